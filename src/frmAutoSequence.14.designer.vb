@@ -1,0 +1,56 @@
+Partial Class frmAutoSequence
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents imgMultiPowerDelete As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerClear As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerAdd As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerSave As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerOpen As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents txtInstructions As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents lblStepLoadFilename As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblStepPowerFilename As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents pnlLoadConfig As System.Windows.Forms.Panel
+    Friend WithEvents imgLoadOK As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lblCombinedLoad As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents imgExtLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgIntLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents optIntExt As System.Windows.Forms.RadioButton
+    Friend WithEvents optExternal As System.Windows.Forms.RadioButton
+    Friend WithEvents optInternal As System.Windows.Forms.RadioButton
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents pnlLeakageMode As System.Windows.Forms.Panel
+    Friend WithEvents imgLeakage3 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents imgLeakage2 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLeakage1b As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLeakage1a As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgAveraging As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgRange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPulsed As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgDisplayMode As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLeakageSelect As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgShowConnection As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlScreenSelect As System.Windows.Forms.Panel
+    Friend WithEvents imgScreen6 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgScreen5 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgScreen4 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents imgScreen3 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgScreen2 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgScreen1 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlFilterSpeed As System.Windows.Forms.Panel
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents imgFilterSlow As Resco.Controls.OutlookControls.ImageButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmAutoSequence
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblBrirodorHighLimit As System.Windows.Forms.Label
+    Friend WithEvents imgBrirodorSetting As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents cboBrirodorMode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents cboBrirodorType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents imgPrintAutoSequence As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlPrintProgress As System.Windows.Forms.Panel
+    Friend WithEvents lblPrintProgress As System.Windows.Forms.Label
+    Friend WithEvents pgbPrintStatus As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents optStepRfMeasure As System.Windows.Forms.RadioButton
+    Friend WithEvents optStepInstruction As System.Windows.Forms.RadioButton
+    Friend WithEvents optStepTypeCqm As System.Windows.Forms.RadioButton
+    Friend WithEvents optStepLoadCurve As System.Windows.Forms.RadioButton
+    Friend WithEvents imgStepSetup As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlStepRfMeasure As System.Windows.Forms.Panel
+    Friend WithEvents pnlStepLoadCurve As System.Windows.Forms.Panel
+    Friend WithEvents pnlStepCqm As System.Windows.Forms.Panel
+    Friend WithEvents imgCqm As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents chkAllowEdit As System.Windows.Forms.CheckBox
+    Friend WithEvents imgCqmSetupOpen As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents pnlToleranceSelect As System.Windows.Forms.Panel
+    Friend WithEvents optConfigScreen As System.Windows.Forms.RadioButton
+    Friend WithEvents optConfigTolerance As System.Windows.Forms.RadioButton
+    Friend WithEvents lblConfigure As System.Windows.Forms.Label
+    Friend WithEvents imgStepRfMeasureBack As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStepCqmBack As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStepLoadCurveBack As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgDutSetup As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlDutSetup As System.Windows.Forms.Panel
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents imgStepDutBack As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlMenu As System.Windows.Forms.Panel
+    Friend WithEvents imgMenuOpenSequence As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMenuLoadResults As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMenuNewSequence As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents pnlMeasureMentCont As System.Windows.Forms.Panel
+    Friend WithEvents imgHelpCont9 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont8 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont7 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont6 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont5 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont4 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont3 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont2 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont1 As Resco.Controls.OutlookControls.ImageButton
+End Class

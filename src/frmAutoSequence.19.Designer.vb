@@ -1,0 +1,56 @@
+Partial Class frmAutoSequence
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents optCqmAutoSingleNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents optCqmAutoStepNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents optCqmAutoStepAlarm As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents imgCqmAutoStepNum As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoStepOhms As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoStepStop As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoStepStart As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents optCqmAutoStepNum As System.Windows.Forms.RadioButton
+    Friend WithEvents optCqmAutoStepOhms As System.Windows.Forms.RadioButton
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents lblCqmStepListFilename As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents imgCqmAutoDeleteLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoClearList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoAddLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoSaveList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoOpenList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lstCqmAutoList As System.Windows.Forms.ListBox
+    Friend WithEvents optCqmAutoListNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents optCqmAutoListAlarm As System.Windows.Forms.RadioButton
+    Friend WithEvents imgCqmAutoStepTolerance As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAutoListTolerance As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlCqmAutoTolerance As System.Windows.Forms.Panel
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents imgCqmAutoTrip As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents imgCqmAutoLimitLow As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents imgCqmAutoLimitHigh As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents imgCqmAutoToleranceOK As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents pnlCqmDutControl As System.Windows.Forms.Panel
+    Friend WithEvents imgHelpCqmSetup As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlCqmDutModel As System.Windows.Forms.Panel
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents cboCqmBrirodorMan As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCqmBrirodorModel As System.Windows.Forms.ComboBox
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents pnlCqmDutManual As System.Windows.Forms.Panel
+    Friend WithEvents txtCqmDutCommands As System.Windows.Forms.TextBox
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmCQM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents imgOhmsUp As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPercentUp As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPercentDn As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOhmsDown As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPercentChange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqm As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOhmsChange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgZero As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents cmdMain As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOpenCqm As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents pnlCQMConfig As System.Windows.Forms.Panel
+    Friend WithEvents imgCqmDeleteLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmClearList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmAddLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmSaveList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgCqmLoadList As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lstCQMList As System.Windows.Forms.ListBox
+    Friend WithEvents pnlManualCQM As System.Windows.Forms.Panel
+    Friend WithEvents imgAddOpen As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblCQMFilename As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents imgMoveDown As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMoveUp As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents pnlCQMMenu As System.Windows.Forms.Panel
+    Friend WithEvents imgOpenCurveProfile As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgRunDefaultCurve As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgManualCQM As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgConfigureCurve As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents pnlAutoCqm As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents imgStepNext As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStepPrevious As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lstAutoCQM As System.Windows.Forms.ListBox
+    Friend WithEvents lblStepNum As System.Windows.Forms.Label
+    Friend WithEvents imgStartCQM As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlCqmAutoSequence As System.Windows.Forms.Panel
+    Friend WithEvents AdvancedList1 As Resco.Controls.AdvancedList.AdvancedList
+    Friend WithEvents imgNewSequence As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStartAutoSequence As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgInsertStep As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgDeleteStep As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgEditStep As Resco.Controls.OutlookControls.ImageButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmLoadCurve
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents imgStartTest As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerDelete As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerClear As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerAdd As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerSave As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerOpen As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgFirstLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLastLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStepNum As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgStepOhms As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerStepNum As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerStepWatts As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerEnd As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgMultiPowerStart As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgSinglePower As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgContinue As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgAbort As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lblStepLoadFilename As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblStepPowerFilename As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents imgSave As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgView As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLoadFile As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlCurveMenu As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents imgRunDefaultCurve As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgConfigureCurve As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgSaveLoadConfig As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOpenCurveProfile As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlCurveConfig As System.Windows.Forms.Panel
+    Friend WithEvents lblFileName As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents pnlDutSetupManual As System.Windows.Forms.Panel
+    Friend WithEvents cboDutFootSwitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents cboDutSetup As System.Windows.Forms.ComboBox
+    Friend WithEvents cboDutBaudRate As System.Windows.Forms.ComboBox
+    Friend WithEvents lblDutBaudRate As System.Windows.Forms.Label
+    Friend WithEvents chkDutEnableRs232 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblDutCommand As System.Windows.Forms.Label
+    Friend WithEvents txtDutCommand As System.Windows.Forms.TextBox
+    Friend WithEvents imgHelpRs232 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlDutControl As System.Windows.Forms.Panel
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents pnlDutSetupModel As System.Windows.Forms.Panel
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents cboDutOutput As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,161 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmPower
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z9Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z8Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z7Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z6Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z5Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z4Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z3Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z2Cont As System.Windows.Forms.Label
+    Friend WithEvents lblS6Z1Cont As System.Windows.Forms.Label
+    Friend WithEvents imgGraphTissueResponse As Resco.Controls.OutlookControls.ImageButton
+    ''' <summary>
+    ''' Second chart, held apart from CompactChart1. Settings on one do not carry over to the other.
+    ''' </summary>
+    Friend WithEvents chtTissueResponse As Resco.Controls.CompactChart.CompactChart
+    Friend WithEvents lblXaxisLabel As System.Windows.Forms.Label
+    Friend WithEvents imgFootSwitchTrigger As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgFootSwitchConfigure As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlFootSwitchConfig As System.Windows.Forms.Panel
+    Friend WithEvents cboFootSwitchDuration As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents cboFootSwitchSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Also a Forms timer on the UI thread. Setting Enabled to False stops further ticks, but a
+    ''' tick already queued may still be delivered.
+    ''' </summary>
+    Friend WithEvents tmrFootSwitchDeactivate As System.Windows.Forms.Timer
+    Friend WithEvents imgTissueFootSwitch As Resco.Controls.OutlookControls.ImageButton
+    ''' <summary>
+    ''' Same threading rules as the other two timers. All three share the UI thread, so none of
+    ''' their handlers can run at the same time.
+    ''' </summary>
+    Friend WithEvents tmrKeyDelay As System.Windows.Forms.Timer
+    Friend WithEvents pnlDutType As System.Windows.Forms.Panel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents imgDutIsolated As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgDutGndReferenced As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lblRfMeasure As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlMeasureDutType As System.Windows.Forms.Panel
+    Friend WithEvents imgHelpDutType As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents imgOutputGndReferenced As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOutputIsolated As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents lblRfMeasureGnd As System.Windows.Forms.Label
+    Friend WithEvents pctLeakage2NewLB As System.Windows.Forms.PictureBox
+    Friend WithEvents pctLeakage3NewLB As System.Windows.Forms.PictureBox
+
+    ''' <summary>
+    ''' Dim at class level declares a Private field. The array is Nothing until assigned, so
+    ''' indexing it first throws NullReferenceException.
+    ''' </summary>
+    Dim ReadingArray As String()
+    ''' <summary>
+    ''' Two-dimensional array, Nothing until sized. ReDim bounds are inclusive upper bounds, so
+    ''' ReDim ScreenSetting(5, 3) gives 6 by 4 elements.
+    ''' </summary>
+    Public ScreenSetting(,) As Integer
+    ''' <summary>
+    ''' These Public arrays can be read and replaced from outside the form. Each is Nothing until
+    ''' assigned, so code that indexes them must run after they are filled.
+    ''' </summary>
+    Public LeakageCommand() As String
+    Public InputRangeText() As String
+    Public AveragingText() As String
+    Public MeasureText() As String
+    Public LeakageText() As String
+    Public InputRangeCmd() As String
+    Public AveragingCmd() As String
+    Public MeasureModeCmd() As String
+    Public MeasureSettings() As String
+    ''' <summary>
+    ''' Starts at 0 when the form is constructed, so index 0 is the screen in effect before anything
+    ''' sets it.
+    ''' </summary>
+    Public ScreenIndex As Integer
+    ''' <summary>
+    ''' Starts False, so a new form begins out of hold.
+    ''' </summary>
+    Public HoldMode As Boolean
+    ''' <summary>
+    ''' String fields start as Nothing, not as an empty string. Comparing with = "" treats both the
+    ''' same, but calling a method on a Nothing string throws.
+    ''' </summary>
+    Private TempLoad As String
+    ''' <summary>
+    ''' Starts as Nothing. Read it only after it has been set.
+    ''' </summary>
+    Private SourceControl As Control
+    Private SourceID() As String
+    ''' <summary>
+    ''' Nothing until a DataTable is created and assigned.
+    ''' </summary>
+    Private dt As DataTable
+    Private StartPoint As Integer
+    Private SkipNum As Integer
+    Private ReturnedData As String
+    ''' <summary>
+    ''' Long is 64-bit in VB.NET, so the count goes far past Integer.MaxValue (2,147,483,647)
+    ''' without overflowing.
+    ''' </summary>
+    Private NumSamples As Long
+    ''' <summary>
+    ''' Starts False, so the form opens out of lamp-test mode.
+    ''' </summary>
+    Private LampTestMode As Boolean
+    ''' <summary>
+    ''' Integer, starts at 0 until a value is stored.
+    ''' </summary>
+    Private LastTissueCurrent As Integer
+    ''' <summary>
+    ''' Starts False.
+    ''' </summary>
+    Private Range1000 As Boolean
+    ''' <summary>
+    ''' Nothing until assigned, like the other unsized arrays.
+    ''' </summary>
+    Private DataBlock() As String
+    ''' <summary>
+    ''' Long, so an offset past 2,147,483,647 does not overflow. Assigning it to an Integer would
+    ''' overflow beyond that.
+    ''' </summary>
+    Private ReadingOffset As Long
+    ''' <summary>
+    ''' Long as well. A HScrollBar's Maximum is an Integer, so values above Integer.MaxValue
+    ''' overflow when assigned to it.
+    ''' </summary>
+    Private GraphScrollMax As Long
+    ''' <summary>
+    ''' Starts False.
+    ''' </summary>
+    Private FileDataSource As Boolean
+    Private FileDataName As String
+    Private LoadFilename As String
+
+
+    Public PreviousMode As Integer  ' Keep track of the mode we RF leakage coming from
+    ''' <summary>
+    ''' Unsized arrays, Nothing until assigned. Indexing them first throws NullReferenceException.
+    ''' </summary>
+    Public TissueResponse() As String
+    Public HelpText() As String
+
+End Class

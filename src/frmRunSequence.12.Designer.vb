@@ -1,0 +1,56 @@
+Partial Class frmRunSequence
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents imgZero As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOhmsChange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPercentChange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgRunPercentDown As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOhmsDown As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPercentUp As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgOhmsUp As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents imgDisplayMode As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgRange As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgAveraging As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLoad As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgPulsed As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgLeakageSelect As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgShowConnection As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlStepRfMeasureInstructions As System.Windows.Forms.Panel
+    Friend WithEvents txtStepRfMeasureInstructions As System.Windows.Forms.TextBox
+    Friend WithEvents lblStepRfMeasureTitle As System.Windows.Forms.Label
+    Friend WithEvents pnlStepLoadCurveInstructions As System.Windows.Forms.Panel
+    Friend WithEvents txtStepLoadCurveInstructions As System.Windows.Forms.TextBox
+    Friend WithEvents lblStepLoadCurveTitle As System.Windows.Forms.Label
+    Friend WithEvents optStepShowMeter As System.Windows.Forms.RadioButton
+    Friend WithEvents optStepShowText As System.Windows.Forms.RadioButton
+    Friend WithEvents chkStepPass As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents chkStepFail As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgRerunCurve As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlComplete As System.Windows.Forms.Panel
+    Friend WithEvents lblSequenceResults As System.Windows.Forms.Label
+    Friend WithEvents imgSequencePrint As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgSequenceNext As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgSequenceMenu As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgSequenceSave As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgAttach As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents pnlNotes As System.Windows.Forms.Panel
+    Friend WithEvents lblNotesInfo As System.Windows.Forms.Label
+    Friend WithEvents imgNotesClear As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgNotesDone As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtStepNotes As System.Windows.Forms.TextBox
+    Friend WithEvents imgSequenceDoneExit As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents txtRunCqmInstructions As System.Windows.Forms.TextBox
+    Friend WithEvents lblRunCqmTitle As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents pnlPrintProgress As System.Windows.Forms.Panel
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents pgbPrintStatus As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblPrintProgress As System.Windows.Forms.Label
+    Friend WithEvents pnlMeasureMentCont As System.Windows.Forms.Panel
+    Friend WithEvents imgHelpCont9 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont8 As Resco.Controls.OutlookControls.ImageButton
+    Friend WithEvents imgHelpCont7 As Resco.Controls.OutlookControls.ImageButton
+End Class
