@@ -279,7 +279,7 @@ Partial Public Class frmAutoSequence
                 ' Text longer than 45 characters is cut to 41 plus " ...", which is 45 characters
                 ' in total.
                 If Len(SequenceStep(2)) > 45 Then
-                    TmpStepArray(2) = Left$(SequenceStep(2), 41) + " ..."
+                    TmpStepArray(2) = Microsoft.VisualBasic.Left(SequenceStep(2), 41) + " ..."
                 Else
                     TmpStepArray(2) = SequenceStep(2)
                 End If

@@ -174,10 +174,5 @@ Partial Public Class frmAutoSequence
     ''' release the old one.
     ''' </summary>
     Private PrintGraphics As Drawing.Graphics
-    Dim cyPhysPage As Int32
-    Dim cxOff As Int32
-    Dim cyOff As Int32
-    Dim yOffset As Int32
-    Dim cxyInch As Int32
 
 End Class

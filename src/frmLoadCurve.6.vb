@@ -428,4 +428,14 @@ abort1:
     End Sub
 
 
+    Private Sub SetPowerLevel(ByVal power As String)
+    End Sub
+
+    Private Function GetPowerMeasurement(ByVal power As String, ByVal load As String) As String
+        Return ""
+    End Function
+
+    Private Sub SendViperScript()
+    End Sub
+
 End Class

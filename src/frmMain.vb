@@ -168,4 +168,34 @@ Partial Public Class frmMain
     Public ForceTriad_3_8_PM_Filename As String
 #End Region
 
+    Public Delegate Sub ProcessComoDelegate()
+    Public Delegate Sub ProcessTerminalDelegate(ByVal text As String)
+    Public Delegate Sub AddMessage(ByVal message As String)
+
+    ''' <summary>The value of SystemMode for each screen: the main screen is 0.</summary>
+    Public Enum Mode
+        Main = 0
+    End Enum
+
+    ''' <summary>True while code fills controls: sounds are silent and handlers skip their side effects.</summary>
+    Public MuteSounds As Boolean
+
+    Public Function BrirodorWrite(ByVal cmd As String) As String
+        Return ""
+    End Function
+
+    Public Function ReadBuffer(ByVal cmd As String, ByVal length As Integer, ByVal flag As Boolean) As String
+        Return ""
+    End Function
+
+    Public Function DutWrite(ByVal cmd As String, ByVal waitReply As Boolean) As String
+        Return ""
+    End Function
+
+    Public Sub SetLoadValue(ByVal ohms As String)
+    End Sub
+
+    Public Sub OpenProfile(ByVal name As String)
+    End Sub
+
 End Class

@@ -214,10 +214,10 @@ Partial Public Class frmRunSequence
             ' An empty field gets a rule to write on instead of text. The rules end at fixed 3.9
             ' and 7.25 inches, while their start points are measured from cxOff.
             If frmMain.fDutInfo.txtDutManuf.Text = "" Then
-                PrintGraphics.DrawLine(penHeaderF, cxOff + 1.2 * cxyInch, yOffset, 3.9 * cxyInch, yOffset)
+                PrintGraphics.DrawLine(penHeaderF, CSng(cxOff + 1.2 * cxyInch), yOffset, CSng(3.9 * cxyInch), yOffset)
             End If
             If frmMain.fDutInfo.txtDutIdNumber.Text = "" Then
-                PrintGraphics.DrawLine(penHeaderF, cxOff + 4.5 * cxyInch, yOffset, 7.25 * cxyInch, yOffset)
+                PrintGraphics.DrawLine(penHeaderF, CSng(cxOff + 4.5 * cxyInch), yOffset, CSng(7.25 * cxyInch), yOffset)
             End If
             yOffset = yOffset + lineHeight * 0.75
 
@@ -241,10 +241,10 @@ Partial Public Class frmRunSequence
             'Increment yaxis, draw line, increment yaxis
             yOffset = yOffset + lineHeight * 1.25
             If frmMain.fDutInfo.txtDutModel.Text = "" Then
-                PrintGraphics.DrawLine(penHeaderF, cxOff + 1.2 * cxyInch, yOffset, 3.9 * cxyInch, yOffset)
+                PrintGraphics.DrawLine(penHeaderF, CSng(cxOff + 1.2 * cxyInch), yOffset, CSng(3.9 * cxyInch), yOffset)
             End If
             If frmMain.fDutInfo.txtDutSerialNum.Text = "" Then
-                PrintGraphics.DrawLine(penHeaderF, cxOff + 4.5 * cxyInch, yOffset, 7.25 * cxyInch, yOffset)
+                PrintGraphics.DrawLine(penHeaderF, CSng(cxOff + 4.5 * cxyInch), yOffset, CSng(7.25 * cxyInch), yOffset)
             End If
 
             yOffset = yOffset + lineHeight * 0.75
@@ -275,7 +275,7 @@ Partial Public Class frmRunSequence
                 'Increment yaxis, Draw Line, increment yaxis
                 yOffset = yOffset + lineHeight * 1.25
                 penHeaderF = New Pen(Color.Black, (1 * cxyInch) / 95)
-                PrintGraphics.DrawLine(penHeaderF, cxOff + 1.2 * cxyInch, yOffset, 3.9 * cxyInch, yOffset)
+                PrintGraphics.DrawLine(penHeaderF, CSng(cxOff + 1.2 * cxyInch), yOffset, CSng(3.9 * cxyInch), yOffset)
 
                 yOffset = yOffset + lineHeight * 0.75
             End If

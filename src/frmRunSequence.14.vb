@@ -35,4 +35,26 @@ Partial Public Class frmRunSequence
 
 #End Region
 
+    Public Sub ShowTestResults()
+    End Sub
+
+    Private Function GetRfMeasurement() As String()
+        Return Split(frmMain.BrirodorWrite("Read:ALL?"), ",")
+    End Function
+
+    Private Sub imgStartCurve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub UpdateLoadValue()
+    End Sub
+
+    Private Sub UpdateLoadConfig()
+    End Sub
+
+    Private Sub UpdateMeasureMode()
+    End Sub
+
+    Private Sub ConfigureDORLERIAGenerator()
+    End Sub
+
 End Class

@@ -130,7 +130,6 @@ Partial Public Class frmTools
     ''' <summary>
     ''' These are the standard well-known ports, used when a server runs on its default port.
     ''' </summary>
-    Private Const INTERNET_DEFAULT_FTP_PORT As Int32 = 21
     Private Const INTERNET_DEFAULT_HTTP_PORT As Int32 = 80
     ''' <summary>
     ''' The service value tells InternetConnectW which protocol to use. FTP is 1 and HTTP is 3;

@@ -1,0 +1,3 @@
+Public Class frmTransferFiles
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmWarning
+
+End Class
