@@ -170,7 +170,7 @@ Namespace Resco.Controls.AdvancedList
 
         Public Sub New()
             DataRows = New RowCollection(Me)
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
+            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
         End Sub
 
         Public Property HeaderRow As HeaderRow

@@ -1,0 +1,46 @@
+''' <summary>
+''' The running program as the tests see it: the main screen's default instance (the one every
+''' screen calls frmMain), started once, and the message pump the screens' timers and dialogs need.
+''' </summary>
+Public Module Program
+
+    ''' <summary>The program's main screen, started as Sub Main starts it (shown, its Load run).</summary>
+    Public Function Main() As frmMain
+        Dim f As frmMain = Global.MILATRO.My.MyProject.Forms.frmMain
+        If Not f.Visible Then
+            f.Show()
+            Pump(100)
+        End If
+        Return f
+    End Function
+
+    ''' <summary>Runs the message loop for a while, so timers tick and screens paint.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>
+    ''' Runs answer on the first visible form of type T that opens within the next seconds: the way
+    ''' a test answers a modal dialog that the code under test is about to show.
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal seconds As Integer = 10)
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If TypeOf f Is T AndAlso f.Visible Then
+                                          poll.Stop()
+                                          answer(DirectCast(f, T))
+                                          Return
+                                      End If
+                                  Next
+                                  If Date.Now > until Then poll.Stop()
+                              End Sub
+        poll.Start()
+    End Sub
+
+End Module
