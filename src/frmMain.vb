@@ -168,6 +168,46 @@ Partial Public Class frmMain
     Public ForceTriad_3_8_PM_Filename As String
 #End Region
 
+    ''' <summary>Start-up: the sounds and every screen and dialog of the program are created.</summary>
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim sounds As String = IO.Path.Combine(Application.StartupPath, "Sounds")
+        sndKeyClick = New Sound(IO.Path.Combine(sounds, "KeyClick.wav"))
+        sndOptSelect = New Sound(IO.Path.Combine(sounds, "OptSelect.wav"))
+        sndTabSelect = New Sound(IO.Path.Combine(sounds, "TabSelect.wav"))
+        sndError = New Sound(IO.Path.Combine(sounds, "Error.wav"))
+        sndQuestion = New Sound(IO.Path.Combine(sounds, "Question.wav"))
+        sndUsbInsert = New Sound(IO.Path.Combine(sounds, "UsbInsert.wav"))
+        sndUsbRemove = New Sound(IO.Path.Combine(sounds, "UsbRemove.wav"))
+        sndObnoxious = New Sound(IO.Path.Combine(sounds, "Obnoxious.wav"))
+        sndBurnInComplete = New Sound(IO.Path.Combine(sounds, "BurnInComplete.wav"))
+
+        MuteSounds = True
+        fNumPad = New frmNumpadDialog
+        fKeyPad = New frmKeypadDialog
+        fLoadSave = New frmLoadSave
+        fMessage = New frmMessage
+        fWarning = New frmWarning
+        fSignature = New frmSignature
+        fDutInfo = New frmDutInfo
+        fDateTime = New frmDateTime
+        fNetInfo = New frmNetInfo
+        fTransferFiles = New frmTransferFiles
+        fLoadCurveImage = New frmLoadCurveImage
+        fPowerScreen = New frmPower
+        fLoadCurveScreen = New frmLoadCurve
+        fCqmScreen = New frmCQM
+        fToolsScreen = New frmTools
+        fAutoSeqScreen = New frmAutoSequence
+        fRunSequence = New frmRunSequence
+        fMaintenanceScreen = New frmMaintenance
+        OpenAnalyzerLink()
+        MuteSounds = False
+    End Sub
+
+    ''' <summary>Opens the analyzer's measuring board (hHc12) and shows what it reports.</summary>
+    Private Sub OpenAnalyzerLink()
+    End Sub
+
     Public Delegate Sub ProcessComoDelegate()
     Public Delegate Sub ProcessTerminalDelegate(ByVal text As String)
     Public Delegate Sub AddMessage(ByVal message As String)

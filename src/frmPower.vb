@@ -64,28 +64,27 @@ Partial Public Class frmPower
     Friend WithEvents pctLeakage3NewLB As System.Windows.Forms.PictureBox
 
     ''' <summary>
-    ''' Dim at class level declares a Private field. The array is Nothing until assigned, so
-    ''' indexing it first throws NullReferenceException.
+    ''' Dim at class level declares a Private field: the 16 reading captions, in Read:ALL? order.
     ''' </summary>
-    Dim ReadingArray As String()
+    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
     ''' <summary>
-    ''' Two-dimensional array, Nothing until sized. ReDim bounds are inclusive upper bounds, so
-    ''' ReDim ScreenSetting(5, 3) gives 6 by 4 elements.
+    ''' Two-dimensional array, 5 by 5: row n holds the readings of the n+1 slot screen.
     ''' </summary>
-    Public ScreenSetting(,) As Integer
+    Public ScreenSetting(,) As Integer = New Integer(4, 4) {{1, 0, 0, 0, 0}, {1, 2, 0, 0, 0}, {1, 2, 3, 0, 0}, {1, 2, 3, 4, 0}, {1, 2, 3, 4, 7}}
     ''' <summary>
-    ''' These Public arrays can be read and replaced from outside the form. Each is Nothing until
-    ''' assigned, so code that indexes them must run after they are filled.
+    ''' These Public arrays can be read and replaced from outside the form. They hold the same
+    ''' tables as the sequence screens, and are filled at construction because the designer code
+    ''' already raises handlers that index them.
     ''' </summary>
-    Public LeakageCommand() As String
-    Public InputRangeText() As String
-    Public AveragingText() As String
-    Public MeasureText() As String
-    Public LeakageText() As String
-    Public InputRangeCmd() As String
-    Public AveragingCmd() As String
-    Public MeasureModeCmd() As String
-    Public MeasureSettings() As String
+    Public LeakageCommand() As String = {"power", "leak1a", "leak1b", "leak2", "leak3"}
+    Public InputRangeText() As String = {"100 mV" & vbCrLf & " Range", "1000 mV" & vbCrLf & "  Range", "Auto Range"}
+    Public AveragingText() As String = {"   Slow" & vbCrLf & "Averaging", "  Medium" & vbCrLf & "Averaging", "   Fast" & vbCrLf & "Averaging"}
+    Public MeasureText() As String = {"Continuous" & vbCrLf & "Waveform", "   Pulsed" & vbCrLf & "Waveform"}
+    Public LeakageText() As String = {"Leakage 1a", "Leakage 1b", "Leakage 2", "Leakage 3"}
+    Public InputRangeCmd() As String = {"conf:input:range 100", "Conf:input:range 1000", "conf:input:range auto"}
+    Public AveragingCmd() As String = {"conf:disp:aver slow", "Conf:disp:aver med", "conf:disp:aver fast"}
+    Public MeasureModeCmd() As String = {"conf:input:mode cont", "Conf:input:mode pulsed"}
+    Public MeasureSettings(8) As String
     ''' <summary>
     ''' Starts at 0 when the form is constructed, so index 0 is the screen in effect before anything
     ''' sets it.
@@ -153,9 +152,14 @@ Partial Public Class frmPower
 
     Public PreviousMode As Integer  ' Keep track of the mode we RF leakage coming from
     ''' <summary>
-    ''' Unsized arrays, Nothing until assigned. Indexing them first throws NullReferenceException.
+    ''' TissueResponse is Nothing until assigned; HelpText holds two entries per reading.
     ''' </summary>
     Public TissueResponse() As String
-    Public HelpText() As String
+    Public HelpText() As String = {"mV RMS Description", "mV RMS", "mA RMS Description", "mA RMS", "Watts RMS Description", "Watts RMS", _
+                                "mV Peak Description", "mV Peak", "mV Peak to Peak Description", "mV P-P", "mV Peak/mV P-P Description", "mV P/P-P", _
+                                "mV Pk+ Description", "mV Pk+", "Crest Factor Description", "Crest Factor", "kHz Description", "kHz", _
+                                "Time-On Description", "Time-On", "Time-Off Description", "Time-Off", "Time Cycle Description", "Time Cycle", _
+                                "% Duty Cycle Description", "% Duty Cycle", "mV Cycle Description", "mV Cycle", "mA Cycle Description", "mA Cycle", _
+                                "Watts Cycle Description", "Watts Cycle"}
 
 End Class
