@@ -11,6 +11,7 @@ Public Class frmDateTime
 
     Private Sub imgInsertCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgInsertCancel.Click
         frmMain.sndKeyClick.Play()
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
@@ -18,6 +19,7 @@ Public Class frmDateTime
         frmMain.sndKeyClick.Play()
         SetDateTimeInfo()
         ' Values are saved before the tools screen is shown. Cancel skips this and writes nothing.
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
@@ -57,7 +59,7 @@ Public Class frmDateTime
             End If
         Next
         ' Retrieve Current System Registry Setting for AutoDST
-        rkey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Clock")
+        rkey = Registry.LocalMachine.CreateSubKey("Software\Microsoft\Clock")
         ' Update the Auto-Adjust for Daylight Savings Time
         If rkey.GetValue("AutoDST") = 1 Then
             ' Only a stored value of 1 checks the box. chkAutoDST is hidden, so whatever is read
@@ -102,7 +104,7 @@ Public Class frmDateTime
             Next
         End If
         ' Open the Registry Key
-        rkey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Clock", True)
+        rkey = Registry.LocalMachine.CreateSubKey("Software\Microsoft\Clock")
         ' Update the Registry AutoDST Value
         If chkAutoDST.Checked = True Then
             rkey.SetValue("AutoDST", 1)
@@ -116,9 +118,9 @@ Public Class frmDateTime
         ' Set the New Date and Time
         OpenNETCF.WindowsCE.DateTimeHelper.LocalTime = CDate(strDate & " " & strTime)
         ' Now Retrieve the Top Labels and Update Them With The New Time and Date
-        frmMain.lblTime.Text = Format(Now, "h:mm tt")
-        ' Now and Today are read after LocalTime has been set, so the labels show the new value.
-        frmMain.lblDate.Text = Format(Today, "MM/dd/yyyy")
+        frmMain.lblTime.Text = Format(OpenNETCF.WindowsCE.DateTimeHelper.LocalTime, "h:mm tt")
+        ' The clock is read after LocalTime has been set, so the labels show the new value.
+        frmMain.lblDate.Text = Format(OpenNETCF.WindowsCE.DateTimeHelper.LocalTime, "MM/dd/yyyy")
         ' Also Tell the User Must Cycle Power
         If TimeZoneChanged = True Then
             frmMain.sndQuestion.Play()

@@ -13,6 +13,7 @@ Public Class frmNetInfo
     ''' </summary>
     Private Sub imgClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.Click
         frmMain.sndKeyClick.Play()
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
@@ -27,9 +28,9 @@ Public Class frmNetInfo
             Dim addr As PhysicalAddress = nic.GetPhysicalAddress
             Dim DnsServerAdds() As String
 
-            ' The key path is built from the adapter name. If that key is missing, OpenSubKey
-            ' returns Nothing and the next registry read throws into the Catch.
-            nicReg = Registry.LocalMachine.OpenSubKey("Comm\" & nic.Name & "\Parms\TCPIP", True)
+            ' The key path is built from the adapter name; CreateSubKey opens it, or makes it where
+            ' the adapter has never been set up, so the reads below get their defaults.
+            nicReg = Registry.LocalMachine.CreateSubKey("Comm\" & nic.Name & "\Parms\TCPIP")
 
             lblMacAddress.Text = addr.ToString
 
@@ -55,7 +56,7 @@ Public Class frmNetInfo
 
             'Getting Name
 
-            nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
+            nicReg = Registry.LocalMachine.CreateSubKey("Ident")
             ' "MILATRO" is shown when Ident has no Name value.
             txtNetName.Text = CStr(nicReg.GetValue("Name", "MILATRO"))
 
@@ -108,7 +109,7 @@ Public Class frmNetInfo
         Dim nicReg As RegistryKey
 
         'Getting Ip Address Information
-        nicReg = Registry.LocalMachine.OpenSubKey("Comm\" & nic.Name & "\Parms\TCPIP", True)
+        nicReg = Registry.LocalMachine.CreateSubKey("Comm\" & nic.Name & "\Parms\TCPIP")
 
         Try
             If cboDhcp.SelectedIndex = 1 Then
@@ -132,7 +133,7 @@ Public Class frmNetInfo
             End If
 
             ' The name is saved on OK in both address modes.
-            nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
+            nicReg = Registry.LocalMachine.CreateSubKey("Ident")
             nicReg.SetValue("Name", txtNetName.Text, RegistryValueKind.String)
 
 
@@ -146,6 +147,7 @@ Public Class frmNetInfo
             Exit Sub
         End Try
 
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
@@ -221,7 +223,7 @@ Public Class frmNetInfo
                 Dim nicReg As RegistryKey
                 Dim result As Boolean
 
-                nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
+                nicReg = Registry.LocalMachine.CreateSubKey("Ident")
 
                 'write new name
                 nicReg.SetValue("Name", txtNetName.Text, RegistryValueKind.String)

@@ -22,9 +22,9 @@ Partial Public Class frmTools
         ' The window value is shown with one decimal, so "20" becomes "20.0".
         imgAvgWindow.TextDefault = Format(CDec(frmMain.SystemSetup(4)), "0.0")
 
-        frmMain.BrirodorWrite("syst:aver:fast " & frmMain.SystemSetup(1))
+        frmMain.BrirodorWrite("syst:aver:slow " & frmMain.SystemSetup(1))
         frmMain.BrirodorWrite("syst:aver:medium " & frmMain.SystemSetup(2))
-        frmMain.BrirodorWrite("syst:aver:slow " & frmMain.SystemSetup(3))
+        frmMain.BrirodorWrite("syst:aver:fast " & frmMain.SystemSetup(3))
         frmMain.BrirodorWrite("syst:aver:window " & Format(CDec(frmMain.SystemSetup(4)), "0.0"))
 
         cboStartupScreen.SelectedIndex = frmMain.SystemSetup(5)
@@ -94,8 +94,15 @@ Partial Public Class frmTools
     End Sub
 
     Private Sub imgOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgOpenFile.Click
+        ' Not offered while flash drive access is disabled (Maintenance) or no flash drive is in.
+        If frmMain.FlashDriveDisabled Or Not LookForFlashDrive() Then
+            frmMain.sndError.Play()
+            GalveviaMessageBox.GalveviaMsgbox("USB Flash Drive access is not available.", MsgBoxStyle.OkOnly, "Transfer Files")
+            Exit Sub
+        End If
         frmMain.sndKeyClick.Play()
-        frmTransferFiles.Show()
+        frmMain.fTransferFiles.Show()
+        frmMain.fTransferFiles.RefreshFileList()
     End Sub
 
     Private Sub imgCursor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgCursor.Click

@@ -67,6 +67,7 @@ Partial Public Class frmTools
             frmMain.SystemMode = SystemModes.Measurement
             frmMain.tmrDebounce.Enabled = True
             frmMain.Show()
+            Me.Hide()
         End If
 
     End Sub
@@ -77,7 +78,7 @@ Partial Public Class frmTools
         ' 4 is also the fallback when the CalType value is absent.
         Dim CalType As Long = 4
         Dim MSHkey As Microsoft.Win32.RegistryKey
-        MSHkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Hampshire\CurrentVersion\CalType", True)
+        MSHkey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Hampshire\CurrentVersion\CalType")
         CalType = MSHkey.GetValue("CalType", 4)
         ' Any stored value other than 3, 4, 7 or 20 leaves all four options as they were.
         If CalType = 3 Then optTouchCal3.Checked = True

@@ -88,20 +88,20 @@ Partial Public Class frmTools
             Else
                 frmMain.BrirodorWrite("Cal:calmode on")
                 Select Case frmMain.fMaintenanceScreen.TabControl1.SelectedIndex
-                    Case 0 'main info
+                    Case 0 'Temp
                         'only load and relays need to be updated
                         frmMain.fMaintenanceScreen.imgLoad.TextDefault = Format((frmMain.BrirodorWrite("conf:load:val?") / 10), "0")
                         frmMain.fMaintenanceScreen.lblLoadActual.Text = frmMain.BrirodorWrite("conf:load:actual?")
-                    Case 1 'setup info
-                        'do nothing temp should not change
-                    Case 2 'extended info
-                        'do nothing temp should not change
-                    Case 3 'relays and load
+                    Case 1 'V Cal
+                        'calibration values should not change
+                    Case 2 'Load Cal
+                        'calibration values should not change
+                    Case 3 'Supplies
+                        'read live on the tab
+                    Case 4 'Burn-In
+                        'nothing to refresh
+                    Case 5 'Relays
                         frmMain.fMaintenanceScreen.ReadRelays()
-                    Case 4 'set temperatures
-                        'calibration values should not change
-                    Case 5 'set constant current and power
-                        'calibration values should not change
                 End Select
             End If
 

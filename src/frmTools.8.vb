@@ -260,7 +260,7 @@ Partial Public Class frmTools
         ' The assembly version is reported as the software version.
         lblSoftware.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
         Dim Key As RegistryKey
-        Key = Registry.LocalMachine.OpenSubKey("Ident", True)
+        Key = Registry.LocalMachine.CreateSubKey("Ident")
         lblOsVersion.Text = Key.GetValue("SysVersion", "6.0.0")
         pnlFirmwareVersion.Visible = True
         If frmMain.tmrSysTime.Enabled = True Then

@@ -397,7 +397,7 @@ Partial Public Class frmTools
         If optTouchCal20.Checked Then lCalType = 20
 
         ' CalType is written before hcecal.exe is started.
-        rTouch = Registry.LocalMachine.OpenSubKey("Software\Hampshire\CurrentVersion\CalType", True)
+        rTouch = Registry.LocalMachine.CreateSubKey("Software\Hampshire\CurrentVersion\CalType")
         rTouch.SetValue("CalType", lCalType, RegistryValueKind.DWord)
 
         pnlCalibrateOptions.Visible = False
