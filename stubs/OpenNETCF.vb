@@ -96,25 +96,32 @@ Namespace OpenNETCF.WindowsCE
             Zone = z
         End Sub
 
+        ''' <summary>The offset from UTC and the zone's name, e.g. "(UTC-05:00) America/New_York".</summary>
         Public ReadOnly Property DisplayName As String
             Get
-                Return If(Zone Is Nothing, "", Zone.DisplayName)
+                If Zone Is Nothing Then Return ""
+                Return "(UTC" & If(Zone.BaseUtcOffset < TimeSpan.Zero, "-", "+") & Zone.BaseUtcOffset.ToString("hh\:mm") & ") " & Zone.Id
             End Get
         End Property
 
+        ''' <summary>The zone's own name: this machine's zone names are unique where their abbreviations are not.</summary>
         Public ReadOnly Property StandardName As String
             Get
-                Return If(Zone Is Nothing, "", Zone.StandardName)
+                Return If(Zone Is Nothing, "", Zone.Id)
             End Get
         End Property
     End Class
 
+    ''' <summary>This machine's time zones, the one the program's clock is set to among them.</summary>
     Public Class TimeZoneCollection
         Inherits Collection(Of TimeZoneInformation)
 
         Public Sub Initialize()
+            Dim zones As New List(Of TimeZoneInfo)(TimeZoneInfo.GetSystemTimeZones())
+            If Not zones.Exists(Function(z) z.Id = DateTimeHelper.Zone.Id) Then zones.Add(DateTimeHelper.Zone)
+            zones.Sort(Function(a, b) If(a.BaseUtcOffset = b.BaseUtcOffset, String.CompareOrdinal(a.Id, b.Id), a.BaseUtcOffset.CompareTo(b.BaseUtcOffset)))
             Clear()
-            For Each z As TimeZoneInfo In TimeZoneInfo.GetSystemTimeZones()
+            For Each z As TimeZoneInfo In zones
                 Add(New TimeZoneInformation(z))
             Next
         End Sub
@@ -124,6 +131,12 @@ Namespace OpenNETCF.WindowsCE
     Public Class DateTimeHelper
         Private Shared mZone As TimeZoneInfo = TimeZoneInfo.Local
         Private Shared mOffset As TimeSpan = TimeSpan.Zero
+
+        Friend Shared ReadOnly Property Zone As TimeZoneInfo
+            Get
+                Return mZone
+            End Get
+        End Property
 
         Public Shared Property LocalTime As Date
             Get
@@ -175,7 +188,8 @@ Namespace OpenNETCF.Net.NetworkInformation
         Public Shared Function GetAllNetworkInterfaces() As NetworkInterface()
             Dim list As New List(Of NetworkInterface)
             For Each n As System.Net.NetworkInformation.NetworkInterface In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
-                If n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback Then list.Add(New NetworkInterface(n))
+                ' The adapters bound to TCP/IP, as the device lists them.
+                If n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback AndAlso n.Supports(System.Net.NetworkInformation.NetworkInterfaceComponent.IPv4) Then list.Add(New NetworkInterface(n))
             Next
             Return list.ToArray()
         End Function
