@@ -121,15 +121,12 @@ Public Class frmNetInfo
 
             Else
                 ' The values are written as one-element REG_MULTI_SZ arrays, under the same names
-                ' that RefreshAdapterInfo reads.
-                Dim IpAddress(0) As String
+                ' that RefreshAdapterInfo reads; each gets its own array, as Mono's registry keeps
+                ' the array it is given rather than a copy.
                 nicReg.SetValue("EnableDHCP", 0, RegistryValueKind.DWord)
-                IpAddress(0) = txtIpAddress.Text
-                nicReg.SetValue("IpAddress", IpAddress, RegistryValueKind.MultiString)
-                IpAddress(0) = txtSubnetMask.Text
-                nicReg.SetValue("SubNetMask", IpAddress, RegistryValueKind.MultiString)
-                IpAddress(0) = txtGateWay.Text
-                nicReg.SetValue("DefaultGateway", IpAddress, RegistryValueKind.MultiString)
+                nicReg.SetValue("IpAddress", New String() {txtIpAddress.Text}, RegistryValueKind.MultiString)
+                nicReg.SetValue("SubNetMask", New String() {txtSubnetMask.Text}, RegistryValueKind.MultiString)
+                nicReg.SetValue("DefaultGateway", New String() {txtGateWay.Text}, RegistryValueKind.MultiString)
             End If
 
             ' The name is saved on OK in both address modes.
