@@ -25,7 +25,7 @@ Partial Public Class frmAutoSequence
         PageNumber = 1
 
         'Display the print dialog to get the user settings
-        RegKey = Registry.CurrentUser.OpenSubKey("\ControlPanel\Volume", True)
+        RegKey = Registry.CurrentUser.CreateSubKey("ControlPanel\Volume")
         ' The key is opened writable so "Screen" can be set back to 0 on both exit paths.
         RegKey.SetValue("Screen", 1)
         ' The setup struct is filled here, passed to CreatePrinterDC, and released by
@@ -416,7 +416,7 @@ Partial Public Class frmAutoSequence
                                     Dim CommandArray() As String
                                     ' The command list is Chr(3)-separated and padded to five
                                     ' entries so index 0 exists. Only the first entry is printed.
-                                    CommandArray = Split(SequenceStep(23), Chr(3))
+                                    CommandArray = Split(TempArray(23), Chr(3))
 
                                     If UBound(CommandArray) < 4 Then
                                         ReDim Preserve CommandArray(4)
@@ -622,7 +622,7 @@ Partial Public Class frmAutoSequence
                                     PrintGraphics.DrawString(ThisString, PrintFont, PrintBrush, cxOff, yOffset)
 
                                     Dim CommandArray() As String
-                                    CommandArray = Split(SequenceStep(23), Chr(3))
+                                    CommandArray = Split(TempArray(23), Chr(3))
 
                                     If UBound(CommandArray) < 4 Then
                                         ReDim Preserve CommandArray(4)

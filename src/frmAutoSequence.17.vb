@@ -499,10 +499,10 @@ Partial Public Class frmAutoSequence
                         End If
                         Dim fbout() As String
 
-                        ' Power steps keep their feedback settings in field 24, not field 16 as
-                        ' load steps do. Here field 16 is the total watt step count, so field
-                        ' indexes mean different things for each step type.
+                        ' Field 24 of a load curve holds the meter's range, mode and filter; the
+                        ' curve reads forward power, so a missing reading item is Watts RMS.
                         fbout = Split(strTemp(24), ",")
+                        If UBound(fbout) < 3 Then ReDim Preserve fbout(3) : fbout(3) = 2
                         s = "Output: "
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
                         ' fbout(3) indexes ReadingArray.

@@ -23,9 +23,9 @@ Partial Public Class frmRunSequence
         Dim hFontPrev As IntPtr
         Dim result As Integer
         Dim PSD_Settings As PAGESETUPDLGSTRUCT = New GalveviaUsbPrint.Drawing.PAGESETUPDLGSTRUCT
-        ' The key must already exist under the current user. It is opened writable, with the
-        ' second argument True, because the value is written here and again on every exit.
-        Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("\ControlPanel\Volume", True)
+        ' The key is created when missing and opened writable, because the value is written here
+        ' and again on every exit.
+        Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("ControlPanel\Volume")
         ' Set to 1 for the length of the print job. Every exit sets it back to 0: the dialog
         ' failure path before the Try does it itself, and every path through the Try relies on the
         ' Finally block.
@@ -789,8 +789,9 @@ Partial Public Class frmRunSequence
                         'Split the output string to read each of the items. This section may need to be modified 
                         'if a new DUT/button table is created.
                         Dim TestCodeArray As String() = Split(PrintTestSummary(24), ",")
-                        ' For a load curve the output codes come from field 24, not field 16, and
-                        ' item 3 indexes ReadingArray.
+                        ' Field 24 of a load curve holds the meter's range, mode and filter; the
+                        ' curve reads forward power, so a missing reading item 3 is Watts RMS.
+                        If UBound(TestCodeArray) < 3 Then ReDim Preserve TestCodeArray(3) : TestCodeArray(3) = 2
                         PrintString = "Output: "
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                         PrintString = ReadingArray(TestCodeArray(3))

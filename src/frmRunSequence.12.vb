@@ -792,12 +792,14 @@ Partial Public Class frmRunSequence
                         'Add Measurments
 
                         StepMeasure = Split(strChart(24), ",")
+                        ' Field 24 of a load curve holds the meter's range, mode and filter; the
+                        ' curve reads forward power, so a missing reading item is Watts RMS.
+                        If UBound(StepMeasure) < 3 Then ReDim Preserve StepMeasure(3) : StepMeasure(3) = 2
 
                         s = "Output: "
                         Page.Canvas.DrawText(s, f, Nothing, brush, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
 
-                        ' The fourth comma value of field 24 indexes ReadingArray. Field 24 must
-                        ' hold at least four values.
+                        ' The fourth comma value of field 24 indexes ReadingArray.
                         s = ReadingArray(StepMeasure(3))
                         Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (1.5 * cxyInch), yOffset, 0, PDFTextAlign.TopLeft)
 
