@@ -48,14 +48,18 @@ Public Class PrintTests
         Return shown
     End Function
 
-    ''' <summary>Taps a print button of a screen (shown unless Nothing), OK in the printer dialog; the pages printed.</summary>
-    Private Shared Function Print(ByVal screen As Form, ByVal button As Resco.Controls.OutlookControls.ImageButton) As String()
+    ''' <summary>
+    ''' Taps a print button of a screen (shown unless Nothing), answers the printer dialog (OK unless
+    ''' told otherwise) and returns the pages printed.
+    ''' </summary>
+    Private Shared Function Print(ByVal screen As Form, ByVal button As Resco.Controls.OutlookControls.ImageButton, _
+                                  Optional ByVal answer As Action(Of GalveviaUsbPrint.Drawing.PrinterDialog) = Nothing) As String()
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Dim oldFolder As String = GalveviaUsbPrint.Drawing.Printing.PagesFolder
         GalveviaUsbPrint.Drawing.Printing.PagesFolder = Folder
         Try
             If screen IsNot Nothing Then screen.Show()
-            Program.WhenShown(Of GalveviaUsbPrint.Drawing.PrinterDialog)(Sub(d) d.btnOK.PerformClick())
+            Program.WhenShown(If(answer, Sub(d) d.btnOK.PerformClick()))
             Assert.Equal("", Messages(Sub() button.PerformClick()))
         Finally
             GalveviaUsbPrint.Drawing.Printing.PagesFolder = oldFolder
@@ -143,25 +147,15 @@ Public Class PrintTests
     Public Sub CancelInThePrinterDialogPrintsNothing()
         Dim editor As frmAutoSequence = Program.Main().fAutoSeqScreen
         editor.AutoSequence = Sequence()
-        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
-        Dim oldFolder As String = GalveviaUsbPrint.Drawing.Printing.PagesFolder
-        GalveviaUsbPrint.Drawing.Printing.PagesFolder = Folder
+        Dim volume As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("ControlPanel\Volume")
         Dim screenWhileAsked As Object = Nothing
-        Try
-            editor.Show()
-            Program.WhenShown(Of GalveviaUsbPrint.Drawing.PrinterDialog)(Sub(d)
-                                                                             screenWhileAsked = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ControlPanel\Volume").GetValue("Screen")
-                                                                             d.btnCancel.PerformClick()
-                                                                         End Sub)
-            Assert.Equal("", Messages(Sub() editor.imgSequencePrint.PerformClick()))
-        Finally
-            GalveviaUsbPrint.Drawing.Printing.PagesFolder = oldFolder
-            editor.Hide()
-            Program.Main().Show()
-        End Try
+        Dim pages As String() = Print(editor, editor.imgSequencePrint, Sub(d)
+                                                                           screenWhileAsked = volume.GetValue("Screen")
+                                                                           d.btnCancel.PerformClick()
+                                                                       End Sub)
+        Assert.Empty(pages)
         Assert.Equal(1, screenWhileAsked)
-        Assert.Equal(0, Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ControlPanel\Volume").GetValue("Screen"))
-        Assert.Empty(Directory.GetFiles(Folder))
+        Assert.Equal(0, volume.GetValue("Screen"))
     End Sub
 
     <Fact>
