@@ -158,7 +158,10 @@ Namespace GalveviaUsbPrint.Drawing
             Dim dc As PrinterDC = DCs(hdc)
             dc.PageCount += 1
             dc.PageGraphics.Flush()
-            dc.Page.Save(IO.Path.Combine(PagesFolder, dc.JobName & "_Page" & dc.PageCount & ".png"), System.Drawing.Imaging.ImageFormat.Png)
+            ' Through a managed stream: MONO_IOMAP maps the \Hard Disk\ path there, not in libgdiplus.
+            Using f As New IO.FileStream(IO.Path.Combine(PagesFolder, dc.JobName & "_Page" & dc.PageCount & ".png"), IO.FileMode.Create)
+                dc.Page.Save(f, System.Drawing.Imaging.ImageFormat.Png)
+            End Using
             Return 1
         End Function
 

@@ -4,7 +4,9 @@
 ''' </summary>
 Public Class PrintTests
 
-    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "PrintTests")
+    ' The tests' own printer folder and PDF files, in the program's style of path (MONO_IOMAP).
+    Private Const Folder As String = "\Hard Disk\BRIRODOR-2400\Printer\PrintTests"
+    Private Const Pdf As String = "\Hard Disk\BRIRODOR-2400\Data\PrintTests.pdf"
 
     ' A sequence as the editor stores it: an instruction, an RF measurement triggered over RS-232 and
     ' a load curve (30 fields each, Chr(1) between them).
@@ -74,7 +76,7 @@ Public Class PrintTests
     ''' <summary>Whether a printed page holds this left-aligned text in the reports' 10-point font, pixel for pixel.</summary>
     Private Shared Function Shows(ByVal pageFile As String, ByVal text As String, Optional ByVal style As Drawing.FontStyle = Drawing.FontStyle.Regular) As Boolean
         Dim page As Integer(), pageWidth As Integer, stamp As Integer(), stampWidth As Integer
-        Using bmp As New Drawing.Bitmap(pageFile)
+        Using png As FileStream = File.OpenRead(pageFile), bmp As New Drawing.Bitmap(png)
             page = Pixels(bmp) : pageWidth = bmp.Width
         End Using
         Using bmp As New Drawing.Bitmap(400, 40), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp), _
@@ -162,8 +164,7 @@ Public Class PrintTests
     Public Sub EditorSavesTheSequenceAsPdf()
         Dim f As frmMain = Program.Main()
         Dim editor As frmAutoSequence = f.fAutoSeqScreen
-        Dim pdf As String = Path.Combine(Path.GetTempPath(), "PrintTests.pdf")
-        File.Delete(pdf)
+        File.Delete(Pdf)
         ' frmLoadSave is still a skeleton on this branch: its filter list is filled here.
         If f.fLoadSave.cboPdfFilter.Items.Count = 0 Then f.fLoadSave.cboPdfFilter.Items.AddRange(New Object() {"PDF", "Sequence"})
         editor.AutoSequence = Sequence()
@@ -172,7 +173,7 @@ Public Class PrintTests
         Try
             editor.Show()
             Program.WhenShown(Of frmLoadSave)(Sub(d)
-                                                  d.FullFilename = pdf
+                                                  d.FullFilename = Pdf
                                                   d.cboPdfFilter.SelectedIndex = 0
                                                   d.DialogResult = DialogResult.OK
                                               End Sub)
@@ -182,7 +183,7 @@ Public Class PrintTests
             editor.Hide()
             f.Show()
         End Try
-        Dim text As String = PdfText(pdf)
+        Dim text As String = PdfText(Pdf)
         Assert.Contains("PrintTests", text)
         Assert.Contains("Bipolar output check", text)
         Assert.Contains("SETPOWER 40", text)
@@ -203,13 +204,12 @@ Public Class PrintTests
     <Fact>
     Public Sub RunnerSavesTheResultsAsPdf()
         Dim f As frmMain = Program.Main()
-        Dim pdf As String = Path.Combine(Path.GetTempPath(), "PrintTestsResults.pdf")
-        File.Delete(pdf)
+        File.Delete(Pdf)
         SetResults(f)
-        f.fLoadSave.FullFilename = pdf
+        f.fLoadSave.FullFilename = Pdf
         ' The runner's Load stops on this branch (its screen is issue 10's), so it is not shown.
         Assert.Equal("", Messages(Sub() f.fRunSequence.imgSequencePdfDetails.PerformClick()))
-        Dim text As String = PdfText(pdf)
+        Dim text As String = PdfText(Pdf)
         Assert.Contains("41.5 W", text)
         Assert.Contains("Failed", text)
         Assert.Contains("Passed", text)
