@@ -17,6 +17,167 @@ Partial Public Class frmMain
         Application.Run(frmMain)
     End Sub
 
+    ''' <summary>
+    ''' Shows the main screen and brings it to the front: every screen returns with frmMain.Show()
+    ''' and stays open behind it.
+    ''' </summary>
+    Public Shadows Sub Show()
+        MyBase.Show()
+        BringToFront()
+    End Sub
+
+    ''' <summary>Once the main screen is up, the start-up screen of the profile is opened.</summary>
+    Private Sub tmrLoadProfile_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLoadProfile.Tick
+        tmrLoadProfile.Enabled = False
+        ' SystemSetup(5) is the start-up screen: 0 main, 1 RF measure, 2 leakage, 3 load curves,
+        ' 4 sequence, 5 CQM.
+        Select Case CInt(SystemSetup(5))
+            Case 1 : cmdShowPower_Click(cmdShowPower, e)
+            Case 2 : cmdShowPower_Click(imgLeakage, e)
+            Case 3 : imgPowerCurve_Click(imgPowerCurve, e)
+            Case 4 : imgAutoSequence_Click(imgAutoSequence, e)
+            Case 5 : imgCqm_Click(imgCqm, e)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Measure opens frmPower in RF measure mode (SystemMode 1), Leakage in leakage mode (SystemMode 2)
+    ''' with the stored leakage test selected.
+    ''' </summary>
+    Private Sub cmdShowPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowPower.Click, imgLeakage.Click
+        ' Taps right after a screen has returned are ignored (tmrDebounce).
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        If sender Is imgLeakage Then SystemMode = 2 Else SystemMode = 1
+        fPowerScreen.Show()
+        fPowerScreen.BringToFront()
+        fPowerScreen.lblRfMeasure.Visible = (SystemMode = 1)
+        fPowerScreen.imgLeakageSelect.Visible = (SystemMode = 2)
+        If SystemMode = 2 Then fPowerScreen.imgLeakageSelect.TextDefault = fPowerScreen.LeakageText(CInt(SystemSetup(14)))
+        fPowerScreen.UpdateMeasureMode()
+        fPowerScreen.tmrRead.Enabled = True
+        MuteSounds = False
+    End Sub
+
+    Private Sub imgPowerCurve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgPowerCurve.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        fLoadCurveScreen.Show()
+        fLoadCurveScreen.BringToFront()
+    End Sub
+
+    Private Sub imgAutoSequence_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAutoSequence.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        fAutoSeqScreen.Show()
+        fAutoSeqScreen.BringToFront()
+    End Sub
+
+    Private Sub imgCqm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgCqm.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        fCqmScreen.Show()
+        fCqmScreen.BringToFront()
+    End Sub
+
+    Private Sub imgTools_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgTools.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        fToolsScreen.Show()
+        fToolsScreen.BringToFront()
+    End Sub
+
+    Private Sub tmrDebounce_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrDebounce.Tick
+        tmrDebounce.Enabled = False
+    End Sub
+
+    Private Sub imgAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAbout.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        pnlAbout.Visible = True
+    End Sub
+
+    Private Sub imgBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBack.Click
+        sndKeyClick.Play()
+        pnlAbout.Visible = False
+    End Sub
+
+    ''' <summary>The faults panel lists AlmMessage with AlmStatus, one row each.</summary>
+    Private Sub imgWarning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgWarning.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        UpdateFaultList()
+        pnlErrors.Visible = True
+    End Sub
+
+    Private Sub UpdateFaultList()
+        Dim i As Integer
+        lstErrors.DataRows.Clear()
+        For i = 0 To UBound(AlmMessage)
+            lstErrors.DataRows.Add(New Resco.Controls.AdvancedList.Row(0, 0, -1, -1, New String() {AlmMessage(i), AlmStatus(i)}))
+        Next
+    End Sub
+
+    ''' <summary>Drops the faults whose status is "Cleared"; the active ones stay listed.</summary>
+    Private Sub imgWarningReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgWarningReset.Click
+        Dim i As Integer
+        Dim k As Integer = 0
+        sndKeyClick.Play()
+        For i = 0 To UBound(AlmMessage)
+            If AlmStatus(i) <> "Cleared" Then
+                AlmMessage(k) = AlmMessage(i)
+                AlmStatus(k) = AlmStatus(i)
+                k += 1
+            End If
+        Next
+        ReDim Preserve AlmMessage(k - 1)
+        ReDim Preserve AlmStatus(k - 1)
+        UpdateFaultList()
+    End Sub
+
+    Private Sub imgHideErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgHideErrors.Click
+        sndKeyClick.Play()
+        pnlErrors.Visible = False
+    End Sub
+
+    ''' <summary>The clock shows the program's own time (set in Tools, Set Time and Date).</summary>
+    Private Sub tmrSysTime_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSysTime.Tick
+        lblTime.Text = Format(OpenNETCF.WindowsCE.DateTimeHelper.LocalTime, "h:mm tt")
+        lblDate.Text = Format(OpenNETCF.WindowsCE.DateTimeHelper.LocalTime, "MM/dd/yyyy")
+    End Sub
+
+    ''' <summary>
+    ''' The ForceTriad script choice: the default script of the program, or a script file in
+    ''' \Configuration (ScriptFilename) that the sequence runner downloads instead.
+    ''' </summary>
+    Private Sub cmdSetupScript_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetupScript.Click
+        If tmrDebounce.Enabled Then Exit Sub
+        sndKeyClick.Play()
+        txtScriptFileName.Text = ScriptFilename
+        pnlScriptSetup.Visible = True
+    End Sub
+
+    Private Sub imgScriptBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgScriptBrowse.Click
+        sndKeyClick.Play()
+        fLoadSave.lblLoadSaveTitle.Text = "Select Script File"
+        fLoadSave.FileType = ".txt"
+        fLoadSave.lblPath.Text = "\Configuration"
+        fLoadSave.StartPath = "\Configuration"
+        fLoadSave.RootPath = "\Hard Disk\BRIRODOR-2400"
+        fLoadSave.LastPath = fLoadSave.StartPath
+        fLoadSave.UpdateFileList()
+        If fLoadSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtScriptFileName.Text = Replace(fLoadSave.FullFilename, "\Hard Disk\BRIRODOR-2400\Configuration\", "")
+        End If
+        fLoadSave.Hide()
+    End Sub
+
+    Private Sub imgScriptOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgScriptOK.Click
+        sndKeyClick.Play()
+        ScriptFilename = txtScriptFileName.Text
+        pnlScriptSetup.Visible = False
+    End Sub
+
 #Region " windows API functions "
     Public m_hPort As Integer
     Public hHc12 As Integer
@@ -170,6 +331,11 @@ Partial Public Class frmMain
 
     ''' <summary>Start-up: the sounds and every screen and dialog of the program are created.</summary>
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Numbers and dates are read and written as on the device (en-US).
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = Thread.CurrentThread.CurrentCulture
+        Dim Key As RegistryKey
+        Dim Profile As String
         Dim sounds As String = IO.Path.Combine(Application.StartupPath, "Sounds")
         sndKeyClick = New Sound(IO.Path.Combine(sounds, "KeyClick.wav"))
         sndOptSelect = New Sound(IO.Path.Combine(sounds, "OptSelect.wav"))
@@ -182,6 +348,15 @@ Partial Public Class frmMain
         sndBurnInComplete = New Sound(IO.Path.Combine(sounds, "BurnInComplete.wav"))
 
         MuteSounds = True
+        Me.Width = 320
+        Me.Height = 240
+        pnlAbout.Left = 6 : pnlAbout.Top = 54
+        pnlErrors.Left = 0 : pnlErrors.Top = 0
+        pnlScriptSetup.Left = 0 : pnlScriptSetup.Top = 0
+        lblDate.Location = lblCalDue.Location
+        AlmMessage = New String() {}
+        AlmStatus = New String() {}
+
         fNumPad = New frmNumpadDialog
         fKeyPad = New frmKeypadDialog
         fLoadSave = New frmLoadSave
@@ -201,6 +376,36 @@ Partial Public Class frmMain
         fRunSequence = New frmRunSequence
         fMaintenanceScreen = New frmMaintenance
         OpenAnalyzerLink()
+
+        ' The device's settings; a value never stored keeps its default.
+        AccessCode = fMaintenanceScreen.imgAccessCode.TextDefault
+        LoadImpedanceTable = New String() {"0,0"}
+        Key = Registry.LocalMachine.OpenSubKey("Software\SyraLor")
+        If Key IsNot Nothing Then
+            AccessCode = Key.GetValue("AccessCode", AccessCode)
+            FlashDriveDisabled = Key.GetValue("FlashDriveDisabled", "False")
+            LoadImpedanceMode = Key.GetValue("ImpedanceMode", "False")
+            LoadImpedanceTable = Key.GetValue("ImpedanceTable", LoadImpedanceTable)
+            LB_Generation = Key.GetValue("LB_Generation", 0)
+            Key.Close()
+        End If
+        ForceTriad_3_5_PM_Filename = "\Hard Disk\BRIRODOR-2400\Configuration\PM\Triad_3_5.seq"
+        ForceTriad_3_6_PM_Filename = "\Hard Disk\BRIRODOR-2400\Configuration\PM\Triad_3_6.seq"
+        ForceTriad_3_8_PM_Filename = "\Hard Disk\BRIRODOR-2400\Configuration\PM\Triad_3_8.seq"
+        ScriptFilename = ""
+
+        ' The stored profile, or the defaults when there is none.
+        Profile = Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "")
+        If Profile <> "" AndAlso IO.File.Exists("\Hard Disk\BRIRODOR-2400\Configuration\" & Profile & ".pfl") Then
+            OpenProfile(Profile)
+        Else
+            fToolsScreen.imgProfileDefault_Click(sender, e)
+        End If
+
+        tmrSysTime_Tick(sender, e)
+        tmrSysTime.Enabled = True
+        ' The start-up screen follows once the main screen is shown.
+        tmrLoadProfile.Enabled = True
         MuteSounds = False
     End Sub
 
@@ -236,6 +441,19 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub OpenProfile(ByVal name As String)
+        ' \Configuration\name.pfl as the Tools profile save writes it: title, versions, the last
+        ' index, then one value a line. It goes into SystemSetup and is applied as the defaults are.
+        Dim i As Integer
+        Using instance As New IO.StreamReader("\Hard Disk\BRIRODOR-2400\Configuration\" & name & ".pfl")
+            instance.ReadLine()
+            instance.ReadLine()
+            ReDim SystemSetup(CInt(instance.ReadLine()))
+            For i = 0 To UBound(SystemSetup)
+                SystemSetup(i) = instance.ReadLine()
+            Next
+        End Using
+        fToolsScreen.txtProfileName.Text = name
+        fToolsScreen.ApplyProfile()
     End Sub
 
 End Class

@@ -5,16 +5,27 @@ Partial Public Class frmTools
 
     Private Const INTERNET_DEFAULT_FTP_PORT As Integer = 21
 
-    Private Sub imgProfileDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgProfileDefault.Click
+    Friend Sub imgProfileDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgProfileDefault.Click
         frmMain.sndKeyClick.Play()
         txtProfileName.Text = "Default"
-        ' MuteSounds stays True across the control and instrument updates below. It is cleared
-        ' before the volume is set.
-        frmMain.MuteSounds = True
 
         ' Defaults for all 31 setup fields. Index 0 is the volume (7). Indexes 1-4 feed the
         ' averaging captions and commands below. Index 5 is the startup screen list position (0).
         frmMain.SystemSetup = {"7", "150", "15", "4", "20", "0", "200", "0", "0", "0", "2", "1", "1", "0", "0", "200", "0", "0", "0", "2", "1", "1", "0", "0", "0", "0", "0", "0", "0", "0", "0"}
+
+        ' Clears the stored profile name in the registry.
+        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "", Microsoft.Win32.RegistryValueKind.String)
+        ApplyProfile()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the profile in frmMain.SystemSetup on the System Setup page and sends its averaging
+    ''' to the analyzer: the defaults above, or a profile that frmMain.OpenProfile has read.
+    ''' </summary>
+    Public Sub ApplyProfile()
+        ' MuteSounds stays True across the control and instrument updates below. It is cleared
+        ' before the volume is set.
+        frmMain.MuteSounds = True
 
         imgAvgSlow.TextDefault = frmMain.SystemSetup(1)
         imgAvgMedium.TextDefault = frmMain.SystemSetup(2)
@@ -30,8 +41,6 @@ Partial Public Class frmTools
         cboStartupScreen.SelectedIndex = frmMain.SystemSetup(5)
         frmMain.MuteSounds = False
 
-        ' Clears the stored profile name in the registry.
-        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "", Microsoft.Win32.RegistryValueKind.String)
         nudVolume.Value = CDec(frmMain.SystemSetup(0))
         ' Cleared last, after every control has been updated.
         SaveNeeded = False
