@@ -74,9 +74,10 @@ Partial Public Class frmPower
     ''' <summary>
     ''' These Public arrays can be read and replaced from outside the form. They hold the same
     ''' tables as the sequence screens, and are filled at construction because the designer code
-    ''' already raises handlers that index them.
+    ''' already raises handlers that index them. LeakageCommand has no power entry here: the
+    ''' leakage buttons' Tag (0 to 3) indexes it and LeakageText alike.
     ''' </summary>
-    Public LeakageCommand() As String = {"power", "leak1a", "leak1b", "leak2", "leak3"}
+    Public LeakageCommand() As String = {"leak1a", "leak1b", "leak2", "leak3"}
     Public InputRangeText() As String = {"100 mV" & vbCrLf & " Range", "1000 mV" & vbCrLf & "  Range", "Auto Range"}
     Public AveragingText() As String = {"   Slow" & vbCrLf & "Averaging", "  Medium" & vbCrLf & "Averaging", "   Fast" & vbCrLf & "Averaging"}
     Public MeasureText() As String = {"Continuous" & vbCrLf & "Waveform", "   Pulsed" & vbCrLf & "Waveform"}

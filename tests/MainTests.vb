@@ -49,6 +49,7 @@ Public Class MainTests
         Assert.False(main.fToolsScreen.SaveNeeded)
         main.fToolsScreen.imgProfileDefault_Click(Nothing, EventArgs.Empty)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", If(stored, ""))
+        File.Delete("\Hard Disk\BRIRODOR-2400\Configuration\Issue4Start.pfl")
     End Sub
 
     <Fact>
