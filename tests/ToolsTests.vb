@@ -15,7 +15,7 @@ Public Class ToolsTests
         While m.tmrDebounce.Enabled AndAlso Date.Now < until
             Program.Pump(50)
         End While
-        m.imgTools.PerformClick() : If Not m.fToolsScreen.Visible Then m.fToolsScreen.Show() 'TEMP
+        m.imgTools.PerformClick()
         Program.Pump(200)
         Return m.fToolsScreen
     End Function
