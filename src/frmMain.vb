@@ -228,9 +228,55 @@ Partial Public Class frmMain
         Return ""
     End Function
 
+    ''' <summary>
+    ''' Writes one command line to the generator under test on comBRIRODOR, which the caller has
+    ''' opened at the generator's baud rate. With waitReply the input is emptied first and the
+    ''' reply returned: what arrives within a second, read until the line has been quiet for
+    ''' 100 ms (prompt included); "" when nothing comes.
+    ''' </summary>
     Public Function DutWrite(ByVal cmd As String, ByVal waitReply As Boolean) As String
-        Return ""
+        Dim reply As String = ""
+        If waitReply Then comBRIRODOR.DiscardInBuffer()
+        comBRIRODOR.Write(cmd & vbNewLine)
+        If waitReply Then
+            Dim quiet As Date = Now.AddSeconds(1)
+            Do While Now < quiet
+                Thread.Sleep(20)
+                If comBRIRODOR.BytesToRead > 0 Then
+                    reply = reply & comBRIRODOR.ReadExisting()
+                    quiet = Now.AddMilliseconds(100)
+                End If
+            Loop
+        End If
+        Return reply
     End Function
+
+    ''' <summary>
+    ''' Mono's SerialPort never raises DataReceived, so this pool-thread timer calls the receive
+    ''' handler every 100 ms as well.
+    ''' </summary>
+    Private tmrDutReceive As New System.Threading.Timer(New TimerCallback(AddressOf comBRIRODOR_DataReceived), Nothing, 100, 100)
+
+    ''' <summary>
+    ''' The terminal's receive path: while TerminalMode, what comBRIRODOR received is handed to
+    ''' the UI thread through myProcessTerminalSub and added to the Tools terminal. It runs on a
+    ''' worker thread, where an exception would end the program, so a port closed meanwhile is
+    ''' left for the next call.
+    ''' </summary>
+    Private Sub comBRIRODOR_DataReceived() Handles comBRIRODOR.DataReceived
+        Try
+            If Not TerminalMode OrElse comBRIRODOR.BytesToRead = 0 Then Exit Sub
+            comBRIRODORInputString = comBRIRODOR.ReadExisting()
+            If myProcessTerminalSub Is Nothing Then myProcessTerminalSub = AddressOf ProcessTerminal
+            BeginInvoke(myProcessTerminalSub, comBRIRODORInputString)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ProcessTerminal(ByVal text As String)
+        fToolsScreen.TerminalData = fToolsScreen.TerminalData & text
+        fToolsScreen.txtTerminal.AppendText(text)
+    End Sub
 
     Public Sub SetLoadValue(ByVal ohms As String)
     End Sub
