@@ -206,6 +206,24 @@ Partial Public Class frmMain
 
     ''' <summary>Opens the analyzer's measuring board (hHc12) and shows what it reports.</summary>
     Private Sub OpenAnalyzerLink()
+        D2XX_mod.FT_Open(0, hHc12)
+        strFirmware = BrirodorWrite("syst:ver?")
+        ' The assembly version is reported as the software version.
+        strSoftware = System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
+        ' Registry.GetValue gives Nothing when the Ident key itself is missing.
+        strOsVersion = Registry.GetValue("HKEY_LOCAL_MACHINE\Ident", "SysVersion", "6.0.0")
+        If strOsVersion Is Nothing Then strOsVersion = "6.0.0"
+        strSerialNumber = BrirodorWrite("cal:set_serial_number?")
+        lblFirmware.Text = strFirmware : fToolsScreen.lblFirmware.Text = strFirmware
+        lblSoftware.Text = strSoftware : fToolsScreen.lblSoftware.Text = strSoftware
+        lblOsVersion.Text = strOsVersion : fToolsScreen.lblOsVersion.Text = strOsVersion
+        lblSerialNumber.Text = strSerialNumber : fToolsScreen.lblSerialNumber.Text = strSerialNumber
+        ' The board keeps the date as "M,dd,yyyy"; the labels show the same fields with slashes.
+        Dim tempDate As String = Replace(BrirodorWrite("cal:set_caldate?"), ",", "/")
+        If IsDate(tempDate) Then
+            lblCalDueDate.Text = Format(CDate(tempDate), "M/dd/yyyy")
+            lblCalDue.Text = "Cal Due: " & lblCalDueDate.Text
+        End If
     End Sub
 
     Public Delegate Sub ProcessComoDelegate()
@@ -220,19 +238,91 @@ Partial Public Class frmMain
     ''' <summary>True while code fills controls: sounds are silent and handlers skip their side effects.</summary>
     Public MuteSounds As Boolean
 
+    ''' <summary>
+    ''' Sends one command line (cmd and CR) to the analyzer's board on hHc12, with ComoActive raised
+    ''' during the exchange. A query (ending in "?") returns the reply line without its CR, or ""
+    ''' when none comes within a second; any other command returns "".
+    ''' </summary>
     Public Function BrirodorWrite(ByVal cmd As String) As String
-        Return ""
+        ComoActive = True
+        Try
+            If Not SendToBoard(cmd) OrElse Not cmd.EndsWith("?") Then Return ""
+            Return ReadFromBoard(-1)
+        Finally
+            ComoActive = False
+        End Try
     End Function
 
+    ''' <summary>
+    ''' Sends cmd and returns the length raw bytes of the reply (fewer when they do not come within a
+    ''' second), one character per byte as Chr gives it, so that Asc gives each byte back. Every
+    ''' caller passes flag True.
+    ''' </summary>
     Public Function ReadBuffer(ByVal cmd As String, ByVal length As Integer, ByVal flag As Boolean) As String
-        Return ""
+        ComoActive = True
+        Try
+            If Not SendToBoard(cmd) Then Return ""
+            Return ReadFromBoard(length)
+        Finally
+            ComoActive = False
+        End Try
+    End Function
+
+    Private Function SendToBoard(ByVal cmd As String) As Boolean
+        Dim DataToWrite() As Byte = System.Text.Encoding.ASCII.GetBytes(cmd & vbCr)
+        Dim BytesWritten As Integer
+        D2XX_mod.FT_Purge(hHc12, D2XX_mod.D2XX_constants.FT_PURGE_TX Or D2XX_mod.D2XX_constants.FT_PURGE_RX)
+        Return D2XX_mod.FT_Write(hHc12, DataToWrite, DataToWrite.Length, BytesWritten) = D2XX_mod.FT_STATUS.FT_OK
+    End Function
+
+    ''' <summary>Reads length bytes from the board, or one CR-ended line when length is negative.</summary>
+    Private Function ReadFromBoard(ByVal length As Integer) As String
+        Dim RxBytes(255) As Byte
+        Dim RxBytesRead, ftdiQueueStatus, ftdiTxQueue, ftdiEvent As Integer
+        Dim RxData As New System.Text.StringBuilder
+        Dim TicksLast As Integer = System.Environment.TickCount And &H7FFFFFFF
+        Do While RxData.Length <> length AndAlso (System.Environment.TickCount And &H7FFFFFFF) - TicksLast < 1000
+            D2XX_mod.FT_GetStatus(hHc12, ftdiQueueStatus, ftdiTxQueue, ftdiEvent)
+            If ftdiQueueStatus > 0 Then
+                If length >= 0 Then ftdiQueueStatus = Math.Min(ftdiQueueStatus, length - RxData.Length)
+                D2XX_mod.FT_Read(hHc12, RxBytes, Math.Min(ftdiQueueStatus, RxBytes.Length), RxBytesRead)
+                For i As Integer = 0 To RxBytesRead - 1
+                    If length < 0 AndAlso RxBytes(i) = 13 Then Return RxData.ToString
+                    RxData.Append(Chr(RxBytes(i)))
+                Next
+            Else
+                Thread.Sleep(1)
+            End If
+        Loop
+        Return If(length < 0, "", RxData.ToString)
     End Function
 
     Public Function DutWrite(ByVal cmd As String, ByVal waitReply As Boolean) As String
         Return ""
     End Function
 
+    ''' <summary>
+    ''' Sets the analyzer's internal load. In LoadImpedanceMode the value is an impedance: the
+    ''' resistance sent is interpolated between the LoadImpedanceTable rows ("ohms,impedance") around
+    ''' it, or along the nearest two rows beyond the table's ends.
+    ''' </summary>
     Public Sub SetLoadValue(ByVal ohms As String)
+        If LoadImpedanceMode AndAlso LoadImpedanceTable IsNot Nothing AndAlso UBound(LoadImpedanceTable) > 0 Then
+            Dim Rows As New SortedList(Of Double, Double)
+            For Each Row As String In LoadImpedanceTable
+                Dim Pair() As String = Split(Row, ",")
+                If UBound(Pair) > 0 AndAlso Not Rows.ContainsKey(Val(Pair(1))) Then Rows.Add(Val(Pair(1)), Val(Pair(0)))
+            Next
+            If Rows.Count > 1 Then
+                Dim Z As Double = Val(ohms)
+                Dim i As Integer = 1
+                Do While i < Rows.Count - 1 AndAlso Rows.Keys(i) < Z
+                    i += 1
+                Loop
+                ohms = Format(Rows.Values(i - 1) + (Z - Rows.Keys(i - 1)) * (Rows.Values(i) - Rows.Values(i - 1)) / (Rows.Keys(i) - Rows.Keys(i - 1)), "0")
+            End If
+        End If
+        BrirodorWrite("conf:load:val " & ohms)
     End Sub
 
     Public Sub OpenProfile(ByVal name As String)
