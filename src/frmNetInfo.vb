@@ -228,7 +228,12 @@ Public Class frmNetInfo
                 nicReg.Flush()
 
                 'Rebooting the device
-                result = CBool(KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing))
+                Try
+                    result = CBool(KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing))
+                Catch ex As Exception
+                    ' The reboot is the CE kernel's (README); the name is already stored.
+                    GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, , "Rename System")
+                End Try
 
             Else
                 frmMain.sndKeyClick.Play()

@@ -91,7 +91,11 @@ Partial Public Class frmTools
     Private Sub imgShowWeb_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles imgShowWeb.Click
         frmMain.sndKeyClick.Play()
 
-        System.Diagnostics.Process.Start("iesample.exe", "www.cyderix.com")
+        Try
+            System.Diagnostics.Process.Start("iesample.exe", "www.cyderix.com")
+        Catch ex As Exception
+            GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Go To Internet")
+        End Try
     End Sub
 
     Private Sub imgExit_Click(ByVal Sender As Object, ByVal e As EventArgs)
@@ -227,30 +231,34 @@ Partial Public Class frmTools
             txtNetworkConnected.Text = "yes"
             Refresh()
             Thread.Sleep(200)
-            ' Opens Internet handle
-            hOpen = InternetOpenW(strUrl, 1, vbNullString, vbNullString, 0)
-            ' Exiting here skips the final test, so imgUpdate keeps whatever visibility it had
-            ' before.
-            If hOpen = 1 Then Exit Sub
-            ' Opens a connection to a web site
-            hConnection = InternetConnectW(hOpen, "www.microsoft.com", INTERNET_DEFAULT_HTTP_PORT, _
-                              vbNullString, vbNullString, INTERNET_SERVICE_HTTP, 0, 0)
-            ' Reaching a well-known web server is taken as proof of internet access. The update
-            ' server is only tried after that succeeds.
-            If hConnection <> 0 Then
-                txtInternetReachable.Text = "yes"
-                lblFtpUpdateStatus.Text = "Contacting FTP Server, Please Wait"
-                lblFtpUpdateStatus.Visible = True
-                Refresh()
-                hConnection = InternetConnectW(hOpen, "ftp.welteria.com", INTERNET_DEFAULT_FTP_PORT, _
-                              "Anonymous", "mail@not.sent", INTERNET_SERVICE_FTP, 0, 0)
+            Try
+                ' Opens Internet handle
+                hOpen = InternetOpenW(strUrl, 1, vbNullString, vbNullString, 0)
+                ' Exiting here skips the final test, so imgUpdate keeps whatever visibility it had
+                ' before.
+                If hOpen = 1 Then Exit Sub
+                ' Opens a connection to a web site
+                hConnection = InternetConnectW(hOpen, "www.microsoft.com", INTERNET_DEFAULT_HTTP_PORT, _
+                                  vbNullString, vbNullString, INTERNET_SERVICE_HTTP, 0, 0)
+                ' Reaching a well-known web server is taken as proof of internet access. The update
+                ' server is only tried after that succeeds.
                 If hConnection <> 0 Then
-                    txtRemoteServerReachable.Text = "yes"
+                    txtInternetReachable.Text = "yes"
+                    lblFtpUpdateStatus.Text = "Contacting FTP Server, Please Wait"
+                    lblFtpUpdateStatus.Visible = True
+                    Refresh()
+                    hConnection = InternetConnectW(hOpen, "ftp.welteria.com", INTERNET_DEFAULT_FTP_PORT, _
+                                  "Anonymous", "mail@not.sent", INTERNET_SERVICE_FTP, 0, 0)
+                    If hConnection <> 0 Then
+                        txtRemoteServerReachable.Text = "yes"
+                    End If
+                    lblFtpUpdateStatus.Visible = False
+                    Refresh()
                 End If
-                lblFtpUpdateStatus.Visible = False
-                Refresh()
-            End If
-            intReturn = InternetCloseHandle(hOpen)
+                intReturn = InternetCloseHandle(hOpen)
+            Catch ex As Exception
+                ' No WinInet on this host (README): the internet and the update server stay "no".
+            End Try
         End If
         ' The update button appears only when all three checks read "yes".
         If txtNetworkConnected.Text = "yes" And txtInternetReachable.Text = "yes" And txtRemoteServerReachable.Text = "yes" Then

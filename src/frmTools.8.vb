@@ -410,9 +410,10 @@ Partial Public Class frmTools
                                 End If
                             Loop Until InStr(RxData, "*") > 0
                         End If
+                        ' Only the lines sent are counted, as nLinesToWrite counts them, so the bar ends at 100.
+                        nLinesWritten += 1
+                        pgbUpdateStatus.Value = (nLinesWritten / nLinesToWrite) * 100
                     End If
-                    nLinesWritten += 1
-                    pgbUpdateStatus.Value = (nLinesWritten / nLinesToWrite) * 100
                 Loop While objLine IsNot Nothing
                 Sr.Close()
             End Using

@@ -39,6 +39,81 @@ Public Class ToolsTests
         Return Function() text
     End Function
 
+    ''' <summary>Enters text on the number pad that is about to open, then Enter.</summary>
+    Private Shared Sub NumPad(ByVal text As String)
+        Program.WhenShown(Of frmNumpadDialog)(Sub(p)
+                                                  p.txtNumPad.Text = text
+                                                  p.imgNumPadEnter.PerformClick()
+                                              End Sub)
+    End Sub
+
+    ''' <summary>An S-record: type, count, the bytes given (address and data), checksum.</summary>
+    Private Shared Function SRecord(ByVal type As Char, ByVal bytes() As Byte) As String
+        Dim all As New List(Of Byte) From {CByte(bytes.Length + 1)}
+        all.AddRange(bytes)
+        Dim sum As Integer = 0
+        For Each b As Byte In all
+            sum += b
+        Next
+        all.Add(CByte((Not sum) And &HFF))
+        Return "S" & type & BitConverter.ToString(all.ToArray()).Replace("-", "")
+    End Function
+
+    ''' <summary>A firmware image whose S0 header names the version it reports once flashed.</summary>
+    Private Shared Sub WriteFirmware(ByVal file As String, ByVal version As String)
+        Dim header As New List(Of Byte) From {0, 0}
+        header.AddRange(Text.Encoding.ASCII.GetBytes(version))
+        IO.File.WriteAllLines(file, {SRecord("0"c, header.ToArray()), SRecord("1"c, {&H10, 0, 1, 2, 3, 4}), SRecord("1"c, {&H10, 4, 5, 6, 7, 8}), SRecord("9"c, {0, 0})})
+    End Sub
+
+    ''' <summary>Flashes the board back to version (the tests share one board).</summary>
+    Private Shared Sub FlashBack(ByVal version As String)
+        Dim file As String = "\Hard Disk\BRIRODOR-2400\Updates\tools12_back.s19"
+        WriteFirmware(file, version)
+        Milatro.fToolsScreen.UpdateFlash(file)
+        IO.File.Delete(file)
+    End Sub
+
+    ''' <summary>An FTP server on this machine (Debian's python3-pyftpdlib, anonymous), reached through MILATRO_FTP_SERVER.</summary>
+    Private Class LocalFtpServer
+        Implements IDisposable
+
+        Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "Ftp" & Guid.NewGuid().ToString("N"))
+        Private ReadOnly Server As Process
+
+        Public Sub New()
+            Directory.CreateDirectory(Folder)
+            Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            free.Start()
+            Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+            free.Stop()
+            Dim info As New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & port & " -d """ & Folder & """")
+            info.UseShellExecute = False
+            info.RedirectStandardError = True
+            Server = Process.Start(info)
+            AddHandler Server.ErrorDataReceived, Sub(sender, e)
+                                                 End Sub
+            Server.BeginErrorReadLine()
+            Environment.SetEnvironmentVariable("MILATRO_FTP_SERVER", "127.0.0.1:" & port)
+            Assert.True(DutLink.WaitFor(Function()
+                                            Try
+                                                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                                                    Return True
+                                                End Using
+                                            Catch ex As Net.Sockets.SocketException
+                                                Return False
+                                            End Try
+                                        End Function))
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Environment.SetEnvironmentVariable("MILATRO_FTP_SERVER", Nothing)
+            If Not Server.HasExited Then Server.Kill()
+            Server.WaitForExit()
+            Directory.Delete(Folder, True)
+        End Sub
+    End Class
+
     <Fact>
     Public Sub PageButtonsSwitchBetweenTheTwoPagesOfTools()
         Dim t As frmTools = OpenTools()
@@ -213,6 +288,231 @@ Public Class ToolsTests
         Assert.Contains(If(Milatro.CursorVisible, "Hide", "Show"), t.imgCursor.TextDefault)
         t.imgCursor.PerformClick()
         Assert.Equal(was, Milatro.CursorVisible)
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub SystemSetupSendsAveragingToTheAnalyzerAndKeepsVolumeAndStartupScreen()
+        Dim t As frmTools = OpenTools()
+        Dim before() As String = CType(Milatro.SystemSetup.Clone(), String())
+        t.imgMeasConfig.PerformClick()
+        Assert.True(t.pnlSetupDisplay.Visible)
+        Try
+            NumPad("120")
+            t.imgAvgSlow.PerformClick()
+            Assert.Equal("120", Milatro.SystemSetup(1))
+            Assert.Equal("120", Milatro.BrirodorWrite("syst:aver:slow?"))
+            NumPad("9")
+            t.imgAvgFast.PerformClick()
+            Assert.Equal("9", Milatro.SystemSetup(3))
+            Assert.Equal("9", Milatro.BrirodorWrite("syst:aver:fast?"))
+            t.nudVolume.Value = 4
+            Assert.Equal(286331153L * 6, Sound.Volume)
+            t.cboStartupScreen.SelectedIndex = 3
+            Assert.Equal("3", Milatro.SystemSetup(5))
+
+            Dim title As String = Nothing
+            Program.WhenShown(Of GalveviaMessageBox)(Sub(b)
+                                                          title = b.Text
+                                                          b.imgOKonly.PerformClick()
+                                                      End Sub)
+            t.imgHelpSlow.PerformClick()
+            Assert.Equal("Slow Filter Setting", title)
+
+            Dim question As Func(Of String) = Answer("imgNo")
+            t.cmdMain.PerformClick()
+            Assert.Contains("have not been saved", question())
+            Assert.False(t.pnlSetupDisplay.Visible)
+        Finally
+            Milatro.SystemSetup = before
+            t.ApplyProfile()
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub DefaultProfileSendsEachAveragingToItsOwnSetting()
+        Dim t As frmTools = OpenTools()
+        Dim before() As String = CType(Milatro.SystemSetup.Clone(), String())
+        Dim profile As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "")
+        t.imgMeasConfig.PerformClick()
+        Try
+            t.imgProfileDefault.PerformClick()
+            Assert.Equal("150", Milatro.BrirodorWrite("syst:aver:slow?"))
+            Assert.Equal("15", Milatro.BrirodorWrite("syst:aver:medium?"))
+            Assert.Equal("4", Milatro.BrirodorWrite("syst:aver:fast?"))
+            Assert.Equal("20.0", Milatro.BrirodorWrite("syst:aver:window?"))
+            Assert.Equal("150", t.imgAvgSlow.TextDefault)
+            Assert.Equal("4", t.imgAvgFast.TextDefault)
+        Finally
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", If(profile, ""))
+            Milatro.SystemSetup = before
+            t.ApplyProfile()
+        End Try
+        t.cmdMain.PerformClick()
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub SystemVersionShowsWhatTheBoardAndTheProgramReport()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Assert.True(t.pnlFirmwareVersion.Visible)
+        Assert.Equal(Milatro.BrirodorWrite("syst:ver?"), t.lblFirmware.Text)
+        Assert.Equal(GetType(frmMain).Assembly.GetName().Version.ToString(), t.lblSoftware.Text)
+        Assert.Equal("6.0.0", t.lblOsVersion.Text)
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub FtpUpdateDownloadsNewerFirmwareAndFlashesIt()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Dim original As String = t.lblFirmware.Text
+        Dim version As String = original & "-ftp"
+        Dim name As String = original & "_" & Guid.NewGuid().ToString("N") & ".s19"
+        Using server As New LocalFtpServer()
+            Dim folder As String = Path.Combine(server.Folder, "Flash_Programming/Flash_Programs/Customer_Folder/BRIRODOR-2400")
+            Directory.CreateDirectory(folder)
+            WriteFirmware(Path.Combine(folder, name), version)
+            t.imgFirmwareUpdate.PerformClick()
+            Assert.True(t.pnlUpdate.Visible)
+            ' The connection check is wininet's (README): it answers for this machine's server.
+            t.Controls.Find("txtRemoteServerReachable", True)(0).Text = "yes"
+            t.imgUpdate.PerformClick()
+            Assert.True(t.pnlFtpUpdate.Visible)
+            Assert.True(t.chkFirmware.Checked)
+            Assert.False(t.chkSoftware.Checked Or t.chkOs.Checked)
+            Try
+                t.imgFtpDoUpdate.PerformClick()
+                Assert.Equal(File.ReadAllText(Path.Combine(folder, name)), File.ReadAllText("\Hard Disk\BRIRODOR-2400\Updates\" & name))
+                Assert.True(File.Exists("\Hard Disk\BRIRODOR-2400\Backup\" & name))
+                Assert.Equal(version, Milatro.BrirodorWrite("syst:ver?"))
+                Assert.Equal(version, t.lblFirmware.Text)
+                Assert.False(t.pnlUpdate.Visible Or t.pnlFtpUpdate.Visible)
+            Finally
+                FlashBack(original)
+                File.Delete("\Hard Disk\BRIRODOR-2400\Updates\" & name)
+                File.Delete("\Hard Disk\BRIRODOR-2400\Backup\" & name)
+            End Try
+        End Using
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub FtpUpdateFindsNothingNewerThanTheRunningVersions()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Using server As New LocalFtpServer()
+            Dim folder As String = Path.Combine(server.Folder, "Flash_Programming/Flash_Programs/Customer_Folder/BRIRODOR-2400")
+            Directory.CreateDirectory(folder)
+            File.WriteAllText(Path.Combine(folder, "BRIRODOR-2400_0-9-0-0.exe"), "older")
+            File.WriteAllText(Path.Combine(folder, "NK_6-0-0.bin"), "same")
+            t.imgFirmwareUpdate.PerformClick()
+            t.Controls.Find("txtRemoteServerReachable", True)(0).Text = "yes"
+            Dim message As Func(Of String) = Answer("imgOKonly")
+            t.imgUpdate.PerformClick()
+            Assert.Contains("No Updates", message())
+            Assert.False(t.pnlFtpUpdate.Visible)
+        End Using
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub RestorePreviousVersionFlashesTheChosenFirmwareBackup()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Dim original As String = t.lblFirmware.Text
+        Dim name As String = "7378_tools12_" & Guid.NewGuid().ToString("N") & ".s19"
+        WriteFirmware("\Hard Disk\BRIRODOR-2400\Backup\" & name, original & "-restored")
+        Try
+            t.imgShowRestore.PerformClick()
+            Assert.True(t.pnlRestore.Visible)
+            Dim row As Integer = -1
+            For i As Integer = 0 To t.alFirmware.DataRows.Count - 1
+                If t.alFirmware.DataRows(i).StringData(0) = name Then row = i
+            Next
+            Assert.NotEqual(-1, row)
+            t.alFirmware.ActiveRowIndex = row
+            t.imgRestore.PerformClick()
+            Assert.Equal(original & "-restored", t.lblFirmware.Text)
+            Assert.False(t.pnlRestore.Visible)
+        Finally
+            FlashBack(original)
+            File.Delete("\Hard Disk\BRIRODOR-2400\Backup\" & name)
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceOpensOnlyWithTheAccessCode()
+        Dim t As frmTools = OpenTools()
+        t.imgPageNext.PerformClick()
+        NumPad(CStr(Milatro.AccessCode + 1))
+        t.imgMaintenance.PerformClick()
+        Assert.False(Milatro.fMaintenanceScreen.Visible)
+        NumPad(CStr(Milatro.AccessCode))
+        t.imgMaintenance.PerformClick()
+        Assert.True(Milatro.fMaintenanceScreen.Visible)
+        Milatro.fMaintenanceScreen.Hide()
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceReopenedOnItsRelaysTabReadsTheRelays()
+        Dim t As frmTools = OpenTools()
+        Dim m As frmMaintenance = Milatro.fMaintenanceScreen
+        NumPad(CStr(Milatro.AccessCode))
+        t.imgMaintenance.PerformClick()
+        m.TabControl1.SelectedIndex = 5
+        m.Hide()
+        Milatro.BrirodorWrite("syst:relay1 " & (256 + 2048))
+        Try
+            NumPad(CStr(Milatro.AccessCode))
+            t.imgMaintenance.PerformClick()
+            Assert.True(m.CheckBox1.Checked)
+            Assert.False(m.CheckBox2.Checked)
+            Assert.True(m.CheckBox3.Checked)
+        Finally
+            Milatro.BrirodorWrite("syst:relay1 0")
+            m.TabControl1.SelectedIndex = 0
+            m.Hide()
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub TerminalSetsTheLoadReadsTheCurrentAndAppliesSerialSettings()
+        Using link As New DutLink()
+            Dim t As frmTools = OpenTools()
+            t.imgTerminalShow.PerformClick()
+            Try
+                Assert.True(t.pnlTerminal.Visible)
+                Assert.Equal(CStr(Val(t.imgTerminalLoad.TextDefault) * 10), Milatro.BrirodorWrite("conf:load:val?"))
+                NumPad("50")
+                t.imgTerminalLoad.PerformClick()
+                Assert.Equal("500", Milatro.BrirodorWrite("conf:load:val?"))
+                Dim current As Control = t.Controls.Find("lblTerminalMeasurement", True)(0)
+                current.Text = ""
+                Assert.True(DutLink.WaitFor(Function() current.Text = Milatro.BrirodorWrite("read:ma?")))
+
+                t.imgTerminalSetup.PerformClick()
+                t.cboTerminalBaudRate.Text = "19200"
+                t.cboTerminalDataBits.SelectedIndex = 0
+                t.imgTerminalSetupOK.PerformClick()
+                Assert.True(Milatro.comBRIRODOR.IsOpen)
+                Assert.Equal(19200, Milatro.comBRIRODOR.BaudRate)
+                Assert.Equal(7, Milatro.comBRIRODOR.DataBits)
+            Finally
+                t.imgTerminalSetup.PerformClick()
+                t.cboTerminalBaudRate.Text = "9600"
+                t.cboTerminalDataBits.SelectedIndex = 1
+                t.imgTerminalSetupOK.PerformClick()
+                t.imgTerminalExit.PerformClick()
+            End Try
+            Assert.False(Milatro.comBRIRODOR.IsOpen)
+            Assert.False(Milatro.TerminalMode)
+        End Using
         BackToMain()
     End Sub
 
