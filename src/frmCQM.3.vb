@@ -184,7 +184,7 @@ Partial Public Class frmCQM
     ''' Waits while frmMain.ComoActive is set so this command is not sent in the middle of other
     ''' traffic. DoEvents keeps the screen responding meanwhile. The text "Open" sends the
     ''' open-circuit command; any other value is sent as the load value and resets the open-circuit
-    ''' button.
+    ''' buttons of the manual and run panels.
     ''' </summary>
     Private Sub UpdateCQM(ByVal NewCQM As String)
 
@@ -196,6 +196,7 @@ Partial Public Class frmCQM
             frmMain.BrirodorWrite("conf:load:val " & NewCQM)
             imgOpenCqm.Checked = False
             imgOpenCqm.TextDefault = "Open Circuit"
+            imgRunOpenCqm.Checked = False
         Else
             frmMain.BrirodorWrite("conf:copen yes")
         End If

@@ -290,10 +290,10 @@ Partial Public Class frmCQM
             frmMain.sndQuestion.Play()
             If GalveviaMessageBox.GalveviaMsgbox("This file already Exists." & vbCrLf & "Are you sure you want to overwrite it?", MsgBoxStyle.YesNo) = vbNo Then Exit Sub
         End If
-        ' This is the display name, e.g. "\Hard Disk\BRIRODOR-2400\Configuration\Run.seq" gives "Run".
+        ' This is the display name, e.g. "\Hard Disk\BRIRODOR-2400\Configuration\Run.cqm" gives "Run".
         strFilenameShort = Replace(strFilename, "\Hard Disk\BRIRODOR-2400\", "")
         strFilenameShort = Replace(strFilenameShort, "Configuration\", "")
-        strFilenameShort = Replace(strFilenameShort, ".seq", "")
+        strFilenameShort = Replace(strFilenameShort, ".cqm", "")
         lblSequenceName.Text = strFilenameShort
 
         Using objWriter As New System.IO.StreamWriter(strFilename)
@@ -482,6 +482,11 @@ Partial Public Class frmCQM
     End Sub
 
     Private Sub imgstartautosequence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles imgStartAutoSequence.Click
+        If AdvancedList1.DataRows.Count = 0 Then
+            frmMain.sndError.Play()
+            GalveviaMessageBox.GalveviaMsgbox("The sequence is empty, there is nothing to run!", , "Start Autosequence")
+            Exit Sub
+        End If
 
         frmMain.sndKeyClick.Play()
         ' Device-under-test details are collected before the run starts.
@@ -510,6 +515,10 @@ Partial Public Class frmCQM
                                    MsgBoxStyle.YesNo, "New Autosequence") = MsgBoxResult.Yes Then
             frmMain.sndKeyClick.Play()
             AdvancedList1.DataRows.Clear()
+            ' A single empty slot that matches no row; the insert handler treats an empty list as
+            ' a fresh start.
+            ReDim AutoSequence(0)
+            lblSequenceName.Text = ""
         Else
             frmMain.sndKeyClick.Play()
         End If
@@ -543,6 +552,7 @@ Partial Public Class frmCQM
             ' refills it from the default step.
             TempRow = New Resco.Controls.AdvancedList.Row(0, 1, AdvancedList1.DataRows(AdvancedList1.DataRows.Count - 1).StringData)
         End If
+        SequenceStep = DefaultSequenceStep.Clone()
 
 
         If optInsertBeginning.Checked Then
