@@ -12,12 +12,17 @@ Public Class CqmTests
         Program.Pump(20)
     End Sub
 
+    ' The analyzer stand-in's load before a test, put back after it.
+    Private Shared LoadBefore, OpenBefore As String
+
     ''' <summary>Opens the CQM screen with the main screen's CQM button, once main takes taps again.</summary>
     Private Shared Function OpenScreen() As frmCQM
         Dim main As frmMain = Program.Main()
         Do While main.tmrDebounce.Enabled
             Program.Pump(100)
         Loop
+        LoadBefore = main.BrirodorWrite("conf:load:val?")
+        OpenBefore = main.BrirodorWrite("conf:copen?")
         Tap(main.imgCqm)
         Assert.True(main.fCqmScreen.Visible)
         Return main.fCqmScreen
@@ -33,6 +38,8 @@ Public Class CqmTests
         Assert.True(main.tmrDebounce.Enabled)
         Program.Pump(600)
         cqm.Hide()
+        main.BrirodorWrite("conf:load:val " & Val(LoadBefore) / 10)
+        main.BrirodorWrite("conf:copen " & OpenBefore)
     End Sub
 
     ''' <summary>Answers the number pad the next tap opens by keying value and Enter.</summary>
@@ -61,6 +68,10 @@ Public Class CqmTests
     ''' <summary>The load the analyzer stand-in holds, in ohms.</summary>
     Private Shared Function Load() As Double
         Return Val(Program.Main().BrirodorWrite("conf:load:val?")) / 10
+    End Function
+
+    Private Shared Function IsOpen() As Boolean
+        Return Program.Main().BrirodorWrite("conf:copen?") = "YES"
     End Function
 
     ''' <summary>The steps as "instructions=ohms=allow-edit" and the list rows as "label|text|value".</summary>
@@ -117,6 +128,9 @@ Public Class CqmTests
         AddStep(cqm, cqm.optInsertEnd, "Set the REM to green", "120", False)
         AddStep(cqm, cqm.optInsertEnd, "Raise the load until the alarm", "130", True)
         AddStep(cqm, cqm.optInsertEnd, "Open the circuit", "Open", False)
+        ' The stand-in keeps the circuit open after a load value (the program closes it by setting
+        ' one): closed here, so that only the run's Open step opens it.
+        Program.Main().BrirodorWrite("conf:copen no")
         Program.WhenShown(Of frmDutInfo)(Sub(d) Tap(d.imgDone))
         Tap(cqm.imgStartAutoSequence)
         Assert.True(cqm.pnlRunSequence.Visible)
@@ -152,6 +166,7 @@ Public Class CqmTests
         Tap(cqm.imgPercentDn)
         Assert.Equal(189, Load())
         Tap(cqm.imgOpenCqm)
+        Assert.True(IsOpen())
         Assert.Equal("Open", cqm.imgCqm.TextDefault)
         Assert.Equal("Close Circuit", cqm.imgOpenCqm.TextDefault)
         Tap(cqm.imgOpenCqm)
@@ -226,6 +241,7 @@ Public Class CqmTests
         Assert.Equal("Step 1/3", cqm.lblCqmStepNum.Text)
         Assert.Equal("Set the REM to green", cqm.txtRunCqmInstructions.Text)
         Assert.Equal(120, Load())
+        Assert.False(IsOpen())
         Assert.False(cqm.pnlAllowUserEdit.Visible)
 
         ' Next needs a verdict.
@@ -244,6 +260,7 @@ Public Class CqmTests
         Tap(cqm.chkStepFail)
         Tap(cqm.imgNextStep)
         Assert.Equal("Step 3/3", cqm.lblCqmStepNum.Text)
+        Assert.True(IsOpen())
         Assert.Equal("Exit", cqm.imgAbortSequence.TextDefault)
         said = Box(Function(b) b.imgOKonly)
         Tap(cqm.chkStepPass)
