@@ -11,7 +11,9 @@ Public Class frmDutInfo
     ''' unchanged.
     ''' </summary>
     Private Sub txtDutIdNumber_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDutIdNumber.GotFocus, txtDutManuf.GotFocus, txtDutModel.GotFocus, txtDutSerialNum.GotFocus, txtDutTestedBy.GotFocus
-        frmMain.fDutInfo.Focus()
+        ' The focus moves off the box, so the box does not take it back (and reopen the keypad)
+        ' when the keypad closes.
+        frmMain.fDutInfo.imgDone.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = DirectCast(sender, TextBox).Tag
         frmMain.fKeyPad.txtKeyPad.Text = ""

@@ -53,7 +53,9 @@ Public Class frmSignature
         Try
             ' A load failure only reports the exception, and the current signature stays as it
             ' was.
-            Dim image As New Bitmap(Filename)
+            ' Read and written through File, like every other file of the program: GDI+ given a
+            ' path opens it by itself, outside the program's file system layer.
+            Dim image As New Bitmap(New MemoryStream(File.ReadAllBytes(Filename)))
             Me.InkBox1.Image = image
         Catch ex As Exception
             GalveviaMsgbox(ex.ToString, MsgBoxStyle.OkOnly, "Error Opening File")
@@ -98,7 +100,9 @@ Public Class frmSignature
         End If
         Dim bmpTemp As Bitmap
         bmpTemp = InkBox1.Image
-        bmpTemp.Save(Filename, Drawing.Imaging.ImageFormat.Jpeg)
+        Using SignatureFile As Stream = File.Create(Filename)
+            bmpTemp.Save(SignatureFile, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
     End Sub
 
     Private Sub imgCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgCancel.Click

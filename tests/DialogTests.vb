@@ -1,0 +1,230 @@
+''' <summary>
+''' The shared dialogs as their callers use them: the file dialog (fLoadSave) under the CQM list's
+''' save and open, the numeric pad, the keypad behind the DUT boxes and the signature pad.
+''' </summary>
+Public Class DialogTests
+
+    Private Const Root As String = "\Hard Disk\BRIRODOR-2400"
+
+    ''' <summary>Answers the next keypad: taps the keys of text (lower case, digits), then Enter.</summary>
+    Private Shared Sub KeypadTypes(ByVal text As String)
+        Program.WhenShown(Of frmKeypadDialog)(
+            Sub(k)
+                For Each ch As Char In text
+                    For Each key As Control In k.pnlLowerCase.Controls
+                        Dim b = TryCast(key, Resco.Controls.OutlookControls.ImageButton)
+                        If b IsNot Nothing AndAlso b.TextDefault = ch Then b.PerformClick() : Exit For
+                    Next
+                Next
+                k.imgNumPadEnter.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Answers the next file dialog; whatever the answer leaves open is cancelled.</summary>
+    Private Shared Sub FileDialogAnswers(ByVal answer As Action(Of frmLoadSave))
+        Program.WhenShown(Of frmLoadSave)(
+            Sub(d)
+                d.DialogResult = DialogResult.None
+                Try
+                    answer(d)
+                Finally
+                    If d.Visible AndAlso d.DialogResult = DialogResult.None Then d.imgCancel.PerformClick()
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CqmListSavedInAFolderIsListedAndOpensAgain()
+        Dim m = Program.Main()
+        Dim cqm = m.fCqmScreen
+        cqm.Show()
+        Program.Pump(100)
+        Dim folder As String = Root & "\Configuration\issue5"
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        IO.Directory.CreateDirectory(folder)
+        cqm.lstCQMList.Items.Clear()
+        cqm.lstCQMList.Items.AddRange(New Object() {"10", "150"})
+
+        ' Save: into the subfolder, the name typed on the keypad, without its extension.
+        FileDialogAnswers(Sub(d)
+                              d.lstFiles.SelectedItem = "\issue5"
+                              KeypadTypes("bench5")
+                              d.txtFileName.Focus()
+                              d.imgOK.PerformClick()
+                          End Sub)
+        cqm.imgCqmSaveList.PerformClick()
+        Assert.Equal(folder & "\bench5.cqm", m.fLoadSave.FullFilename)
+        Assert.True(IO.File.Exists(folder & "\bench5.cqm"))
+        Assert.False(m.fLoadSave.SaveMode)
+
+        ' Open: up to the root, down again, the file picked from the list.
+        cqm.lstCQMList.Items.Clear()
+        Dim listed As New List(Of String)
+        FileDialogAnswers(Sub(d)
+                              d.imgUp.PerformClick()
+                              d.lstFiles.SelectedItem = "\Configuration"
+                              d.lstFiles.SelectedItem = "\issue5"
+                              listed.AddRange(d.lstFiles.Items.Cast(Of String))
+                              d.lstFiles.SelectedItem = "bench5.cqm"
+                              d.imgOK.PerformClick()
+                          End Sub)
+        cqm.imgCqmLoadList.PerformClick()
+        Assert.Equal({"bench5.cqm"}, listed.ToArray())
+        Assert.Equal({"10", "150"}, cqm.lstCQMList.Items.Cast(Of String).ToArray())
+        Assert.Equal("bench5", cqm.lblCQMFilename.Text)
+        IO.Directory.Delete(folder, True)
+        cqm.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub CancelOpensNoFile()
+        Dim m = Program.Main()
+        Dim cqm = m.fCqmScreen
+        Dim file As String = Root & "\Configuration\issue5cancel.cqm"
+        IO.File.WriteAllLines(file, {"BRIRODOR-2400 CQM List", "77"})
+        cqm.lstCQMList.Items.Clear()
+        cqm.lstCQMList.Items.Add("42")
+
+        FileDialogAnswers(Sub(d)
+                              d.lstFiles.SelectedItem = "issue5cancel.cqm"
+                              d.imgCancel.PerformClick()
+                          End Sub)
+        cqm.imgCqmLoadList.PerformClick()
+        Assert.Equal("", m.fLoadSave.FullFilename)
+        Assert.Equal({"42"}, cqm.lstCQMList.Items.Cast(Of String).ToArray())
+        IO.File.Delete(file)
+    End Sub
+
+    ''' <summary>
+    ''' The results save (frmRunSequence.9.vb): FilterType 3 shows its own combo, whose choice
+    ''' gives the extension; after closing, the dialog is back in open mode with no filter.
+    ''' </summary>
+    <Fact>
+    Public Sub FilterComboGivesTheExtensionAndResetsOnClose()
+        Dim m = Program.Main()
+        Dim d = m.fLoadSave
+        d.lblLoadSaveTitle.Text = "Select Directory and Enter Filename"
+        d.FileType = ".pdf"
+        d.SaveMode = True
+        d.lblPath.Text = "\Data"
+        d.StartPath = "\Data"
+        d.RootPath = Root
+        d.LastPath = d.StartPath
+        d.FilterType = 3
+        d.cboPdfResultsFilter.SelectedIndex = 0
+        d.UpdateFileList()
+        Dim shown As String = ""
+        FileDialogAnswers(Sub(f)
+                              shown = f.cboPdfFilter.Visible & f.cboPdfResultsFilter.Visible & f.cboSeqFilter.Visible
+                              f.cboPdfResultsFilter.SelectedIndex = 1
+                              KeypadTypes("run5")
+                              f.txtFileName.Focus()
+                              f.imgOK.PerformClick()
+                          End Sub)
+        Assert.Equal(DialogResult.OK, d.ShowDialog())
+        d.Hide()
+        Assert.Equal("FalseTrueFalse", shown)
+        Assert.Equal(Root & "\Data\run5.tst", d.FullFilename)
+        Assert.Equal(0, d.FilterType)
+        Assert.False(d.SaveMode)
+    End Sub
+
+    ''' <summary>The access code (password mode) and then a CQM load: the second pad starts empty, in clear.</summary>
+    <Fact>
+    Public Sub NumpadStartsEmptyEachShowing()
+        Dim m = Program.Main()
+        Dim first As String = "", second As String = ""
+        Program.WhenShown(Of frmNumpadDialog)(Sub(p)
+                                                  p.imgNumPad9.PerformClick()
+                                                  p.imgNumPad8.PerformClick()
+                                                  first = p.txtNumPad.Text & If(p.txtNumPad.PasswordChar = "*"c, "*", "")
+                                                  p.imgNumPadEnter.PerformClick()
+                                              End Sub)
+        m.fToolsScreen.imgMaintenance.PerformClick()
+        Program.WhenShown(Of frmNumpadDialog)(Sub(p)
+                                                  second = p.txtNumPad.Text & If(p.txtNumPad.PasswordChar = "*"c, "*", "")
+                                                  p.imgNumPadCancel.PerformClick()
+                                              End Sub)
+        m.fCqmScreen.imgCqmAddLoad.PerformClick()
+        Assert.Equal("98*", first)
+        Assert.Equal("", second)
+    End Sub
+
+    ''' <summary>A DUT box opens the keypad once and takes its text (it used to reopen it at once).</summary>
+    <Fact>
+    Public Sub DutBoxTakesOneKeypadEntry()
+        Dim m = Program.Main()
+        Dim shown As Integer
+        Dim count As EventHandler = Sub()
+                                        If Not m.fKeyPad.Visible Then Exit Sub
+                                        shown += 1
+                                        ' A second keypad would come back for ever: it is let go.
+                                        If shown = 2 Then Program.WhenShown(Of frmKeypadDialog)(Sub(k)
+                                                                                                    m.fDutInfo.imgDone.Focus()
+                                                                                                    k.imgNumPadCancel.PerformClick()
+                                                                                                End Sub)
+                                    End Sub
+        AddHandler m.fKeyPad.VisibleChanged, count
+        m.fDutInfo.txtDutManuf.Text = ""
+        Program.WhenShown(Of frmDutInfo)(Sub(dut)
+                                             KeypadTypes("acme")
+                                             dut.txtDutManuf.Focus()
+                                             Program.Pump(300)
+                                             dut.imgDone.PerformClick()
+                                         End Sub)
+        m.fDutInfo.ShowDialog()
+        m.fDutInfo.Hide()
+        RemoveHandler m.fKeyPad.VisibleChanged, count
+        Assert.Equal(1, shown)
+        Assert.Equal("acme", m.fDutInfo.txtDutManuf.Text)
+    End Sub
+
+    ''' <summary>A pen stroke through the InkBox's own mouse handling.</summary>
+    Private Shared Sub Stroke(ByVal ink As Control, ByVal y As Integer)
+        Dim raise = Sub(name As String, x As Integer) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ink, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        raise("OnMouseDown", 20)
+        For x As Integer = 20 To 280 Step 20
+            raise("OnMouseMove", x)
+        Next
+        raise("OnMouseUp", 280)
+    End Sub
+
+    Private Shared Function Inked(ByVal img As Drawing.Image, ByVal y As Integer) As Boolean
+        Return CType(img, Drawing.Bitmap).GetPixel(150, y).GetBrightness() < 0.5
+    End Function
+
+    <Fact>
+    Public Sub SignatureSavedAndLoadedBack()
+        Dim m = Program.Main()
+        Dim file As String = Root & "\Users\issue5sig.jpg"
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Dim drawn, cleared As Boolean
+        Program.WhenShown(Of frmSignature)(Sub(s)
+                                               Stroke(s.InkBox1, 60)
+                                               drawn = Inked(s.InkBox1.Image, 60)
+                                               FileDialogAnswers(Sub(d)
+                                                                     KeypadTypes("issue5sig")
+                                                                     d.txtFileName.Focus()
+                                                                     d.imgOK.PerformClick()
+                                                                 End Sub)
+                                               s.imgSave.PerformClick()
+                                               s.imgClear.PerformClick()
+                                               cleared = Not Inked(s.InkBox1.Image, 60)
+                                               FileDialogAnswers(Sub(d)
+                                                                     d.lstFiles.SelectedItem = "issue5sig.jpg"
+                                                                     d.imgOK.PerformClick()
+                                                                 End Sub)
+                                               s.imgLoad.PerformClick()
+                                               s.cmdMain.PerformClick()
+                                           End Sub)
+        Assert.Equal(DialogResult.OK, m.fSignature.ShowDialog())
+        m.fSignature.Hide()
+        Assert.True(drawn)
+        Assert.True(cleared)
+        Assert.True(IO.File.Exists(file))
+        Assert.True(Inked(m.fSignature.InkBox1.Image, 60))
+        Assert.False(Inked(m.fSignature.InkBox1.Image, 120))
+        IO.File.Delete(file)
+    End Sub
+
+End Class
