@@ -5,7 +5,7 @@
 Public Class CqmTests
 
     ' The tests' own sequence file, in the program's style of path (MONO_IOMAP).
-    Private Const CqmFile As String = "\Hard Disk\BRIRODOR-2400\Configuration\CqmTests.cqm"
+    Private Const CqmFile As String = "\Hard Disk\BRIRODOR-2400\Configuration\cqmtests.cqm"
 
     Private Shared Sub Tap(ByVal button As Object)
         button.PerformClick()
@@ -137,15 +137,20 @@ Public Class CqmTests
         Return cqm
     End Function
 
-    ' The file dialog (issue 5): a name typed for a save, a file picked for an open.
+    ' The file dialog: a name typed on the keypad for a save, a file picked from the list to open.
     Private Shared Sub SaveAs(ByVal d As frmLoadSave, ByVal name As String)
-        d.FullFilename = d.RootPath & d.StartPath & "\" & name & d.FileType
-        d.DialogResult = DialogResult.OK
+        Program.WhenShown(Of frmKeypadDialog)(Sub(k)
+                                                  k.txtKeyPad.Text = name
+                                                  Tap(k.imgNumPadEnter)
+                                              End Sub)
+        d.txtFileName.Focus()
+        Program.Pump(300)
+        Tap(d.imgOK)
     End Sub
 
     Private Shared Sub OpenFile(ByVal d As frmLoadSave, ByVal name As String)
-        d.FullFilename = d.RootPath & d.StartPath & "\" & name
-        d.DialogResult = DialogResult.OK
+        d.lstFiles.SelectedItem = name
+        Tap(d.imgOK)
     End Sub
 
     <Fact>
@@ -219,18 +224,18 @@ Public Class CqmTests
         AddStep(cqm, cqm.optInsertEnd, "Connect the DUT" & vbCrLf & "REM green", "120", True)
         AddStep(cqm, cqm.optInsertEnd, "Open it", "Open", False)
         Dim saved As String = Steps(cqm), shown As String = Rows(cqm)
-        Program.WhenShown(Of frmLoadSave)(Sub(d) SaveAs(d, "CqmTests"))
+        Program.WhenShown(Of frmLoadSave)(Sub(d) SaveAs(d, "cqmtests"))
         Tap(cqm.imgSaveSequence)
         Assert.True(File.Exists(CqmFile))
-        Assert.Equal("CqmTests", cqm.lblSequenceName.Text)
+        Assert.Equal("cqmtests", cqm.lblSequenceName.Text)
 
         Box(Function(b) b.imgYes)
         Tap(cqm.imgNewSequence)
-        Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, "CqmTests.cqm"))
+        Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, "cqmtests.cqm"))
         Tap(cqm.imgLoadSequence)
         Assert.Equal(saved, Steps(cqm))
         Assert.Equal(shown, Rows(cqm))
-        Assert.Equal("CqmTests", cqm.lblSequenceName.Text)
+        Assert.Equal("cqmtests", cqm.lblSequenceName.Text)
         File.Delete(CqmFile)
         Leave(cqm)
     End Sub
