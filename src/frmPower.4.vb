@@ -3,18 +3,12 @@ Partial Public Class frmPower
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' With no Handles clause, this runs only if attached elsewhere with AddHandler.
-    ''' </summary>
-    Private Sub frmPower_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPower_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus
         ' Restarts live readings when the screen comes back to the front.
         tmrRead.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' With no Handles clause, this runs only if attached elsewhere with AddHandler.
-    ''' </summary>
-    Private Sub frmPower_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPower_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.LostFocus
         ' Stops live readings while another screen or dialog has focus, so readings do not keep
         ' running in the background.
         tmrRead.Enabled = False

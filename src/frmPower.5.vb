@@ -2,7 +2,7 @@ Imports MILATRO.GalveviaMessageBox
 Partial Public Class frmPower
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPower_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPower_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         frmMain.MuteSounds = True
 

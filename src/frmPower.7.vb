@@ -213,8 +213,7 @@ Partial Public Class frmPower
             imgDisplayMode.Visible = True               ' make screen select visible
             optExternal.Enabled = True
             optIntExt.Enabled = True
-            ' 18 + 5 is SystemSetup(23), the same entry that is split on commas for the foot
-            ' switch settings further down.
+            ' 18 + 5 is SystemSetup(23), the DUT output type (1 = ground referenced).
             If frmMain.SystemSetup(18 + 5) = 1 Then
                 imgDutGndReferenced.Checked = True
                 imgDutIsolated.Checked = False
@@ -278,7 +277,7 @@ Partial Public Class frmPower
         frmMain.BrirodorWrite(AveragingCmd(MeasureSettings(7)))      'write out whatever the settings were...
         frmMain.BrirodorWrite(InputRangeCmd(MeasureSettings(5)))
         frmMain.BrirodorWrite(MeasureModeCmd(MeasureSettings(4)))
-        TmpArray = Split(frmMain.SystemSetup(23), ",")
+        TmpArray = Split(frmMain.SystemSetup(24), ",")
         ' A setting with no comma splits into one element, and so does an empty string. In that
         ' case both foot switch indexes default to 0.
         If UBound(TmpArray) = 0 Then

@@ -129,9 +129,9 @@ Partial Public Class frmPower
         Else
             pnlFootSwitchConfig.Visible = False
             ' The setting is stored as "select index,duration index", e.g. "2,1", and whatever
-            ' reads SystemSetup(23) depends on this order.
+            ' reads SystemSetup(24) depends on this order.
             Dim strItem() As String = {CStr(cboFootSwitchSelect.SelectedIndex), CStr(cboFootSwitchDuration.SelectedIndex)}
-            frmMain.SystemSetup(23) = Join(strItem, ",")
+            frmMain.SystemSetup(24) = Join(strItem, ",")
         End If
 
     End Sub

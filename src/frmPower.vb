@@ -105,17 +105,16 @@ Partial Public Class frmPower
     Private SourceControl As Control
     Private SourceID() As String
     ''' <summary>
-    ''' Nothing until a DataTable is created and assigned.
+    ''' The table both charts draw: columns "Reading" (X) and "mV", added in frmPower_Load.
     ''' </summary>
-    Private dt As DataTable
+    Private dt As New DataTable
     Private StartPoint As Integer
     Private SkipNum As Integer
     Private ReturnedData As String
     ''' <summary>
-    ''' Long is 64-bit in VB.NET, so the count goes far past Integer.MaxValue (2,147,483,647)
-    ''' without overflowing.
+    ''' Samples per section read from the capture: 128 sections of 256 make its 32768 samples.
     ''' </summary>
-    Private NumSamples As Long
+    Private NumSamples As Long = 256
     ''' <summary>
     ''' Starts False, so the form opens out of lamp-test mode.
     ''' </summary>
