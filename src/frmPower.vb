@@ -66,7 +66,7 @@ Partial Public Class frmPower
     ''' <summary>
     ''' Dim at class level declares a Private field: the 16 reading captions, in Read:ALL? order.
     ''' </summary>
-    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
+    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "% Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
     ''' <summary>
     ''' Two-dimensional array, 5 by 5: row n holds the readings of the n+1 slot screen.
     ''' </summary>
@@ -74,9 +74,10 @@ Partial Public Class frmPower
     ''' <summary>
     ''' These Public arrays can be read and replaced from outside the form. They hold the same
     ''' tables as the sequence screens, and are filled at construction because the designer code
-    ''' already raises handlers that index them.
+    ''' already raises handlers that index them. LeakageCommand is indexed like LeakageText (the
+    ''' leakage test, 0 = Leakage 1a); the sequence screens' table starts with "power" instead.
     ''' </summary>
-    Public LeakageCommand() As String = {"power", "leak1a", "leak1b", "leak2", "leak3"}
+    Public LeakageCommand() As String = {"leak1a", "leak1b", "leak2", "leak3"}
     Public InputRangeText() As String = {"100 mV" & vbCrLf & " Range", "1000 mV" & vbCrLf & "  Range", "Auto Range"}
     Public AveragingText() As String = {"   Slow" & vbCrLf & "Averaging", "  Medium" & vbCrLf & "Averaging", "   Fast" & vbCrLf & "Averaging"}
     Public MeasureText() As String = {"Continuous" & vbCrLf & "Waveform", "   Pulsed" & vbCrLf & "Waveform"}
