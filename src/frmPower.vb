@@ -66,7 +66,7 @@ Partial Public Class frmPower
     ''' <summary>
     ''' Dim at class level declares a Private field: the 16 reading captions, in Read:ALL? order.
     ''' </summary>
-    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "% Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
+    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
     ''' <summary>
     ''' Two-dimensional array, 5 by 5: row n holds the readings of the n+1 slot screen.
     ''' </summary>
@@ -74,8 +74,8 @@ Partial Public Class frmPower
     ''' <summary>
     ''' These Public arrays can be read and replaced from outside the form. They hold the same
     ''' tables as the sequence screens, and are filled at construction because the designer code
-    ''' already raises handlers that index them. LeakageCommand is indexed like LeakageText (the
-    ''' leakage test, 0 = Leakage 1a); the sequence screens' table starts with "power" instead.
+    ''' already raises handlers that index them. LeakageCommand has no power entry here: the
+    ''' leakage buttons' Tag (0 to 3) indexes it and LeakageText alike.
     ''' </summary>
     Public LeakageCommand() As String = {"leak1a", "leak1b", "leak2", "leak3"}
     Public InputRangeText() As String = {"100 mV" & vbCrLf & " Range", "1000 mV" & vbCrLf & "  Range", "Auto Range"}
@@ -106,16 +106,17 @@ Partial Public Class frmPower
     Private SourceControl As Control
     Private SourceID() As String
     ''' <summary>
-    ''' The table both charts draw: columns "Reading" (X) and "mV", added in frmPower_Load.
+    ''' Nothing until a DataTable is created and assigned.
     ''' </summary>
-    Private dt As New DataTable
+    Private dt As DataTable
     Private StartPoint As Integer
     Private SkipNum As Integer
     Private ReturnedData As String
     ''' <summary>
-    ''' Samples per section read from the capture: 128 sections of 256 make its 32768 samples.
+    ''' Long is 64-bit in VB.NET, so the count goes far past Integer.MaxValue (2,147,483,647)
+    ''' without overflowing.
     ''' </summary>
-    Private NumSamples As Long = 256
+    Private NumSamples As Long
     ''' <summary>
     ''' Starts False, so the form opens out of lamp-test mode.
     ''' </summary>
