@@ -66,7 +66,7 @@ Partial Public Class frmPower
     ''' <summary>
     ''' Dim at class level declares a Private field: the 16 reading captions, in Read:ALL? order.
     ''' </summary>
-    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
+    Dim ReadingArray As String() = {"mV RMS", "mA RMS", "Watts RMS", "mV Peak", "mV P-P", "mV P/P-P", "mV Pk+", "Crest Factor", "kHz", "Time On", "Time Off", "Time Cycle", "% Duty Cycle", "mV Cycle", "mA Cycle", "Watts Cycle"}
     ''' <summary>
     ''' Two-dimensional array, 5 by 5: row n holds the readings of the n+1 slot screen.
     ''' </summary>
@@ -106,17 +106,16 @@ Partial Public Class frmPower
     Private SourceControl As Control
     Private SourceID() As String
     ''' <summary>
-    ''' Nothing until a DataTable is created and assigned.
+    ''' The table both charts draw: columns "Reading" (X) and "mV", added in frmPower_Load.
     ''' </summary>
-    Private dt As DataTable
+    Private dt As New DataTable
     Private StartPoint As Integer
     Private SkipNum As Integer
     Private ReturnedData As String
     ''' <summary>
-    ''' Long is 64-bit in VB.NET, so the count goes far past Integer.MaxValue (2,147,483,647)
-    ''' without overflowing.
+    ''' Samples per section read from the capture: 128 sections of 256 make its 32768 samples.
     ''' </summary>
-    Private NumSamples As Long
+    Private NumSamples As Long = 256
     ''' <summary>
     ''' Starts False, so the form opens out of lamp-test mode.
     ''' </summary>
