@@ -77,10 +77,10 @@ Partial Public Class frmPower
         imgLeakageSelect.Checked = False
         ' Set Optional External and Internal/External Load Switch Not Enabled 
         ' for measurement mode = 2 side plate leakage
-        If (MeasureSettings(0) = 2 And optInternal.Checked = False) Then
+        If MeasureSettings(0) = 2 Then
             ' MuteSounds is raised only while optInternal is checked from code, and lowered right
-            ' after. Setting Checked fires optInternal_CheckedChanged, which resends the load
-            ' configuration.
+            ' after. Setting Checked fires optInternal_CheckedChanged (when it was not checked
+            ' yet), which resends the load configuration.
             frmMain.MuteSounds = True
             optInternal.Checked = True
             frmMain.MuteSounds = False

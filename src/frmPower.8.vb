@@ -36,10 +36,11 @@ Partial Public Class frmPower
         ' intBufferLength is a Short, so a count above 16383 overflows here.
         intBufferLength = strBufferLength * 2
         Dim Buffer(intBufferLength - 1) As Byte
-        ' ReadBuffer must return at least intBufferLength characters, each one byte under
-        ' Encoding.Default, because the loop below reads Buffer up to index intBufferLength - 1.
+        ' ReadBuffer must return at least intBufferLength characters, each one byte in the ANSI
+        ' code page (1252, as Chr and Asc use it), because the loop below reads Buffer up to index
+        ' intBufferLength - 1.
         strReply = frmMain.ReadBuffer("read:tbuff?", intBufferLength, True)
-        Buffer = System.Text.Encoding.Default.GetBytes(strReply)
+        Buffer = System.Text.Encoding.GetEncoding(1252).GetBytes(strReply)
 
 
         ReDim TissueResponse(intBufferLength / 2 - 1)
