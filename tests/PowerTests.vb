@@ -355,6 +355,45 @@ Public Class PowerTests
         BackToMain(p)
     End Sub
 
+    ''' <summary>Answers the next file dialog: the name is typed (save) or picked from the list (open).</summary>
+    Private Shared Sub FileDialogAnswers(ByVal name As String, ByVal save As Boolean)
+        Program.WhenShown(Of frmLoadSave)(Sub(d)
+                                              If save Then d.txtFileName.Text = name Else d.lstFiles.SelectedItem = name
+                                              d.imgOK.PerformClick()
+                                          End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedWaveformLoadsBackToTheSameSamples()
+        Dim file As String = "\Hard Disk\BRIRODOR-2400\Data\issue6wave.dat"
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Dim p As frmPower = Open(True)
+        Tap(p.imgFootSwitchTrigger, 100)
+        p.imgGraph.PerformClick()
+        Program.Pump(1200)
+        Dim live() As Double = Graph(p)
+        Assert.True(live.Max() > 0)
+
+        FileDialogAnswers("issue6wave", True)
+        p.imgGraphSave.PerformClick()
+        Assert.Equal(3 + 32768, IO.File.ReadAllLines(file).Length)
+        Assert.Equal("OFF", Board("conf:hold?"))
+        ' The foot switch lets go after its 5 s: the live graph goes flat.
+        Do While p.imgFootSwitchTrigger.Checked
+            Program.Pump(100)
+        Loop
+        Program.Pump(1200)
+        Assert.Equal(0, Graph(p).Max())
+        FileDialogAnswers("issue6wave.dat", False)
+        p.imgGraphLoad.PerformClick()
+        Assert.Equal(live, Graph(p))
+        Assert.True(p.lblFileName.Visible)
+
+        p.imgCloseGraph.PerformClick()
+        BackToMain(p)
+        IO.File.Delete(file)
+    End Sub
+
     <Fact>
     Public Sub TissueResponseTestDrawsTheLampCurrent()
         Dim p As frmPower = Open(True)
