@@ -129,9 +129,9 @@ Partial Public Class frmPower
     ''' </summary>
     Private Range1000 As Boolean
     ''' <summary>
-    ''' Nothing until assigned, like the other unsized arrays.
+    ''' The fields of the last Read:ALL?; until tmrRead's first reading, one field 0 (no power).
     ''' </summary>
-    Private DataBlock() As String
+    Private DataBlock() As String = {"0"}
     ''' <summary>
     ''' Long, so an offset past 2,147,483,647 does not overflow. Assigning it to an Integer would
     ''' overflow beyond that.
