@@ -112,6 +112,10 @@ Public Class frmNetInfo
         nicReg = Registry.LocalMachine.CreateSubKey("Comm\" & nic.Name & "\Parms\TCPIP")
 
         Try
+            ' The name is saved on OK in both address modes, before a DHCP renew shows the stored
+            ' one again.
+            Registry.LocalMachine.CreateSubKey("Ident").SetValue("Name", txtNetName.Text, RegistryValueKind.String)
+
             If cboDhcp.SelectedIndex = 1 Then
                 nicReg.SetValue("EnableDHCP", 1)
                 'Call NET RST
@@ -129,9 +133,6 @@ Public Class frmNetInfo
                 nicReg.SetValue("DefaultGateway", New String() {txtGateWay.Text}, RegistryValueKind.MultiString)
             End If
 
-            ' The name is saved on OK in both address modes.
-            nicReg = Registry.LocalMachine.CreateSubKey("Ident")
-            nicReg.SetValue("Name", txtNetName.Text, RegistryValueKind.String)
 
 
             GalveviaMsgbox("IP configuration changes won't take place until power is cycled.", , "Set IP Configuration")
@@ -149,7 +150,9 @@ Public Class frmNetInfo
     End Sub
 
     Private Sub txtSubnetMask_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.GotFocus, txtIpAddress.GotFocus, txtGateWay.GotFocus
-        Me.Focus()
+        ' The focus leaves the box for OK (a form keeps its focused box), so the box does not take
+        ' it back, and open the pad again, when the pad closes.
+        imgUpdateCfg.Focus()
         frmMain.sndKeyClick.Play()
         ' Each address box's Tag holds its numpad prompt.
         frmMain.fNumPad.lblNumPad.Text = CType(sender, TextBox).Tag
@@ -197,7 +200,7 @@ Public Class frmNetInfo
     End Sub
 
     Private Sub txtNetName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.GotFocus
-        Me.Focus()
+        imgUpdateCfg.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Device Network Name"
         frmMain.fKeyPad.txtKeyPad.Text = ""

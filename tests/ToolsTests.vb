@@ -29,14 +29,25 @@ Public Class ToolsTests
         Next
     End Sub
 
-    ''' <summary>Answers the next message box with the button named ("imgOKonly", "imgYes", "imgNo"...), keeping its text.</summary>
-    Private Shared Function Answer(ByVal button As String) As Func(Of String)
-        Dim text As String = Nothing
-        Program.WhenShown(Of GalveviaMessageBox)(Sub(b)
-                                                      text = b.txtMessage.Text
-                                                      CType(b.Controls.Find(button, True)(0), Resco.Controls.OutlookControls.ImageButton).PerformClick()
-                                                  End Sub)
-        Return Function() text
+    ''' <summary>Answers the next message boxes in turn with the buttons named ("imgOKonly", "imgYes", "imgNo"...), keeping their texts.</summary>
+    Private Shared Function Answer(ByVal ParamArray buttons() As String) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim until As Date = Date.Now.AddSeconds(10)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      Dim b As GalveviaMessageBox = TryCast(f, GalveviaMessageBox)
+                                      ' A box still showing the text just answered is that box, closing.
+                                      If b Is Nothing OrElse Not b.Visible OrElse (texts.Count > 0 AndAlso b.txtMessage.Text = texts(texts.Count - 1)) Then Continue For
+                                      texts.Add(b.txtMessage.Text)
+                                      If texts.Count = buttons.Length Then poll.Stop()
+                                      CType(b.Controls.Find(buttons(texts.Count - 1), True)(0), Resco.Controls.OutlookControls.ImageButton).PerformClick()
+                                      Exit For
+                                  Next
+                                  If Date.Now > until Then poll.Stop()
+                              End Sub
+        poll.Start()
+        Return texts
     End Function
 
     ''' <summary>Enters text on the number pad that is about to open, then Enter.</summary>
@@ -157,11 +168,14 @@ Public Class ToolsTests
 
         screen.cboDhcp.SelectedIndex = 0
         Assert.True(screen.txtIpAddress.Enabled)
-        screen.txtIpAddress.Text = "10.1.2.3"
-        Dim message As Func(Of String) = Answer("imgOKonly")
+        NumPad("10.1.2.3")
+        screen.txtIpAddress.Focus()
+        Program.Pump(300)
+        Assert.Equal("10.1.2.3", screen.txtIpAddress.Text)
+        Dim message As List(Of String) = Answer("imgOKonly")
         screen.imgUpdateCfg.PerformClick()
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Comm\" & nic.Name & "\Parms\TCPIP", True)
-        Assert.Contains("power is cycled", message())
+        Assert.Contains("power is cycled", message(0))
         Assert.Equal(0, key.GetValue("EnableDHCP"))
         Assert.Equal("10.1.2.3", CType(key.GetValue("IpAddress"), String())(0))
         Assert.False(screen.Visible)
@@ -208,9 +222,9 @@ Public Class ToolsTests
         f.optToFlash.PerformClick()
         f.cboFolder.SelectedItem = "Data"
         f.lstFiles.SetSelected(f.lstFiles.Items.IndexOf(name), True)
-        Dim question As Func(Of String) = Answer("imgNo")
+        Dim question As List(Of String) = Answer("imgNo")
         f.imgCopy.PerformClick()
-        Assert.Contains("already exists", question())
+        Assert.Contains("already exists", question(0))
         Assert.Equal("old", IO.File.ReadAllText("\Hard Disk2\Data\" & name))
         f.imgExit.PerformClick()
         IO.File.Delete("\Hard Disk2\Data\" & name)
@@ -224,9 +238,9 @@ Public Class ToolsTests
         Dim t As frmTools = OpenTools()
         Milatro.FlashDriveDisabled = True
         Try
-            Dim message As Func(Of String) = Answer("imgOKonly")
+            Dim message As List(Of String) = Answer("imgOKonly")
             t.imgOpenFile.PerformClick()
-            Assert.Contains("not available", message())
+            Assert.Contains("not available", message(0))
             Assert.False(Milatro.fTransferFiles.Visible)
         Finally
             Milatro.FlashDriveDisabled = False
@@ -246,9 +260,9 @@ Public Class ToolsTests
         Try
             d.tchSetDate.Value = New Date(2031, 5, 17)
             d.cboTimeZones.SelectedItem = "(UTC+09:00) Asia/Tokyo"
-            Dim message As Func(Of String) = Answer("imgOKonly")
+            Dim message As List(Of String) = Answer("imgOKonly")
             d.imgInsertOk.PerformClick()
-            Assert.Contains("cycle power", message())
+            Assert.Contains("cycle power", message(0))
             Assert.False(d.Visible)
             BackToMain()
             Program.Pump(1500)
@@ -319,9 +333,9 @@ Public Class ToolsTests
             t.imgHelpSlow.PerformClick()
             Assert.Equal("Slow Filter Setting", title)
 
-            Dim question As Func(Of String) = Answer("imgNo")
+            Dim question As List(Of String) = Answer("imgNo")
             t.cmdMain.PerformClick()
-            Assert.Contains("have not been saved", question())
+            Assert.Contains("have not been saved", question(0))
             Assert.False(t.pnlSetupDisplay.Visible)
         Finally
             Milatro.SystemSetup = before
@@ -410,9 +424,9 @@ Public Class ToolsTests
             File.WriteAllText(Path.Combine(folder, "NK_6-0-0.bin"), "same")
             t.imgFirmwareUpdate.PerformClick()
             t.Controls.Find("txtRemoteServerReachable", True)(0).Text = "yes"
-            Dim message As Func(Of String) = Answer("imgOKonly")
+            Dim message As List(Of String) = Answer("imgOKonly")
             t.imgUpdate.PerformClick()
-            Assert.Contains("No Updates", message())
+            Assert.Contains("No Updates", message(0))
             Assert.False(t.pnlFtpUpdate.Visible)
         End Using
         BackToMain()
@@ -513,6 +527,109 @@ Public Class ToolsTests
             Assert.False(Milatro.comBRIRODOR.IsOpen)
             Assert.False(Milatro.TerminalMode)
         End Using
+        BackToMain()
+    End Sub
+
+    ''' <summary>Types name on the keypad of the save dialog's name box, then OK.</summary>
+    Private Shared Sub SaveAs(ByVal d As frmLoadSave, ByVal name As String)
+        Program.WhenShown(Of frmKeypadDialog)(Sub(k)
+                                                  k.txtKeyPad.Text = name
+                                                  k.imgNumPadEnter.PerformClick()
+                                              End Sub)
+        d.txtFileName.Focus()
+        Program.Pump(300)
+        d.imgOK.PerformClick()
+    End Sub
+
+    ''' <summary>Picks name in the file dialog's list, then OK.</summary>
+    Private Shared Sub OpenFile(ByVal d As frmLoadSave, ByVal name As String)
+        d.lstFiles.SelectedItem = name
+        d.imgOK.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub SavedProfileLoadsBackIntoSystemSetupAndReachesTheAnalyzer()
+        Dim t As frmTools = OpenTools()
+        Dim before() As String = CType(Milatro.SystemSetup.Clone(), String())
+        Dim profile As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "")
+        Dim name As String = "tools12_" & Guid.NewGuid().ToString("N")
+        Dim file As String = "\Hard Disk\BRIRODOR-2400\Configuration\" & name & ".pfl"
+        t.imgMeasConfig.PerformClick()
+        Try
+            NumPad("33")
+            t.imgAvgMedium.PerformClick()
+            Program.WhenShown(Of frmLoadSave)(Sub(d) SaveAs(d, name))
+            t.imgProfileSave.PerformClick()
+            Assert.True(IO.File.Exists(file))
+            Assert.Equal(name, t.txtProfileName.Text)
+
+            t.imgProfileDefault.PerformClick()
+            Assert.Equal("15", Milatro.BrirodorWrite("syst:aver:medium?"))
+            Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, name & ".pfl"))
+            t.imgProfileLoad.PerformClick()
+            Assert.Equal("33", Milatro.SystemSetup(2))
+            Assert.Equal("33", t.imgAvgMedium.TextDefault)
+            Assert.Equal("33", Milatro.BrirodorWrite("syst:aver:medium?"))
+            Assert.Equal(name, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", ""))
+        Finally
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", If(profile, ""))
+            Milatro.SystemSetup = before
+            t.ApplyProfile()
+            IO.File.Delete(file)
+        End Try
+        t.cmdMain.PerformClick()
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateSystemFlashesAFirmwareFileThroughTheBootloader()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Dim original As String = t.lblFirmware.Text
+        Dim name As String = "7378_tools12_" & Guid.NewGuid().ToString("N")
+        Dim backup As String = "\Hard Disk\BRIRODOR-2400\Backup\" & name & "_Backup_" & Replace(CStr(Date.Today), "/", "-") & ".s19"
+        WriteFirmware("\Hard Disk\BRIRODOR-2400\Updates\" & name & ".s19", original & "-flash")
+        t.imgFirmwareUpdate.PerformClick()
+        Assert.True(t.pnlUpdate.Visible)
+        Try
+            Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, name & ".s19"))
+            t.imgBrowseFirmware.PerformClick()
+            Assert.Equal(original & "-flash", Milatro.BrirodorWrite("syst:ver?"))
+            Assert.Equal(original & "-flash", t.lblFirmware.Text)
+            Assert.True(IO.File.Exists(backup))
+            Assert.False(t.pnlUpdate.Visible)
+        Finally
+            FlashBack(original)
+            IO.File.Delete("\Hard Disk\BRIRODOR-2400\Updates\" & name & ".s19")
+            IO.File.Delete(backup)
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub RenameIsStoredByOkWithoutReboot()
+        Dim old As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Ident", "Name", "MILATRO")
+        Dim t As frmTools = OpenTools()
+        t.imgNetInfo.PerformClick()
+        Dim screen As frmNetInfo = Milatro.fNetInfo
+        Try
+            Program.WhenShown(Of frmKeypadDialog)(Sub(k)
+                                                      k.txtKeyPad.Text = "Bench 7"
+                                                      k.imgNumPadEnter.PerformClick()
+                                                  End Sub)
+            Dim boxes As List(Of String) = Answer("imgOKonly", "imgCancel")
+            screen.txtNetName.Focus()
+            Program.Pump(300)
+            Assert.Contains("Spaces", boxes(0))
+            Assert.Contains("reboot", boxes(1))
+            Assert.Equal("Bench7", screen.txtNetName.Text)
+            Answer("imgOKonly")
+            screen.imgUpdateCfg.PerformClick()
+            Assert.Equal("Bench7", Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Ident", "Name", ""))
+        Finally
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Ident", "Name", old)
+            screen.Hide()
+        End Try
         BackToMain()
     End Sub
 
