@@ -48,9 +48,12 @@ Public Class AnalyzerTests
     <Fact>
     Public Sub ReadBufferKeepsEveryByteOfTheWaveform()
         Dim f As frmMain = Program.Main()
+        Dim load As String = f.BrirodorWrite("conf:load:val?")
+        f.BrirodorWrite("conf:load:val 2000")
         f.BrirodorWrite("syst:foot 1")
         Dim data As String = f.ReadBuffer("Read:section 1,1?", 512, True)
         f.BrirodorWrite("syst:foot 0")
+        f.BrirodorWrite("conf:load:val " & Val(load) / 10)
 
         Assert.Equal(512, Len(data))
         Dim negative As Integer = 0

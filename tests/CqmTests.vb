@@ -128,9 +128,6 @@ Public Class CqmTests
         AddStep(cqm, cqm.optInsertEnd, "Set the REM to green", "120", False)
         AddStep(cqm, cqm.optInsertEnd, "Raise the load until the alarm", "130", True)
         AddStep(cqm, cqm.optInsertEnd, "Open the circuit", "Open", False)
-        ' The stand-in keeps the circuit open after a load value (the program closes it by setting
-        ' one): closed here, so that only the run's Open step opens it.
-        Program.Main().BrirodorWrite("conf:copen no")
         Program.WhenShown(Of frmDutInfo)(Sub(d) Tap(d.imgDone))
         Tap(cqm.imgStartAutoSequence)
         Assert.True(cqm.pnlRunSequence.Visible)

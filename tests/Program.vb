@@ -11,6 +11,11 @@ Public Module Program
             f.Show()
             Pump(100)
         End If
+        ' A screen that just handed back to main leaves the debounce running, and main ignores taps
+        ' until it has run out.
+        Do While f.tmrDebounce.Enabled
+            Pump(20)
+        Loop
         Return f
     End Function
 
