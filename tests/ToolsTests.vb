@@ -8,13 +8,9 @@ Public Class ToolsTests
         End Get
     End Property
 
-    ''' <summary>Taps Tools on the main screen, once the main screen takes taps again.</summary>
+    ''' <summary>Taps Tools on the main screen.</summary>
     Private Shared Function OpenTools() As frmTools
         Dim m As frmMain = Program.Main()
-        Dim until As Date = Date.Now.AddSeconds(5)
-        While m.tmrDebounce.Enabled AndAlso Date.Now < until
-            Program.Pump(50)
-        End While
         m.imgTools.PerformClick()
         Program.Pump(200)
         Return m.fToolsScreen
