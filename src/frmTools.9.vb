@@ -207,66 +207,74 @@ Partial Public Class frmTools
         ' The tab index chooses both the list to read and the restore target: 0 is firmware,
         ' flashed through UpdateFlash; 1 is software, copied over BRIRODOR-2400.exe; 2 is the OS,
         ' copied over nk.bin.
-        Try
-            Select Case tabRestore.SelectedIndex
-                Case 0  'Restore Firmware
-                    If alFirmware.ActiveRowIndex < 0 Then
-                        frmMain.sndError.Play()
-                        GalveviaMessageBox.GalveviaMsgbox("You must select a program to restore", MsgBoxStyle.OkOnly, "Restore System")
-                        Exit Sub
-                    End If
-                    frmMain.sndKeyClick.Play()
+        Select Case tabRestore.SelectedIndex
+            Case 0  'Restore Firmware
+                If alFirmware.ActiveRowIndex < 0 Then
+                    frmMain.sndError.Play()
+                    GalveviaMessageBox.GalveviaMsgbox("You must select a program to restore", MsgBoxStyle.OkOnly, "Restore System")
+                    Exit Sub
+                End If
+                frmMain.sndKeyClick.Play()
 
-                    sFileData = alFirmware.SelectedRow.StringData
-                    UpdateFlash("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0))
-                Case 1  'Restore Software
-                    If alSoftware.ActiveRowIndex < 0 Then
-                        frmMain.sndError.Play()
-                        GalveviaMessageBox.GalveviaMsgbox("You must select a program to restore", MsgBoxStyle.OkOnly, "Restore System")
-                        Exit Sub
-                    End If
-                    frmMain.sndKeyClick.Play()
+                sFileData = alFirmware.SelectedRow.StringData
+                UpdateFlash("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0))
+            Case 1  'Restore Software
+                If alSoftware.ActiveRowIndex < 0 Then
+                    frmMain.sndError.Play()
+                    GalveviaMessageBox.GalveviaMsgbox("You must select a program to restore", MsgBoxStyle.OkOnly, "Restore System")
+                    Exit Sub
+                End If
+                frmMain.sndKeyClick.Play()
 
-                    sFileData = alSoftware.SelectedRow.StringData
-                    pnlUpdateProgress.Visible = True
-                    pgbUpdateStatus.Value = 0
-                    txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new software."
-                    Me.Refresh()
-                    CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
+                sFileData = alSoftware.SelectedRow.StringData
+                pnlUpdateProgress.Visible = True
+                pgbUpdateStatus.Value = 0
+                txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new software."
+                Me.Refresh()
+                CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
+                ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
+                Try
                     CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CopyCallBack, 0, 0, 0)
-                    GalveviaMessageBox.GalveviaMsgbox("The new Software will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "Software Update")
+                Catch ex As Exception
+                    GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
                     pnlUpdateProgress.Visible = False
-                Case 2  'Restore OS
-                    If alOperatingSystem.ActiveRowIndex < 0 Then
-                        frmMain.sndError.Play()
-                        GalveviaMessageBox.GalveviaMsgbox("You must select a version to restore", MsgBoxStyle.OkOnly, "Restore System")
-                        Exit Sub
-                    End If
-                    frmMain.sndKeyClick.Play()
+                    Exit Sub
+                End Try
+                GalveviaMessageBox.GalveviaMsgbox("The new Software will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "Software Update")
+                pnlUpdateProgress.Visible = False
+            Case 2  'Restore OS
+                If alOperatingSystem.ActiveRowIndex < 0 Then
+                    frmMain.sndError.Play()
+                    GalveviaMessageBox.GalveviaMsgbox("You must select a version to restore", MsgBoxStyle.OkOnly, "Restore System")
+                    Exit Sub
+                End If
+                frmMain.sndKeyClick.Play()
 
-                    sFileData = alOperatingSystem.SelectedRow.StringData
-                    pnlUpdateProgress.Visible = True
-                    pgbUpdateStatus.Value = 0
-                    txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new OS."
-                    Me.Refresh()
-                    CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
+                sFileData = alOperatingSystem.SelectedRow.StringData
+                pnlUpdateProgress.Visible = True
+                pgbUpdateStatus.Value = 0
+                txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new OS."
+                Me.Refresh()
+                CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
+                ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
+                Try
                     CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)
-
-                    ' The pointx0 value is removed the same way as after an OS update, and only if it
-                    ' exists.
-                    If Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Hampshire\CurrentVersion\Global", "pointx0", Nothing) IsNot Nothing Then
-                        regRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Hampshire\CurrentVersion\Global", True)
-                        regRegKey.DeleteValue("pointx0")
-                    End If
-
-                    GalveviaMessageBox.GalveviaMsgbox("The new OS will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "OS Update")
+                Catch ex As Exception
+                    GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
                     pnlUpdateProgress.Visible = False
-            End Select
-        Catch ex As Exception
-            ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
-            GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
-            pnlUpdateProgress.Visible = False
-        End Try
+                    Exit Sub
+                End Try
+
+                ' The pointx0 value is removed the same way as after an OS update, and only if it
+                ' exists.
+                If Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Hampshire\CurrentVersion\Global", "pointx0", Nothing) IsNot Nothing Then
+                    regRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Hampshire\CurrentVersion\Global", True)
+                    regRegKey.DeleteValue("pointx0")
+                End If
+
+                GalveviaMessageBox.GalveviaMsgbox("The new OS will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "OS Update")
+                pnlUpdateProgress.Visible = False
+        End Select
         pnlRestore.Visible = False
     End Sub
 

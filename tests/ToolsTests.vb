@@ -28,13 +28,15 @@ Public Class ToolsTests
     ''' <summary>Answers the next message boxes in turn with the buttons named ("imgOKonly", "imgYes", "imgNo"...), keeping their texts.</summary>
     Private Shared Function Answer(ByVal ParamArray buttons() As String) As List(Of String)
         Dim texts As New List(Of String)
+        Dim last As String = Nothing
         Dim until As Date = Date.Now.AddSeconds(10)
         Dim poll As New Timer With {.Interval = 50}
         AddHandler poll.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
                                       Dim b As GalveviaMessageBox = TryCast(f, GalveviaMessageBox)
-                                      ' A box still showing the text just answered is that box, closing.
-                                      If b Is Nothing OrElse Not b.Visible OrElse (texts.Count > 0 AndAlso b.txtMessage.Text = texts(texts.Count - 1)) Then Continue For
+                                      ' A box still showing the title and text just answered is that box, closing.
+                                      If b Is Nothing OrElse Not b.Visible OrElse b.Text & b.txtMessage.Text = last Then Continue For
+                                      last = b.Text & b.txtMessage.Text
                                       texts.Add(b.txtMessage.Text)
                                       If texts.Count = buttons.Length Then poll.Stop()
                                       CType(b.Controls.Find(buttons(texts.Count - 1), True)(0), Resco.Controls.OutlookControls.ImageButton).PerformClick()
@@ -627,6 +629,24 @@ Public Class ToolsTests
             screen.Hide()
         End Try
         BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub CeHostProgramsEndInAMessageAndToolsStillReturnsToMain()
+        Dim t As frmTools = OpenTools()
+        t.imgCalTouch.PerformClick()
+        Assert.True(t.pnlCalibrateOptions.Visible)
+        t.optTouchCal7.Checked = True
+        Dim boxes As List(Of String) = Answer("imgOKonly", "imgOKonly")
+        t.imgTouchCalStart.PerformClick()
+        Assert.Equal(7, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Hampshire\CurrentVersion\CalType", "CalType", 0))
+        t.imgPageNext.PerformClick()
+        t.imgShowWeb.PerformClick()
+        Assert.Equal(2, boxes.Count)
+        Assert.All(boxes, Sub(b) Assert.Contains("Error", b))
+        BackToMain()
+        Assert.False(t.Visible)
+        Assert.True(Milatro.Visible)
     End Sub
 
 End Class
