@@ -94,10 +94,10 @@ Partial Public Class frmLoadCurve
 
         DataGrid1.Top = 0
 
-        If (DataGrid1.Controls(1) IsNot Nothing) Then
+        If DataGrid1.Controls.Count > 1 Then
             DataGrid1.Controls(1).Width = 25
         End If
-        If (DataGrid1.Controls(0) IsNot Nothing) Then
+        If DataGrid1.Controls.Count > 0 Then
             DataGrid1.Controls(0).Height = 25
         End If
 

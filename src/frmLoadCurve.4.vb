@@ -497,8 +497,12 @@ Partial Public Class frmLoadCurve
 
     End Sub
 
-    Private Sub pnlLoadCurve_draw(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlActivate.Paint
-
+    Private Sub pnlLoadCurve_draw(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlActivate.Paint, _
+        pnlDeactivate.Paint, pnlDutUpdate.Paint, pnlLoadCurveTriggerDelay.Paint
+        ' The prompts of the run get the black border, inset 2 pixels, of the other screens' panels.
+        Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
+        MyData = New Pen(Color.Black, 1)
+        e.Graphics.DrawRectangle(MyData, myline)
     End Sub
 
     ''' <summary>
@@ -527,7 +531,7 @@ Partial Public Class frmLoadCurve
     Private Sub imgContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgContinue.Click
         frmMain.sndKeyClick.Play()
 
-        ' Only this handler sets the flag, and nothing in this form clears it.
+        ' SetPowerLevel clears the flag and waits for it.
         ESUready = True
     End Sub
 

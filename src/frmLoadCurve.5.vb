@@ -361,4 +361,17 @@ Partial Public Class frmLoadCurve
 
     End Sub
 
+    ''' <summary>
+    ''' During a run the button aborts it (the run stops at its next check); once the run is over it
+    ''' reads "Close" and closes the graph, as the Main button does.
+    ''' </summary>
+    Private Sub imgAbort_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgAbort.MouseDown
+        If imgAbort.TextDefault = "Close" Then
+            cmdMain_Click(sender, e)
+        Else
+            frmMain.sndKeyClick.Play()
+            AbortTest = True
+        End If
+    End Sub
+
 End Class

@@ -104,8 +104,6 @@ reset_table:
                     PowerStep = imgMultiPowerStepWatts.TextDefault
                     ' PowerNum is a count of steps, so Pm0 holds PowerNum + 1 levels. For example,
                     ' 10 to 50 W in 10 W steps gives 4 steps and the levels 10, 20, 30, 40 and 50.
-                    ' CInt rounds, so the last level is PowerStart + PowerNum * PowerStep and need
-                    ' not equal PowerEnd.
                     PowerNum = CInt((PowerEnd - PowerStart) / PowerStep)
                 Else
                     PowerStart = imgMultiPowerStart.TextDefault
@@ -116,11 +114,13 @@ reset_table:
                     PowerStep = (CDec(PowerEnd) - CDec(PowerStart)) / CDec(PowerNum)
                     If PowerStep < 1 Then PowerStep = 1
                 End If
-                ReDim Pm0(PowerNum)
+                ' Levels stop at PowerEnd as the loads stop at CurveEnd: the steps are rounded, so
+                ' the last level is clamped to PowerEnd and no level is repeated (each is a column).
+                ReDim Pm0(Math.Min(PowerNum, Math.Ceiling((PowerEnd - PowerStart) / PowerStep)))
                 dt.Columns(1).ColumnName = PowerStart & "W"
                 CType(Me.chtPowerCurve.Series(1), Resco.Controls.CompactChart.SeriesByColumn).ColumnName = PowerStart & "W"
                 For i = 0 To UBound(Pm0)
-                    Pm0(i) = PowerStart + (i * PowerStep)
+                    Pm0(i) = Math.Min(PowerStart + (i * PowerStep), PowerEnd)
                     If i > 0 Then
                         dt.Columns.Add(Pm0(i) & "W", System.Type.GetType("System.String"))
                         If i < 20 Then
@@ -165,7 +165,7 @@ reset_table:
         If TriggerConfig(0) = 2 Then
             'send configuration information to CONMED generator
             If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
-                Me.SendViperScript()
+                frmMain.fRunSequence.SendViperScript(LoadCurveConfig(20), pnlDutUpdate, pgbConfigureDUT)
             End If
 
             ' LoadCurveConfig(22) was already applied to comBRIRODOR above, so setting 19200 here does
@@ -379,6 +379,7 @@ reset_table:
 ' This label is reached after normal completion, after a failed list check and after an abort, so
 ' the footswitch command and the DUT reset script run on every path.
 abort1:
+        pnlLoadCurveTriggerDelay.Visible = False
 
         'Reset selected DUT to power up condition
 
@@ -428,14 +429,109 @@ abort1:
     End Sub
 
 
+    ''' <summary>
+    ''' Brings the DUT to the power level of the next readings: a known model gets its power
+    ''' command (DutCommand(1); a CONMED generator its binary frame), a manual setup with RS-232 the
+    ''' user's commands (DutCommand(0)). Otherwise the operator sets the generator and taps
+    ''' Continue on pnlSetBRIRODOR.
+    ''' </summary>
     Private Sub SetPowerLevel(ByVal power As String)
+        If TriggerConfig(0) = 2 And TriggerConfig(1) = 1 Then
+            SetCONMEDPowerLevel(power)
+        ElseIf TriggerConfig(0) = 2 Then
+            SendDutCommand(DutCommand(1), power)
+        ElseIf TriggerConfig(0) = 1 And LoadCurveConfig(22) <> 0 Then
+            SendDutCommand(DutCommand(0), power)
+        Else
+            lblSetPower.Text = power & " W"
+            ESUready = False
+            pnlSetBRIRODOR.Visible = True
+            pnlSetBRIRODOR.BringToFront()
+            Do Until ESUready Or AbortTest
+                WaitReading(50)
+            Loop
+            pnlSetBRIRODOR.Visible = False
+        End If
     End Sub
 
+    ''' <summary>
+    ''' Takes one reading of the curve, the analyzer's watts while the DUT is keyed, and logs it in
+    ''' txtResponse. The operator keys the generator (pnlActivate) and releases it after the reading
+    ''' (pnlDeactivate); otherwise the analyzer's foot switch output keys it (a ForceTriad its rf
+    ''' on/off commands), and pnlLoadCurveTriggerDelay shows the pause before the next trigger.
+    ''' </summary>
     Private Function GetPowerMeasurement(ByVal power As String, ByVal load As String) As String
-        Return ""
+        Dim Reading As String
+        Dim Triad As Boolean = (TriggerConfig(0) = 2 And TriggerConfig(1) = 0 And TriggerConfig(2) = 1)
+        If AbortTest Then Return ""
+        pnlLoadCurveTriggerDelay.Visible = False
+        If TriggerConfig(0) = 0 Then
+            lblPowerSetting.Text = power & " W"
+            pnlActivate.Visible = True
+            pnlActivate.BringToFront()
+            WaitForPower(True)
+            WaitReading(1000)
+            Reading = Split(frmMain.BrirodorWrite("Read:ALL?"), ",")(2)
+            pnlActivate.Visible = False
+            pnlDeactivate.Visible = True
+            pnlDeactivate.BringToFront()
+            WaitForPower(False)
+            pnlDeactivate.Visible = False
+        Else
+            If Triad Then
+                SendDutCommand(DutCommand(2), power)
+            Else
+                frmMain.BrirodorWrite("syst:foot " & 2 ^ LoadCurveConfig(21))
+            End If
+            WaitReading(1000)
+            Reading = Split(frmMain.BrirodorWrite("Read:ALL?"), ",")(2)
+            If Triad Then
+                SendDutCommand(DutCommand(3), power)
+            Else
+                frmMain.BrirodorWrite("syst:foot 0")
+            End If
+            lblLoadCurveTriggerDelay.Text = ReadingDelay / 1000 & " Seconds"
+            pnlLoadCurveTriggerDelay.Visible = True
+            pnlLoadCurveTriggerDelay.BringToFront()
+        End If
+        txtResponse.Text = txtResponse.Text & load & " Ohm, " & power & " W: " & Reading & " W" & vbCrLf
+        txtResponse.SelectionStart = Len(txtResponse.Text)
+        txtResponse.ScrollToCaret()
+        Return Reading
     End Function
 
-    Private Sub SendViperScript()
+    ''' <summary>
+    ''' Sends a DUT command through frmMain.DutWrite, one line per Chr(2)-separated part, with %P
+    ''' replaced by the power.
+    ''' </summary>
+    Private Sub SendDutCommand(ByVal Command As String, ByVal power As String)
+        Dim s() As String = Split(Replace(Command, "%P", power), Chr(2))
+        Dim j As Integer
+        For j = 0 To UBound(s)
+            If s(j) <> "" Then frmMain.DutWrite(s(j), True)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Waits until the analyzer sees the output applied (True) or removed (False), or the test is
+    ''' aborted. Readings of at most 2.5 (field 0) and 25 mA (field 1) mean no power applied.
+    ''' </summary>
+    Private Sub WaitForPower(ByVal Applied As Boolean)
+        Dim DataBlock() As String
+        Do Until AbortTest
+            DataBlock = Split(frmMain.BrirodorWrite("Read:ALL?"), ",")
+            If (CDec(DataBlock(0)) > 2.5 Or CDec(DataBlock(1)) > 25) = Applied Then Exit Do
+            WaitReading(250)
+        Loop
+    End Sub
+
+    ''' <summary>Pumps messages for the given milliseconds, so that Abort is handled, or until the test is aborted.</summary>
+    Private Sub WaitReading(ByVal Delay As Integer)
+        Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
+        Do While (System.Environment.TickCount And Integer.MaxValue) - Now < Delay And Not AbortTest
+            System.Windows.Forms.Application.DoEvents()
+            System.Threading.Thread.Sleep(10)
+        Loop
     End Sub
 
 End Class

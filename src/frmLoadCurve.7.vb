@@ -322,6 +322,12 @@ Partial Public Class frmLoadCurve
         imgStartTest_MouseDown(sender, e)
     End Sub 'Run default load curve
 
+    Private Sub imgConfigureCurve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgConfigureCurve.Click
+        frmMain.sndKeyClick.Play()
+        pnlCurveConfig.Visible = True
+        pnlCurveMenu.Visible = False
+    End Sub 'Configure load curve
+
 
     Private Sub imgOpenCurveProfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgOpenCurveProfile.Click
         frmMain.sndKeyClick.Play()

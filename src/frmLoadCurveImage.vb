@@ -5,13 +5,6 @@ Imports System.Runtime.InteropServices.Marshal
 Partial Public Class frmLoadCurveImage
     Inherits System.Windows.Forms.Form
 
-    '***********  used to copy the window image to a bitmap *************
-    Const SRCCOPY As Integer = &HCC0020
-    ''' <summary>
-    ''' Copies a rectangle from the form's screen surface into the bitmap, and SRCCOPY copies the
-    ''' source pixels unchanged.
-    ''' </summary>
-    Public Declare Function BitBlt Lib "coredll.dll" Alias "BitBlt" (ByVal hdc As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
     ''' <summary>
     ''' Shared by all steps, and only its first two columns survive from one step to the next.
     ''' </summary>
@@ -37,7 +30,7 @@ Partial Public Class frmLoadCurveImage
         Dim bmp As Bitmap
         Dim LoadValues() As String
         Dim TempValues() As String
-        Dim gr As Graphics, dc As Graphics
+        Dim dc As Graphics
         Dim RetLoadData() As String
         Dim Count0 As Integer
         Dim GraphCalcSeries As Resco.Controls.CompactChart.SeriesByColumn
@@ -53,8 +46,7 @@ Partial Public Class frmLoadCurveImage
                 CurrentStep = Split(frmMain.fAutoSeqScreen.AutoSequence(StepCount), Chr(1))
                 If CurrentStep(0) = 2 Then
                     RetLoadData = Split(frmMain.fRunSequence.AutoSequenceResults(StepCount), Chr(1))
-                    ' This ends the whole method, so later steps get no image either.
-                    If UBound(RetLoadData) < 3 Then Exit Sub ' No key loads present
+                    If UBound(RetLoadData) < 3 Then Continue For ' No key loads present
                     LoadValues = Split(RetLoadData(2), ",")
 
                     ' Remove all series except the initial two series
@@ -127,12 +119,13 @@ Partial Public Class frmLoadCurveImage
 
                     bmp = New Bitmap(chtPowerCurve.Width, chtPowerCurve.Height)
                     dc = Graphics.FromImage(bmp)
-                    gr = Me.CreateGraphics
-                    BitBlt(dc.GetHdc, 0, 0, chtPowerCurve.Width, chtPowerCurve.Height, gr.GetHdc, chtPowerCurve.Left, chtPowerCurve.Top, SRCCOPY)
+                    dc.CopyFromScreen(chtPowerCurve.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
                     ' The file name carries the step index, so step 3 is saved as LoadCurve3.bmp.
-                    bmp.Save("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & StepCount & ".bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+                    Using fs As New IO.FileStream("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & StepCount & ".bmp", IO.FileMode.Create)
+                        bmp.Save(fs, System.Drawing.Imaging.ImageFormat.Bmp)
+                    End Using
                     bmp.Dispose()
-                    gr.Dispose()
+                    dc.Dispose()
                 End If
             Next
 

@@ -140,12 +140,20 @@ Partial Public Class frmRunSequence
     End Function
 
     Private Sub SendViperScript()
+        SendViperScript(CurrentStep(20), pnlDutUpdate, pgbConfigureDUT)
+    End Sub
+
+    ''' <summary>
+    ''' Prepares a ForceTriad (trigger field "2,0,1,...") for remote control, showing the download
+    ''' on the given panel and progress bar: the runner's, or the load curve screen's.
+    ''' </summary>
+    Friend Sub SendViperScript(ByVal TriggerField As String, ByVal pnlDutUpdate As Panel, ByVal pgbConfigureDUT As ProgressBar)
         If frmMain.comBRIRODOR.IsOpen = False Then
             frmMain.comBRIRODOR.Open()
         End If
 
         Dim ScriptArray() As String
-        ScriptArray = Split(CurrentStep(20), ",")
+        ScriptArray = Split(TriggerField, ",")
         ' Pads the list to five entries so that indexes 0 to 4 can be read even when the step
         ' field holds fewer values.
         If UBound(ScriptArray) < 4 Then
