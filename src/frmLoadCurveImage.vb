@@ -114,8 +114,10 @@ Partial Public Class frmLoadCurveImage
                     DataGrid1.Left = 320 - DataGrid1.Width
                     DataGrid1.DataSource = dt
                     DataGrid1.Visible = False
-                    ' The chart must be painted before its pixels are copied from the screen.
+                    ' The chart must be painted, and the form just shown on the screen, before its
+                    ' pixels are copied from the screen.
                     Me.Refresh()
+                    Application.DoEvents()
 
                     bmp = New Bitmap(chtPowerCurve.Width, chtPowerCurve.Height)
                     dc = Graphics.FromImage(bmp)

@@ -363,4 +363,32 @@ Public Class LoadCurveTests
         BackToMain(screen)
     End Sub
 
+    <Fact>
+    Public Sub CurveImagesAreSavedForEachCurveStepWithData()
+        Dim main As frmMain = Program.Main()
+        Dim image As String = Folder & "ScreenShots\LoadCurve1.bmp"
+        Dim curve(29) As String
+        curve(0) = "2" : curve(1) = "Cut curve" : curve(20) = "0,0,0,0,0"
+        main.fAutoSeqScreen.AutoSequence = New String() {Join(curve, Chr(1)), Join(curve, Chr(1))}
+        ' The first curve step has no data, the second one the load and power table.
+        main.fRunSequence.AutoSequenceResults = New String() {"False" & Chr(1) & "", _
+            Join(New String() {"True", "", "Load,50W", "100,20", "200,35", "300,30"}, Chr(1))}
+        File.Delete(image)
+        main.fLoadCurveImage.Show()
+        main.fLoadCurveImage.GetLoadCurveImages()
+        main.fLoadCurveImage.Hide()
+        Assert.True(File.Exists(image))
+        Dim colors As New Collections.Generic.HashSet(Of Integer)
+        Using bmp As New Drawing.Bitmap(New MemoryStream(File.ReadAllBytes(image)))
+            Assert.Equal(main.fLoadCurveImage.chtPowerCurve.Size, bmp.Size)
+            For x As Integer = 0 To bmp.Width - 1 Step 3
+                For y As Integer = 0 To bmp.Height - 1 Step 3
+                    colors.Add(bmp.GetPixel(x, y).ToArgb())
+                Next
+            Next
+        End Using
+        Assert.True(colors.Count > 2)
+        File.Delete(image)
+    End Sub
+
 End Class
