@@ -4,6 +4,34 @@
 ''' close; and the curve images of the sequence reports (frmLoadCurveImage).
 ''' </summary>
 Public Class LoadCurveTests
+    Implements IClassFixture(Of LoadCurveTests.GeneratorLink)
+
+    ''' <summary>
+    ''' The DUT link (its port COM2 is opened by every curve run), one for all the tests here; its
+    ''' start is tried twice, as the stand-in can be slow to come up on a busy machine.
+    ''' </summary>
+    Public Class GeneratorLink
+        Implements IDisposable
+        Public ReadOnly Link As DutLink
+
+        Public Sub New()
+            Try
+                Link = New DutLink()
+            Catch ex As Exception
+                Link = New DutLink()
+            End Try
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Link.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly Link As DutLink
+
+    Public Sub New(ByVal generator As GeneratorLink)
+        Link = generator.Link
+    End Sub
 
     ' The tests' own files, in the program's style of path (MONO_IOMAP).
     Private Const Folder As String = "\Hard Disk\BRIRODOR-2400\"
@@ -90,6 +118,14 @@ Public Class LoadCurveTests
         Return shown
     End Function
 
+    ''' <summary>The run's prompt on show: the operator's set, activate or deactivate panel, or none.</summary>
+    Private Shared Function Prompt(ByVal screen As frmLoadCurve) As String
+        If screen.pnlSetBRIRODOR.Visible Then Return "set " & screen.lblSetPower.Text
+        If screen.pnlActivate.Visible Then Return "activate " & screen.lblPowerSetting.Text
+        If screen.pnlDeactivate.Visible Then Return "deactivate"
+        Return ""
+    End Function
+
     ''' <summary>The analyzer's watts at a load with its generator keyed by the foot switch output.</summary>
     Private Shared Function Watts(ByVal main As frmMain, ByVal load As String) As String
         main.SetLoadValue(load)
@@ -151,25 +187,24 @@ Public Class LoadCurveTests
         Dim main As frmMain = Program.Main()
         Dim screen As frmLoadCurve = Open()
         Dim prompts As New Collections.Generic.List(Of String)
-        Dim keyed As Boolean, readings As Integer
+        Dim shown As String = "", readings As Integer
+        ' The operator keys the generator (here through the analyzer's foot switch output) when
+        ' asked to activate it, and releases it when asked to; Abort after the second reading.
         Dim messages As String = During(Sub() screen.imgRunDefaultCurve.PerformClick(),
                                         Sub()
-                                            If screen.pnlSetBRIRODOR.Visible Then
-                                                prompts.Add("set " & screen.lblSetPower.Text)
-                                                screen.imgContinue.PerformClick()
-                                            ElseIf screen.pnlActivate.Visible And Not keyed Then
-                                                prompts.Add("activate " & screen.lblPowerSetting.Text)
-                                                main.BrirodorWrite("syst:foot 1")
-                                                keyed = True
-                                            ElseIf screen.pnlDeactivate.Visible And keyed Then
+                                            If Prompt(screen) = shown Then Return
+                                            shown = Prompt(screen)
+                                            If shown <> "" Then prompts.Add(shown)
+                                            If shown.StartsWith("set") Then screen.imgContinue.PerformClick()
+                                            If shown.StartsWith("activate") Then main.BrirodorWrite("syst:foot 1")
+                                            If shown = "deactivate" Then
                                                 main.BrirodorWrite("syst:foot 0")
-                                                keyed = False
                                                 readings += 1
                                                 If readings = 2 Then screen.imgAbort.PerformClick()
                                             End If
                                         End Sub)
         Assert.Equal("", messages)
-        Assert.Equal({"set 100 W", "activate 100 W", "activate 100 W"}, prompts.ToArray())
+        Assert.Equal({"set 100 W", "activate 100 W", "deactivate", "activate 100 W", "deactivate"}, prompts.ToArray())
         Dim dt As Data.DataTable = Table(screen)
         Assert.Equal(128, dt.Rows.Count)
         Assert.Equal("50,100,150", Join(Column(dt, 0), ",").Substring(0, 10))
@@ -192,14 +227,13 @@ Public Class LoadCurveTests
         Dim screen As frmLoadCurve = Open()
         ConfigureFootSwitchCurve(screen, "100", "300", "100", "50")
         Dim prompts As New Collections.Generic.List(Of String)
+        Dim shown As String = ""
         Dim messages As String = During(Sub() screen.imgStartTest.PerformClick(),
                                         Sub()
-                                            If screen.pnlSetBRIRODOR.Visible Then
-                                                prompts.Add("set " & screen.lblSetPower.Text)
-                                                screen.imgContinue.PerformClick()
-                                            ElseIf screen.pnlActivate.Visible Then
-                                                prompts.Add("activate")
-                                            End If
+                                            If Prompt(screen) = shown Then Return
+                                            shown = Prompt(screen)
+                                            If shown <> "" Then prompts.Add(shown)
+                                            If shown.StartsWith("set") Then screen.imgContinue.PerformClick()
                                         End Sub)
         Assert.Equal("", messages)
         Assert.Equal({"set 50 W"}, prompts.ToArray())
@@ -217,6 +251,29 @@ Public Class LoadCurveTests
         Assert.Same(dt, screen.DataGrid1.DataSource)
         screen.imgView.PerformClick()
         Assert.False(screen.DataGrid1.Visible)
+        BackToMain(screen)
+    End Sub
+
+    <Fact>
+    Public Sub ModelTriggerSetsTheGeneratorsModeAndPower()
+        Dim main As frmMain = Program.Main()
+        Dim screen As frmLoadCurve = Open()
+        ConfigureFootSwitchCurve(screen, "100", "200", "100", "40")
+        screen.cboDutSetup.SelectedIndex = 1
+        screen.cboBRIRODORMan.SelectedIndex = 0
+        screen.cboBRIRODORModel.SelectedIndex = 0
+        screen.cboDutOutput.SelectedIndex = 1
+        screen.cboDutMode.SelectedIndex = 2
+        Dim prompts As String = ""
+        Dim messages As String = During(Sub() screen.imgStartTest.PerformClick(),
+                                        Sub() prompts &= Prompt(screen))
+        Assert.Equal("", messages)
+        Assert.Equal("", prompts)
+        Assert.True(Link.Has("< :FGM2"))
+        Assert.True(Link.Has("< :FGP40"))
+        Dim dt As Data.DataTable = Table(screen)
+        Assert.Equal({"100", "200"}, Column(dt, 0))
+        Assert.Equal({Watts(main, "100"), Watts(main, "200")}, Column(dt, 1))
         BackToMain(screen)
     End Sub
 
