@@ -278,6 +278,25 @@ Public Class LoadCurveTests
     End Sub
 
     <Fact>
+    Public Sub ManualSetupSendsTheUsersPowerCommandsOverRs232()
+        Dim screen As frmLoadCurve = Open()
+        ConfigureFootSwitchCurve(screen, "100", "101", "100", "25")
+        screen.chkDutEnableRs232.Checked = True
+        screen.cboDutBaudRate.SelectedIndex = 0
+        screen.txtDutCommand.Text = ":FTM1" & vbCrLf & ":FTP%P"
+        Dim prompts As String = ""
+        Dim messages As String = During(Sub() screen.imgStartTest.PerformClick(),
+                                        Sub() prompts &= Prompt(screen))
+        Assert.Equal("", messages)
+        Assert.Equal("", prompts)
+        Assert.True(Link.Has("< :FTM1"))
+        Assert.True(Link.Has("< :FTP25"))
+        Assert.Equal({"100"}, Column(Table(screen), 0))
+        screen.chkDutEnableRs232.Checked = False
+        BackToMain(screen)
+    End Sub
+
+    <Fact>
     Public Sub SavedCurveDataLoadsBackTheSameTable()
         Dim screen As frmLoadCurve = Open()
         ConfigureFootSwitchCurve(screen, "200", "400", "200", "30")
