@@ -83,11 +83,21 @@ Public Class LoadCurveTests
         Enter(firstButton, first)
     End Sub
 
-    ''' <summary>Taps a button whose handler opens the file dialog, and picks the file.</summary>
+    ''' <summary>
+    ''' Taps a button whose handler opens the file dialog, and answers it as the user: to save,
+    ''' the name typed without its extension; to open, the file picked from the folder's list
+    ''' (a dialog left open is cancelled).
+    ''' </summary>
     Private Shared Sub Pick(ByVal tap As Action, ByVal file As String)
         Program.WhenShown(Of frmLoadSave)(Sub(d)
-                                              d.FullFilename = file
-                                              d.DialogResult = DialogResult.OK
+                                              d.DialogResult = DialogResult.None
+                                              If d.SaveMode Then
+                                                  d.txtFileName.Text = Path.GetFileNameWithoutExtension(file)
+                                              Else
+                                                  d.lstFiles.SelectedItem = Path.GetFileName(file)
+                                              End If
+                                              d.imgOK.PerformClick()
+                                              If d.DialogResult = DialogResult.None Then d.imgCancel.PerformClick()
                                           End Sub)
         tap()
     End Sub
