@@ -494,6 +494,9 @@ abort1:
             pnlLoadCurveTriggerDelay.Visible = True
             pnlLoadCurveTriggerDelay.BringToFront()
         End If
+        ' The chart is drawn again with the reading once it is in the table: the form's Refresh does
+        ' not repaint the chart inside pnlCurveGraph on Mono.
+        chtPowerCurve.Invalidate()
         txtResponse.Text = txtResponse.Text & load & " Ohm, " & power & " W: " & Reading & " W" & vbCrLf
         txtResponse.SelectionStart = Len(txtResponse.Text)
         txtResponse.ScrollToCaret()
