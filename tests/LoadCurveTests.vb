@@ -43,9 +43,6 @@ Public Class LoadCurveTests
     ''' <summary>Opens the Load Curve screen from the main screen.</summary>
     Private Shared Function Open() As frmLoadCurve
         Dim main As frmMain = Program.Main()
-        Do While main.tmrDebounce.Enabled
-            Program.Pump(50)
-        Loop
         main.imgPowerCurve.PerformClick()
         Program.Pump(50)
         Assert.True(main.fLoadCurveScreen.pnlCurveMenu.Visible)
@@ -60,7 +57,6 @@ Public Class LoadCurveTests
         screen.cmdMain.PerformClick()
         Assert.True(main.tmrDebounce.Enabled)
         screen.Hide()
-        Program.Pump(600)
     End Sub
 
     ''' <summary>Taps a button whose handler asks for a number, and enters it on the numpad.</summary>
