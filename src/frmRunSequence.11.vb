@@ -158,6 +158,7 @@ Partial Public Class frmRunSequence
         frmMain.fAutoSeqScreen.pnlStepConfig.Visible = False
         frmMain.ViperEnabled = False
         frmMain.ViperMode = False
+        Me.Hide()
         frmMain.fAutoSeqScreen.Show()
         pnlComplete.Visible = False
     End Sub
@@ -355,11 +356,11 @@ Partial Public Class frmRunSequence
                     If CqmStop Then Exit For
                     GetRemState(RemAlarm)
                     If CqmStop Then Exit For
-                    ' CurrentStep(14) = 1 stops at the first load that raises the alarm, and 0
-                    ' stops at the first load that clears it.
-                    If (RemAlarm = "True") And (CurrentStep(14) = 1) Then
+                    ' Field 12 (sweep) or 14 (list) = 1 stops at the first load that raises the
+                    ' alarm, and 0 stops at the first load that clears it.
+                    If (RemAlarm = "True") And (CurrentStep(If(CurrentStep(5) = "2", 12, 14)) = 1) Then
                         Exit For
-                    ElseIf RemAlarm = "False" And CurrentStep(14) = 0 Then
+                    ElseIf RemAlarm = "False" And CurrentStep(If(CurrentStep(5) = "2", 12, 14)) = 0 Then
                         Exit For
                     End If
                 Next

@@ -256,8 +256,8 @@ GetViperVersion:
 
                                         End If
                                         ' Comment lines are skipped but still advance the progress
-                                        ' bar, so the last line gives 100.
-                                        pgbConfigureDUT.Value = num * 100 / UBound(sArray)
+                                        ' bar, so the last line gives 100 (a one-line script too).
+                                        pgbConfigureDUT.Value = (num + 1) * 100 / (UBound(sArray) + 1)
                                     Next num
                                 Else
                                     Dim scriptLength As Integer

@@ -155,10 +155,10 @@ Partial Public Class frmRunSequence
         lblBytesReceived.Text = ""
         lblBytesReceived.Visible = False
         DataGrid1.Top = 0
-        If Not DataGrid1.Controls(1) Is Nothing Then
+        If DataGrid1.Controls.Count > 1 Then
             DataGrid1.Controls(1).Width = 25
         End If
-        If Not DataGrid1.Controls(0) Is Nothing Then
+        If DataGrid1.Controls.Count > 0 Then
             DataGrid1.Controls(0).Height = 25
         End If
 

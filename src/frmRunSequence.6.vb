@@ -177,6 +177,8 @@ StoreResult:
             MySequenceStep(intData + 2) = DataBlock(intData)
         Next
         Dim Frequency() As String = Split(CurrentStep(16), ",")
+        ' A legacy seven-item field gets tolerance type 0 as its eighth, as setup and reports pad it.
+        If UBound(Frequency) < 7 Then ReDim Preserve Frequency(7) : Frequency(7) = 0
         Dim decMeasurement As Decimal = 9999
         ' A reading that is not numeric keeps 9999, so it fails any high limit below that and
         ' passes a low limit.
@@ -284,6 +286,7 @@ NewCapture:
             frmMain.sndQuestion.Play()
             If GalveviaMsgbox("All progress will be lost, Are you sure?", MsgBoxStyle.YesNo, "Abort Autosequence") = MsgBoxResult.Yes Then
                 tmrRead.Enabled = False
+                Me.Hide()
                 frmMain.fAutoSeqScreen.Show()
                 ESUready = False
                 AbortTest = True
@@ -316,6 +319,7 @@ NewCapture:
         Else
             frmMain.sndKeyClick.Play()
             tmrRead.Enabled = False
+            Me.Hide()
             frmMain.fAutoSeqScreen.Show()
             frmMain.fAutoSeqScreen.AdvancedList1.SetScrollPos(0, 0, 0)
             If TriggerConfig(0) = 2 Then

@@ -159,7 +159,7 @@ Partial Public Class frmRunSequence
                     Else
 
                         If TriggerConfig(1) = 1 Then
-                            ConfigureDORLERIAGenerator()
+                            ConfigureCONMEDGenerator()
 
                         Else
                             'dorleria is not to be triggered, parse through dut commands and execute them
@@ -426,7 +426,7 @@ Partial Public Class frmRunSequence
                         ' Field 1 = 1 hands the step to the DORLERIA setup instead of sending the
                         ' raw commands.
                         If TriggerConfig(1) = 1 Then
-                            ConfigureDORLERIAGenerator()
+                            ConfigureCONMEDGenerator()
 
                         Else
                             'dorleria is not to be triggered, parse through dut commands and execute them

@@ -302,8 +302,8 @@ Partial Public Class frmRunSequence
     'Zero button
     Private Sub imgZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgZero.Click
         frmMain.sndKeyClick.Play()
-        ' LastCQM is not updated here, so leaving the open state later restores the last value
-        ' typed on the keypad.
+        ' LastCQM is not updated here, so leaving the open state later restores the load shown
+        ' when the circuit was opened.
         imgCqm.TextDefault = 0
         UpdateCQM(imgCqm.TextDefault)
     End Sub
@@ -398,8 +398,8 @@ Partial Public Class frmRunSequence
         If frmMain.fNumPad.ShowDialog = Windows.Forms.DialogResult.OK Then
             CType(sender, Resco.Controls.OutlookControls.ImageButton).TextDefault = frmMain.fNumPad.txtNumPad.Text
             UpdateCQM(imgCqm.TextDefault)
-            ' LastCQM changes only here. It is the value restored when the load leaves the "Open"
-            ' state.
+            ' LastCQM changes here and when the circuit is opened. It is the value restored when
+            ' the load leaves the "Open" state.
             LastCQM = imgCqm.TextDefault
             If imgOpenCqm.Checked = True Then imgOpenCqm.Checked = False
         End If

@@ -61,6 +61,8 @@ Partial Public Class frmRunSequence
             Dim I As Integer
 
             Using objWriter As New StreamWriter(Filename)
+                ' Lines end in CR LF on every platform: the signature offset below counts 2 for it.
+                objWriter.NewLine = vbCrLf
                 objWriter.WriteLine("BRIRODOR-2400 AutoSequence Results")
                 objWriter.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," _
                                                   & frmMain.fToolsScreen.lblSoftware.Text & "," _
@@ -96,8 +98,9 @@ Partial Public Class frmRunSequence
                 Dim f As New System.IO.FileInfo(Filename)
                 ' This records the byte offset where the signature bitmap begins: the current
                 ' length, plus the digits of this number, plus 2 for its CRLF. For example, a
-                ' length of 1234 gives 1234 + 4 + 2 = 1240.
-                objWriter.WriteLine((f.Length + 2 + (Len(Format(f.Length, "0")))))
+                ' length of 1234 gives 1234 + 4 + 2 = 1240, and 9995 gives 9995 + 5 + 2 = 10002
+                ' (the digits of the offset itself, which may be one more than the length's).
+                objWriter.WriteLine(f.Length + 2 + Len(Format(f.Length + 2 + Len(Format(f.Length, "0")), "0")))
 
                 objWriter.Close()
 
