@@ -63,6 +63,15 @@ Public Class RunSequenceTests
         editor.lblSequenceName.Text = "RunSequenceTests"
         editor.AdvancedList1.DataRows.Clear()
         editor.AdvancedList1.DataRows.Add(New Resco.Controls.AdvancedList.Row(0, 0, New String() {"01"}))
+        AnswerDutInfo()
+        editor.imgStartAutoSequence.PerformClick()
+        Program.Pump(50)
+        Assert.True(main.fRunSequence.Visible, "A2 step " & Program.Main().fRunSequence.SequenceStep)
+        Return main.fRunSequence
+    End Function
+
+    ''' <summary>Answers the DUT information dialog that is about to open, as the operator fills it in.</summary>
+    Private Shared Sub AnswerDutInfo()
         Program.WhenShown(Of frmDutInfo)(Sub(d)
                                              d.txtDutIdNumber.Text = "ESU-7"
                                              d.txtDutManuf.Text = "Stand-in"
@@ -71,11 +80,7 @@ Public Class RunSequenceTests
                                              d.txtDutTestedBy.Text = "Tester"
                                              d.imgDone.PerformClick()
                                          End Sub)
-        editor.imgStartAutoSequence.PerformClick()
-        Program.Pump(50)
-        Assert.True(main.fRunSequence.Visible, "A2 step " & Program.Main().fRunSequence.SequenceStep)
-        Return main.fRunSequence
-    End Function
+    End Sub
 
     ''' <summary>Leaves the program as the tests found it: runner and editor hidden, main shown, the DUT port closed.</summary>
     Private Shared Sub Finish()
@@ -161,6 +166,241 @@ Public Class RunSequenceTests
                 Assert.Equal("50", Split(runner.AutoSequenceResults(3), Chr(1))(2))
                 Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
                 Assert.True(link.Has("< read.remstatus"), "A9 step " & Program.Main().fRunSequence.SequenceStep)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Taps Save Results on the completion panel and answers the file dialog with the results file
+    ''' (cboPdfResultsFilter 1) or a PDF (0).
+    ''' </summary>
+    Private Shared Sub Save(ByVal runner As frmRunSequence, ByVal fileName As String, ByVal filter As Integer)
+        Dim dialog As frmLoadSave = Program.Main().fLoadSave
+        ' frmLoadSave is still a skeleton on this branch: its filter list is filled here.
+        If dialog.cboPdfResultsFilter.Items.Count = 0 Then dialog.cboPdfResultsFilter.Items.AddRange(New Object() {"PDF", "Results"})
+        File.Delete(fileName)
+        Program.WhenShown(Of frmLoadSave)(Sub(d)
+                                              d.FullFilename = fileName
+                                              d.cboPdfResultsFilter.SelectedIndex = filter
+                                              d.DialogResult = DialogResult.OK
+                                          End Sub)
+        runner.imgSequenceSave.PerformClick()
+    End Sub
+
+    ''' <summary>Opens a results file from the editor's menu, as View Saved Results does.</summary>
+    Private Shared Sub View(ByVal fileName As String)
+        Program.WhenShown(Of frmLoadSave)(Sub(d)
+                                              d.FullFilename = fileName
+                                              d.DialogResult = DialogResult.OK
+                                          End Sub)
+        Program.Main().fAutoSeqScreen.imgMenuLoadResults.PerformClick()
+    End Sub
+
+    ''' <summary>Runs a one-step sequence (an instruction, passed) to its completion panel.</summary>
+    Private Shared Function Completed() As frmRunSequence
+        Dim runner As frmRunSequence = Start(Instruction())
+        runner.chkStepPass.PerformClick()
+        runner.imgNextStep.PerformClick()
+        Assert.True(runner.pnlComplete.Visible)
+        Return runner
+    End Function
+
+    <Fact>
+    Public Sub SavedResultsLoadBackWithTheirNotesDutInfoAndSignature()
+        Dim main As frmMain = Program.Main()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Start(Instruction())
+                runner.imgAttach.PerformClick()
+                Assert.True(runner.pnlNotes.Visible)
+                runner.txtStepNotes.Text = "Cable worn"
+                runner.imgNotesClear.PerformClick()
+                runner.txtStepNotes.Text = "Cable" & vbCrLf & "replaced"
+                runner.imgNotesDone.PerformClick()
+                Assert.False(runner.pnlNotes.Visible)
+                runner.chkStepPass.PerformClick()
+                runner.imgNextStep.PerformClick()
+                Assert.Equal("Autosequence Passed", runner.lblSequenceResults.Text)
+                Using g As Drawing.Graphics = Drawing.Graphics.FromImage(main.fSignature.InkBox1.Image)
+                    g.FillRectangle(Drawing.Brushes.Black, 5, 5, 10, 10)
+                End Using
+                Save(runner, Saved, 1)
+                Dim results() As String = runner.AutoSequenceResults
+                Assert.Equal("True" & Chr(1) & "Cable" & vbCrLf & "replaced", results(0))
+
+                runner.AutoSequenceResults = New String() {Chr(1)}
+                main.fDutInfo.txtDutSerialNum.Text = ""
+                main.fSignature.InkBox1.Image = Nothing
+                View(Saved)
+                Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
+                Assert.Equal(results, runner.AutoSequenceResults)
+                Assert.Equal("S/N 42", main.fDutInfo.txtDutSerialNum.Text)
+                Dim signature As Drawing.Bitmap = main.fDutInfo.pctDutSignature.Image
+                Assert.Equal(Drawing.Color.Black.ToArgb(), signature.GetPixel(10, 10).ToArgb())
+                Assert.NotEqual(Drawing.Color.Black.ToArgb(), signature.GetPixel(30, 30).ToArgb())
+                Assert.True(runner.Visible And runner.pnlComplete.Visible And Not runner.imgSequenceDoneExit.Visible)
+            Finally
+                main.fSignature.InkBox1.Image = Nothing
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSignatureIsFoundWhenItsOffsetHasOneDigitMoreThanTheText()
+        Dim main As frmMain = Program.Main()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Completed()
+                Save(runner, Saved, 1)
+                ' The text before the offset line ends with the tester's name.
+                Dim text As Integer = System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(Saved)).IndexOf("Tester" & vbCrLf) + 8
+                ' Longer notes make that text 9998 bytes: its offset, 10005, has five digits.
+                runner.AutoSequenceResults(0) = "True" & Chr(1) & New String("n"c, 9998 - text)
+                Using g As Drawing.Graphics = Drawing.Graphics.FromImage(main.fSignature.InkBox1.Image)
+                    g.Clear(Drawing.Color.Black)
+                End Using
+                Save(runner, Saved, 1)
+                main.fSignature.InkBox1.Image = Nothing
+                View(Saved)
+                Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
+                Assert.Equal(Drawing.Color.Black.ToArgb(), DirectCast(main.fDutInfo.pctDutSignature.Image, Drawing.Bitmap).GetPixel(10, 10).ToArgb())
+            Finally
+                main.fSignature.InkBox1.Image = Nothing
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PreviousAndNextKeepEachStepsResultAndAbortReturnsToTheEditor()
+        Dim main As frmMain = Program.Main()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Start(Instruction(), Instruction(), Instruction())
+                runner.imgNextStep.PerformClick()
+                Assert.Equal(0, runner.SequenceStep)
+                Assert.Equal("You must determine whether this step has passed or failed before proceeding.", Assert.Single(boxes.Texts))
+                runner.chkStepPass.PerformClick()
+                runner.imgNextStep.PerformClick()
+                Assert.Equal(1, runner.SequenceStep)
+                Assert.False(runner.chkStepPass.Checked Or runner.chkStepFail.Checked)
+                runner.chkStepPass.PerformClick()
+                runner.chkStepFail.PerformClick()
+                Assert.False(runner.chkStepPass.Checked)
+                Program.Pump(600)
+                runner.imgPrevious.PerformClick()
+                Assert.Equal(0, runner.SequenceStep)
+                Assert.True(runner.chkStepPass.Checked)
+                Program.Pump(600)
+                runner.imgNextStep.PerformClick()
+                Assert.True(runner.chkStepFail.Checked)
+                Assert.Equal(New String() {"True", "False", ""}, Flags(runner))
+                Program.Pump(600)
+                runner.imgAbortSequence.PerformClick()
+                Assert.Equal("All progress will be lost, Are you sure?", boxes.Texts.Last())
+                Assert.False(runner.Visible)
+                Assert.True(main.fAutoSeqScreen.Visible)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheCompletionPanelSavesAPdfStartsTheNextDutAndReturnsToTheMenu()
+        Dim main As frmMain = Program.Main()
+        Dim pdf As String = "\Hard Disk\BRIRODOR-2400\Data\RunSequenceTests.pdf"
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Completed()
+                Save(runner, pdf, 0)
+                Assert.True(runner.pnlPdfMenu.Visible)
+                runner.imgSequencePdfSummary.PerformClick()
+                Assert.False(runner.pnlPdfMenu.Visible)
+                Assert.StartsWith("%PDF", File.ReadAllText(pdf))
+
+                AnswerDutInfo()
+                runner.imgSequenceNext.PerformClick()
+                Assert.False(runner.pnlComplete.Visible)
+                Assert.Equal(0, runner.SequenceStep)
+                Assert.Equal(New String() {""}, Flags(runner))
+                Assert.Equal("Abort", runner.imgAbortSequence.TextDefault)
+                runner.chkStepFail.PerformClick()
+                runner.imgNextStep.PerformClick()
+                Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
+
+                runner.imgSequenceMenu.PerformClick()
+                Assert.False(runner.Visible)
+                Assert.True(main.fAutoSeqScreen.Visible And main.fAutoSeqScreen.pnlMenu.Visible)
+                Assert.Empty(boxes.Texts)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AManualCqmStepOpensAndClosesTheCircuit()
+        Dim main As frmMain = Program.Main()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                ' The operator may edit the load (field 4) of a manual step (field 5 = 0) at 100 ohms.
+                Dim runner As frmRunSequence = Start(Record("3", "REM alarm", "Check the alarm.", "100", "1", "0"))
+                Assert.True(runner.pnlStepCQM.Visible And runner.pnlAllowUserEdit.Visible)
+                Assert.Equal("1000", main.BrirodorWrite("conf:load:val?"))
+                runner.imgOpenCqm.PerformClick()
+                Assert.Equal("Open", runner.imgCqm.TextDefault)
+                Assert.Contains(" OPEN", main.BrirodorWrite("Status?"))
+                runner.imgOpenCqm.PerformClick()
+                Assert.Equal("100", runner.imgCqm.TextDefault)
+                runner.imgOhmsUp.PerformClick()
+                Assert.Equal(CStr(100 + CDec(runner.imgOhmsChange.TextDefault)), runner.imgCqm.TextDefault)
+                Assert.Equal(CStr((100 + CDec(runner.imgOhmsChange.TextDefault)) * 10), main.BrirodorWrite("conf:load:val?"))
+                runner.chkStepPass.PerformClick()
+                runner.imgNextStep.PerformClick()
+                Assert.Equal(New String() {"True"}, Flags(runner))
+                Assert.Empty(boxes.Texts)
+            Finally
+                main.BrirodorWrite("conf:copen no")
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnRfStepShowsItsSetupAndGradesItsCaptureByTheLimits()
+        Dim main As frmMain = Program.Main()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                ' Expected 50 W +-10%: the 40 W read fails. No auto-capture, no operator grading.
+                Dim runner As frmRunSequence = Start(RfPower("0,0", "50"))
+                Assert.True(runner.pnlStepRfMeasureInstructions.Visible)
+                runner.optStepShowMeter.PerformClick()
+                Assert.False(runner.pnlStepRfMeasureInstructions.Visible)
+                Assert.Equal("Test Load:" & vbCrLf & "200 Ohms", runner.imgLoad.TextDefault)
+                Assert.StartsWith("POWER LOAD INT", main.BrirodorWrite("Status?"))
+                runner.imgShowConnection.PerformClick()
+                Assert.True(runner.pctRfMeasure.Visible)
+                ' A tap on the picture (PictureBox has no PerformClick).
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(runner.pctRfMeasure, New Object() {EventArgs.Empty})
+                Assert.False(runner.pctRfMeasure.Visible)
+                runner.imgLoad.PerformClick()
+                Assert.True(runner.pnlLoadConfig.Visible)
+                runner.imgLoad.PerformClick()
+                Assert.False(runner.pnlLoadConfig.Visible)
+                runner.chkStepPass.PerformClick()
+                Assert.False(runner.chkStepPass.Checked)
+
+                runner.imgCapture.PerformClick()
+                Assert.True(runner.chkStepFail.Checked And Not runner.chkStepPass.Checked)
+                Dim fields() As String = Split(runner.AutoSequenceResults(0), Chr(1))
+                Assert.Equal("False", fields(0))
+                Assert.Equal("40.00", fields(2 + 2))
+                Assert.StartsWith("0.0,", main.BrirodorWrite("Read:ALL?"))
+                Assert.Empty(boxes.Texts)
             Finally
                 Finish()
             End Try
