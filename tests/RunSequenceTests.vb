@@ -173,27 +173,24 @@ Public Class RunSequenceTests
     End Sub
 
     ''' <summary>
-    ''' Taps Save Results on the completion panel and answers the file dialog with the results file
-    ''' (cboPdfResultsFilter 1) or a PDF (0).
+    ''' Taps Save Results on the completion panel and answers the file dialog as the operator: the
+    ''' results filter (1) or PDF (0), the name RunSequenceTests, OK (in \Data, where it opens).
     ''' </summary>
     Private Shared Sub Save(ByVal runner As frmRunSequence, ByVal fileName As String, ByVal filter As Integer)
-        Dim dialog As frmLoadSave = Program.Main().fLoadSave
-        ' frmLoadSave is still a skeleton on this branch: its filter list is filled here.
-        If dialog.cboPdfResultsFilter.Items.Count = 0 Then dialog.cboPdfResultsFilter.Items.AddRange(New Object() {"PDF", "Results"})
         File.Delete(fileName)
         Program.WhenShown(Of frmLoadSave)(Sub(d)
-                                              d.FullFilename = fileName
                                               d.cboPdfResultsFilter.SelectedIndex = filter
-                                              d.DialogResult = DialogResult.OK
+                                              d.txtFileName.Text = "RunSequenceTests"
+                                              d.imgOK.PerformClick()
                                           End Sub)
         runner.imgSequenceSave.PerformClick()
     End Sub
 
-    ''' <summary>Opens a results file from the editor's menu, as View Saved Results does.</summary>
-    Private Shared Sub View(ByVal fileName As String)
+    ''' <summary>Opens the saved results from the editor's menu (View Saved Results), picking the file.</summary>
+    Private Shared Sub View()
         Program.WhenShown(Of frmLoadSave)(Sub(d)
-                                              d.FullFilename = fileName
-                                              d.DialogResult = DialogResult.OK
+                                              d.lstFiles.SelectedItem = Path.GetFileName(Saved)
+                                              d.imgOK.PerformClick()
                                           End Sub)
         Program.Main().fAutoSeqScreen.imgMenuLoadResults.PerformClick()
     End Sub
@@ -233,7 +230,7 @@ Public Class RunSequenceTests
                 runner.AutoSequenceResults = New String() {Chr(1)}
                 main.fDutInfo.txtDutSerialNum.Text = ""
                 main.fSignature.InkBox1.Image = Nothing
-                View(Saved)
+                View()
                 Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
                 Assert.Equal(results, runner.AutoSequenceResults)
                 Assert.Equal("S/N 42", main.fDutInfo.txtDutSerialNum.Text)
@@ -264,7 +261,7 @@ Public Class RunSequenceTests
                 End Using
                 Save(runner, Saved, 1)
                 main.fSignature.InkBox1.Image = Nothing
-                View(Saved)
+                View()
                 Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
                 Assert.Equal(Drawing.Color.Black.ToArgb(), DirectCast(main.fDutInfo.pctDutSignature.Image, Drawing.Bitmap).GetPixel(10, 10).ToArgb())
             Finally
