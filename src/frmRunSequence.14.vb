@@ -119,9 +119,9 @@ Partial Public Class frmRunSequence
         Next
         frmMain.BrirodorWrite("syst:foot 0")
         pnlLoadCurveTriggerDelay.Visible = False
+        LoadCurveRunning = False
         ' An abort has already set up the screen again (or another step): the readings are dropped.
         If AbortTest Then Exit Sub
-        LoadCurveRunning = False
         For i = 0 To UBound(Loads)
             Result(i + 3) = String.Join(",", dt.Rows(i).ItemArray)
         Next

@@ -55,7 +55,6 @@ Public Class RunSequenceTests
     ''' </summary>
     Private Shared Function Start(ByVal ParamArray steps() As String) As frmRunSequence
         Dim main As frmMain = Program.Main()
-        Assert.True(DutLink.WaitFor(Function() Not main.tmrDebounce.Enabled), "A1 step " & Program.Main().fRunSequence.SequenceStep)
         main.imgAutoSequence.PerformClick()
         Program.Pump(50)
         Dim editor As frmAutoSequence = main.fAutoSeqScreen
@@ -66,7 +65,7 @@ Public Class RunSequenceTests
         AnswerDutInfo()
         editor.imgStartAutoSequence.PerformClick()
         Program.Pump(50)
-        Assert.True(main.fRunSequence.Visible, "A2 step " & Program.Main().fRunSequence.SequenceStep)
+        Assert.True(main.fRunSequence.Visible)
         Return main.fRunSequence
     End Function
 
@@ -132,14 +131,14 @@ Public Class RunSequenceTests
             Try
                 Dim runner As frmRunSequence = Start(Instruction(), RfPower(), Curve(), CqmSweep())
                 ' Instruction: the operator passes it.
-                Assert.True(runner.pnlInstruction.Visible, "A3 boxes: " & Join(boxes.Texts.ToArray(), "|"))
+                Assert.True(runner.pnlInstruction.Visible)
                 runner.chkStepPass.PerformClick()
                 runner.imgNextStep.PerformClick()
                 ' RF: captured by itself, graded by the limits, and on to the next step.
-                Assert.True(runner.pnlRFPower.Visible, "A4 step " & Program.Main().fRunSequence.SequenceStep)
-                Assert.True(DutLink.WaitFor(Function() runner.SequenceStep = 2, 15), "step " & runner.SequenceStep & " " & Join(Flags(runner), "|") & " boxes: " & Join(boxes.Texts.ToArray(), "|"))
+                Assert.True(runner.pnlRFPower.Visible)
+                Assert.True(DutLink.WaitFor(Function() runner.SequenceStep = 2, 15), Join(boxes.Texts.ToArray(), vbLf))
                 ' Load curve: started by the operator, who sets the power when asked.
-                Assert.True(runner.pnlCurveGraph.Visible, "A6 step " & Program.Main().fRunSequence.SequenceStep)
+                Assert.True(runner.pnlCurveGraph.Visible)
                 Dim asked As New List(Of String)
                 Dim continueTap As New Timer With {.Interval = 100}
                 AddHandler continueTap.Tick, Sub()
@@ -157,15 +156,47 @@ Public Class RunSequenceTests
                 Assert.Equal("Load,40W", rows(2))
                 Assert.Equal("100,35.56", rows(3))
                 Assert.Equal("200,40.00", rows(4))
-                Assert.True(runner.imgView.Visible, "A7 step " & Program.Main().fRunSequence.SequenceStep)
+                Assert.True(runner.imgView.Visible)
                 runner.chkStepFail.PerformClick()
                 runner.imgNextStep.PerformClick()
                 ' CQM: the sweep runs by itself up to 50 ohms (no alarm), passes and ends the sequence.
-                Assert.True(DutLink.WaitFor(Function() runner.pnlComplete.Visible, 30), "A8 " & Join(Flags(runner), "|") & " boxes: " & Join(boxes.Texts.ToArray(), "|") & " link: " & Join(link.Lines.ToArray(), "|") & " cqm " & runner.imgCqmAuto.TextDefault & runner.imgCqmAutoTestStart.TextDefault)
+                Assert.True(DutLink.WaitFor(Function() runner.pnlComplete.Visible, 30), Join(boxes.Texts.ToArray(), vbLf))
                 Assert.Equal(New String() {"True", "True", "False", "True"}, Flags(runner))
                 Assert.Equal("50", Split(runner.AutoSequenceResults(3), Chr(1))(2))
                 Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
-                Assert.True(link.Has("< read.remstatus"), "A9 step " & Program.Main().fRunSequence.SequenceStep)
+                Assert.True(link.Has("< read.remstatus"))
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnAbortedLoadCurveKeepsNoReadingsAndRunsAgain()
+        Using link As New DutLink(), boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Start(Curve())
+                runner.optStepShowMeter.PerformClick()
+                ' Asked to set the power, the operator aborts the curve instead.
+                Dim tap As New Timer With {.Interval = 100}
+                AddHandler tap.Tick, Sub()
+                                         If runner.pnlSetBRIRODOR.Visible Then
+                                             tap.Stop()
+                                             runner.imgAbortSequence.PerformClick()
+                                         End If
+                                     End Sub
+                tap.Start()
+                runner.imgStartCurve.PerformClick()
+                Assert.Equal("This will abort the Load Curve, are you sure?", Assert.Single(boxes.Texts))
+                Assert.True(runner.pnlStartCurve.Visible And Not runner.pnlSetBRIRODOR.Visible)
+                Assert.Equal("", Flags(runner)(0))
+
+                Dim answer As New Timer With {.Interval = 100}
+                AddHandler answer.Tick, Sub() If runner.pnlSetBRIRODOR.Visible Then runner.imgContinue.PerformClick()
+                answer.Start()
+                runner.imgStartCurve.PerformClick()
+                answer.Stop()
+                Assert.Equal("200,40.00", Split(runner.AutoSequenceResults(0), Chr(1))(4))
             Finally
                 Finish()
             End Try
