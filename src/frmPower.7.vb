@@ -327,6 +327,14 @@ Partial Public Class frmPower
     End Sub
 
     Public Sub UpdateLoadConfig()
+        UpdateLoadConfig(imgLoad, lblCombinedLoad, imgIntLoad, imgExtLoad, optInternal, optExternal)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the load on imgLoad and sends it to the analyzer: the measure screen's and the
+    ''' sequence runner's load panels (the same controls) share it.
+    ''' </summary>
+    Friend Shared Sub UpdateLoadConfig(ByVal imgLoad As Resco.Controls.OutlookControls.ImageButton, ByVal lblCombinedLoad As Label, ByVal imgIntLoad As Resco.Controls.OutlookControls.ImageButton, ByVal imgExtLoad As Resco.Controls.OutlookControls.ImageButton, ByVal optInternal As RadioButton, ByVal optExternal As RadioButton)
         While frmMain.ComoActive = True : Application.DoEvents() : End While  'Race condition avoidance
         If frmMain.LoadImpedanceMode = False Then
             imgLoad.TextDefault = "Test Load:" & Chr(13) & Chr(10) & lblCombinedLoad.Text & " Ohms"

@@ -397,23 +397,8 @@ Partial Public Class frmRunSequence
         End If
     End Sub
 
-    ''' <summary>Shows the load on imgLoad and sends it to the analyzer, as the measure screen does.</summary>
     Private Sub UpdateLoadConfig()
-        While frmMain.ComoActive = True : Application.DoEvents() : End While
-        If frmMain.LoadImpedanceMode = False Then
-            imgLoad.TextDefault = "Test Load:" & Chr(13) & Chr(10) & lblCombinedLoad.Text & " Ohms"
-        Else
-            imgLoad.TextDefault = "Test Load(Z):" & Chr(13) & Chr(10) & lblCombinedLoad.Text & " Ohms"
-        End If
-        frmMain.SetLoadValue(imgIntLoad.TextDefault)
-        frmMain.BrirodorWrite("conf:load:ext " & imgExtLoad.TextDefault)
-        If optInternal.Checked = True Then
-            frmMain.BrirodorWrite("conf:load:mode int")
-        ElseIf optExternal.Checked = True Then
-            frmMain.BrirodorWrite("conf:load:mode ext")
-        Else
-            frmMain.BrirodorWrite("conf:load:mode int/ext")
-        End If
+        frmPower.UpdateLoadConfig(imgLoad, lblCombinedLoad, imgIntLoad, imgExtLoad, optInternal, optExternal)
     End Sub
 
     ''' <summary>

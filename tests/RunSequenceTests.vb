@@ -3,8 +3,20 @@
 ''' analyzer stand-in and, on the DUT link, the generator stand-in.
 ''' </summary>
 Public Class RunSequenceTests
+    Implements IClassFixture(Of RunSequenceTests.Generator)
 
     Private Const Saved As String = "\Hard Disk\BRIRODOR-2400\Data\RunSequenceTests.tst"
+
+    ''' <summary>The generator under test on the DUT link (every step opens it), one for all the runner's tests.</summary>
+    Public Class Generator
+        Inherits DutLink
+    End Class
+
+    Private ReadOnly Link As DutLink
+
+    Public Sub New(ByVal generator As Generator)
+        Link = generator
+    End Sub
 
     ' Steps as the editor stores them (30 fields, Chr(1) between them; "0" where not given).
     Private Shared Function Record(ByVal ParamArray fields() As String) As String
@@ -127,7 +139,7 @@ Public Class RunSequenceTests
 
     <Fact>
     Public Sub ASequenceOfEachStepTypeRunsToItsCompletionPanel()
-        Using link As New DutLink("3.50.2"), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Start(Instruction(), RfPower(), Curve(), CqmSweep())
                 ' Instruction: the operator passes it.
@@ -164,7 +176,7 @@ Public Class RunSequenceTests
                 Assert.Equal(New String() {"True", "True", "False", "True"}, Flags(runner))
                 Assert.Equal("50", Split(runner.AutoSequenceResults(3), Chr(1))(2))
                 Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
-                Assert.True(link.Has("< read.remstatus"))
+                Assert.True(Link.Has("< read.remstatus"))
             Finally
                 Finish()
             End Try
@@ -173,7 +185,7 @@ Public Class RunSequenceTests
 
     <Fact>
     Public Sub AnAbortedLoadCurveKeepsNoReadingsAndRunsAgain()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Start(Curve())
                 runner.optStepShowMeter.PerformClick()
@@ -238,7 +250,7 @@ Public Class RunSequenceTests
     <Fact>
     Public Sub SavedResultsLoadBackWithTheirNotesDutInfoAndSignature()
         Dim main As frmMain = Program.Main()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Start(Instruction())
                 runner.imgAttach.PerformClick()
@@ -279,7 +291,7 @@ Public Class RunSequenceTests
     <Fact>
     Public Sub TheSignatureIsFoundWhenItsOffsetHasOneDigitMoreThanTheText()
         Dim main As frmMain = Program.Main()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Completed()
                 Save(runner, Saved, 1)
@@ -305,7 +317,7 @@ Public Class RunSequenceTests
     <Fact>
     Public Sub PreviousAndNextKeepEachStepsResultAndAbortReturnsToTheEditor()
         Dim main As frmMain = Program.Main()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Start(Instruction(), Instruction(), Instruction())
                 runner.imgNextStep.PerformClick()
@@ -341,7 +353,7 @@ Public Class RunSequenceTests
     Public Sub TheCompletionPanelSavesAPdfStartsTheNextDutAndReturnsToTheMenu()
         Dim main As frmMain = Program.Main()
         Dim pdf As String = "\Hard Disk\BRIRODOR-2400\Data\RunSequenceTests.pdf"
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 Dim runner As frmRunSequence = Completed()
                 Save(runner, pdf, 0)
@@ -373,7 +385,7 @@ Public Class RunSequenceTests
     <Fact>
     Public Sub AManualCqmStepOpensAndClosesTheCircuit()
         Dim main As frmMain = Program.Main()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 ' The operator may edit the load (field 4) of a manual step (field 5 = 0) at 100 ohms.
                 Dim runner As frmRunSequence = Start(Record("3", "REM alarm", "Check the alarm.", "100", "1", "0"))
@@ -401,7 +413,7 @@ Public Class RunSequenceTests
     <Fact>
     Public Sub AnRfStepShowsItsSetupAndGradesItsCaptureByTheLimits()
         Dim main As frmMain = Program.Main()
-        Using link As New DutLink(), boxes As New Boxes()
+        Using boxes As New Boxes()
             Try
                 ' Expected 50 W +-10%: the 40 W read fails. No auto-capture, no operator grading.
                 Dim runner As frmRunSequence = Start(RfPower("0,0", "50"))
