@@ -113,6 +113,8 @@ Partial Public Class frmRunSequence
                 If UBound(Powers) > 0 Then SetPowerLevel(Powers(j))
                 If AbortTest Then Exit For
                 dt.Rows(i)(j + 1) = GetPowerMeasurement(Powers(j), Loads(i))
+                ' The chart is drawn again with the reading (the form's Refresh does not reach it on Mono).
+                chtPowerCurve.Invalidate()
                 Me.Refresh()
                 If i < UBound(Loads) Or j < UBound(Powers) Then WaitReading(ReadingDelay)
             Next
