@@ -13,6 +13,7 @@ Public Class frmNetInfo
     ''' </summary>
     Private Sub imgClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.Click
         frmMain.sndKeyClick.Play()
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
@@ -27,9 +28,9 @@ Public Class frmNetInfo
             Dim addr As PhysicalAddress = nic.GetPhysicalAddress
             Dim DnsServerAdds() As String
 
-            ' The key path is built from the adapter name. If that key is missing, OpenSubKey
-            ' returns Nothing and the next registry read throws into the Catch.
-            nicReg = Registry.LocalMachine.OpenSubKey("Comm\" & nic.Name & "\Parms\TCPIP", True)
+            ' The key path is built from the adapter name; CreateSubKey opens it, or makes it where
+            ' the adapter has never been set up, so the reads below get their defaults.
+            nicReg = Registry.LocalMachine.CreateSubKey("Comm\" & nic.Name & "\Parms\TCPIP")
 
             lblMacAddress.Text = addr.ToString
 
@@ -55,7 +56,7 @@ Public Class frmNetInfo
 
             'Getting Name
 
-            nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
+            nicReg = Registry.LocalMachine.CreateSubKey("Ident")
             ' "MILATRO" is shown when Ident has no Name value.
             txtNetName.Text = CStr(nicReg.GetValue("Name", "MILATRO"))
 
@@ -108,9 +109,13 @@ Public Class frmNetInfo
         Dim nicReg As RegistryKey
 
         'Getting Ip Address Information
-        nicReg = Registry.LocalMachine.OpenSubKey("Comm\" & nic.Name & "\Parms\TCPIP", True)
+        nicReg = Registry.LocalMachine.CreateSubKey("Comm\" & nic.Name & "\Parms\TCPIP")
 
         Try
+            ' The name is saved on OK in both address modes, before a DHCP renew shows the stored
+            ' one again.
+            Registry.LocalMachine.CreateSubKey("Ident").SetValue("Name", txtNetName.Text, RegistryValueKind.String)
+
             If cboDhcp.SelectedIndex = 1 Then
                 nicReg.SetValue("EnableDHCP", 1)
                 'Call NET RST
@@ -120,20 +125,14 @@ Public Class frmNetInfo
 
             Else
                 ' The values are written as one-element REG_MULTI_SZ arrays, under the same names
-                ' that RefreshAdapterInfo reads.
-                Dim IpAddress(0) As String
+                ' that RefreshAdapterInfo reads; each gets its own array, as Mono's registry keeps
+                ' the array it is given rather than a copy.
                 nicReg.SetValue("EnableDHCP", 0, RegistryValueKind.DWord)
-                IpAddress(0) = txtIpAddress.Text
-                nicReg.SetValue("IpAddress", IpAddress, RegistryValueKind.MultiString)
-                IpAddress(0) = txtSubnetMask.Text
-                nicReg.SetValue("SubNetMask", IpAddress, RegistryValueKind.MultiString)
-                IpAddress(0) = txtGateWay.Text
-                nicReg.SetValue("DefaultGateway", IpAddress, RegistryValueKind.MultiString)
+                nicReg.SetValue("IpAddress", New String() {txtIpAddress.Text}, RegistryValueKind.MultiString)
+                nicReg.SetValue("SubNetMask", New String() {txtSubnetMask.Text}, RegistryValueKind.MultiString)
+                nicReg.SetValue("DefaultGateway", New String() {txtGateWay.Text}, RegistryValueKind.MultiString)
             End If
 
-            ' The name is saved on OK in both address modes.
-            nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
-            nicReg.SetValue("Name", txtNetName.Text, RegistryValueKind.String)
 
 
             GalveviaMsgbox("IP configuration changes won't take place until power is cycled.", , "Set IP Configuration")
@@ -146,11 +145,14 @@ Public Class frmNetInfo
             Exit Sub
         End Try
 
+        Me.Hide()
         frmMain.fToolsScreen.Show()
     End Sub
 
     Private Sub txtSubnetMask_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.GotFocus, txtIpAddress.GotFocus, txtGateWay.GotFocus
-        Me.Focus()
+        ' The focus leaves the box for OK (a form keeps its focused box), so the box does not take
+        ' it back, and open the pad again, when the pad closes.
+        imgUpdateCfg.Focus()
         frmMain.sndKeyClick.Play()
         ' Each address box's Tag holds its numpad prompt.
         frmMain.fNumPad.lblNumPad.Text = CType(sender, TextBox).Tag
@@ -198,7 +200,7 @@ Public Class frmNetInfo
     End Sub
 
     Private Sub txtNetName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.GotFocus
-        Me.Focus()
+        imgUpdateCfg.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Device Network Name"
         frmMain.fKeyPad.txtKeyPad.Text = ""
@@ -221,7 +223,7 @@ Public Class frmNetInfo
                 Dim nicReg As RegistryKey
                 Dim result As Boolean
 
-                nicReg = Registry.LocalMachine.OpenSubKey("Ident", True)
+                nicReg = Registry.LocalMachine.CreateSubKey("Ident")
 
                 'write new name
                 nicReg.SetValue("Name", txtNetName.Text, RegistryValueKind.String)
@@ -229,7 +231,12 @@ Public Class frmNetInfo
                 nicReg.Flush()
 
                 'Rebooting the device
-                result = CBool(KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing))
+                Try
+                    result = CBool(KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing))
+                Catch ex As Exception
+                    ' The reboot is the CE kernel's (README); the name is already stored.
+                    GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, , "Rename System")
+                End Try
 
             Else
                 frmMain.sndKeyClick.Play()

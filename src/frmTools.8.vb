@@ -260,7 +260,7 @@ Partial Public Class frmTools
         ' The assembly version is reported as the software version.
         lblSoftware.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
         Dim Key As RegistryKey
-        Key = Registry.LocalMachine.OpenSubKey("Ident", True)
+        Key = Registry.LocalMachine.CreateSubKey("Ident")
         lblOsVersion.Text = Key.GetValue("SysVersion", "6.0.0")
         pnlFirmwareVersion.Visible = True
         If frmMain.tmrSysTime.Enabled = True Then
@@ -410,9 +410,10 @@ Partial Public Class frmTools
                                 End If
                             Loop Until InStr(RxData, "*") > 0
                         End If
+                        ' Only the lines sent are counted, as nLinesToWrite counts them, so the bar ends at 100.
+                        nLinesWritten += 1
+                        pgbUpdateStatus.Value = (nLinesWritten / nLinesToWrite) * 100
                     End If
-                    nLinesWritten += 1
-                    pgbUpdateStatus.Value = (nLinesWritten / nLinesToWrite) * 100
                 Loop While objLine IsNot Nothing
                 Sr.Close()
             End Using

@@ -232,7 +232,14 @@ Partial Public Class frmTools
                 txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new software."
                 Me.Refresh()
                 CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
-                CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CopyCallBack, 0, 0, 0)
+                ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
+                Try
+                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CopyCallBack, 0, 0, 0)
+                Catch ex As Exception
+                    GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
+                    pnlUpdateProgress.Visible = False
+                    Exit Sub
+                End Try
                 GalveviaMessageBox.GalveviaMsgbox("The new Software will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "Software Update")
                 pnlUpdateProgress.Visible = False
             Case 2  'Restore OS
@@ -249,7 +256,14 @@ Partial Public Class frmTools
                 txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new OS."
                 Me.Refresh()
                 CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
-                CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)
+                ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
+                Try
+                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)
+                Catch ex As Exception
+                    GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
+                    pnlUpdateProgress.Visible = False
+                    Exit Sub
+                End Try
 
                 ' The pointx0 value is removed the same way as after an OS update, and only if it
                 ' exists.
@@ -397,11 +411,15 @@ Partial Public Class frmTools
         If optTouchCal20.Checked Then lCalType = 20
 
         ' CalType is written before hcecal.exe is started.
-        rTouch = Registry.LocalMachine.OpenSubKey("Software\Hampshire\CurrentVersion\CalType", True)
+        rTouch = Registry.LocalMachine.CreateSubKey("Software\Hampshire\CurrentVersion\CalType")
         rTouch.SetValue("CalType", lCalType, RegistryValueKind.DWord)
 
         pnlCalibrateOptions.Visible = False
-        Process.Start("hcecal.exe", "")
+        Try
+            Process.Start("hcecal.exe", "")
+        Catch ex As Exception
+            GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Calibrate Touchscreen")
+        End Try
     End Sub
 
     Private Sub imgTouchCalCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgTouchCalCancel.Click
