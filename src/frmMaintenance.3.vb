@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Partial Public Class frmMaintenance
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMain.Click
         frmMain.sndKeyClick.Play()
 
         ' Timer reads are stopped first so they cannot interleave with the save commands.
@@ -45,11 +45,12 @@ Partial Public Class frmMaintenance
         System.Threading.Thread.Sleep(1500)
         frmMain.fMessage.Hide()
         frmMain.SystemMode = 0
+        frmMain.tmrDebounce.Enabled = True
         frmMain.Show()
     End Sub
 
 
-    Private Sub imgReadTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadTemp.Click
         frmMain.sndKeyClick.Play()
         UpdateTempReadings()
     End Sub
@@ -84,11 +85,11 @@ Partial Public Class frmMaintenance
 
         lblOffsetName.Text = ""  'Selection name to be displayed as a title
 
-        If Not DataGrid1.Controls.Item(1) Is Nothing Then
+        If DataGrid1.Controls.Count > 1 Then
             DataGrid1.Controls.Item(1).Width = 25 'Adjust the width of the Column
         End If
 
-        If Not DataGrid1.Controls.Item(0) Is Nothing Then
+        If DataGrid1.Controls.Count > 0 Then
             DataGrid1.Controls.Item(0).Height = 25 'Adjust the height of the Column
         End If
 
@@ -143,7 +144,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgAutoZero_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub imgAutoZero_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgAutoZero.MouseDown
         frmMain.sndKeyClick.Play()
 
         frmMain.BrirodorWrite("cal:azero")
@@ -172,7 +173,7 @@ Partial Public Class frmMaintenance
         SkipSend = False
 
     End Sub
-    Private Sub imgReadLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadLowZero.Click
         frmMain.sndKeyClick.Play()
 
         ' This waits, while still pumping messages, until the port is no longer busy. Other
@@ -190,7 +191,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadLowGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadLowGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadLowGain.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -202,7 +203,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadHighZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadHighZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadHighZero.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -217,7 +218,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadHighGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadHighGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadHighGain.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -278,7 +279,7 @@ Partial Public Class frmMaintenance
         tmrRead.Enabled = True
     End Sub
 
-    Private Sub imgLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgLowZero.Click, imgLowGain.Click, imgHighZero.Click, imgHighGain.Click
         frmMain.sndKeyClick.Play()
 
         frmMain.fNumPad.imgPlusMinus.Visible = True
@@ -322,7 +323,7 @@ Partial Public Class frmMaintenance
     End Sub
 
 
-    Private Sub optHighRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optHighRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optHighRange.CheckedChanged
         ' CheckedChanged fires on both the option being cleared and the one being set. Only the
         ' set one sends its range.
         If Me.optHighRange.Checked = True Then
@@ -334,7 +335,7 @@ Partial Public Class frmMaintenance
         End If
     End Sub
 
-    Private Sub optLowRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optLowRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optLowRange.CheckedChanged
         If Me.optLowRange.Checked = True Then
             frmMain.sndOptSelect.Play()
             While frmMain.ComoActive = True
@@ -344,7 +345,7 @@ Partial Public Class frmMaintenance
         End If
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 
         frmMain.sndTabSelect.Play()
         tmrRead.Enabled = False

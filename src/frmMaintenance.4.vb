@@ -48,7 +48,7 @@ Partial Public Class frmMaintenance
         frmMain.BrirodorWrite(imgtag(1) & " " & imgHighGain.TextDefault)
     End Sub
 
-    Private Sub imgExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgExit.Click
         frmMain.sndKeyClick.Play()
 
         Dim Dir As DirectoryInfo = New DirectoryInfo("\Windows\Desktop")
@@ -90,7 +90,7 @@ Partial Public Class frmMaintenance
         End Try
     End Sub
 
-    Private Sub imgMinTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgMinTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMinTemp.Click, imgMaxTemp.Click, imgWarnTemp.Click
         Dim safetylimit As Int16
         Dim warninglimit As Int16
 
@@ -127,15 +127,17 @@ Partial Public Class frmMaintenance
             imgWarnTemp.TextDefault = templimit2
 
             Do While frmMain.ComoActive : Application.DoEvents() : Loop
-            ' Sends the sender's Tag and its current text. When the sender is imgMinTemp, the
-            ' device receives the clamped value from above.
-            frmMain.BrirodorWrite(CType(sender, Resco.Controls.OutlookControls.ImageButton).Tag & " " & CType(sender, Resco.Controls.OutlookControls.ImageButton).TextDefault)
+            ' Each limit goes out with its Tag as the command, so the device also receives a limit
+            ' moved above to keep Min <= Max <= Warning.
+            frmMain.BrirodorWrite(imgMinTemp.Tag & " " & imgMinTemp.TextDefault)
+            frmMain.BrirodorWrite(imgMaxTemp.Tag & " " & imgMaxTemp.TextDefault)
+            frmMain.BrirodorWrite(imgWarnTemp.Tag & " " & imgWarnTemp.TextDefault)
         End If
         ' The number pad is hidden, not disposed, so the same instance is reused.
         frmMain.fNumPad.Hide()
     End Sub
 
-    Private Sub imgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgLoad.Click
         frmMain.sndKeyClick.Play()
 
         frmMain.fNumPad.lblNumPad.Text = "Enter Load Resistance"
@@ -150,7 +152,7 @@ Partial Public Class frmMaintenance
         frmMain.fNumPad.Hide()
     End Sub
 
-    Private Sub imgFanControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgFanControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgFanControl.Click
         frmMain.sndKeyClick.Play()
         ' The caption names the action the next press will take.
         If FanControl Then
@@ -167,7 +169,7 @@ Partial Public Class frmMaintenance
     End Sub
 
 
-    Private Sub TabPage3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub TabPage3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage3.Paint
         Dim rect As System.Drawing.Rectangle
         Dim drawPen As Pen
 
@@ -179,7 +181,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub nudFanspeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudFanspeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudFanspeed.ValueChanged
         ' Returns until frmMain.fToolsScreen.CalUpdated is true. Until then the spinner changes
         ' locally only.
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
@@ -193,14 +195,14 @@ Partial Public Class frmMaintenance
         imgFanControl.TextDefault = "Enable Fan Control"
     End Sub
 
-    Private Sub nudBackLight_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudBackLight_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudBackLight.ValueChanged
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
         Do While frmMain.ComoActive : Application.DoEvents() : Loop
         frmMain.BrirodorWrite("syst:back " & CStr(nudBackLight.Value))
         imgBackLight.TextDefault = CStr(nudBackLight.Value)
     End Sub
 
-    Private Sub imgCalDateToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgCalDateToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgCalDateToday.Click
         frmMain.sndKeyClick.Play()
         ' The due date is set to the same day one year from today.
         Me.tchSetCalDate.Value = DateAdd(DateInterval.Year, 1, Today)
@@ -212,7 +214,7 @@ Partial Public Class frmMaintenance
         frmMain.lblCalDueDate.Text = Format(Me.tchSetCalDate.Value, "M/dd/yyyy")
     End Sub
 
-    Private Sub imgSetSerial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgSetSerial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgSetSerial.Click
         frmMain.sndKeyClick.Play()
         frmMain.fNumPad.SettingLimit = 9999
         frmMain.fNumPad.lblNumPad.Text = CType(imgSetSerial.Tag, String)
@@ -220,19 +222,34 @@ Partial Public Class frmMaintenance
             CType(sender, Resco.Controls.OutlookControls.ImageButton).TextDefault = frmMain.fNumPad.txtNumPad.Text
             Do While frmMain.ComoActive : Application.DoEvents() : Loop
             frmMain.BrirodorWrite("Cal:Set_serial_number " & frmMain.fNumPad.txtNumPad.Text)
+            frmMain.fToolsScreen.lblSerialNumber.Text = frmMain.fNumPad.txtNumPad.Text
         End If
         frmMain.fNumPad.Hide()
-        frmMain.fToolsScreen.lblSerialNumber.Text = frmMain.fNumPad.txtNumPad.Text
     End Sub
 
-    Private Sub tchSetCalDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' The access code that Tools asks for before this screen opens. The new code is kept on the
+    ''' button; cmdMain_Click stores it on exit.
+    ''' </summary>
+    Private Sub imgAccessCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgAccessCode.Click
+        frmMain.sndKeyClick.Play()
+        ' Tools takes codes of up to five digits.
+        frmMain.fNumPad.SettingLimit = 99999
+        frmMain.fNumPad.lblNumPad.Text = "Enter New Access Code"
+        If (frmMain.fNumPad.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            imgAccessCode.TextDefault = frmMain.fNumPad.txtNumPad.Text
+        End If
+        frmMain.fNumPad.Hide()
+    End Sub
+
+    Private Sub tchSetCalDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles tchSetCalDate.CloseUp
         frmMain.BrirodorWrite("cal:set_caldate " + Format(Me.tchSetCalDate.Value, "M,dd,yyyy"))
         frmMain.lblCalDue.Text = "Cal Due: " & Format(Me.tchSetCalDate.Value, "M/dd/yyyy")
         frmMain.lblCalDueDate.Text = Format(Me.tchSetCalDate.Value, "M/dd/yyyy")
 
     End Sub
 
-    Private Sub pnlRefresh_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlRefresh_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlRefresh.Paint
         Dim rect As System.Drawing.Rectangle
         Dim drawPen As Pen
         ' Border inset 2 px on each side, so the right and bottom edges sit 2 px inside the panel.
@@ -250,7 +267,7 @@ Partial Public Class frmMaintenance
         imgFanControl.TextDefault = "Enable Fan Control"
     End Sub
 
-    Private Sub imgFanSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgFanSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgFanSpeed.Click
         frmMain.sndKeyClick.Play()
 
         frmMain.fNumPad.lblNumPad.Text = "Enter Desired Fan Speed"
@@ -265,7 +282,7 @@ Partial Public Class frmMaintenance
         frmMain.fNumPad.Hide()
     End Sub
 
-    Private Sub imgBackLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgBackLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBackLight.Click
         frmMain.sndKeyClick.Play()
 
         frmMain.fNumPad.lblNumPad.Text = "Enter Desired Backlight Setting"
@@ -316,19 +333,19 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgRlyRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgRlyRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRlyRead.Click
         frmMain.sndKeyClick.Play()
         ReadRelays()
     End Sub
 
-    Private Sub imgRlyWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgRlyWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRlyWrite.Click
         frmMain.sndKeyClick.Play()
         ' Sends both masks as the check boxes left them. Nothing is read back.
         frmMain.BrirodorWrite("syst:relay1 " & CStr(RelayValues(0)))
         frmMain.BrirodorWrite("syst:relay2 " & CStr(RelayValues(1)))
     End Sub
 
-    Private Sub imgRlyClrAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgRlyClrAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRlyClrAll.Click
         frmMain.sndKeyClick.Play()
 
         Dim ctrl As System.Windows.Forms.Control
@@ -338,7 +355,7 @@ Partial Public Class frmMaintenance
             If ctrl.GetType Is CheckBox1.GetType Then CType(ctrl, CheckBox).Checked = False
         Next ctrl
     End Sub
-    Private Sub imgRlySetAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgRlySetAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRlySetAll.Click
         frmMain.sndKeyClick.Play()
 
         Dim ctrl As System.Windows.Forms.Control
@@ -347,7 +364,7 @@ Partial Public Class frmMaintenance
         Next ctrl
     End Sub
 
-    Private Sub CheckBox1_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckStateChanged, CheckBox2.CheckStateChanged, CheckBox3.CheckStateChanged, CheckBox4.CheckStateChanged, CheckBox5.CheckStateChanged, CheckBox6.CheckStateChanged, CheckBox7.CheckStateChanged, CheckBox8.CheckStateChanged, CheckBox9.CheckStateChanged, CheckBox10.CheckStateChanged, CheckBox11.CheckStateChanged, CheckBox12.CheckStateChanged, CheckBox13.CheckStateChanged, CheckBox14.CheckStateChanged, CheckBox15.CheckStateChanged, CheckBox16.CheckStateChanged, CheckBox17.CheckStateChanged, CheckBox18.CheckStateChanged, CheckBox19.CheckStateChanged, CheckBox20.CheckStateChanged, CheckBox21.CheckStateChanged, CheckBox22.CheckStateChanged, CheckBox23.CheckStateChanged, CheckBox24.CheckStateChanged, CheckBox25.CheckStateChanged, CheckBox26.CheckStateChanged, CheckBox27.CheckStateChanged, CheckBox28.CheckStateChanged, CheckBox29.CheckStateChanged, CheckBox30.CheckStateChanged, CheckBox31.CheckStateChanged, CheckBox32.CheckStateChanged
         Dim ctrlresult() As String = Strings.Split(CType(CType(sender, CheckBox).Tag, String), ",")
         If CType(sender, CheckBox).Checked Then
             ' The tag is "bank,bit value". The bit value is ORed into the mask of that bank.
@@ -360,11 +377,11 @@ Partial Public Class frmMaintenance
     End Sub
 
 
-    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click, CheckBox2.Click, CheckBox3.Click, CheckBox4.Click, CheckBox5.Click, CheckBox6.Click, CheckBox7.Click, CheckBox8.Click, CheckBox9.Click, CheckBox10.Click, CheckBox11.Click, CheckBox12.Click, CheckBox13.Click, CheckBox14.Click, CheckBox15.Click, CheckBox16.Click, CheckBox17.Click, CheckBox18.Click, CheckBox19.Click, CheckBox20.Click, CheckBox21.Click, CheckBox22.Click, CheckBox23.Click, CheckBox24.Click, CheckBox25.Click, CheckBox26.Click, CheckBox27.Click, CheckBox28.Click, CheckBox29.Click, CheckBox30.Click, CheckBox31.Click, CheckBox32.Click
         frmMain.sndOptSelect.Play()
     End Sub
 
-    Private Sub imgLoad1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgLoad1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgLoad0.Click, imgLoad1.Click, imgLoad2.Click, imgLoad3.Click, imgLoad4.Click, imgLoad5.Click, imgLoad6.Click, imgLoad7.Click, imgLoad8.Click, imgLoad9.Click, imgLoad10.Click, imgLoad11.Click, imgLoad12.Click, imgLoad13.Click
         frmMain.sndKeyClick.Play()
         Dim strTemp() As String = New String() {""}
 
@@ -392,7 +409,7 @@ Partial Public Class frmMaintenance
 
 
 
-    Private Sub nudCalZeroLow_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudCalZeroLow_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCalZeroLow.ValueChanged
         ' SkipSend is checked before CalUpdated. Either one stops the send.
         If SkipSend Then Exit Sub
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
@@ -401,7 +418,7 @@ Partial Public Class frmMaintenance
         frmMain.BrirodorWrite("cal:lz0.1 " & CStr(nudCalZeroLow.Value))
     End Sub
 
-    Private Sub nudCalZeroHigh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudCalZeroHigh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCalZeroHigh.ValueChanged
         If SkipSend Then Exit Sub
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
         Do While frmMain.ComoActive : Application.DoEvents() : Loop
@@ -409,7 +426,7 @@ Partial Public Class frmMaintenance
         frmMain.BrirodorWrite("cal:hz0.1 " & CStr(nudCalZeroHigh.Value))
     End Sub
 
-    Private Sub nudCalGainLow_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudCalGainLow_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCalGainLow.ValueChanged
         If SkipSend Then Exit Sub
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
         Do While frmMain.ComoActive : Application.DoEvents() : Loop
@@ -417,7 +434,7 @@ Partial Public Class frmMaintenance
         frmMain.BrirodorWrite("cal:lg0.1 " & CStr(nudCalGainLow.Value))
     End Sub
 
-    Private Sub nudCalGainHigh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudCalGainHigh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCalGainHigh.ValueChanged
         If SkipSend Then Exit Sub
         If Not frmMain.fToolsScreen.CalUpdated Then Exit Sub
         Do While frmMain.ComoActive : Application.DoEvents() : Loop
@@ -426,7 +443,7 @@ Partial Public Class frmMaintenance
     End Sub
 
 
-    Private Sub chkEnableOffsets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkEnableOffsets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnableOffsets.Click
         frmMain.sndKeyClick.Play()
         If chkEnableOffsets.Checked Then
             frmMain.BrirodorWrite("Cal:comp on")

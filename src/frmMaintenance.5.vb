@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class frmMaintenance
     Inherits System.Windows.Forms.Form
 
-    Private Sub imgOffsetRead_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgOffsetRead_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgOffsetRead.Click
 
         Dim AllData() As String
         Dim TempData() As String = {""}
@@ -43,7 +43,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgOffsetWrite_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgOffsetWrite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgOffsetWrite.Click
 
         Dim AllData() As String
         Dim TempData() As String = {""}
@@ -74,7 +74,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgOffsetOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgOffsetOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgOffsetOpen.Click
 
         Dim CalFilename As String = ""
 
@@ -162,7 +162,7 @@ CalError:
 
     End Sub
 
-    Private Sub imgOffsetSave_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgOffsetSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgOffsetSave.Click
 
         Dim CalFilename As String = ""
         Dim AllData() As String
@@ -227,7 +227,7 @@ CalError:
 
     End Sub
 
-    Private Sub DataGrid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGrid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid1.CurrentCellChanged
 
         frmMain.sndKeyClick.Play()
 
@@ -253,7 +253,7 @@ CalError:
 
     End Sub
 
-    Private Sub txtOffsetValue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOffsetValue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOffsetValue.KeyPress
 
         If e.KeyChar = Chr(13) Then
             'enter key accepts current value and closes text box
@@ -283,7 +283,7 @@ CalError:
 
     End Sub
 
-    Private Sub DataGrid1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub DataGrid1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGrid1.MouseDown
 
         ' -1 means the grid has no current row, so there is no cell to commit to.
         If Me.DataGrid1.CurrentRowIndex = -1 Then
@@ -296,7 +296,7 @@ CalError:
 
     End Sub
 
-    Private Sub cboBurnInLoad_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboBurnInLoad_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboBurnInLoad.SelectedIndexChanged
 
         ' LoadSetup and PowerSetup are indexed by the combo's SelectedIndex, so each must have an
         ' entry for every combo item.
@@ -310,30 +310,66 @@ CalError:
 
     End Sub
 
-    Private Sub imgBurnInStart_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboBurnInLoadAuto_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboBurnInLoadAuto.SelectedIndexChanged
+
+        ' LoadSetupAuto and PowerSetupAuto are indexed by the combo's SelectedIndex as well. The
+        ' load goes to the analyzer when the auto burn-in starts.
+        Me.lblBurnInInstructionsAuto.Text = "Connect " & LoadSetupAuto(Me.cboBurnInLoadAuto.SelectedIndex) & " to the generator." & vbCrLf & vbCrLf & "Set the Generator for " & PowerSetupAuto(Me.cboBurnInLoadAuto.SelectedIndex) & " Watts." & vbCrLf & vbCrLf & "Then press Start Burn-In."
+
+    End Sub
+
+    Private Sub imgBurnInStartAuto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgBurnInStartAuto.Click
+
+        Dim Ohms As Integer
+
+        ' An RP-nnnn pack is nnnn ohms; four of them in parallel make a quarter of that.
+        Ohms = CInt(Mid(Me.cboBurnInLoadAuto.Text, 4, 4))
+        If LoadSetupAuto(Me.cboBurnInLoadAuto.SelectedIndex).StartsWith("Four") Then Ohms = Ohms / 4
+        While frmMain.ComoActive
+            Application.DoEvents()
+        End While
+        Call frmMain.BrirodorWrite("conf:load:value " & Ohms)
+
+        ' The cycles are those of the manual burn-in: its footswitch output, on and off times and
+        ' cycle count.
+        imgBurnInStart_Click(sender, e)
+
+    End Sub
+
+    Private Sub imgBurnInStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgBurnInStart.Click
 
         Dim iStartTicks As Integer = 0
         Dim iCurrentTicks As Integer = 0
         Dim sTimeRemaining As String = ""
         Dim i As Integer
+        ' The auto burn-in (imgBurnInStartAuto_Click) runs the same cycles on its own panel.
+        Dim Auto As Boolean = sender Is imgBurnInStartAuto
+        Dim pnlStatus As Panel = If(Auto, pnlBurnInStatusAuto, pnlBurnInStatus)
+        Dim lblCycles As Label = If(Auto, lblCyclesRemainingAuto, lblCyclesRemaining)
+        Dim lblInstructions As Label = If(Auto, lblBurnInInstructionsAuto, lblBurnInInstructions)
+        Dim lblTime As Label = If(Auto, lblTimeRemainingAuto, lblTimeRemaining)
+        Dim lblMa As Label = If(Auto, lblBurnInMaAuto, lblBurnInMa)
+        Dim lblWatts As Label = If(Auto, lblBurnInWattsAuto, lblBurnInWatts)
+        Dim imgAbort As Resco.Controls.OutlookControls.ImageButton = If(Auto, imgAbortBurnInAuto, imgAbortBurnIn)
 
         frmMain.sndKeyClick.Play()
 
         ' Reset before the cycles start, otherwise a leftover abort from the last run would stop
         ' this one at once.
         AbortBurnIn = False
-        Me.pnlBurnInStatus.Visible = True
+        pnlStatus.Visible = True
 
-        Me.lblCyclesRemaining.Text = Me.imgBurnInCycles.TextDefault
-        Me.lblBurnInInstructions.Text = "TEST IN PROGRESS." & vbCrLf & vbCrLf & "Press Abort to Cancel Test."
+        lblCycles.Text = Me.imgBurnInCycles.TextDefault
+        lblInstructions.Text = "TEST IN PROGRESS." & vbCrLf & vbCrLf & "Press Abort to Cancel Test."
         ' Total run time has no off period after the last cycle, because the loop exits before the
         ' final off wait. For example, on 10 s, off 5 s and 3 cycles gives 10*3 + 5*2 = 40 s.
         sTimeRemaining = ((Me.imgBurnInOnTime.TextDefault * Me.imgBurnInCycles.TextDefault) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1)))
-        Me.lblTimeRemaining.Text = ConvertToHms(sTimeRemaining)
+        lblTime.Text = ConvertToHms(sTimeRemaining)
         Me.Refresh()
 
         For i = 1 To CInt(Me.imgBurnInCycles.TextDefault)
-            Call frmMain.BrirodorWrite("syst:foot " & Me.cboBurnInOutput.Text)
+            ' Footswitch output n is bit n-1 of the mask, as in the footswitch test.
+            Call frmMain.BrirodorWrite("syst:foot " & CStr(2 ^ Me.cboBurnInOutput.SelectedIndex))
             ' Masking off the sign bit keeps tick values non-negative, so elapsed time is a plain
             ' subtraction of two positive counts.
             iStartTicks = Environment.TickCount And (Int32.MaxValue)
@@ -347,12 +383,12 @@ CalError:
                 ' plus the later off periods, minus elapsed seconds. With on 10, off 5, 3 cycles
                 ' and i = 1, that is 30 + 10 - elapsed.
                 sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1))) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
-                Me.lblTimeRemaining.Text = ConvertToHms(sTimeRemaining)
+                lblTime.Text = ConvertToHms(sTimeRemaining)
                 ' Readings are taken only when the sampled elapsed time lands exactly on a
                 ' multiple of 1000 ms, so some seconds may pass without a reading.
                 If iCurrentTicks - iStartTicks <> 0 And (iCurrentTicks - iStartTicks) Mod 1000 = 0 Then 'one second passed
-                    Me.lblBurnInMa.Text = frmMain.BrirodorWrite("read:ma?")
-                    Me.lblBurnInWatts.Text = frmMain.BrirodorWrite("read:wa?")
+                    lblMa.Text = frmMain.BrirodorWrite("read:ma?")
+                    lblWatts.Text = frmMain.BrirodorWrite("read:wa?")
                 End If
                 iCurrentTicks = Environment.TickCount And (Int32.MaxValue)
             Loop
@@ -367,21 +403,21 @@ CalError:
                 ' Time left during the off phase of cycle i counts only the later on periods. With
                 ' on 10, off 5, 3 cycles and i = 1, that is 20 + 10 - elapsed.
                 sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1) - 1)) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
-                Me.lblTimeRemaining.Text = ConvertToHms(sTimeRemaining)
+                lblTime.Text = ConvertToHms(sTimeRemaining)
                 If iCurrentTicks - iStartTicks <> 0 And (iCurrentTicks - iStartTicks) Mod 1000 = 0 Then 'one second passed
-                    Me.lblBurnInMa.Text = frmMain.BrirodorWrite("read:ma?")
-                    Me.lblBurnInWatts.Text = frmMain.BrirodorWrite("read:wa?")
+                    lblMa.Text = frmMain.BrirodorWrite("read:ma?")
+                    lblWatts.Text = frmMain.BrirodorWrite("read:wa?")
                 End If
                 iCurrentTicks = Environment.TickCount And (Int32.MaxValue)
             Loop
 
-            Me.lblCyclesRemaining.Text = Me.imgBurnInCycles.TextDefault - i
+            lblCycles.Text = Me.imgBurnInCycles.TextDefault - i
 
         Next i
 
-        Me.lblCyclesRemaining.Text = 0
-        Me.imgAbortBurnIn.TextDefault = "Done"
-        Me.lblBurnInInstructions.Text = "BURN-IN COMPLETE." & vbCrLf & vbCrLf & "Press Done to end test."
+        lblCycles.Text = 0
+        imgAbort.TextDefault = "Done"
+        lblInstructions.Text = "BURN-IN COMPLETE." & vbCrLf & vbCrLf & "Press Done to end test."
         Me.Refresh()
 
         ' The Abort button now reads Done, and pressing it sets AbortBurnIn, which ends this loop.
@@ -397,15 +433,19 @@ CalError:
         Loop
         ' The button label goes back to Abort only on the completed path. The abort path jumps
         ' past this line.
-        Me.imgAbortBurnIn.TextDefault = "Abort"
+        imgAbort.TextDefault = "Abort"
 
 AbortBurnInHere:
         ' Both the abort and the completed paths arrive here, so the output is always switched off
         ' before the panel is hidden.
         Call frmMain.BrirodorWrite("syst:foot 0")
 
-        Me.pnlBurnInStatus.Visible = False
-        Me.lblBurnInInstructions.Text = "Connect " & LoadSetup(Me.cboBurnInLoad.SelectedIndex) & " to the generator." & vbCrLf & vbCrLf & "Set the Generator for " & PowerSetup(Me.cboBurnInLoad.SelectedIndex) & " Watts." & vbCrLf & vbCrLf & "Then press Start Burn-In."
+        pnlStatus.Visible = False
+        If Auto Then
+            cboBurnInLoadAuto_SelectedIndexChanged(sender, e)
+        Else
+            Me.lblBurnInInstructions.Text = "Connect " & LoadSetup(Me.cboBurnInLoad.SelectedIndex) & " to the generator." & vbCrLf & vbCrLf & "Set the Generator for " & PowerSetup(Me.cboBurnInLoad.SelectedIndex) & " Watts." & vbCrLf & vbCrLf & "Then press Start Burn-In."
+        End If
 
     End Sub
     Private Function ConvertToHms(ByVal SecondsIn As String) As String
@@ -440,7 +480,7 @@ AbortBurnInHere:
 
     End Function
 
-    Private Sub imgBurnInOnTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgBurnInOnTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgBurnInOnTime.Click, imgBurnInOffTime.Click, imgBurnInCycles.Click
 
         frmMain.sndKeyClick.Play()
         ' The button's Tag is used as the number pad's title, so any ImageButton handled here
@@ -455,13 +495,13 @@ AbortBurnInHere:
 
     End Sub
 
-    Private Sub imgAbortBurnIn_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgAbortBurnIn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgAbortBurnIn.Click, imgAbortBurnInAuto.Click
 
         frmMain.sndKeyClick.Play()
         AbortBurnIn = True
     End Sub
 
-    Private Sub imgTestFootSwitch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub imgTestFootSwitch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgTestFootSwitch.Click
 
         Dim i As Integer
         frmMain.sndKeyClick.Play()
@@ -481,6 +521,15 @@ AbortBurnInHere:
         ' Both radio buttons share this handler, so only the panel for the checked mode is shown.
         Me.pnlBurnInAuto.Visible = Me.optBurnInAuto.Checked
         Me.pnlBurnInManual.Visible = Me.optBurnInManual.Checked
+        If Me.optBurnInManual.Checked Then Me.pnlBurnInManual.Focus()
+
+    End Sub
+
+    Private Sub pnlBurnInManual_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlBurnInManual.GotFocus
+
+        ' Back on the manual panel its load goes to the analyzer again, in place of an auto
+        ' burn-in's load.
+        cboBurnInLoad_SelectedIndexChanged(sender, e)
 
     End Sub
     Private Sub optBurnInAuto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles optBurnInAuto.Click, optBurnInManual.Click
