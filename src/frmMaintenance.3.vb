@@ -45,6 +45,8 @@ Partial Public Class frmMaintenance
         System.Threading.Thread.Sleep(1500)
         frmMain.fMessage.Hide()
         frmMain.SystemMode = 0
+        ' Hidden, so that Tools' Show brings the screen back in front next time.
+        Me.Hide()
         frmMain.tmrDebounce.Enabled = True
         frmMain.Show()
     End Sub
@@ -56,17 +58,25 @@ Partial Public Class frmMaintenance
     End Sub
 
     Private Sub frmMaintenance_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Only the first two tabs by index restart the timer. Any other tab leaves it stopped.
+        ' The tabs with live readings restart the timer, as TabControl1_SelectedIndexChanged does.
+        ' Any other tab leaves it stopped.
         Select Case frmMain.fMaintenanceScreen.TabControl1.SelectedIndex
             Case 0  'Main tab
                 tmrRead.Enabled = True
             Case 1  'Calibration
+                tmrRead.Enabled = True
+            Case 3  'Supplies
                 tmrRead.Enabled = True
 
         End Select
     End Sub
     Private Sub frmMaintenance_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         tmrRead.Enabled = False
+    End Sub
+    Private Sub frmMaintenance_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' Mono raises neither Activated nor Deactivate without a window manager: showing and
+        ' hiding the screen stand in for them.
+        If Visible Then frmMaintenance_Activated(sender, e) Else frmMaintenance_Deactivate(sender, e)
     End Sub
 
     Private Sub frmTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
