@@ -1,0 +1,297 @@
+''' <summary>
+''' The maintenance screen, reached as the program reaches it (main > Tools > Maintenance with the
+''' access code): each tab's job against the analyzer stand-in, and the exit that saves.
+''' </summary>
+Public Class MaintenanceTests
+
+    Private Shared Function Board(ByVal command As String) As String
+        Return Program.Main().BrirodorWrite(command)
+    End Function
+
+    ''' <summary>Answers the next number pad with value and Enter, as the user types it.</summary>
+    Private Shared Sub Type(ByVal value As String)
+        Program.WhenShown(Of frmNumpadDialog)(Sub(pad)
+                                                  pad.txtNumPad.Text = value
+                                                  pad.imgNumPadEnter.PerformClick()
+                                              End Sub)
+    End Sub
+
+    ''' <summary>Answers the next message box with its OK button and returns what it said.</summary>
+    Private Shared Function Answer() As List(Of String)
+        Dim said As New List(Of String)
+        Program.WhenShown(Of GalveviaMessageBox)(Sub(box)
+                                                     said.Add(box.txtMessage.Text)
+                                                     box.imgOKonly.PerformClick()
+                                                 End Sub)
+        Return said
+    End Function
+
+    ''' <summary>Taps a button of the screen and lets the screen run.</summary>
+    Private Shared Sub Tap(ByVal button As Object)
+        button.PerformClick()
+        Program.Pump(50)
+    End Sub
+
+    ''' <summary>Main > Tools > Maintenance with the access code, on the given tab.</summary>
+    Private Shared Function Open(ByVal tab As Integer, Optional ByVal code As String = Nothing) As frmMaintenance
+        Dim main As frmMain = Program.Main()
+        Do While main.tmrDebounce.Enabled
+            Program.Pump(100)
+        Loop
+        Tap(main.imgTools)
+        Type(If(code, CStr(main.AccessCode)))
+        Tap(main.fToolsScreen.imgMaintenance)
+        Dim screen As frmMaintenance = main.fMaintenanceScreen
+        If screen.Visible Then screen.TabControl1.SelectedIndex = tab
+        Program.Pump(100)
+        Return screen
+    End Function
+
+    ''' <summary>The screen's Main button (exit with save), then Tools hidden: main alone is shown.</summary>
+    Private Shared Sub Leave(ByVal screen As frmMaintenance)
+        screen.cmdMain.PerformClick()
+        Program.Main().fToolsScreen.Hide()
+        Program.Pump(50)
+    End Sub
+
+    <Fact>
+    Public Sub TempTabShowsLiveReadingsAndSetsLimitsLoadAndFan()
+        Dim m As frmMaintenance = Open(0)
+        Program.Pump(1200)
+        Assert.True(m.tmrRead.Enabled)
+        Dim temps() As String = Split(Board("read:tall?"), ",")
+        Assert.Equal(temps(0), m.Label23.Text)
+        Assert.Equal(temps(7), m.Label30.Text)
+        Assert.Equal(Board("Status?"), m.lblStatus.Text)
+
+        ' Each limit goes to the board; a Max above Warning moves Warning above it, on the board too.
+        Dim warn As Integer = CInt(Board("syst:almt?"))
+        Dim said As List(Of String) = Answer()
+        Type(CStr(warn + 5))
+        Tap(m.imgMaxTemp)
+        Assert.Equal("Max Temp can't be greater than Warning Temp", Assert.Single(said))
+        Assert.Equal(CStr(warn + 5), Board("syst:maxt?"))
+        Assert.Equal(CStr(warn + 6), Board("syst:almt?"))
+        Assert.Equal(CStr(warn + 6), m.imgWarnTemp.TextDefault)
+
+        Type("50")
+        Tap(m.imgLoad)
+        Assert.Equal(500, CInt(Board("conf:load:val?")))
+        Assert.Equal(Board("conf:load:actual?"), m.lblLoadActual.Text)
+
+        Tap(m.imgFanControl)
+        Assert.Equal("OFF", Board("syst:fanc?"))
+        Tap(m.imgFanControl)
+        Assert.Equal("ON", Board("syst:fanc?"))
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub VoltageCalibrationIsEnteredReadBackAndAutoZeroed()
+        Dim m As frmMaintenance = Open(1)
+        Program.Pump(700)
+        Assert.Equal(Board("Read:mv?"), m.lblmV.Text)
+
+        Type("2500")
+        Tap(m.imgLowGain)
+        Assert.Equal(2500, CDec(Board("cal:lg0.1?")))
+        Assert.Equal(2500D, m.nudCalGainLow.Value)
+        Type("-12")
+        Tap(m.imgHighZero)
+        Assert.Equal(-12, CDec(Board("cal:hz0.1?")))
+
+        Board("cal:hg0.1 3100")
+        Tap(m.imgReadHighGain)
+        Assert.Equal(3100, CDec(m.imgHighGain.TextDefault))
+
+        m.imgAutoZero.PerformClick()
+        Assert.Equal(Format(CDec(Board("cal:lz0.1?")), "0"), m.imgLowZero.TextDefault)
+        Assert.Equal(Format(CDec(Board("cal:hz0.1?")), "0"), m.imgHighZero.TextDefault)
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub LoadCalibrationStepIsEnteredAtItsNominalLoad()
+        Dim m As frmMaintenance = Open(2)
+        Type("4.06")
+        Tap(m.imgLoad3)
+        Assert.Equal(40, CInt(Board("conf:load:val?")))
+        Assert.Equal(4.1, CDbl(Board("Cal:Load 3?")))
+        Assert.Equal("4.1", m.imgLoad3.TextDefault)
+        Assert.False(Program.Main().fNumPad.imgNumPadDp.Visible)
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub SuppliesTabShowsTheElevenVoltages()
+        Dim m As frmMaintenance = Open(3)
+        Program.Pump(700)
+        Dim volts() As String = Split(Board("Read:svol?"), ",")
+        Assert.Equal(volts(0), m.Label53.Text)
+        Assert.Equal(volts(10), m.Label72.Text)
+        Leave(m)
+    End Sub
+
+    ''' <summary>Runs a burn-in from start, records the mA shown while it runs and presses Done at the end.</summary>
+    Private Shared Function BurnIn(ByVal start As Object, ByVal ma As Label, ByVal done As Object) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim poll As New Timer With {.Interval = 20}
+        AddHandler poll.Tick, Sub()
+                                  shown.Add(ma.Text)
+                                  If done.TextDefault = "Done" Then
+                                      poll.Stop()
+                                      done.PerformClick()
+                                  End If
+                              End Sub
+        poll.Start()
+        start.PerformClick()
+        poll.Stop()
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub ManualBurnInKeysAndReleasesTheFootSwitch()
+        Dim m As frmMaintenance = Open(4)
+        m.cboBurnInLoad.SelectedIndex = 7
+        Assert.Equal(1000, CInt(Board("conf:load:val?")))
+        m.cboBurnInOutput.SelectedIndex = 2
+        Type("2")
+        Tap(m.imgBurnInCycles)
+        m.imgBurnInOnTime.TextDefault = "2"
+        m.imgBurnInOffTime.TextDefault = "1"
+        Dim shown As List(Of String) = BurnIn(m.imgBurnInStart, m.lblBurnInMa, m.imgAbortBurnIn)
+        Assert.Contains(shown, Function(s) Val(s) > 0)
+        Assert.Equal(0, Val(Board("read:ma?")))
+        Assert.Equal("0", m.lblCyclesRemaining.Text)
+        Assert.False(m.pnlBurnInStatus.Visible)
+        Assert.StartsWith("Connect Four Parallel 400 Ohm Resistors", m.lblBurnInInstructions.Text)
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub AutoBurnInRunsOnTheSelectedPackAndManualTakesItsLoadBack()
+        Dim m As frmMaintenance = Open(4)
+        m.optBurnInAuto.Checked = True
+        m.cboBurnInLoadAuto.SelectedIndex = 1
+        Assert.StartsWith("Connect Four RP-0200-04 Resistors to the generator." & vbCrLf & vbCrLf & "Set the Generator for 300 Watts.", m.lblBurnInInstructionsAuto.Text)
+        m.imgBurnInCycles.TextDefault = "1"
+        m.imgBurnInOnTime.TextDefault = "2"
+        Dim shown As List(Of String) = BurnIn(m.imgBurnInStartAuto, m.lblBurnInMaAuto, m.imgAbortBurnInAuto)
+        Assert.Contains(shown, Function(s) Val(s) > 0)
+        Assert.Equal(0, Val(Board("read:ma?")))
+        Assert.Equal(500, CInt(Board("conf:load:val?")))
+        Assert.Equal("Abort", m.imgAbortBurnInAuto.TextDefault)
+
+        m.optBurnInManual.Checked = True
+        Program.Pump(50)
+        Assert.Equal(CInt(m.cboBurnInLoad.Text) * 10, CInt(Board("conf:load:val?")))
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub RelaysWrittenAreReadBack()
+        Dim m As frmMaintenance = Open(5)
+        Tap(m.imgRlyClrAll)
+        m.CheckBox1.Checked = True
+        m.CheckBox32.Checked = True
+        Tap(m.imgRlyWrite)
+        Assert.Equal("256", Board("syst:relay1?"))
+        Assert.Equal("1", Board("syst:relay2?"))
+        Tap(m.imgRlySetAll)
+        Assert.Equal(65535, m.RelayValues(0))
+        Tap(m.imgRlyRead)
+        Assert.True(m.CheckBox1.Checked And m.CheckBox32.Checked)
+        Assert.False(m.CheckBox2.Checked Or m.CheckBox31.Checked)
+        Assert.Equal({256, 1}, m.RelayValues)
+        Tap(m.imgRlyClrAll)
+        Tap(m.imgRlyWrite)
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub MiscTabSetsFanBacklightCalDueAndSerial()
+        Dim m As frmMaintenance = Open(6)
+        Type("40")
+        Tap(m.imgFanSpeed)
+        Assert.Equal("40", Board("syst:fan?"))
+        Assert.False(m.FanControl)
+        Type("60")
+        Tap(m.imgBackLight)
+        Assert.Equal("60", Board("syst:back?"))
+
+        Tap(m.imgCalDateToday)
+        Dim due As Date = DateAdd(DateInterval.Year, 1, Today)
+        Assert.Equal(Format(due, "M,dd,yyyy"), Board("cal:set_caldate?"))
+        Assert.Equal(Format(due, "M/dd/yyyy"), Program.Main().lblCalDueDate.Text)
+
+        Dim serial As String = Board("cal:set_serial_number?")
+        Type("4711")
+        Tap(m.imgSetSerial)
+        Assert.Equal("4711", Board("cal:set_serial_number?"))
+        Assert.Equal("4711", Program.Main().fToolsScreen.lblSerialNumber.Text)
+        ' A cancelled entry changes nothing.
+        Program.WhenShown(Of frmNumpadDialog)(Sub(pad)
+                                                  pad.txtNumPad.Text = "12"
+                                                  pad.imgNumPadCancel.PerformClick()
+                                              End Sub)
+        Tap(m.imgSetSerial)
+        Assert.Equal("4711", Program.Main().fToolsScreen.lblSerialNumber.Text)
+        Board("Cal:Set_serial_number " & serial)
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub FootSwitchTestKeysEachOutputAndReleases()
+        Dim m As frmMaintenance = Open(6)
+        Dim started As Date = Now
+        Tap(m.imgTestFootSwitch)
+        Assert.True((Now - started).TotalSeconds >= 5)
+        Assert.Equal(0, Val(Board("read:ma?")))
+        Leave(m)
+    End Sub
+
+    <Fact>
+    Public Sub AccessCodeSavedIsTheOneToolsAsksForNextTime()
+        Dim main As frmMain = Program.Main()
+        Dim code As Long = main.AccessCode
+        Dim m As frmMaintenance = Open(6)
+        Type("2468")
+        Tap(m.imgAccessCode)
+        Leave(m)
+        Assert.Equal(2468L, main.AccessCode)
+        Assert.Equal(2468L, CLng(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "AccessCode", 0)))
+        Open(6, CStr(code))
+        Assert.False(m.Visible)
+        main.fToolsScreen.Hide()
+        m = Open(6, "2468")
+        Assert.True(m.Visible)
+        Assert.Equal("2468", m.imgAccessCode.TextDefault)
+        Type(CStr(code))
+        Tap(m.imgAccessCode)
+        Leave(m)
+        Assert.Equal(code, main.AccessCode)
+    End Sub
+
+    <Fact>
+    Public Sub ExitSavesTheSettingsWithTheSavingPopupAndShowsMain()
+        Dim main As frmMain = Program.Main()
+        Dim m As frmMaintenance = Open(6)
+        Dim disabled As Boolean = main.FlashDriveDisabled
+        m.chkFlashDriveDisabled.Checked = Not disabled
+        Tap(m.imgFanControl)
+        Leave(m)
+        Assert.Equal(Not disabled, main.FlashDriveDisabled)
+        Assert.Equal((Not disabled).ToString, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "FlashDriveDisabled", ""))
+        Assert.Equal(vbCrLf & "Save successful.", main.fMessage.lblMessage.Text)
+        Assert.False(main.fMessage.Visible)
+        Assert.Equal("ON", Board("syst:fanc?"))
+        Assert.False(m.Visible)
+        Assert.False(m.tmrRead.Enabled)
+        Assert.True(main.Visible)
+        Assert.True(main.tmrDebounce.Enabled)
+        m = Open(6)
+        m.chkFlashDriveDisabled.Checked = disabled
+        Leave(m)
+    End Sub
+
+End Class
