@@ -341,6 +341,7 @@ CalError:
         Dim iStartTicks As Integer = 0
         Dim iCurrentTicks As Integer = 0
         Dim sTimeRemaining As String = ""
+        Dim iReadTicks As Integer = 0
         Dim i As Integer
         ' The auto burn-in (imgBurnInStartAuto_Click) runs the same cycles on its own panel.
         Dim Auto As Boolean = sender Is imgBurnInStartAuto
@@ -353,6 +354,9 @@ CalError:
         Dim imgAbort As Resco.Controls.OutlookControls.ImageButton = If(Auto, imgAbortBurnInAuto, imgAbortBurnIn)
 
         frmMain.sndKeyClick.Play()
+        ' Mono keeps the mouse captured by the tapped button until its Click returns, and this one
+        ' runs the whole burn-in: released, so that the Abort button takes the next tap.
+        CType(sender, Control).Capture = False
 
         ' Reset before the cycles start, otherwise a leftover abort from the last run would stop
         ' this one at once.
@@ -384,9 +388,9 @@ CalError:
                 ' and i = 1, that is 30 + 10 - elapsed.
                 sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1))) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
                 lblTime.Text = ConvertToHms(sTimeRemaining)
-                ' Readings are taken only when the sampled elapsed time lands exactly on a
-                ' multiple of 1000 ms, so some seconds may pass without a reading.
-                If iCurrentTicks - iStartTicks <> 0 And (iCurrentTicks - iStartTicks) Mod 1000 = 0 Then 'one second passed
+                ' A reading is taken once a second.
+                If iCurrentTicks - iReadTicks >= 1000 Then 'one second passed
+                    iReadTicks = iCurrentTicks
                     lblMa.Text = frmMain.BrirodorWrite("read:ma?")
                     lblWatts.Text = frmMain.BrirodorWrite("read:wa?")
                 End If
@@ -404,7 +408,8 @@ CalError:
                 ' on 10, off 5, 3 cycles and i = 1, that is 20 + 10 - elapsed.
                 sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1) - 1)) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
                 lblTime.Text = ConvertToHms(sTimeRemaining)
-                If iCurrentTicks - iStartTicks <> 0 And (iCurrentTicks - iStartTicks) Mod 1000 = 0 Then 'one second passed
+                If iCurrentTicks - iReadTicks >= 1000 Then 'one second passed
+                    iReadTicks = iCurrentTicks
                     lblMa.Text = frmMain.BrirodorWrite("read:ma?")
                     lblWatts.Text = frmMain.BrirodorWrite("read:wa?")
                 End If

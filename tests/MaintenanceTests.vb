@@ -32,12 +32,16 @@ Public Class MaintenanceTests
         Program.Pump(50)
     End Sub
 
+    ''' <summary>The analyzer's load when the screen was opened (in 0.1 ohm), put back on leaving.</summary>
+    Private Shared LoadFound As String
+
     ''' <summary>Main > Tools > Maintenance with the access code, on the given tab.</summary>
     Private Shared Function Open(ByVal tab As Integer, Optional ByVal code As String = Nothing) As frmMaintenance
         Dim main As frmMain = Program.Main()
         Do While main.tmrDebounce.Enabled
             Program.Pump(100)
         Loop
+        LoadFound = Board("conf:load:val?")
         Tap(main.imgTools)
         Type(If(code, CStr(main.AccessCode)))
         Tap(main.fToolsScreen.imgMaintenance)
@@ -52,6 +56,7 @@ Public Class MaintenanceTests
         screen.cmdMain.PerformClick()
         Program.Main().fToolsScreen.Hide()
         Program.Pump(50)
+        Program.Main().SetLoadValue(CStr(Val(LoadFound) / 10))
     End Sub
 
     <Fact>
@@ -65,6 +70,7 @@ Public Class MaintenanceTests
         Assert.Equal(Board("Status?"), m.lblStatus.Text)
 
         ' Each limit goes to the board; a Max above Warning moves Warning above it, on the board too.
+        Dim max As String = Board("syst:maxt?")
         Dim warn As Integer = CInt(Board("syst:almt?"))
         Dim said As List(Of String) = Answer()
         Type(CStr(warn + 5))
@@ -84,34 +90,44 @@ Public Class MaintenanceTests
         Tap(m.imgFanControl)
         Assert.Equal("ON", Board("syst:fanc?"))
         Leave(m)
+        Board("syst:maxt " & max)
+        Board("syst:almt " & warn)
     End Sub
 
     <Fact>
     Public Sub VoltageCalibrationIsEnteredReadBackAndAutoZeroed()
+        Dim found() As String = {Board("cal:lz0.1?"), Board("cal:lg0.1?"), Board("cal:hg0.1?")}
         Dim m As frmMaintenance = Open(1)
         Program.Pump(700)
+        Assert.True(m.tmrRead.Enabled)
         Assert.Equal(Board("Read:mv?"), m.lblmV.Text)
 
         Type("2500")
         Tap(m.imgLowGain)
-        Assert.Equal(2500, CDec(Board("cal:lg0.1?")))
+        Assert.Equal("2500", Board("cal:lg0.1?"))
         Assert.Equal(2500D, m.nudCalGainLow.Value)
-        Type("-12")
-        Tap(m.imgHighZero)
-        Assert.Equal(-12, CDec(Board("cal:hz0.1?")))
+        Type("7")
+        Tap(m.imgLowZero)
+        Assert.Equal("7", Board("cal:lz0.1?"))
 
         Board("cal:hg0.1 3100")
         Tap(m.imgReadHighGain)
-        Assert.Equal(3100, CDec(m.imgHighGain.TextDefault))
+        Assert.Equal("3100", m.imgHighGain.TextDefault)
 
-        m.imgAutoZero.PerformClick()
-        Assert.Equal(Format(CDec(Board("cal:lz0.1?")), "0"), m.imgLowZero.TextDefault)
-        Assert.Equal(Format(CDec(Board("cal:hz0.1?")), "0"), m.imgHighZero.TextDefault)
+        ' Auto zero on the low range (the range Tools selects on entry) zeroes its offset.
+        Tap(m.imgAutoZero)
+        Assert.Equal("0", Board("cal:lz0.1?"))
+        Assert.Equal("0", m.imgLowZero.TextDefault)
+        Assert.Equal(0D, m.nudCalZeroLow.Value)
         Leave(m)
+        Board("cal:lz0.1 " & found(0))
+        Board("cal:lg0.1 " & found(1))
+        Board("cal:hg0.1 " & found(2))
     End Sub
 
     <Fact>
     Public Sub LoadCalibrationStepIsEnteredAtItsNominalLoad()
+        Dim found As String = Board("Cal:Load 3?")
         Dim m As frmMaintenance = Open(2)
         Type("4.06")
         Tap(m.imgLoad3)
@@ -120,6 +136,7 @@ Public Class MaintenanceTests
         Assert.Equal("4.1", m.imgLoad3.TextDefault)
         Assert.False(Program.Main().fNumPad.imgNumPadDp.Visible)
         Leave(m)
+        Board("Cal:Load 3," & found)
     End Sub
 
     <Fact>
@@ -132,12 +149,18 @@ Public Class MaintenanceTests
         Leave(m)
     End Sub
 
-    ''' <summary>Runs a burn-in from start, records the mA shown while it runs and presses Done at the end.</summary>
+    ''' <summary>
+    ''' Runs a burn-in from its start button and presses Done at its end; returns the footswitch
+    ''' masks the board had, the mA it read while keyed and the mA the screen showed.
+    ''' </summary>
     Private Shared Function BurnIn(ByVal start As Object, ByVal ma As Label, ByVal done As Object) As List(Of String)
-        Dim shown As New List(Of String)
+        Dim seen As New List(Of String)
         Dim poll As New Timer With {.Interval = 20}
         AddHandler poll.Tick, Sub()
-                                  shown.Add(ma.Text)
+                                  Dim foot As String = Board("syst:foot?")
+                                  seen.Add("foot " & foot)
+                                  If foot <> "0" Then seen.Add("keyed " & Board("read:ma?"))
+                                  seen.Add("shown " & ma.Text)
                                   If done.TextDefault = "Done" Then
                                       poll.Stop()
                                       done.PerformClick()
@@ -146,8 +169,17 @@ Public Class MaintenanceTests
         poll.Start()
         start.PerformClick()
         poll.Stop()
-        Return shown
+        Return seen
     End Function
+
+    ''' <summary>The burn-in showed the board's mA while keyed, and released the footswitch.</summary>
+    Private Shared Sub AssertKeyedAndReleased(ByVal seen As List(Of String), ByVal mask As String)
+        Assert.Contains("foot " & mask, seen)
+        Dim keyed As String = seen.Find(Function(s) s.StartsWith("keyed "))
+        Assert.True(Val(Mid(keyed, 7)) > 0)
+        Assert.Contains("shown " & Mid(keyed, 7), seen)
+        Assert.Equal("0", Board("syst:foot?"))
+    End Sub
 
     <Fact>
     Public Sub ManualBurnInKeysAndReleasesTheFootSwitch()
@@ -159,9 +191,8 @@ Public Class MaintenanceTests
         Tap(m.imgBurnInCycles)
         m.imgBurnInOnTime.TextDefault = "2"
         m.imgBurnInOffTime.TextDefault = "1"
-        Dim shown As List(Of String) = BurnIn(m.imgBurnInStart, m.lblBurnInMa, m.imgAbortBurnIn)
-        Assert.Contains(shown, Function(s) Val(s) > 0)
-        Assert.Equal(0, Val(Board("read:ma?")))
+        ' Footswitch output 3 is mask 4.
+        AssertKeyedAndReleased(BurnIn(m.imgBurnInStart, m.lblBurnInMa, m.imgAbortBurnIn), "4")
         Assert.Equal("0", m.lblCyclesRemaining.Text)
         Assert.False(m.pnlBurnInStatus.Visible)
         Assert.StartsWith("Connect Four Parallel 400 Ohm Resistors", m.lblBurnInInstructions.Text)
@@ -176,9 +207,7 @@ Public Class MaintenanceTests
         Assert.StartsWith("Connect Four RP-0200-04 Resistors to the generator." & vbCrLf & vbCrLf & "Set the Generator for 300 Watts.", m.lblBurnInInstructionsAuto.Text)
         m.imgBurnInCycles.TextDefault = "1"
         m.imgBurnInOnTime.TextDefault = "2"
-        Dim shown As List(Of String) = BurnIn(m.imgBurnInStartAuto, m.lblBurnInMaAuto, m.imgAbortBurnInAuto)
-        Assert.Contains(shown, Function(s) Val(s) > 0)
-        Assert.Equal(0, Val(Board("read:ma?")))
+        AssertKeyedAndReleased(BurnIn(m.imgBurnInStartAuto, m.lblBurnInMaAuto, m.imgAbortBurnInAuto), "1")
         Assert.Equal(500, CInt(Board("conf:load:val?")))
         Assert.Equal("Abort", m.imgAbortBurnInAuto.TextDefault)
 
@@ -210,6 +239,8 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub MiscTabSetsFanBacklightCalDueAndSerial()
+        Dim fan As String = Board("syst:fan?")
+        Dim backlight As String = Board("syst:back?")
         Dim m As frmMaintenance = Open(6)
         Type("40")
         Tap(m.imgFanSpeed)
@@ -236,17 +267,29 @@ Public Class MaintenanceTests
                                               End Sub)
         Tap(m.imgSetSerial)
         Assert.Equal("4711", Program.Main().fToolsScreen.lblSerialNumber.Text)
-        Board("Cal:Set_serial_number " & serial)
         Leave(m)
+        Board("Cal:Set_serial_number " & serial)
+        Board("syst:fan " & fan)
+        Board("syst:back " & backlight)
     End Sub
 
     <Fact>
     Public Sub FootSwitchTestKeysEachOutputAndReleases()
         Dim m As frmMaintenance = Open(6)
-        Dim started As Date = Now
+        ' The test holds each output for a second with the screen blocked: the board is asked
+        ' half-way through each second.
+        Dim seen As New List(Of String)
+        Dim watch As New Threading.Thread(Sub()
+                                               For i As Integer = 0 To 4
+                                                   Threading.Thread.Sleep(If(i = 0, 500, 1000))
+                                                   seen.Add(Board("syst:foot?"))
+                                               Next
+                                           End Sub)
+        watch.Start()
         Tap(m.imgTestFootSwitch)
-        Assert.True((Now - started).TotalSeconds >= 5)
-        Assert.Equal(0, Val(Board("read:ma?")))
+        watch.Join()
+        Assert.Equal({"1", "2", "4", "8", "16"}, seen.ToArray)
+        Assert.Equal("0", Board("syst:foot?"))
         Leave(m)
     End Sub
 
@@ -279,7 +322,9 @@ Public Class MaintenanceTests
         Dim disabled As Boolean = main.FlashDriveDisabled
         m.chkFlashDriveDisabled.Checked = Not disabled
         Tap(m.imgFanControl)
+        Board("Cal:calmode on")
         Leave(m)
+        Assert.Equal("OFF", Board("cal:calmode?"))
         Assert.Equal(Not disabled, main.FlashDriveDisabled)
         Assert.Equal((Not disabled).ToString, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "FlashDriveDisabled", ""))
         Assert.Equal(vbCrLf & "Save successful.", main.fMessage.lblMessage.Text)
