@@ -112,6 +112,12 @@ Partial Public Class frmMaintenance
         Me.Height = 240
         Me.Width = 320
 
+        ' Mono draws no text in a label lower than its font's line (13 px at 8 pt): the Temp tab's
+        ' 11 and 12 px labels get that height.
+        For Each ctl As Control In TabPage2.Controls
+            If TypeOf ctl Is Label AndAlso ctl.Height < 13 Then ctl.Height = 13
+        Next
+
         ' The eight temperature labels show 0 until the first read:tall? reply arrives.
         Label23.Text = 0
         Label24.Text = 0
