@@ -32,6 +32,16 @@ Public Class MaintenanceTests
         Program.Pump(50)
     End Sub
 
+    ''' <summary>
+    ''' Writes the program's registry key out now: Mono writes it a few seconds after a change, and
+    ''' the registry is shared with every other run on this machine.
+    ''' </summary>
+    Private Shared Sub FlushRegistry()
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\SyraLor", True)
+            key.Flush()
+        End Using
+    End Sub
+
     ''' <summary>The analyzer's load when the screen was opened (in 0.1 ohm), put back on leaving.</summary>
     Private Shared LoadFound As String
 
@@ -57,6 +67,9 @@ Public Class MaintenanceTests
         Program.Main().fToolsScreen.Hide()
         Program.Pump(50)
         Program.Main().SetLoadValue(CStr(Val(LoadFound) / 10))
+        Do While Program.Main().tmrDebounce.Enabled
+            Program.Pump(100)
+        Loop
     End Sub
 
     <Fact>
@@ -297,22 +310,28 @@ Public Class MaintenanceTests
     Public Sub AccessCodeSavedIsTheOneToolsAsksForNextTime()
         Dim main As frmMain = Program.Main()
         Dim code As Long = main.AccessCode
+        Dim newCode As String = If(code = 2468, "1357", "2468")
         Dim m As frmMaintenance = Open(6)
-        Type("2468")
-        Tap(m.imgAccessCode)
-        Leave(m)
-        Assert.Equal(2468L, main.AccessCode)
-        Assert.Equal(2468L, CLng(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "AccessCode", 0)))
-        Open(6, CStr(code))
-        Assert.False(m.Visible)
-        main.fToolsScreen.Hide()
-        m = Open(6, "2468")
-        Assert.True(m.Visible)
-        Assert.Equal("2468", m.imgAccessCode.TextDefault)
-        Type(CStr(code))
-        Tap(m.imgAccessCode)
-        Leave(m)
-        Assert.Equal(code, main.AccessCode)
+        Try
+            Type(newCode)
+            Tap(m.imgAccessCode)
+            Leave(m)
+            Assert.Equal(CLng(newCode), main.AccessCode)
+            Assert.Equal(CLng(newCode), CLng(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "AccessCode", 0)))
+            Open(6, CStr(code))
+            Assert.False(m.Visible)
+            main.fToolsScreen.Hide()
+            m = Open(6, newCode)
+            Assert.True(m.Visible)
+            Assert.Equal(newCode, m.imgAccessCode.TextDefault)
+            Leave(m)
+        Finally
+            main.fMaintenanceScreen.Hide()
+            main.fToolsScreen.Hide()
+            main.AccessCode = code
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "AccessCode", code)
+            FlushRegistry()
+        End Try
     End Sub
 
     <Fact>
@@ -323,20 +342,25 @@ Public Class MaintenanceTests
         m.chkFlashDriveDisabled.Checked = Not disabled
         Tap(m.imgFanControl)
         Board("Cal:calmode on")
-        Leave(m)
-        Assert.Equal("OFF", Board("cal:calmode?"))
-        Assert.Equal(Not disabled, main.FlashDriveDisabled)
-        Assert.Equal((Not disabled).ToString, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "FlashDriveDisabled", ""))
-        Assert.Equal(vbCrLf & "Save successful.", main.fMessage.lblMessage.Text)
-        Assert.False(main.fMessage.Visible)
-        Assert.Equal("ON", Board("syst:fanc?"))
-        Assert.False(m.Visible)
-        Assert.False(m.tmrRead.Enabled)
-        Assert.True(main.Visible)
-        Assert.True(main.tmrDebounce.Enabled)
-        m = Open(6)
-        m.chkFlashDriveDisabled.Checked = disabled
-        Leave(m)
+        Try
+            m.cmdMain.PerformClick()
+            Assert.True(main.tmrDebounce.Enabled)
+            Assert.True(main.Visible)
+            Assert.False(m.Visible)
+            Assert.False(m.tmrRead.Enabled)
+            Assert.Equal(vbCrLf & "Save successful.", main.fMessage.lblMessage.Text)
+            Assert.False(main.fMessage.Visible)
+            Assert.Equal("OFF", Board("cal:calmode?"))
+            Assert.Equal("ON", Board("syst:fanc?"))
+            Assert.Equal(Not disabled, main.FlashDriveDisabled)
+            Assert.Equal((Not disabled).ToString, Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "FlashDriveDisabled", ""))
+        Finally
+            main.fToolsScreen.Hide()
+            m = Open(6)
+            m.chkFlashDriveDisabled.Checked = disabled
+            Leave(m)
+            FlushRegistry()
+        End Try
     End Sub
 
 End Class
