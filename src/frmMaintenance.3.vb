@@ -41,6 +41,8 @@ Partial Public Class frmMaintenance
         frmMain.fMessage.pctSaving.Visible = False
         frmMain.fMessage.pctSaveSucces.Visible = True
         frmMain.fMessage.Refresh()
+        ' On Mono the Refresh does not reach the popup's labels: they paint from the message queue.
+        Application.DoEvents()
         ' This blocks the UI thread for 1.5 s so the success message stays visible.
         System.Threading.Thread.Sleep(1500)
         frmMain.fMessage.Hide()
