@@ -127,7 +127,11 @@ Public Class MaintenanceTests
         Tap(m.imgReadHighGain)
         Assert.Equal("3100", m.imgHighGain.TextDefault)
 
-        ' Auto zero on the low range (the range Tools selects on entry) zeroes its offset.
+        m.optHighRange.Checked = True
+        Assert.Equal("1000", Board("conf:input:range?"))
+        m.optLowRange.Checked = True
+        Assert.Equal("100", Board("conf:input:range?"))
+        ' Auto zero on the low range zeroes its offset.
         Tap(m.imgAutoZero)
         Assert.Equal("0", Board("cal:lz0.1?"))
         Assert.Equal("0", m.imgLowZero.TextDefault)
