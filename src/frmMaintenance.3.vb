@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Partial Public Class frmMaintenance
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMain.Click
         frmMain.sndKeyClick.Play()
 
         ' Timer reads are stopped first so they cannot interleave with the save commands.
@@ -41,31 +41,44 @@ Partial Public Class frmMaintenance
         frmMain.fMessage.pctSaving.Visible = False
         frmMain.fMessage.pctSaveSucces.Visible = True
         frmMain.fMessage.Refresh()
+        ' On Mono the Refresh does not reach the popup's labels: they paint from the message queue.
+        Application.DoEvents()
         ' This blocks the UI thread for 1.5 s so the success message stays visible.
         System.Threading.Thread.Sleep(1500)
         frmMain.fMessage.Hide()
         frmMain.SystemMode = 0
+        ' Hidden, so that Tools' Show brings the screen back in front next time.
+        Me.Hide()
+        frmMain.tmrDebounce.Enabled = True
         frmMain.Show()
     End Sub
 
 
-    Private Sub imgReadTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadTemp.Click
         frmMain.sndKeyClick.Play()
         UpdateTempReadings()
     End Sub
 
     Private Sub frmMaintenance_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Only the first two tabs by index restart the timer. Any other tab leaves it stopped.
+        ' The tabs with live readings restart the timer, as TabControl1_SelectedIndexChanged does.
+        ' Any other tab leaves it stopped.
         Select Case frmMain.fMaintenanceScreen.TabControl1.SelectedIndex
             Case 0  'Main tab
                 tmrRead.Enabled = True
             Case 1  'Calibration
+                tmrRead.Enabled = True
+            Case 3  'Supplies
                 tmrRead.Enabled = True
 
         End Select
     End Sub
     Private Sub frmMaintenance_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         tmrRead.Enabled = False
+    End Sub
+    Private Sub frmMaintenance_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' Mono raises neither Activated nor Deactivate without a window manager: showing and
+        ' hiding the screen stand in for them.
+        If Visible Then frmMaintenance_Activated(sender, e) Else frmMaintenance_Deactivate(sender, e)
     End Sub
 
     Private Sub frmTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -84,11 +97,11 @@ Partial Public Class frmMaintenance
 
         lblOffsetName.Text = ""  'Selection name to be displayed as a title
 
-        If Not DataGrid1.Controls.Item(1) Is Nothing Then
+        If DataGrid1.Controls.Count > 1 Then
             DataGrid1.Controls.Item(1).Width = 25 'Adjust the width of the Column
         End If
 
-        If Not DataGrid1.Controls.Item(0) Is Nothing Then
+        If DataGrid1.Controls.Count > 0 Then
             DataGrid1.Controls.Item(0).Height = 25 'Adjust the height of the Column
         End If
 
@@ -100,6 +113,12 @@ Partial Public Class frmMaintenance
 
         Me.Height = 240
         Me.Width = 320
+
+        ' Mono draws no text in a label lower than its font's line (13 px at 8 pt): the Temp tab's
+        ' 11 and 12 px labels get that height.
+        For Each ctl As Control In TabPage2.Controls
+            If TypeOf ctl Is Label AndAlso ctl.Height < 13 Then ctl.Height = 13
+        Next
 
         ' The eight temperature labels show 0 until the first read:tall? reply arrives.
         Label23.Text = 0
@@ -143,7 +162,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgAutoZero_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub imgAutoZero_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgAutoZero.MouseDown
         frmMain.sndKeyClick.Play()
 
         frmMain.BrirodorWrite("cal:azero")
@@ -172,7 +191,7 @@ Partial Public Class frmMaintenance
         SkipSend = False
 
     End Sub
-    Private Sub imgReadLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadLowZero.Click
         frmMain.sndKeyClick.Play()
 
         ' This waits, while still pumping messages, until the port is no longer busy. Other
@@ -190,7 +209,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadLowGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadLowGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadLowGain.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -202,7 +221,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadHighZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadHighZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadHighZero.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -217,7 +236,7 @@ Partial Public Class frmMaintenance
 
     End Sub
 
-    Private Sub imgReadHighGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgReadHighGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgReadHighGain.Click
         frmMain.sndKeyClick.Play()
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -278,7 +297,7 @@ Partial Public Class frmMaintenance
         tmrRead.Enabled = True
     End Sub
 
-    Private Sub imgLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub imgLowZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgLowZero.Click, imgLowGain.Click, imgHighZero.Click, imgHighGain.Click
         frmMain.sndKeyClick.Play()
 
         frmMain.fNumPad.imgPlusMinus.Visible = True
@@ -322,7 +341,7 @@ Partial Public Class frmMaintenance
     End Sub
 
 
-    Private Sub optHighRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optHighRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optHighRange.CheckedChanged
         ' CheckedChanged fires on both the option being cleared and the one being set. Only the
         ' set one sends its range.
         If Me.optHighRange.Checked = True Then
@@ -334,7 +353,7 @@ Partial Public Class frmMaintenance
         End If
     End Sub
 
-    Private Sub optLowRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optLowRange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optLowRange.CheckedChanged
         If Me.optLowRange.Checked = True Then
             frmMain.sndOptSelect.Play()
             While frmMain.ComoActive = True
@@ -344,7 +363,7 @@ Partial Public Class frmMaintenance
         End If
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 
         frmMain.sndTabSelect.Play()
         tmrRead.Enabled = False
