@@ -221,7 +221,7 @@ Partial Public Class frmAutoSequence
                             laststep = UBound(SequenceStep)
                             ReDim Preserve SequenceStep(29)
                             Dim i As Integer
-                            For i = laststep To UBound(SequenceStep)
+                            For i = laststep + 1 To UBound(SequenceStep)
                                 SequenceStep(i) = ""
                             Next i
 
@@ -310,9 +310,8 @@ Partial Public Class frmAutoSequence
 
                     TmpStepArray(2) = SequenceStep(4) + "-" + SequenceStep(5) + " Ohms"
 
-                    ' This label follows the radio button currently on this form, not a field
-                    ' stored in the step.
-                    If optStepByOhms.Checked = True Then
+                    ' Field 6 "0" means steps of field 7 ohms, otherwise field 8 steps in total.
+                    If SequenceStep(6) = "0" Then
                         TmpStepArray(3) = SequenceStep(7) + " Ohm Steps"
                     Else
                         TmpStepArray(3) = SequenceStep(8) + " Steps Total"
@@ -329,11 +328,11 @@ Partial Public Class frmAutoSequence
                 TmpStepArray(2) = SequenceStep(3)
 
                 ' Check CqmAuto Mode
-                If optCqmAuto.Checked Then
+                If SequenceStep(5) <> "0" Then
 
-                    ' AutoCqmMode comes from TabControl1. Mode 1 keeps field 3, mode 2 shows field
-                    ' 7, and mode 3 shows the first comma entry of field 13.
-                    Select Case AutoCqmMode
+                    ' Field 5 is the auto mode. Mode 1 keeps field 3, mode 2 shows field 7, and
+                    ' mode 3 shows the first comma entry of field 13.
+                    Select Case CInt(SequenceStep(5))
                         Case 1  ' Init Mode.
                         Case 2  ' Step by Step Mode
                             TmpStepArray(2) = SequenceStep(7)

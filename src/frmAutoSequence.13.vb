@@ -131,9 +131,9 @@ Partial Public Class frmAutoSequence
             intCtr = 0
             Do
                 ' SequenceStep(11) to SequenceStep(15) hold the settings for screens 1 to 5 as
-                ' space-separated numbers, and every token must convert with CDbl, so an empty
-                ' entry or a doubled space stops the loop with a conversion error.
-                strParse = Split(SequenceStep(11 + intCtr), " ")                  'screen1 to 5 data arrays
+                ' comma-separated numbers, and every token must convert with CDbl, so an empty
+                ' entry stops the loop with a conversion error.
+                strParse = Split(SequenceStep(11 + intCtr), ",")                  'screen1 to 5 data arrays
                 For i = 0 To UBound(strParse) Step 1
                     ' In continuous mode any setting code above 8 is set back to 1 before it is
                     ' copied into ScreenSetting.

@@ -306,9 +306,9 @@ Partial Public Class frmAutoSequence
                         frmMain.fRunSequence.CalDueDate = ""
                         frmMain.fRunSequence.TestDate = ""
                     End If
+                    'get the number of tests run in this file
+                    inputstring = sr.ReadLine
                 End If
-                'get the number of tests run in this file
-                inputstring = sr.ReadLine
                 ' ReDim takes an upper bound, so a count of 3 gives indexes 0 to 3 and four lines
                 ' are read for each array.
                 ReDim frmMain.fRunSequence.AutoSequenceResults(CInt(inputstring))

@@ -294,7 +294,7 @@ GetConnection:
 
                             TempNumber = UBound(SequenceStep)
                             ReDim Preserve SequenceStep(29)
-                            For IntY2 As Integer = TempNumber To UBound(SequenceStep)
+                            For IntY2 As Integer = TempNumber + 1 To UBound(SequenceStep)
                                 SequenceStep(IntY2) = ""
                             Next
 
@@ -316,7 +316,7 @@ GetConnection:
             lblSequenceName.Text = Mid(FilePath, (InStrRev(FilePath, "\")) + 1, InStrRev(FilePath, ".") - (InStrRev(FilePath, "\") + 1))
             frmMain.MuteSounds = False
         Catch ex As Exception
-            frmMain.MuteSounds = True
+            frmMain.MuteSounds = False
             GalveviaMsgbox("The file could not be read:", MsgBoxStyle.OkOnly, "")
         End Try
         AdvancedList1.SetScrollPos(0, 0, 0)

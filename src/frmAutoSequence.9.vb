@@ -508,7 +508,7 @@ Partial Public Class frmAutoSequence
                 ElseIf cboCqmDutSetup.SelectedIndex = 0 Then
                     TriggerConfig = New String() {CStr(1), CStr(0), CStr(0)}
                     SequenceStep(22) = CStr(cboCqmBaudRate.Text)
-                    SequenceStep(23) = Replace(txtCqmDutCommands.Text, vbCrLf, Chr(2))
+                    DutCommand = New String() {Replace(txtCqmDutCommands.Text, vbCrLf, Chr(2)), "", "", "", ""}
                 Else
                     TriggerConfig = New String() {CStr(2), CStr(cboCqmBrirodorMan.SelectedIndex), CStr(cboCqmBrirodorModel.SelectedIndex)}
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 0 Then

@@ -279,8 +279,8 @@ Partial Public Class frmAutoSequence
                         optPowerByStep.Checked = True
                     End If
 
-                    imgMultiPowerStepWatts.TextDefault = SequenceStep(7)
-                    imgMultiPowerStepNum.TextDefault = SequenceStep(8)
+                    imgMultiPowerStepWatts.TextDefault = SequenceStep(15)
+                    imgMultiPowerStepNum.TextDefault = SequenceStep(16)
                     lstPowerList.Items.Clear()
                     NumToSplit = Split(SequenceStep(17), ",", , CompareMethod.Binary)
                     For i = LBound(NumToSplit) To UBound(NumToSplit)
@@ -451,16 +451,14 @@ Partial Public Class frmAutoSequence
                         End If
 
 
-                        ' Unlike the RF and load-curve steps, field 23 is shown whole, with no
-                        ' Chr(3) split.
+                        ' As in the RF and load-curve steps, the manual commands are the first Chr(3)
+                        ' item of field 23.
                         If cboCqmDutSetup.SelectedIndex = 0 Then
                             If SequenceStep(22) = 0 Then
-                                chkDutEnableRs232.Checked = False
-                                txtDutCommand.Text = ""
+                                txtCqmDutCommands.Text = ""
                             Else
-                                chkDutEnableRs232.Checked = True
-                                cboDutBaudRate.Text = SequenceStep(22)
-                                txtDutCommand.Text = Replace(SequenceStep(23), Chr(2), vbCrLf)
+                                cboCqmBaudRate.Text = SequenceStep(22)
+                                txtCqmDutCommands.Text = Replace(Split(SequenceStep(23), Chr(3))(0), Chr(2), vbCrLf)
                             End If
                         Else
                             cboCqmBrirodorMan.SelectedIndex = TriggerConfig(1)
@@ -468,8 +466,8 @@ Partial Public Class frmAutoSequence
                         End If
 
                         ' This runs after the DUT controls are filled, so it rewrites the stored
-                        ' baud rate and the five DutCommand entries while cboDutBaudRate and
-                        ' txtDutCommand keep the values loaded from the step.
+                        ' baud rate and the five DutCommand entries while cboCqmBaudRate and
+                        ' txtCqmDutCommands keep the values loaded from the step.
                         If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
                             ' QPI NGH cable
                             SequenceStep(22) = 115200
