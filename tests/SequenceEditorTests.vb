@@ -87,8 +87,8 @@ Public Class SequenceEditorTests
     Private Shared Sub PickFile(ByVal path As String, Optional ByVal filter As Integer = 0)
         Dim d As frmLoadSave = Program.Main().fLoadSave
         ' The file dialog's filter lists (until the dialog itself fills them).
-        If d.cboPdfFilter.Items.Count = 0 Then d.cboPdfFilter.Items.AddRange(New Object() {"PDF", "Sequence", "Secure Sequence"})
-        If d.cboSeqFilter.Items.Count = 0 Then d.cboSeqFilter.Items.AddRange(New Object() {"Sequence", "Secure Sequence"})
+        If d.cboPdfFilter.Items.Count < 3 Then d.cboPdfFilter.Items.Clear() : d.cboPdfFilter.Items.AddRange(New Object() {"PDF", "Sequence", "Secure Sequence"})
+        If d.cboSeqFilter.Items.Count < 2 Then d.cboSeqFilter.Items.Clear() : d.cboSeqFilter.Items.AddRange(New Object() {"Sequence", "Secure Sequence"})
         Program.WhenShown(Of frmLoadSave)(Sub(f)
                                               If f.FilterType = 2 Then f.cboPdfFilter.SelectedIndex = filter
                                               If f.FilterType = 4 Then f.cboSeqFilter.SelectedIndex = filter
