@@ -47,9 +47,12 @@ Public Class SequenceEditorTests
 
     Private Shared Function Editor() As frmAutoSequence
         Dim m As frmMain = Program.Main()
+        ' Main takes no taps for a while after a screen has returned to it.
+        Do While m.tmrDebounce.Enabled
+            Program.Pump(50)
+        Loop
         m.imgAutoSequence.PerformClick()
         Program.Pump(100)
-        If Not m.fAutoSeqScreen.Visible Then m.fAutoSeqScreen.Show() ' until the Auto button is joined
         Return m.fAutoSeqScreen
     End Function
 
@@ -121,7 +124,6 @@ Public Class SequenceEditorTests
         Assert.False(s.pnlMenu.Visible)
         s.cmdMain.PerformClick()
         Assert.True(s.pnlMenu.Visible)
-        Program.Main().tmrDebounce.Enabled = False
         s.cmdMain.PerformClick()
         Assert.True(Program.Main().tmrDebounce.Enabled)
         Assert.True(Program.Main().Visible)
