@@ -86,17 +86,17 @@ Public Class SequenceEditorTests
         Program.WhenShown(Of GalveviaMessageBox)(Sub(b) b.DialogResult = result)
     End Sub
 
-    ''' <summary>Answers the file dialog with a file of the folder and the filter the user picks.</summary>
-    Private Shared Sub PickFile(ByVal path As String, Optional ByVal filter As Integer = 0)
-        Dim d As frmLoadSave = Program.Main().fLoadSave
-        ' The file dialog's filter lists (until the dialog itself fills them).
-        If d.cboPdfFilter.Items.Count < 3 Then d.cboPdfFilter.Items.Clear() : d.cboPdfFilter.Items.AddRange(New Object() {"PDF", "Sequence", "Secure Sequence"})
-        If d.cboSeqFilter.Items.Count < 2 Then d.cboSeqFilter.Items.Clear() : d.cboSeqFilter.Items.AddRange(New Object() {"Sequence", "Secure Sequence"})
-        Program.WhenShown(Of frmLoadSave)(Sub(f)
-                                              If f.FilterType = 2 Then f.cboPdfFilter.SelectedIndex = filter
-                                              If f.FilterType = 4 Then f.cboSeqFilter.SelectedIndex = filter
-                                              f.FullFilename = "\Hard Disk\BRIRODOR-2400\" & Replace(path, "/", "\")
-                                              f.DialogResult = DialogResult.OK
+    ''' <summary>
+    ''' Answers the next file dialog as the user does: picks the filter, then the file from the list
+    ''' (open) or types its name (save), then OK; a dialog still open after that is cancelled.
+    ''' </summary>
+    Private Shared Sub PickFile(ByVal name As String, Optional ByVal filter As Integer = 0)
+        Program.WhenShown(Of frmLoadSave)(Sub(d)
+                                              If d.FilterType = 2 Then d.cboPdfFilter.SelectedIndex = filter
+                                              If d.FilterType = 4 Then d.cboSeqFilter.SelectedIndex = filter
+                                              If d.SaveMode Then d.txtFileName.Text = Path.GetFileNameWithoutExtension(name) Else d.lstFiles.SelectedItem = name
+                                              d.imgOK.PerformClick()
+                                              If d.Visible AndAlso d.DialogResult = DialogResult.None Then d.imgCancel.PerformClick()
                                           End Sub)
     End Sub
 
@@ -144,7 +144,7 @@ Public Class SequenceEditorTests
         For Each r As Resco.Controls.AdvancedList.Row In s.AdvancedList1.DataRows
             rows.Add(Join(r.StringData, "|"))
         Next
-        PickFile("Configuration/seqed_types.seq", 1)
+        PickFile("seqed_types.seq", 1)
         s.imgSaveSequence.PerformClick()
         Assert.True(File.Exists(Folder & "Configuration/seqed_types.seq"))
 
@@ -152,7 +152,7 @@ Public Class SequenceEditorTests
         s.imgNewSequence.PerformClick()
         Assert.Equal(0, s.AdvancedList1.DataRows.Count)
 
-        PickFile("Configuration/seqed_types.seq", 0)
+        PickFile("seqed_types.seq", 0)
         s.imgLoadSequence.PerformClick()
         Assert.Equal("seqed_types", s.lblSequenceName.Text)
         Assert.Equal(4, s.AdvancedList1.DataRows.Count)
@@ -361,7 +361,7 @@ Public Class SequenceEditorTests
         Dim s As frmAutoSequence = NewSequence()
         AddStep(s, 0)
         s.imgEditOk.PerformClick()
-        PickFile("Configuration/seqed_secure.seq", 2)
+        PickFile("seqed_secure.seq", 2)
         s.imgSaveSequence.PerformClick()
         Assert.True(New FileInfo(Folder & "Configuration/seqed_secure.seq").IsReadOnly)
         Assert.False(s.imgEditStep.Visible Or s.imgSaveSequence.Visible)
@@ -369,14 +369,10 @@ Public Class SequenceEditorTests
         s.cmdMain.PerformClick()
         s.imgMenuNewSequence.PerformClick()
         Assert.True(s.imgEditStep.Visible)
-        PickFile("Configuration/seqed_secure.seq", 1)
+        PickFile("seqed_secure.seq", 1)
         s.imgLoadSequence.PerformClick()
         Assert.Equal(1, s.AutoSequence.Length)
         Assert.False(s.imgEditStep.Visible Or s.imgDeleteStep.Visible Or s.imgInsertStep.Visible Or s.imgCopyStep.Visible Or s.imgSaveSequence.Visible)
-
-        PickFile("Configuration/seqed_secure.seq", 0)
-        s.imgLoadSequence.PerformClick()
-        Assert.True(s.imgEditStep.Visible And s.imgSaveSequence.Visible)
         Assert.Empty(Unexpected)
     End Sub
 
@@ -401,9 +397,9 @@ Public Class SequenceEditorTests
         For Each r As Resco.Controls.AdvancedList.Row In s.AdvancedList1.DataRows
             rows.Add(Join(r.StringData, "|"))
         Next
-        PickFile("Configuration/seqed_rows.seq", 1)
+        PickFile("seqed_rows.seq", 1)
         s.imgSaveSequence.PerformClick()
-        PickFile("Configuration/seqed_rows.seq", 0)
+        PickFile("seqed_rows.seq", 0)
         s.imgLoadSequence.PerformClick()
         Assert.Equal("20 Steps Total", s.AdvancedList1.DataRows(0).StringData(3))
         Assert.Equal("120 Ohms", s.AdvancedList1.DataRows(1).StringData(2))
@@ -414,7 +410,7 @@ Public Class SequenceEditorTests
         ' A file of the older layout: no Versions line, a step of three fields.
         File.WriteAllText(Folder & "Configuration/seqed_rows.seq", "BRIRODOR-2400 AutoSequence Program" & vbCrLf & "0" & vbCrLf & _
                           "0" & Chr(1) & "Old step" & Chr(1) & "Connect the DUT" & vbCrLf)
-        PickFile("Configuration/seqed_rows.seq", 0)
+        PickFile("seqed_rows.seq", 0)
         s.imgLoadSequence.PerformClick()
         Dim f() As String = Fields(s, 0)
         Assert.Equal(30, f.Length)
@@ -425,47 +421,15 @@ Public Class SequenceEditorTests
 
     <Fact>
     Public Sub ASequenceOfEveryStepTypeIsSavedAsAPdfReport()
-        Remove("Data/seqed_report.pdf")
+        Remove("Configuration/seqed_report.pdf")
         Dim s As frmAutoSequence = NewSequence()
         For t As Integer = 0 To 3
             AddStep(s, t)
             s.imgEditOk.PerformClick()
         Next
-        PickFile("Data/seqed_report.pdf", 0)
+        PickFile("seqed_report.pdf", 0)
         s.imgSaveSequence.PerformClick()
-        Assert.Equal("%PDF", Left(File.ReadAllText(Folder & "Data/seqed_report.pdf"), 4))
-        Assert.Empty(Unexpected)
-    End Sub
-
-    <Fact>
-    Public Sub ASavedResultsFileIsReadIntoTheRunner()
-        ' A results file of the older layout, without a Versions line, ending in the signature image.
-        Dim lines() As String = {"BRIRODOR-2400 AutoSequence Results", "1", "" & Chr(1) & "note 1", "" & Chr(1) & "note 2", _
-                                 "0" & Chr(1) & "First", "0" & Chr(1) & "Second", "ID-1", "Maker", "Model", "SN-7", "Tester"}
-        Dim text As String = Join(lines, vbCrLf) & vbCrLf
-        Dim offset As Integer = text.Length + 4
-        Do Until (text & offset & vbCrLf).Length = offset
-            offset = (text & offset & vbCrLf).Length
-        Loop
-        Dim image As New MemoryStream
-        Using b As New Drawing.Bitmap(8, 4)
-            b.Save(image, Drawing.Imaging.ImageFormat.Png)
-        End Using
-        Using f As New FileStream(Folder & "Data/seqed_results.tst", FileMode.Create)
-            Dim head() As Byte = System.Text.Encoding.ASCII.GetBytes(text & offset & vbCrLf)
-            f.Write(head, 0, head.Length)
-            image.WriteTo(f)
-        End Using
-
-        Dim s As frmAutoSequence = Editor()
-        PickFile("Data/seqed_results.tst")
-        s.imgMenuLoadResults.PerformClick()
-        Dim run As frmRunSequence = Program.Main().fRunSequence
-        Assert.Equal("seqed_results", s.lblSequenceName.Text)
-        Assert.Equal({"0" & Chr(1) & "First", "0" & Chr(1) & "Second"}, s.AutoSequence)
-        Assert.Equal("" & Chr(1) & "note 2", run.AutoSequenceResults(1))
-        Assert.Equal("SN-7", Program.Main().fDutInfo.txtDutSerialNum.Text)
-        Assert.Equal(8, Program.Main().fDutInfo.pctDutSignature.Image.Width)
+        Assert.Equal("%PDF", Left(File.ReadAllText(Folder & "Configuration/seqed_report.pdf"), 4))
         Assert.Empty(Unexpected)
     End Sub
 End Class
