@@ -9,8 +9,11 @@ Public Class SequenceEditorTests
     Private ReadOnly Unexpected As New List(Of String)
     Private ReadOnly Watch As New Timer With {.Interval = 250}
     Private Seen As Date = Date.MaxValue
+    Private ReadOnly PoolFree As Integer
 
     Public Sub New()
+        Dim io As Integer
+        Threading.ThreadPool.GetAvailableThreads(PoolFree, io)
         ' A message box nobody expected is noted and closed, so a failing step cannot hang the run.
         Dim box As GalveviaMessageBox = Global.MILATRO.My.MyProject.Forms.GalveviaMessageBox
         AddHandler Watch.Tick, Sub()
@@ -35,7 +38,14 @@ Public Class SequenceEditorTests
         s.Hide()
         m.fRunSequence.Hide()
         m.Show()
-        Program.Pump(50)
+        ' The sounds of the taps play on pool threads (here without a sound device, slowly): they
+        ' are let finish, so that they do not hold up the next test's work.
+        Dim free, io As Integer
+        For i As Integer = 1 To 100
+            Threading.ThreadPool.GetAvailableThreads(free, io)
+            If free >= PoolFree Then Exit For
+            Program.Pump(100)
+        Next
     End Sub
 
     ''' <summary>The editor as the Auto button opens it, on a new empty sequence.</summary>
@@ -48,9 +58,10 @@ Public Class SequenceEditorTests
     Private Shared Function Editor() As frmAutoSequence
         Dim m As frmMain = Program.Main()
         ' Main takes no taps for a while after a screen has returned to it.
-        Do While m.tmrDebounce.Enabled
+        For i As Integer = 1 To 40
+            If Not m.tmrDebounce.Enabled Then Exit For
             Program.Pump(50)
-        Loop
+        Next
         m.imgAutoSequence.PerformClick()
         Program.Pump(100)
         Return m.fAutoSeqScreen
