@@ -57,11 +57,6 @@ Public Class SequenceEditorTests
 
     Private Shared Function Editor() As frmAutoSequence
         Dim m As frmMain = Program.Main()
-        ' Main takes no taps for a while after a screen has returned to it.
-        For i As Integer = 1 To 40
-            If Not m.tmrDebounce.Enabled Then Exit For
-            Program.Pump(50)
-        Next
         m.imgAutoSequence.PerformClick()
         Program.Pump(100)
         Return m.fAutoSeqScreen
@@ -135,9 +130,10 @@ Public Class SequenceEditorTests
         Assert.False(s.pnlMenu.Visible)
         s.cmdMain.PerformClick()
         Assert.True(s.pnlMenu.Visible)
+        Dim m As frmMain = Program.Main()
         s.cmdMain.PerformClick()
-        Assert.True(Program.Main().tmrDebounce.Enabled)
-        Assert.True(Program.Main().Visible)
+        Assert.True(m.tmrDebounce.Enabled)
+        Assert.True(m.Visible)
         Assert.Empty(Unexpected)
     End Sub
 
