@@ -36,6 +36,7 @@ Public Class SequenceEditorTests
         s.pnlPrintMenu.Visible = False
         s.pnlMenu.Visible = True
         s.Hide()
+        m.fRunSequence.pnlComplete.Visible = False
         m.fRunSequence.Hide()
         m.Show()
         ' The sounds of the taps play on pool threads (here without a sound device, slowly): they
@@ -437,6 +438,43 @@ Public Class SequenceEditorTests
         PickFile("seqed_report.pdf", 0)
         s.imgSaveSequence.PerformClick()
         Assert.Equal("%PDF", Left(File.ReadAllText(Folder & "Configuration/seqed_report.pdf"), 4))
+        Assert.Empty(Unexpected)
+    End Sub
+
+    <Fact>
+    Public Sub ASavedResultsFileIsReadIntoTheRunner()
+        ' A results file of the older layout, without a Versions line, ending in the signature image.
+        Dim first(29) As String, second(29) As String
+        first(0) = "0" : first(1) = "First" : first(20) = "0,0,0,0,0" : first(25) = "0,0"
+        second(0) = "0" : second(1) = "Second" : second(20) = "0,0,0,0,0" : second(25) = "0,0"
+        Dim steps() As String = {Join(first, Chr(1)), Join(second, Chr(1))}
+        Dim lines() As String = {"BRIRODOR-2400 AutoSequence Results", "1", "True" & Chr(1) & "note 1", "False" & Chr(1) & "note 2", _
+                                 steps(0), steps(1), "ID-1", "Maker", "Model", "SN-7", "Tester"}
+        Dim text As String = Join(lines, vbCrLf) & vbCrLf
+        Dim offset As Integer = text.Length + 4
+        Do Until (text & offset & vbCrLf).Length = offset
+            offset = (text & offset & vbCrLf).Length
+        Loop
+        Dim image As New MemoryStream
+        Using b As New Drawing.Bitmap(8, 4)
+            b.Save(image, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using f As New FileStream(Folder & "Data/seqed_results.tst", FileMode.Create)
+            Dim head() As Byte = System.Text.Encoding.ASCII.GetBytes(text & offset & vbCrLf)
+            f.Write(head, 0, head.Length)
+            image.WriteTo(f)
+        End Using
+
+        Dim s As frmAutoSequence = Editor()
+        PickFile("seqed_results.tst")
+        s.imgMenuLoadResults.PerformClick()
+        Dim run As frmRunSequence = Program.Main().fRunSequence
+        Assert.True(run.Visible And run.pnlComplete.Visible)
+        Assert.Equal("seqed_results", s.lblSequenceName.Text)
+        Assert.Equal(steps, s.AutoSequence)
+        Assert.Equal("False" & Chr(1) & "note 2", run.AutoSequenceResults(1))
+        Assert.Equal("SN-7", Program.Main().fDutInfo.txtDutSerialNum.Text)
+        Assert.Equal(8, Program.Main().fDutInfo.pctDutSignature.Image.Width)
         Assert.Empty(Unexpected)
     End Sub
 End Class
