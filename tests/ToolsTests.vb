@@ -127,6 +127,8 @@ Public Class ToolsTests
     Public Sub PageButtonsSwitchBetweenTheTwoPagesOfTools()
         Dim t As frmTools = OpenTools()
         Assert.True(t.Visible)
+        ' The page last shown stays shown: start from the first one.
+        t.imgPagePrev.PerformClick()
         Assert.True(t.pnlTools0.Visible)
         t.imgPageNext.PerformClick()
         Assert.True(t.pnlTools1.Visible)
