@@ -23,7 +23,7 @@ Public Class DutLink
         SerialConfigured = True
         Directory.CreateDirectory(Folder)
         Socat = Start("socat", "pty,link=COM2,raw,echo=0,ignoreeof pty,link=DUT,raw,echo=0,ignoreeof")
-        Assert.True(WaitFor(Function() File.Exists(Path.Combine(Folder, "COM2")) And File.Exists(Path.Combine(Folder, "DUT"))))
+        Assert.True(WaitFor(Function() File.Exists(Path.Combine(Folder, "COM2")) And File.Exists(Path.Combine(Folder, "DUT")), 30))
         StandIn = Start("mono", """" & Path.Combine(bin, "GeneratorStandIn.exe") & """ DUT " & version)
         AddHandler StandIn.OutputDataReceived, Sub(sender, e)
                                                    If e.Data Is Nothing Then Exit Sub
@@ -32,7 +32,7 @@ Public Class DutLink
                                                    End SyncLock
                                                End Sub
         StandIn.BeginOutputReadLine()
-        Assert.True(WaitFor(Function() Has("ready")))
+        Assert.True(WaitFor(Function() Has("ready"), 30))
         Environment.CurrentDirectory = Folder
     End Sub
 
