@@ -294,12 +294,14 @@ Public Class MaintenanceTests
     Public Sub FootSwitchTestKeysEachOutputAndReleases()
         Dim m As frmMaintenance = Open(6)
         ' The test holds each output for a second with the screen blocked: the board is asked
-        ' half-way through each second.
+        ' half-way through each second, through the running main screen (a default instance named
+        ' on another thread would be another main screen).
+        Dim main As frmMain = Program.Main()
         Dim seen As New List(Of String)
         Dim watch As New Threading.Thread(Sub()
                                                For i As Integer = 0 To 4
                                                    Threading.Thread.Sleep(If(i = 0, 500, 1000))
-                                                   seen.Add(Board("syst:foot?"))
+                                                   seen.Add(main.BrirodorWrite("syst:foot?"))
                                                Next
                                            End Sub)
         watch.Start()
