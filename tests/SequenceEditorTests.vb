@@ -9,11 +9,8 @@ Public Class SequenceEditorTests
     Private ReadOnly Unexpected As New List(Of String)
     Private ReadOnly Watch As New Timer With {.Interval = 250}
     Private Seen As Date = Date.MaxValue
-    Private ReadOnly PoolFree As Integer
 
     Public Sub New()
-        Dim io As Integer
-        Threading.ThreadPool.GetAvailableThreads(PoolFree, io)
         ' A message box nobody expected is noted and closed, so a failing step cannot hang the run.
         Dim box As GalveviaMessageBox = Global.MILATRO.My.MyProject.Forms.GalveviaMessageBox
         AddHandler Watch.Tick, Sub()
@@ -39,14 +36,6 @@ Public Class SequenceEditorTests
         m.fRunSequence.pnlComplete.Visible = False
         m.fRunSequence.Hide()
         m.Show()
-        ' The sounds of the taps play on pool threads (here without a sound device, slowly): they
-        ' are let finish, so that they do not hold up the next test's work.
-        Dim free, io As Integer
-        For i As Integer = 1 To 100
-            Threading.ThreadPool.GetAvailableThreads(free, io)
-            If free >= PoolFree Then Exit For
-            Program.Pump(100)
-        Next
     End Sub
 
     ''' <summary>The editor as the Auto button opens it, on a new empty sequence.</summary>
