@@ -59,15 +59,6 @@ Public Class LoadCurveTests
         screen.Hide()
     End Sub
 
-    ''' <summary>Taps a button whose handler asks for a number, and enters it on the numpad.</summary>
-    Private Shared Sub Enter(ByVal button As Resco.Controls.OutlookControls.ImageButton, ByVal value As String)
-        Program.WhenShown(Of frmNumpadDialog)(Sub(d)
-                                                  d.txtNumPad.Text = value
-                                                  d.imgNumPadEnter.PerformClick()
-                                              End Sub)
-        button.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Enters a first and a last value (loads or powers) in the order the screen's check, first below
     ''' last, allows.

@@ -8,14 +8,6 @@ Public Class MaintenanceTests
         Return Program.Main().BrirodorWrite(command)
     End Function
 
-    ''' <summary>Answers the next number pad with value and Enter, as the user types it.</summary>
-    Private Shared Sub Type(ByVal value As String)
-        Program.WhenShown(Of frmNumpadDialog)(Sub(pad)
-                                                  pad.txtNumPad.Text = value
-                                                  pad.imgNumPadEnter.PerformClick()
-                                              End Sub)
-    End Sub
-
     ''' <summary>Answers the next message box with its OK button and returns what it said.</summary>
     Private Shared Function Answer() As List(Of String)
         Dim said As New List(Of String)
@@ -53,7 +45,7 @@ Public Class MaintenanceTests
         Loop
         LoadFound = Board("conf:load:val?")
         Tap(main.imgTools)
-        Type(If(code, CStr(main.AccessCode)))
+        NumPad(If(code, CStr(main.AccessCode)))
         Tap(main.fToolsScreen.imgMaintenance)
         Dim screen As frmMaintenance = main.fMaintenanceScreen
         If screen.Visible Then screen.TabControl1.SelectedIndex = tab
@@ -86,14 +78,14 @@ Public Class MaintenanceTests
         Dim max As String = Board("syst:maxt?")
         Dim warn As Integer = CInt(Board("syst:almt?"))
         Dim said As List(Of String) = Answer()
-        Type(CStr(warn + 5))
+        NumPad(CStr(warn + 5))
         Tap(m.imgMaxTemp)
         Assert.Equal("Max Temp can't be greater than Warning Temp", Assert.Single(said))
         Assert.Equal(CStr(warn + 5), Board("syst:maxt?"))
         Assert.Equal(CStr(warn + 6), Board("syst:almt?"))
         Assert.Equal(CStr(warn + 6), m.imgWarnTemp.TextDefault)
 
-        Type("50")
+        NumPad("50")
         Tap(m.imgLoad)
         Assert.Equal(500, CInt(Board("conf:load:val?")))
         Assert.Equal(Board("conf:load:actual?"), m.lblLoadActual.Text)
@@ -115,11 +107,11 @@ Public Class MaintenanceTests
         Assert.True(m.tmrRead.Enabled)
         Assert.Equal(Board("Read:mv?"), m.lblmV.Text)
 
-        Type("2500")
+        NumPad("2500")
         Tap(m.imgLowGain)
         Assert.Equal("2500", Board("cal:lg0.1?"))
         Assert.Equal(2500D, m.nudCalGainLow.Value)
-        Type("7")
+        NumPad("7")
         Tap(m.imgLowZero)
         Assert.Equal("7", Board("cal:lz0.1?"))
 
@@ -146,7 +138,7 @@ Public Class MaintenanceTests
     Public Sub LoadCalibrationStepIsEnteredAtItsNominalLoad()
         Dim found As String = Board("Cal:Load 3?")
         Dim m As frmMaintenance = Open(2)
-        Type("4.06")
+        NumPad("4.06")
         Tap(m.imgLoad3)
         Assert.Equal(40, CInt(Board("conf:load:val?")))
         Assert.Equal(4.1, CDbl(Board("Cal:Load 3?")))
@@ -204,7 +196,7 @@ Public Class MaintenanceTests
         m.cboBurnInLoad.SelectedIndex = 7
         Assert.Equal(1000, CInt(Board("conf:load:val?")))
         m.cboBurnInOutput.SelectedIndex = 2
-        Type("2")
+        NumPad("2")
         Tap(m.imgBurnInCycles)
         m.imgBurnInOnTime.TextDefault = "2"
         m.imgBurnInOffTime.TextDefault = "1"
@@ -259,11 +251,11 @@ Public Class MaintenanceTests
         Dim fan As String = Board("syst:fan?")
         Dim backlight As String = Board("syst:back?")
         Dim m As frmMaintenance = Open(6)
-        Type("40")
+        NumPad("40")
         Tap(m.imgFanSpeed)
         Assert.Equal("40", Board("syst:fan?"))
         Assert.False(m.FanControl)
-        Type("60")
+        NumPad("60")
         Tap(m.imgBackLight)
         Assert.Equal("60", Board("syst:back?"))
 
@@ -273,7 +265,7 @@ Public Class MaintenanceTests
         Assert.Equal(Format(due, "M/dd/yyyy"), Program.Main().lblCalDueDate.Text)
 
         Dim serial As String = Board("cal:set_serial_number?")
-        Type("4711")
+        NumPad("4711")
         Tap(m.imgSetSerial)
         Assert.Equal("4711", Board("cal:set_serial_number?"))
         Assert.Equal("4711", Program.Main().fToolsScreen.lblSerialNumber.Text)
@@ -319,7 +311,7 @@ Public Class MaintenanceTests
         Dim newCode As String = If(code = 2468, "1357", "2468")
         Dim m As frmMaintenance = Open(6)
         Try
-            Type(newCode)
+            NumPad(newCode)
             Tap(m.imgAccessCode)
             Leave(m)
             Assert.Equal(CLng(newCode), main.AccessCode)

@@ -48,4 +48,18 @@ Public Module Program
         poll.Start()
     End Sub
 
+    ''' <summary>Answers the next number pad that opens with value and Enter, as the user types it.</summary>
+    Public Sub NumPad(ByVal value As String)
+        WhenShown(Of frmNumpadDialog)(Sub(pad)
+                                          pad.txtNumPad.Text = value
+                                          pad.imgNumPadEnter.PerformClick()
+                                      End Sub)
+    End Sub
+
+    ''' <summary>Taps a button whose handler asks for a number, and enters value on the number pad.</summary>
+    Public Sub Enter(ByVal button As Resco.Controls.OutlookControls.ImageButton, ByVal value As String)
+        NumPad(value)
+        button.PerformClick()
+    End Sub
+
 End Module

@@ -69,15 +69,6 @@ Public Class SequenceEditorTests
         Return Split(s.AutoSequence(index), Chr(1))
     End Function
 
-    ''' <summary>Types value on the number pad that button opens.</summary>
-    Private Shared Sub Enter(ByVal button As Resco.Controls.OutlookControls.ImageButton, ByVal value As String)
-        Program.WhenShown(Of frmNumpadDialog)(Sub(d)
-                                                  d.txtNumPad.Text = value
-                                                  d.imgNumPadEnter.PerformClick()
-                                              End Sub)
-        button.PerformClick()
-    End Sub
-
     Private Shared Sub Answer(ByVal result As DialogResult)
         Program.WhenShown(Of GalveviaMessageBox)(Sub(b) b.DialogResult = result)
     End Sub

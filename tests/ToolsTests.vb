@@ -48,14 +48,6 @@ Public Class ToolsTests
         Return texts
     End Function
 
-    ''' <summary>Enters text on the number pad that is about to open, then Enter.</summary>
-    Private Shared Sub NumPad(ByVal text As String)
-        Program.WhenShown(Of frmNumpadDialog)(Sub(p)
-                                                  p.txtNumPad.Text = text
-                                                  p.imgNumPadEnter.PerformClick()
-                                              End Sub)
-    End Sub
-
     ''' <summary>An S-record: type, count, the bytes given (address and data), checksum.</summary>
     Private Shared Function SRecord(ByVal type As Char, ByVal bytes() As Byte) As String
         Dim all As New List(Of Byte) From {CByte(bytes.Length + 1)}
