@@ -375,6 +375,12 @@ Partial Public Class frmMain
         fAutoSeqScreen = New frmAutoSequence
         fRunSequence = New frmRunSequence
         fMaintenanceScreen = New frmMaintenance
+        ' Under Mono a form shown again comes back at its old place, behind the one that showed it,
+        ' and is raised only once it is on the display: each screen and dialog is brought to the front
+        ' right after it is shown.
+        For Each f As Form In New Form() {fNumPad, fKeyPad, fLoadSave, fMessage, fWarning, fSignature, fDutInfo, fDateTime, fNetInfo, fTransferFiles, fLoadCurveImage, fPowerScreen, fLoadCurveScreen, fCqmScreen, fToolsScreen, fAutoSeqScreen, fRunSequence, fMaintenanceScreen}
+            AddHandler f.VisibleChanged, Sub(s, a) If s.Visible Then s.BeginInvoke(New MethodInvoker(Sub() s.BringToFront()))
+        Next
         OpenAnalyzerLink()
 
         ' The device's settings; a value never stored keeps its default.

@@ -51,6 +51,7 @@ Partial Public Class frmRunSequence
         If frmMain.fLoadSave.cboPdfResultsFilter.SelectedIndex = 0 Then
             'if SEQUENCE file
             pnlPdfMenu.Visible = True
+            pnlPdfMenu.BringToFront()
 
         Else
             'save data to file

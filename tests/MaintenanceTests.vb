@@ -333,6 +333,17 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
+    Public Sub EnteredASecondTimeTheScreenIsInFrontAndItsExitTappedReturnsToMain()
+        Leave(Open(0))
+        Dim m As frmMaintenance = Open(0)
+        ' Behind Tools, the tap would reach Tools' own Main button instead.
+        Program.Tap(m.cmdMain)
+        Assert.False(m.Visible)
+        Assert.True(Program.Main().fToolsScreen.Visible)
+        Program.Main().fToolsScreen.Hide()
+    End Sub
+
+    <Fact>
     Public Sub ExitSavesTheSettingsWithTheSavingPopupAndShowsMain()
         Dim main As frmMain = Program.Main()
         Dim m As frmMaintenance = Open(6)
