@@ -42,7 +42,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Measure opens frmPower in RF measure mode (SystemMode 1), Leakage in leakage mode (SystemMode 2)
-    ''' with the stored leakage test selected.
+    ''' with the stored leakage test selected; the analyzer is set to the mode shown before the first
+    ''' reading.
     ''' </summary>
     Private Sub cmdShowPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowPower.Click, imgLeakage.Click
         ' Taps right after a screen has returned are ignored (tmrDebounce).
@@ -55,6 +56,9 @@ Partial Public Class frmMain
         fPowerScreen.imgLeakageSelect.Visible = (SystemMode = 2)
         If SystemMode = 2 Then fPowerScreen.imgLeakageSelect.TextDefault = fPowerScreen.LeakageText(CInt(SystemSetup(14)))
         fPowerScreen.UpdateMeasureMode()
+        ' The mode is sent as the screen's leakage test and generator type buttons send it.
+        If SystemMode = 2 Then BrirodorWrite("conf:mode " & fPowerScreen.LeakageCommand(CInt(SystemSetup(14))))
+        If SystemMode = 1 Then BrirodorWrite(If(fPowerScreen.imgDutIsolated.Checked, "conf:mode:power", "conf:mode:leak1a"))
         fPowerScreen.tmrRead.Enabled = True
         MuteSounds = False
     End Sub

@@ -190,6 +190,25 @@ Public Class PowerTests
     End Sub
 
     <Fact>
+    Public Sub EnteringTheScreenSetsTheModeItShows()
+        Dim p As frmPower = Open(False)
+        p.imgLeakageSelect.PerformClick()
+        p.imgLeakage2.PerformClick()
+        BackToMain(p)
+        Board("conf:mode:power")
+        p = Open(False)
+        Assert.Equal("LEAK2", Board("conf:mode?"))
+        p.imgLeakageSelect.PerformClick()
+        p.imgLeakage1a.PerformClick()
+        BackToMain(p)
+
+        p = Open(True)
+        Assert.True(p.imgDutIsolated.Checked)
+        Assert.Equal("POWER", Board("conf:mode?"))
+        BackToMain(p)
+    End Sub
+
+    <Fact>
     Public Sub DutTypeAndFootSwitchSettingsAreKeptApart()
         Dim p As frmPower = Open(True)
         p.lblRfMeasure.PerformClick()
