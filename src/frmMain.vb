@@ -42,7 +42,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Measure opens frmPower in RF measure mode (SystemMode 1), Leakage in leakage mode (SystemMode 2)
-    ''' with the stored leakage test selected.
+    ''' with the stored leakage test selected; the analyzer is set to the mode shown before the first
+    ''' reading.
     ''' </summary>
     Private Sub cmdShowPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowPower.Click, imgLeakage.Click
         ' Taps right after a screen has returned are ignored (tmrDebounce).
@@ -55,6 +56,9 @@ Partial Public Class frmMain
         fPowerScreen.imgLeakageSelect.Visible = (SystemMode = 2)
         If SystemMode = 2 Then fPowerScreen.imgLeakageSelect.TextDefault = fPowerScreen.LeakageText(CInt(SystemSetup(14)))
         fPowerScreen.UpdateMeasureMode()
+        ' The mode is sent as the screen's leakage test and generator type buttons send it.
+        If SystemMode = 2 Then BrirodorWrite("conf:mode " & fPowerScreen.LeakageCommand(CInt(SystemSetup(14))))
+        If SystemMode = 1 Then BrirodorWrite(If(fPowerScreen.imgDutIsolated.Checked, "conf:mode:power", "conf:mode:leak1a"))
         fPowerScreen.tmrRead.Enabled = True
         MuteSounds = False
     End Sub
@@ -375,6 +379,12 @@ Partial Public Class frmMain
         fAutoSeqScreen = New frmAutoSequence
         fRunSequence = New frmRunSequence
         fMaintenanceScreen = New frmMaintenance
+        ' Under Mono a form shown again comes back at its old place, behind the one that showed it,
+        ' and is raised only once it is on the display: each screen and dialog is brought to the front
+        ' right after it is shown.
+        For Each f As Form In New Form() {fNumPad, fKeyPad, fLoadSave, fMessage, fWarning, fSignature, fDutInfo, fDateTime, fNetInfo, fTransferFiles, fLoadCurveImage, fPowerScreen, fLoadCurveScreen, fCqmScreen, fToolsScreen, fAutoSeqScreen, fRunSequence, fMaintenanceScreen}
+            AddHandler f.VisibleChanged, Sub(s, a) If s.Visible Then s.BeginInvoke(New MethodInvoker(Sub() s.BringToFront()))
+        Next
         OpenAnalyzerLink()
 
         ' The device's settings; a value never stored keeps its default.
