@@ -10,7 +10,7 @@ Partial Class frmAutoSequence
         '
         'lblS2Z2
         '
-        Me.lblS2Z2.Size = New System.Drawing.Size(190, 52)
+        Me.lblS2Z2.Size = New System.Drawing.Size(190, 55)
         Me.lblS2Z2.Text = "000.0"
         Me.lblS2Z2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -19,7 +19,7 @@ Partial Class frmAutoSequence
         Me.lblS2Z1.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Regular)
         Me.lblS2Z1.Location = New System.Drawing.Point(-3, -7)
         Me.lblS2Z1.Name = "lblS2Z1"
-        Me.lblS2Z1.Size = New System.Drawing.Size(190, 52)
+        Me.lblS2Z1.Size = New System.Drawing.Size(190, 55)
         Me.lblS2Z1.Text = "000.0"
         Me.lblS2Z1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -533,7 +533,7 @@ Partial Class frmAutoSequence
         Me.lblS5Z1.Font = New System.Drawing.Font("Arial", 32.0!, System.Drawing.FontStyle.Regular)
         Me.lblS5Z1.Location = New System.Drawing.Point(-9, -4)
         Me.lblS5Z1.Name = "lblS5Z1"
-        Me.lblS5Z1.Size = New System.Drawing.Size(136, 46)
+        Me.lblS5Z1.Size = New System.Drawing.Size(136, 49)
         Me.lblS5Z1.Text = "000.0"
         Me.lblS5Z1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '

@@ -255,7 +255,7 @@ Partial Class frmLoadCurve
         Me.lblFileName.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblFileName.Location = New System.Drawing.Point(2, 0)
         Me.lblFileName.Name = "lblFileName"
-        Me.lblFileName.Size = New System.Drawing.Size(313, 15)
+        Me.lblFileName.Size = New System.Drawing.Size(313, 16)
         Me.lblFileName.Text = "lblFileName"
         Me.lblFileName.Visible = False
         '

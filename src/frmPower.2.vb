@@ -115,7 +115,7 @@ Partial Public Class frmPower
         Me.lblS6Z16.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z16.Location = New System.Drawing.Point(120, 142)
         Me.lblS6Z16.Name = "lblS6Z16"
-        Me.lblS6Z16.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z16.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z16.Text = "000.0"
         Me.lblS6Z16.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -124,7 +124,7 @@ Partial Public Class frmPower
         Me.lblS6Z15.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z15.Location = New System.Drawing.Point(120, 122)
         Me.lblS6Z15.Name = "lblS6Z15"
-        Me.lblS6Z15.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z15.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z15.Text = "000.0"
         Me.lblS6Z15.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -133,7 +133,7 @@ Partial Public Class frmPower
         Me.lblS6Z14.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z14.Location = New System.Drawing.Point(120, 102)
         Me.lblS6Z14.Name = "lblS6Z14"
-        Me.lblS6Z14.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z14.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z14.Text = "000.0"
         Me.lblS6Z14.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -142,7 +142,7 @@ Partial Public Class frmPower
         Me.lblS6Z13.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z13.Location = New System.Drawing.Point(120, 82)
         Me.lblS6Z13.Name = "lblS6Z13"
-        Me.lblS6Z13.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z13.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z13.Text = "000.0"
         Me.lblS6Z13.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -151,7 +151,7 @@ Partial Public Class frmPower
         Me.lblS6Z12.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z12.Location = New System.Drawing.Point(120, 62)
         Me.lblS6Z12.Name = "lblS6Z12"
-        Me.lblS6Z12.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z12.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z12.Text = "000.0"
         Me.lblS6Z12.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -160,7 +160,7 @@ Partial Public Class frmPower
         Me.lblS6Z11.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z11.Location = New System.Drawing.Point(120, 42)
         Me.lblS6Z11.Name = "lblS6Z11"
-        Me.lblS6Z11.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z11.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z11.Text = "000.0"
         Me.lblS6Z11.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -169,7 +169,7 @@ Partial Public Class frmPower
         Me.lblS6Z10.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z10.Location = New System.Drawing.Point(120, 22)
         Me.lblS6Z10.Name = "lblS6Z10"
-        Me.lblS6Z10.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z10.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z10.Text = "000.0"
         Me.lblS6Z10.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -178,7 +178,7 @@ Partial Public Class frmPower
         Me.lblS6Z9.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z9.Location = New System.Drawing.Point(120, 2)
         Me.lblS6Z9.Name = "lblS6Z9"
-        Me.lblS6Z9.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z9.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z9.Text = "000.0"
         Me.lblS6Z9.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -187,7 +187,7 @@ Partial Public Class frmPower
         Me.lblS6Z8.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z8.Location = New System.Drawing.Point(-4, 142)
         Me.lblS6Z8.Name = "lblS6Z8"
-        Me.lblS6Z8.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z8.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z8.Text = "000.0"
         Me.lblS6Z8.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -196,7 +196,7 @@ Partial Public Class frmPower
         Me.lblS6Z7.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z7.Location = New System.Drawing.Point(-4, 122)
         Me.lblS6Z7.Name = "lblS6Z7"
-        Me.lblS6Z7.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z7.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z7.Text = "000.0"
         Me.lblS6Z7.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -205,7 +205,7 @@ Partial Public Class frmPower
         Me.lblS6Z6.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z6.Location = New System.Drawing.Point(-4, 102)
         Me.lblS6Z6.Name = "lblS6Z6"
-        Me.lblS6Z6.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z6.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z6.Text = "000.0"
         Me.lblS6Z6.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -214,7 +214,7 @@ Partial Public Class frmPower
         Me.lblS6Z5.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z5.Location = New System.Drawing.Point(-4, 82)
         Me.lblS6Z5.Name = "lblS6Z5"
-        Me.lblS6Z5.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z5.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z5.Text = "000.0"
         Me.lblS6Z5.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -223,7 +223,7 @@ Partial Public Class frmPower
         Me.lblS6Z4.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z4.Location = New System.Drawing.Point(-4, 62)
         Me.lblS6Z4.Name = "lblS6Z4"
-        Me.lblS6Z4.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z4.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z4.Text = "000.0"
         Me.lblS6Z4.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -232,7 +232,7 @@ Partial Public Class frmPower
         Me.lblS6Z3.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z3.Location = New System.Drawing.Point(-4, 42)
         Me.lblS6Z3.Name = "lblS6Z3"
-        Me.lblS6Z3.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z3.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z3.Text = "000.0"
         Me.lblS6Z3.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -241,7 +241,7 @@ Partial Public Class frmPower
         Me.lblS6Z2.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z2.Location = New System.Drawing.Point(-4, 22)
         Me.lblS6Z2.Name = "lblS6Z2"
-        Me.lblS6Z2.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z2.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z2.Text = "000.0"
         Me.lblS6Z2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -250,7 +250,7 @@ Partial Public Class frmPower
         Me.lblS6Z1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
         Me.lblS6Z1.Location = New System.Drawing.Point(-4, 2)
         Me.lblS6Z1.Name = "lblS6Z1"
-        Me.lblS6Z1.Size = New System.Drawing.Size(59, 17)
+        Me.lblS6Z1.Size = New System.Drawing.Size(59, 19)
         Me.lblS6Z1.Text = "000.0"
         Me.lblS6Z1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '

@@ -517,7 +517,7 @@ Partial Class frmPower
         Me.lblS3Z1.Font = New System.Drawing.Font("Arial", 40.0!, System.Drawing.FontStyle.Regular)
         Me.lblS3Z1.Location = New System.Drawing.Point(-40, -2)
         Me.lblS3Z1.Name = "lblS3Z1"
-        Me.lblS3Z1.Size = New System.Drawing.Size(190, 59)
+        Me.lblS3Z1.Size = New System.Drawing.Size(190, 61)
         Me.lblS3Z1.Text = "000.0"
         Me.lblS3Z1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
@@ -526,7 +526,7 @@ Partial Class frmPower
         Me.lblS3Z2.Font = New System.Drawing.Font("Arial", 40.0!, System.Drawing.FontStyle.Regular)
         Me.lblS3Z2.Location = New System.Drawing.Point(-40, 49)
         Me.lblS3Z2.Name = "lblS3Z2"
-        Me.lblS3Z2.Size = New System.Drawing.Size(190, 60)
+        Me.lblS3Z2.Size = New System.Drawing.Size(190, 61)
         Me.lblS3Z2.Text = "000.0"
         Me.lblS3Z2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '

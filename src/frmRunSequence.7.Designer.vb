@@ -414,7 +414,7 @@ Partial Class frmRunSequence
         Me.lblSequenceResults.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
         Me.lblSequenceResults.Location = New System.Drawing.Point(38, 20)
         Me.lblSequenceResults.Name = "lblSequenceResults"
-        Me.lblSequenceResults.Size = New System.Drawing.Size(245, 24)
+        Me.lblSequenceResults.Size = New System.Drawing.Size(245, 25)
         Me.lblSequenceResults.Text = "Autosequence Passed"
         Me.lblSequenceResults.TextAlign = System.Drawing.ContentAlignment.TopCenter
         Me.imgAttach.AutoTransparent = False
@@ -493,7 +493,7 @@ Partial Class frmRunSequence
         Me.Label2.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Label2.Location = New System.Drawing.Point(10, 17)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(243, 15)
+        Me.Label2.Size = New System.Drawing.Size(243, 16)
         Me.Label2.Text = "Enter notes or comments below:"
         Me.txtStepNotes.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular)
         Me.txtStepNotes.Location = New System.Drawing.Point(10, 35)
