@@ -84,6 +84,21 @@ Public Class PowerTests
     End Sub
 
     <Fact>
+    Public Sub ThreeReadingsScreenDrawsItsValuesWhileKeyed()
+        Dim p As frmPower = Open(True)
+        ShowScreen(p, 3)
+        Assert.True(p.Panel3.Visible)
+        Tap(p.imgFootSwitchTrigger)
+        For Each value As Label In {p.lblS3Z1, p.lblS3Z2, p.lblS3Z3}
+            Assert.True(Val(value.Text) > 0, value.Name)
+            Assert.True(Program.Drawn(value), value.Name)
+        Next
+        Tap(p.imgFootSwitchTrigger)
+        ShowScreen(p, 1)
+        BackToMain(p)
+    End Sub
+
+    <Fact>
     Public Sub BackToMainIsRefusedWhilePowerIsApplied()
         Dim p As frmPower = Open(True)
         Tap(p.imgFootSwitchTrigger)
@@ -119,6 +134,9 @@ Public Class PowerTests
         reading = Split(Board("Read:ALL?"), ",")
         Assert.Equal(reading(9), p.lblS6Z10.Text)
         Assert.Equal(reading(15), p.lblS6Z16.Text)
+        For i As Integer = 1 To 16
+            Assert.True(Program.Drawn(p.Panel6.Controls("lblS6Z" & i)), "lblS6Z" & i)
+        Next
         Tap(p.imgFootSwitchTrigger)
 
         p.imgPulsed.PerformClick()

@@ -63,6 +63,23 @@ Public Module Program
     End Sub
 
     ''' <summary>
+    ''' Whether label paints its text as the screen shows it: drawn into a picture, some pixel is nearer
+    ''' its text colour than its background (Mono draws no line that does not fit whole).
+    ''' </summary>
+    Public Function Drawn(ByVal label As Label) As Boolean
+        Dim away As Func(Of Drawing.Color, Drawing.Color, Integer) = Function(a, b) Math.Abs(CInt(a.R) - b.R) + Math.Abs(CInt(a.G) - b.G) + Math.Abs(CInt(a.B) - b.B)
+        Using picture As New Drawing.Bitmap(label.Width, label.Height)
+            label.DrawToBitmap(picture, New Drawing.Rectangle(Drawing.Point.Empty, label.Size))
+            For x As Integer = 0 To picture.Width - 1
+                For y As Integer = 0 To picture.Height - 1
+                    If away(picture.GetPixel(x, y), label.ForeColor) < away(picture.GetPixel(x, y), label.BackColor) Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
+    ''' <summary>
     ''' Taps the middle of control on the display as a finger does: a real pointer click (xdotool) that
     ''' reaches whatever window is in front there, with the focus changes a tap makes.
     ''' </summary>

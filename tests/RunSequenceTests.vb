@@ -244,6 +244,7 @@ Public Class RunSequenceTests
         runner.chkStepPass.PerformClick()
         runner.imgNextStep.PerformClick()
         Assert.True(runner.pnlComplete.Visible)
+        Assert.True(Program.Drawn(runner.lblSequenceResults))
         Return runner
     End Function
 
@@ -371,6 +372,7 @@ Public Class RunSequenceTests
                 runner.chkStepFail.PerformClick()
                 runner.imgNextStep.PerformClick()
                 Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
+                Assert.True(Program.Drawn(runner.lblSequenceResults))
 
                 runner.imgSequenceMenu.PerformClick()
                 Assert.False(runner.Visible)
