@@ -76,7 +76,7 @@ Partial Public Class frmAutoSequence
                 For idx = 0 To UBound(AutoSequence)
                     CfgLine = AutoSequence(idx)
                     ' Replace Carrage Return / Line Feed code
-                    CfgLine = Replace(CfgLine, Chr(13) + Chr(10), Chr(2))
+                    CfgLine = Replace(Replace(Replace(CfgLine, Chr(13) + Chr(10), Chr(2)), Chr(10), Chr(2)), Chr(13), Chr(2))
                     f.WriteLine(CfgLine)
                 Next
                 f.Close()

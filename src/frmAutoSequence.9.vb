@@ -172,7 +172,7 @@ Partial Public Class frmAutoSequence
                         SequenceStep(22) = CStr(cboDutBaudRate.Text)
                         ' Line breaks are stored as Chr(2), so the command holds no CrLf once the
                         ' step is joined and saved.
-                        DutCommand = New String() {Replace(txtDutCommand.Text, vbCrLf, Chr(2)), "", "", "", ""}
+                        DutCommand = New String() {Replace(Replace(Replace(txtDutCommand.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                     Else
                         SequenceStep(22) = CStr(0)
                         SequenceStep(23) = ""
@@ -357,7 +357,7 @@ Partial Public Class frmAutoSequence
                     SequenceStep(21) = CStr(cboDutFootSwitch.SelectedIndex)
                     If chkDutEnableRs232.Checked = True Then
                         SequenceStep(22) = CStr(cboDutBaudRate.Text)
-                        DutCommand = New String() {Replace(txtDutCommand.Text, vbCrLf, Chr(2)), "", "", "", ""}
+                        DutCommand = New String() {Replace(Replace(Replace(txtDutCommand.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                     Else
                         SequenceStep(22) = CStr(0)
                         SequenceStep(23) = ""
@@ -508,7 +508,7 @@ Partial Public Class frmAutoSequence
                 ElseIf cboCqmDutSetup.SelectedIndex = 0 Then
                     TriggerConfig = New String() {CStr(1), CStr(0), CStr(0)}
                     SequenceStep(22) = CStr(cboCqmBaudRate.Text)
-                    DutCommand = New String() {Replace(txtCqmDutCommands.Text, vbCrLf, Chr(2)), "", "", "", ""}
+                    DutCommand = New String() {Replace(Replace(Replace(txtCqmDutCommands.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                 Else
                     TriggerConfig = New String() {CStr(2), CStr(cboCqmBrirodorMan.SelectedIndex), CStr(cboCqmBrirodorModel.SelectedIndex)}
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 0 Then

@@ -310,7 +310,7 @@ Partial Public Class frmCQM
                 strDescription = AutoSequence(ii)
                 ' Line breaks inside a step become Chr(2) so each step stays on one line. The
                 ' loader turns Chr(2) back into vbCrLf.
-                strDescription = Replace(strDescription, vbCrLf, Chr(2))
+                strDescription = Replace(Replace(Replace(strDescription, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2))
                 objWriter.WriteLine(strDescription)
             Next
             objWriter.Close()

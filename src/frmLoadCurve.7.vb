@@ -248,7 +248,7 @@ Partial Public Class frmLoadCurve
                     LoadCurveConfig(22) = cboDutBaudRate.Text
                     ' Line breaks are stored as Chr(2) so the text fits the Chr(3)-separated field
                     ' 23 on one file line.
-                    DutCommand = New String() {Replace(txtDutCommand.Text, vbCrLf, Chr(2)), "", "", "", ""}
+                    DutCommand = New String() {Replace(Replace(Replace(txtDutCommand.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                 Else
                     LoadCurveConfig(22) = "0"
                     LoadCurveConfig(23) = ""

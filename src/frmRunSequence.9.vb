@@ -76,14 +76,14 @@ Partial Public Class frmRunSequence
                 objWriter.WriteLine(UBound(AutoSequenceResults))
                 For I = 0 To UBound(frmMain.fAutoSeqScreen.AutoSequence)
                     s = AutoSequenceResults(I)
-                    ' Embedded CRLFs become Chr(2) so that each entry stays on one line of the
-                    ' file.
-                    s = Replace(s, vbCrLf, Chr(2))
+                    ' Embedded line breaks (CR LF, LF or CR) become Chr(2) so that each entry
+                    ' stays on one line of the file.
+                    s = Replace(Replace(Replace(s, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2))
                     objWriter.WriteLine(s)
                 Next
                 For I = 0 To UBound(AutoSequenceResults)
                     s = frmMain.fAutoSeqScreen.AutoSequence(I)
-                    s = Replace(s, vbCrLf, Chr(2))
+                    s = Replace(Replace(Replace(s, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2))
                     objWriter.WriteLine(s)
                 Next
 

@@ -375,6 +375,29 @@ Public Class LoadCurveTests
     End Sub
 
     <Fact>
+    Public Sub CommandLinesTypedAsMonosTextBoxJoinsThemAreSavedAndRunFromTheConfiguration()
+        Dim screen As frmLoadCurve = Open()
+        ConfigureFootSwitchCurve(screen, "100", "101", "100", "35")
+        screen.chkDutEnableRs232.Checked = True
+        screen.cboDutBaudRate.SelectedIndex = 0
+        screen.txtDutCommand.Text = ":FTM3" & vbLf & ":FTP%P"
+        File.Delete(Ldc)
+        Pick(Sub() screen.imgSaveLoadConfig.PerformClick(), Ldc)
+        screen.txtDutCommand.Text = ""
+        screen.cmdMain.PerformClick()
+        Dim messages As String = ""
+        Pick(Sub() messages = During(Sub() screen.imgOpenCurveProfile.PerformClick(), Sub() Return), Ldc)
+        Assert.Equal("", messages)
+        Assert.Equal(":FTM3" & vbCrLf & ":FTP%P", screen.txtDutCommand.Text)
+        Assert.True(Link.Has("< :FTM3"))
+        Assert.True(Link.Has("< :FTP35"))
+        Assert.Equal({"100"}, Column(Table(screen), 0))
+        screen.chkDutEnableRs232.Checked = False
+        File.Delete(Ldc)
+        BackToMain(screen)
+    End Sub
+
+    <Fact>
     Public Sub LoadAndPowerListsAreSavedAndOpened()
         Dim screen As frmLoadCurve = Open()
         screen.imgConfigureCurve.PerformClick()

@@ -257,7 +257,7 @@ Public Class RunSequenceTests
                 Assert.True(runner.pnlNotes.Visible)
                 runner.txtStepNotes.Text = "Cable worn"
                 runner.imgNotesClear.PerformClick()
-                runner.txtStepNotes.Text = "Cable" & vbCrLf & "replaced"
+                runner.txtStepNotes.Text = "Cable" & vbLf & "replaced"
                 runner.imgNotesDone.PerformClick()
                 Assert.False(runner.pnlNotes.Visible)
                 runner.chkStepPass.PerformClick()
@@ -268,14 +268,14 @@ Public Class RunSequenceTests
                 End Using
                 Save(runner, Saved, 1)
                 Dim results() As String = runner.AutoSequenceResults
-                Assert.Equal("True" & Chr(1) & "Cable" & vbCrLf & "replaced", results(0))
+                Assert.Equal("True" & Chr(1) & "Cable" & vbLf & "replaced", results(0))
 
                 runner.AutoSequenceResults = New String() {Chr(1)}
                 main.fDutInfo.txtDutSerialNum.Text = ""
                 main.fSignature.InkBox1.Image = Nothing
                 View()
                 Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
-                Assert.Equal(results, runner.AutoSequenceResults)
+                Assert.Equal({"True" & Chr(1) & "Cable" & vbCrLf & "replaced"}, runner.AutoSequenceResults)
                 Assert.Equal("S/N 42", main.fDutInfo.txtDutSerialNum.Text)
                 Dim signature As Drawing.Bitmap = main.fDutInfo.pctDutSignature.Image
                 Assert.Equal(Drawing.Color.Black.ToArgb(), signature.GetPixel(10, 10).ToArgb())

@@ -246,6 +246,31 @@ Public Class SequenceEditorTests
     End Sub
 
     <Fact>
+    Public Sub LinesTypedAsMonosTextBoxJoinsThemAreSavedOnTheStepsOneLine()
+        Remove("Configuration/seqed_lines.seq")
+        Dim s As frmAutoSequence = NewSequence()
+        AddStep(s, 1)
+        s.txtInstructions.Text = "Connect" & vbLf & "the DUT"
+        s.imgDutSetup.PerformClick()
+        s.optTriggerMILATRO.PerformClick()
+        s.cboDutSetup.SelectedIndex = 0
+        s.chkDutEnableRs232.Checked = True
+        s.cboDutBaudRate.Text = "9600"
+        s.txtDutCommand.Text = "mode cut" & vbLf & "power 40"
+        s.imgEditOk.PerformClick()
+        PickFile("seqed_lines.seq", 1)
+        s.imgSaveSequence.PerformClick()
+        Assert.Equal(4, File.ReadAllLines(Folder & "Configuration/seqed_lines.seq").Length)
+
+        PickFile("seqed_lines.seq", 0)
+        s.imgLoadSequence.PerformClick()
+        EditStep(s, 0)
+        Assert.Equal({"Connect" & vbCrLf & "the DUT", "mode cut" & vbCrLf & "power 40"}, {s.txtInstructions.Text, s.txtDutCommand.Text})
+        s.imgEditCancel.PerformClick()
+        Assert.Empty(Unexpected)
+    End Sub
+
+    <Fact>
     Public Sub CqmStepsManualAndAutomaticKeepTheirSetupWhenEditedAgain()
         Dim s As frmAutoSequence = NewSequence()
         ' Manual: the operator sets 75 ohms and may change it.
