@@ -950,7 +950,7 @@ Partial Public Class frmRunSequence
                         If File.Exists("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & i & ".bmp") Then
                             ' The image is drawn only when the file exists. A step without one
                             ' still prints its measurements.
-                            Dim bmpLoadCurve As Bitmap = New Bitmap("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & i & ".bmp")
+                            Dim bmpLoadCurve As Bitmap = New Bitmap(New MemoryStream(File.ReadAllBytes("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & i & ".bmp")))
                             Source = New Rectangle(0, 0, bmpLoadCurve.Width, bmpLoadCurve.Height)
                             Destination = New Rectangle(CInt(4.15 * cxyInch + cxOff), yOffset, CInt(3.33 * cxyInch), CInt(1.58 * cxyInch))
                             PrintGraphics.DrawImage(bmpLoadCurve, Destination, Source, GraphicsUnit.Pixel)

@@ -112,7 +112,7 @@ Namespace O2S.Components.PDF4NET.Graphics.Shapes
         Friend ReadOnly XImage As PdfSharp.Drawing.XImage
 
         Public Sub New(ByVal fileName As String)
-            Using image As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+            Using image As System.Drawing.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fileName)))
                 XImage = ToXImage(image)
             End Using
         End Sub

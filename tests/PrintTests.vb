@@ -215,4 +215,25 @@ Public Class PrintTests
         Assert.Contains("Passed", text)
     End Sub
 
+    <Fact>
+    Public Sub RunnerDetailsOfALoadCurveStepCarryItsCurvePicture()
+        Dim f As frmMain = Program.Main()
+        f.fAutoSeqScreen.AutoSequence = Sequence()
+        f.fRunSequence.AutoSequenceResults = New String() {"True" & Chr(1), "True" & Chr(1) & "" & Chr(1) & "0" & Chr(1) & "0" & Chr(1) & "41.5", _
+                                                           Join(New String() {"True", "", "Load,40W", "100,20", "200,35", "300,30"}, Chr(1))}
+        Dim pages As String() = Print(f.fRunSequence, f.fRunSequence.imgSequencePrintDetails)
+        ' The picture is the only colour on the page (the text is grey on white).
+        Using png As FileStream = File.OpenRead(pages(pages.Length - 1)), bmp As New Drawing.Bitmap(png)
+            Assert.Contains(Pixels(bmp), Function(p) (p And &HFF) <> (p >> 16 And &HFF))
+        End Using
+        File.Delete(Pdf)
+        f.fLoadSave.FullFilename = Pdf
+        f.fRunSequence.Show()
+        Assert.Equal("", Messages(Sub() f.fRunSequence.imgSequencePdfDetails.PerformClick()))
+        f.fRunSequence.Hide()
+        Using doc As PdfSharp.Pdf.PdfDocument = PdfSharp.Pdf.IO.PdfReader.Open(Pdf, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Assert.NotNull(doc.Pages(doc.PageCount - 1).Resources.Elements.GetDictionary("/XObject"))
+        End Using
+    End Sub
+
 End Class
