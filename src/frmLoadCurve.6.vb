@@ -104,7 +104,7 @@ reset_table:
                     PowerStep = imgMultiPowerStepWatts.TextDefault
                     ' PowerNum is a count of steps, so Pm0 holds PowerNum + 1 levels. For example,
                     ' 10 to 50 W in 10 W steps gives 4 steps and the levels 10, 20, 30, 40 and 50.
-                    PowerNum = CInt((PowerEnd - PowerStart) / PowerStep)
+                    PowerNum = Math.Ceiling((PowerEnd - PowerStart) / PowerStep)
                 Else
                     PowerStart = imgMultiPowerStart.TextDefault
                     PowerEnd = imgMultiPowerEnd.TextDefault
@@ -221,7 +221,7 @@ reset_table:
                 CurveStart = imgFirstLoad.TextDefault
                 CurveEnd = imgLastLoad.TextDefault
                 CurveStep = imgStepOhms.TextDefault
-                CurvePoints = CInt(((CurveEnd - CurveStart) / CurveStep))
+                CurvePoints = Math.Ceiling((CurveEnd - CurveStart) / CurveStep)
             Else
                 CurveStart = imgFirstLoad.TextDefault
                 CurveEnd = imgLastLoad.TextDefault
@@ -234,9 +234,9 @@ reset_table:
             Dim Load As Integer = CurveStart
             For i = 1 To CurvePoints + 1
                 drCurrent = dt.NewRow()
-                ' Row loads are clamped to CurveEnd because CInt rounds CurvePoints. For example,
-                ' 0 to 100 ohms in 35-ohm steps gives CInt(2.857) = 3, so the loads are 0, 35, 70
-                ' and 105, and 105 becomes 100.
+                ' Row loads are clamped to CurveEnd because CurvePoints is rounded up. For example,
+                ' 100 to 350 ohms in 100-ohm steps gives 3, so the loads are 100, 200, 300 and
+                ' 400, and 400 becomes 350.
                 drCurrent(0) = CurveStart + ((i - 1) * CurveStep)
                 If drCurrent(0) > CurveEnd Then
                     drCurrent(0) = CurveEnd

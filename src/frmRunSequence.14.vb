@@ -143,7 +143,7 @@ Partial Public Class frmRunSequence
         If ByCount Then
             StepSize = Math.Max(1, CInt((CDec(Last) - CDec(First)) / CDec(Count)))
         Else
-            Count = CInt((CDec(Last) - CDec(First)) / CDec(StepSize))
+            Count = Math.Ceiling((CDec(Last) - CDec(First)) / CDec(StepSize))
         End If
         Dim Points(Math.Min(CInt(Count), Math.Ceiling((CDec(Last) - CDec(First)) / CDec(StepSize)))) As String
         For i As Integer = 0 To UBound(Points)

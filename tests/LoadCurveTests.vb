@@ -288,7 +288,7 @@ Public Class LoadCurveTests
         Assert.Equal("", prompts)
         Assert.True(Link.Has("< :FTM1"))
         Assert.True(Link.Has("< :FTP25"))
-        Assert.Equal({"100"}, Column(Table(screen), 0))
+        Assert.Equal({"100", "101"}, Column(Table(screen), 0))
         screen.chkDutEnableRs232.Checked = False
         BackToMain(screen)
     End Sub
@@ -391,7 +391,7 @@ Public Class LoadCurveTests
         Assert.Equal(":FTM3" & vbCrLf & ":FTP%P", screen.txtDutCommand.Text)
         Assert.True(Link.Has("< :FTM3"))
         Assert.True(Link.Has("< :FTP35"))
-        Assert.Equal({"100"}, Column(Table(screen), 0))
+        Assert.Equal({"100", "101"}, Column(Table(screen), 0))
         screen.chkDutEnableRs232.Checked = False
         File.Delete(Ldc)
         BackToMain(screen)
@@ -430,20 +430,21 @@ Public Class LoadCurveTests
     End Sub
 
     <Fact>
-    Public Sub SteppedPowerLevelsStopAtTheLastPower()
+    Public Sub SteppedLoadsAndPowerLevelsStopAtTheLastValue()
         Dim screen As frmLoadCurve = Open()
-        ConfigureFootSwitchCurve(screen, "100", "200", "100", "50")
+        ConfigureFootSwitchCurve(screen, "100", "350", "100", "50")
         screen.TabControl1.SelectedIndex = 1
         screen.TabControl2.SelectedIndex = 1
         screen.optStepPower.Checked = True
         screen.optPowerByWatts.Checked = True
-        Range(screen.imgMultiPowerStart, screen.imgMultiPowerEnd, "10", "50")
-        Enter(screen.imgMultiPowerStepWatts, "15")
+        Range(screen.imgMultiPowerStart, screen.imgMultiPowerEnd, "20", "45")
+        Enter(screen.imgMultiPowerStepWatts, "10")
         During(Sub() screen.imgStartTest.PerformClick(),
                Sub()
                    If screen.pnlSetBRIRODOR.Visible Then screen.imgAbort.PerformClick()
                End Sub)
-        Assert.Equal({"Load", "10W", "25W", "40W", "50W"}, Names(Table(screen)))
+        Assert.Equal({"Load", "20W", "30W", "40W", "45W"}, Names(Table(screen)))
+        Assert.Equal({"100", "200", "300", "350"}, Column(Table(screen), 0))
 
         ' By step count: 10 to 12 W in 4 steps rounds to 1 W steps, which reach 12 W in two.
         screen.cmdMain.PerformClick()

@@ -215,6 +215,32 @@ Public Class RunSequenceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ASteppedCurveStepEndsAtItsLastLoadAndPower()
+        Using boxes As New Boxes()
+            Try
+                ' Loads 100 to 350 by 100 ohms, powers 20 to 45 by 10 W; the operator sets each power.
+                Dim c() As String = Split(Record("2", "Stepped curve", "", "0", "100", "350", "0", "100", "0", "", "1", "0", "20", "45", "0", "10"), Chr(1))
+                c(20) = "1,0,0,0,0" : c(24) = "2,0,1"
+                Dim runner As frmRunSequence = Start(Join(c, Chr(1)))
+                Dim planned As String = ""
+                Dim tap As New Timer With {.Interval = 100}
+                AddHandler tap.Tick, Sub()
+                                         If runner.pnlSetBRIRODOR.Visible Then
+                                             tap.Stop()
+                                             planned = Replace(runner.AutoSequenceResults(0), Chr(1), "|")
+                                             runner.imgAbortSequence.PerformClick()
+                                         End If
+                                     End Sub
+                tap.Start()
+                runner.imgStartCurve.PerformClick()
+                Assert.EndsWith("|Load,20W,30W,40W,45W|100|200|300|350", planned)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Taps Save Results on the completion panel and answers the file dialog as the operator: the
     ''' results filter (1) or PDF (0), the name RunSequenceTests, OK (in \Data, where it opens).
