@@ -215,6 +215,32 @@ Public Class RunSequenceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ASteppedCurveStepEndsAtItsLastLoadAndPower()
+        Using boxes As New Boxes()
+            Try
+                ' Loads 100 to 350 by 100 ohms, powers 20 to 45 by 10 W; the operator sets each power.
+                Dim c() As String = Split(Record("2", "Stepped curve", "", "0", "100", "350", "0", "100", "0", "", "1", "0", "20", "45", "0", "10"), Chr(1))
+                c(20) = "1,0,0,0,0" : c(24) = "2,0,1"
+                Dim runner As frmRunSequence = Start(Join(c, Chr(1)))
+                Dim planned As String = ""
+                Dim tap As New Timer With {.Interval = 100}
+                AddHandler tap.Tick, Sub()
+                                         If runner.pnlSetBRIRODOR.Visible Then
+                                             tap.Stop()
+                                             planned = Replace(runner.AutoSequenceResults(0), Chr(1), "|")
+                                             runner.imgAbortSequence.PerformClick()
+                                         End If
+                                     End Sub
+                tap.Start()
+                runner.imgStartCurve.PerformClick()
+                Assert.EndsWith("|Load,20W,30W,40W,45W|100|200|300|350", planned)
+            Finally
+                Finish()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Taps Save Results on the completion panel and answers the file dialog as the operator: the
     ''' results filter (1) or PDF (0), the name RunSequenceTests, OK (in \Data, where it opens).
@@ -258,7 +284,7 @@ Public Class RunSequenceTests
                 Assert.True(runner.pnlNotes.Visible)
                 runner.txtStepNotes.Text = "Cable worn"
                 runner.imgNotesClear.PerformClick()
-                runner.txtStepNotes.Text = "Cable" & vbCrLf & "replaced"
+                runner.txtStepNotes.Text = "Cable" & vbLf & "replaced"
                 runner.imgNotesDone.PerformClick()
                 Assert.False(runner.pnlNotes.Visible)
                 runner.chkStepPass.PerformClick()
@@ -269,14 +295,14 @@ Public Class RunSequenceTests
                 End Using
                 Save(runner, Saved, 1)
                 Dim results() As String = runner.AutoSequenceResults
-                Assert.Equal("True" & Chr(1) & "Cable" & vbCrLf & "replaced", results(0))
+                Assert.Equal("True" & Chr(1) & "Cable" & vbLf & "replaced", results(0))
 
                 runner.AutoSequenceResults = New String() {Chr(1)}
                 main.fDutInfo.txtDutSerialNum.Text = ""
                 main.fSignature.InkBox1.Image = Nothing
                 View()
                 Assert.Equal(Array.Empty(Of String)(), boxes.Texts.ToArray())
-                Assert.Equal(results, runner.AutoSequenceResults)
+                Assert.Equal({"True" & Chr(1) & "Cable" & vbCrLf & "replaced"}, runner.AutoSequenceResults)
                 Assert.Equal("S/N 42", main.fDutInfo.txtDutSerialNum.Text)
                 Dim signature As Drawing.Bitmap = main.fDutInfo.pctDutSignature.Image
                 Assert.Equal(Drawing.Color.Black.ToArgb(), signature.GetPixel(10, 10).ToArgb())
