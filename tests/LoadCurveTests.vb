@@ -184,22 +184,26 @@ Public Class LoadCurveTests
         Dim main As frmMain = Program.Main()
         Dim screen As frmLoadCurve = Open()
         Dim prompts As New Collections.Generic.List(Of String)
-        Dim shown As String = "", readings As Integer
-        ' The operator keys the generator (here through the analyzer's foot switch output) when
-        ' asked to activate it, and releases it when asked to; Abort after the second reading.
+        Dim shown As String = "", readings As Integer, since As Date = Date.Now
+        ' The operator keys the generator with its own pedal (the file "pedal", as the README says)
+        ' when asked to activate it, and releases it when asked to; Abort after the second reading,
+        ' or when a prompt stays 10 s.
         Dim messages As String = During(Sub() screen.imgRunDefaultCurve.PerformClick(),
                                         Sub()
+                                            If Prompt(screen) = shown AndAlso Date.Now > since.AddSeconds(10) Then screen.imgAbort.PerformClick()
                                             If Prompt(screen) = shown Then Return
                                             shown = Prompt(screen)
+                                            since = Date.Now
                                             If shown <> "" Then prompts.Add(shown)
                                             If shown.StartsWith("set") Then screen.imgContinue.PerformClick()
-                                            If shown.StartsWith("activate") Then main.BrirodorWrite("syst:foot 1")
+                                            If shown.StartsWith("activate") Then File.WriteAllText("pedal", "")
                                             If shown = "deactivate" Then
-                                                main.BrirodorWrite("syst:foot 0")
+                                                File.Delete("pedal")
                                                 readings += 1
                                                 If readings = 2 Then screen.imgAbort.PerformClick()
                                             End If
                                         End Sub)
+        File.Delete("pedal")
         Assert.Equal("", messages)
         Assert.Equal({"set 100 W", "activate 100 W", "deactivate", "activate 100 W", "deactivate"}, prompts.ToArray())
         Dim dt As Data.DataTable = Table(screen)

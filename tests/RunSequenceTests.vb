@@ -447,4 +447,28 @@ Public Class RunSequenceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnOperatorTriggeredRfStepCapturesWhatThePedalKeys()
+        Using boxes As New Boxes()
+            Try
+                ' Operator trigger (field 20 item 0 = 0): the step reads on while the operator keys the
+                ' generator with its own pedal (the file "pedal", as the README says); Capture keeps it.
+                Dim rf() As String = Split(RfPower("0,0"), Chr(1))
+                rf(20) = "0,0,0,0,0"
+                Dim runner As frmRunSequence = Start(Join(rf, Chr(1)))
+                runner.optStepShowMeter.PerformClick()
+                File.WriteAllText("pedal", "")
+                Program.Pump(1000)
+                runner.imgCapture.PerformClick()
+                File.Delete("pedal")
+                Dim fields() As String = Split(runner.AutoSequenceResults(0), Chr(1))
+                Assert.Equal({"True", "40.00"}, {fields(0), fields(2 + 2)})
+                Assert.Empty(boxes.Texts)
+            Finally
+                File.Delete("pedal")
+                Finish()
+            End Try
+        End Using
+    End Sub
+
 End Class
