@@ -257,7 +257,7 @@ Partial Public Class frmTools
                 End If
                 intReturn = InternetCloseHandle(hOpen)
             Catch ex As Exception
-                ' No WinInet on this host (README): the internet and the update server stay "no".
+                ' A failing call leaves the internet and the update server at "no".
             End Try
         End If
         ' The update button appears only when all three checks read "yes".

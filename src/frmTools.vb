@@ -193,7 +193,7 @@ Partial Public Class frmTools
     ' Description:  Closes any open internet handle
     '               Wininet.h
     ' -------------------------------------------------------------------------
-    Private Declare Function InternetCloseHandle Lib "wininet.dll" (ByRef hInet As Int32) As Int32
+    ' InternetCloseHandle is answered by the wininet stand-in (stubs/WinInet.vb).
 
 
     '----------------------------------------------------------------------------
@@ -216,7 +216,7 @@ Partial Public Class frmTools
     ' Description:  Returns a connection handle to an FTP server
     '               Wininet.h
     ' -------------------------------------------------------------------------
-    Declare Function InternetConnectW Lib "wininet.dll" (ByVal hInternetSession As Int32, ByVal sServerName As String, ByVal nServerPort As Int32, ByVal sUserName As String, ByVal sPassword As String, ByVal lService As Int32, ByVal lFlags As Int32, ByVal lContext As Int32) As Int32
+    ' InternetConnectW is answered by the wininet stand-in (stubs/WinInet.vb).
 
     '----------------------------------------------------------------------------
     ' Function:     InternetOpen
@@ -233,7 +233,7 @@ Partial Public Class frmTools
     '               DLL functions.
     '               Wininet.h
     ' -------------------------------------------------------------------------
-    Private Declare Function InternetOpenW Lib "wininet.dll" (ByVal sAgent As String, ByVal lAccessType As Int32, ByVal sProxyName As String, ByVal sProxyBypass As String, ByVal lFlags As Int32) As Int32
+    ' InternetOpenW is answered by the wininet stand-in (stubs/WinInet.vb).
 
     '----------------------------------------------------------------------------
     ' Function:     FtpGetFile

@@ -44,10 +44,15 @@ Namespace EnterpriseDT.Net.Ftp
             End Get
         End Property
 
+        ''' <summary>The server every session reaches (the wininet stand-in's too): MILATRO_FTP_SERVER, else this machine.</summary>
+        Friend Shared Function Server() As String
+            Dim name As String = Environment.GetEnvironmentVariable("MILATRO_FTP_SERVER")
+            If String.IsNullOrEmpty(name) Then name = "127.0.0.1"
+            Return name
+        End Function
+
         Private Function Request(ByVal method As String, Optional ByVal file As String = "") As System.Net.FtpWebRequest
-            Dim server As String = Environment.GetEnvironmentVariable("MILATRO_FTP_SERVER")
-            If String.IsNullOrEmpty(server) Then server = "127.0.0.1"
-            Dim r As System.Net.FtpWebRequest = CType(System.Net.WebRequest.Create("ftp://" & server & "/" & mDirectory & file), System.Net.FtpWebRequest)
+            Dim r As System.Net.FtpWebRequest = CType(System.Net.WebRequest.Create("ftp://" & Server() & "/" & mDirectory & file), System.Net.FtpWebRequest)
             r.Method = method
             r.Credentials = New System.Net.NetworkCredential(UserName, Password)
             r.UseBinary = True

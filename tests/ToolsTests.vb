@@ -383,9 +383,10 @@ Public Class ToolsTests
             WriteFirmware(Path.Combine(folder, name), version)
             t.imgFirmwareUpdate.PerformClick()
             Assert.True(t.pnlUpdate.Visible)
-            ' The connection check is wininet's (README): it answers for this machine's server.
-            t.Controls.Find("txtRemoteServerReachable", True)(0).Text = "yes"
-            t.imgUpdate.PerformClick()
+            ' The connection check reaches the server: network, internet and server "yes", and the Update button.
+            Dim found As Func(Of String, String) = Function(box) t.Controls.Find(box, True)(0).Text
+            Assert.Equal({"yes", "yes", "yes"}, {found("txtNetworkConnected"), found("txtInternetReachable"), found("txtRemoteServerReachable")})
+            Tap(t.imgUpdate)
             Assert.True(t.pnlFtpUpdate.Visible)
             Assert.True(t.chkFirmware.Checked)
             Assert.False(t.chkSoftware.Checked Or t.chkOs.Checked)
@@ -415,7 +416,6 @@ Public Class ToolsTests
             File.WriteAllText(Path.Combine(folder, "BRIRODOR-2400_0-9-0-0.exe"), "older")
             File.WriteAllText(Path.Combine(folder, "NK_6-0-0.bin"), "same")
             t.imgFirmwareUpdate.PerformClick()
-            t.Controls.Find("txtRemoteServerReachable", True)(0).Text = "yes"
             Dim message As List(Of String) = Answer("imgOKonly")
             t.imgUpdate.PerformClick()
             Assert.Contains("No Updates", message(0))
