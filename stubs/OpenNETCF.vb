@@ -189,7 +189,16 @@ Namespace OpenNETCF.Net.NetworkInformation
             Dim list As New List(Of NetworkInterface)
             For Each n As System.Net.NetworkInformation.NetworkInterface In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
                 ' The adapters bound to TCP/IP, as the device lists them.
-                If n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback AndAlso n.Supports(System.Net.NetworkInformation.NetworkInterfaceComponent.IPv4) Then list.Add(New NetworkInterface(n))
+                If n.NetworkInterfaceType <> System.Net.NetworkInformation.NetworkInterfaceType.Loopback AndAlso n.Supports(System.Net.NetworkInformation.NetworkInterfaceComponent.IPv4) Then
+                    list.Add(New NetworkInterface(n))
+                    ' The device's network stack keeps the DHCP gateway in the adapter's key, where the
+                    ' program reads it: here it is this machine's adapter's gateway.
+                    Dim gateway As String = "0.0.0.0"
+                    For Each g As System.Net.NetworkInformation.GatewayIPAddressInformation In n.GetIPProperties().GatewayAddresses
+                        If g.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then gateway = g.Address.ToString() : Exit For
+                    Next
+                    Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Comm\" & n.Name & "\Parms\TCPIP", "DhcpDefaultGateway", New String() {gateway}, Microsoft.Win32.RegistryValueKind.MultiString)
+                End If
             Next
             Return list.ToArray()
         End Function

@@ -71,7 +71,17 @@ Namespace Resco.Controls.AdvancedList
         Friend Owner As RowCollection
         Public Property TemplateIndex As Integer
         Public Property SelectedTemplateIndex As Integer
-        Public Property StringData As String() = New String() {}
+        Private mStringData As String() = New String() {}
+
+        ''' <summary>The row's texts: a row keeps its own copy of the array it is given.</summary>
+        Public Property StringData As String()
+            Get
+                Return mStringData
+            End Get
+            Set(ByVal value As String())
+                mStringData = CType(value?.Clone(), String())
+            End Set
+        End Property
 
         Public Sub New()
         End Sub

@@ -176,7 +176,7 @@ Namespace Resco.Controls.OutlookControls
         Public ReadOnly Property IsToggle As Boolean
             Get
                 Select Case ButtonStyle
-                    Case ButtonType.HotTrack, ButtonType.OnOffSwitch, ButtonType.Box, ButtonType.ToolBarButton, ButtonType.ToggleCheck, ButtonType.CheckBoxStyle, ButtonType.FlatToggle, ButtonType.FlatButtonInflate, ButtonType.SlideTextDownImage, ButtonType.ButtonLikeLabel, ButtonType.GlowingButton, ButtonType.Nice, ButtonType.CheckBox, ButtonType.ToggleButton
+                    Case ButtonType.HotTrack, ButtonType.OnOffSwitch, ButtonType.Box, ButtonType.ToolBarButton, ButtonType.ToggleCheck, ButtonType.CheckBoxStyle, ButtonType.FlatToggle, ButtonType.FlatButtonInflate, ButtonType.SlideTextDownImage, ButtonType.ButtonLikeLabel, ButtonType.GlowingButton, ButtonType.Nice, ButtonType.CheckBox, ButtonType.ToggleButton, ButtonType.Text
                         Return True
                 End Select
                 Return False

@@ -179,6 +179,32 @@ Public Class DialogTests
         Assert.Equal("acme", m.fDutInfo.txtDutManuf.Text)
     End Sub
 
+    ''' <summary>
+    ''' A DUT box typed on the keypad with Shift (one capital, then lower case again) and Caps Lock
+    ''' (capitals until it is tapped again): each key tapped where it sits on the pad.
+    ''' </summary>
+    <Fact>
+    Public Sub KeypadShiftGivesOneCapitalAndCapsLockCapitalsUntilReleased()
+        Dim m = Program.Main()
+        m.fDutInfo.txtDutIdNumber.Text = ""
+        Program.WhenShown(Of frmDutInfo)(Sub(dut)
+                                             Program.WhenShown(Of frmKeypadDialog)(
+                                                 Sub(k)
+                                                     Dim key As Func(Of String, Control) = Function(ch) k.pnlLowerCase.Controls.Cast(Of Control)().First(Function(c) TryCast(c, Resco.Controls.OutlookControls.ImageButton)?.TextDefault = ch)
+                                                     For Each c As Control In {k.imgShift, key("g"), key("e"), key("n"), key("7"), k.imgCapsLock, key("a"), key("b"), k.imgCapsLock, key("c")}
+                                                         Tap(c)
+                                                     Next
+                                                     k.imgNumPadEnter.PerformClick()
+                                                 End Sub)
+                                             dut.txtDutIdNumber.Focus()
+                                             Program.Pump(300)
+                                             dut.imgDone.PerformClick()
+                                         End Sub)
+        m.fDutInfo.ShowDialog()
+        m.fDutInfo.Hide()
+        Assert.Equal("Gen7ABc", m.fDutInfo.txtDutIdNumber.Text)
+    End Sub
+
     ''' <summary>A pen stroke through the InkBox's own mouse handling.</summary>
     Private Shared Sub Stroke(ByVal ink As Control, ByVal y As Integer)
         Dim raise = Sub(name As String, x As Integer) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ink, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})

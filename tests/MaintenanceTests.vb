@@ -154,7 +154,8 @@ Public Class MaintenanceTests
         Program.Pump(700)
         Dim volts() As String = Split(Board("Read:svol?"), ",")
         Assert.Equal(volts(0), m.Label53.Text)
-        Assert.Equal(volts(10), m.Label72.Text)
+        ' Each supply its own voltage: +12V, +5V, +3D, +3ETX, +3DISP, Front, Bottom and Top USB.
+        Assert.Equal({"12.00", "5.00", "3.30", "3.30", "3.30", "5.00", "5.00", "5.00"}, {m.Label54.Text, m.Label58.Text, m.Label60.Text, m.Label62.Text, m.Label64.Text, m.Label68.Text, m.Label70.Text, m.Label72.Text})
         Leave(m)
     End Sub
 

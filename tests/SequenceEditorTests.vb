@@ -335,11 +335,18 @@ Public Class SequenceEditorTests
         s.AdvancedList1.ActiveRowIndex = 1
         s.imgDeleteStep.PerformClick()
         Assert.Equal(steps, s.AutoSequence)
-        Dim labels As New List(Of String)
-        For Each r As Resco.Controls.AdvancedList.Row In s.AdvancedList1.DataRows
-            labels.Add(r.StringData(0) & " " & r.StringData(1))
-        Next
-        Assert.Equal({"Step 1 Title 0", "Step 2 Title 1", "Step 3 Title 2"}, labels)
+        Dim labels As Func(Of String()) = Function() s.AdvancedList1.DataRows.Select(Function(r) r.StringData(0) & " " & r.StringData(1)).ToArray()
+        Assert.Equal({"Step 1 Title 0", "Step 2 Title 1", "Step 3 Title 2"}, labels())
+
+        ' A copy of the last step is numbered after it, and an edit of it leaves the other rows' titles.
+        s.AdvancedList1.ActiveRowIndex = 2
+        s.imgCopyStep.PerformClick()
+        s.imgInsertOk.PerformClick()
+        Assert.Equal({"Step 1 Title 0", "Step 2 Title 1", "Step 3 Title 2", "Step 4 Title 2"}, labels())
+        EditStep(s, 3)
+        s.txtTitle.Text = "Title 3"
+        s.imgEditOk.PerformClick()
+        Assert.Equal({"Step 1 Title 0", "Step 2 Title 1", "Step 3 Title 2", "Step 4 Title 3"}, labels())
         Assert.Empty(Unexpected)
     End Sub
 

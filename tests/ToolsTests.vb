@@ -157,6 +157,8 @@ Public Class ToolsTests
         Assert.True(screen.Visible)
         Assert.Equal(BitConverter.ToString(nic.GetPhysicalAddress().GetAddressBytes()), screen.lblMacAddress.Text)
         Assert.Equal(ip.ToString(), screen.txtIpAddress.Text)
+        Dim gateway As Net.NetworkInformation.GatewayIPAddressInformation = Array.Find(nic.GetIPProperties().GatewayAddresses.ToArray(), Function(g) g.Address.AddressFamily = Net.Sockets.AddressFamily.InterNetwork)
+        Assert.Equal(If(gateway Is Nothing, "0.0.0.0", gateway.Address.ToString()), screen.txtGateWay.Text)
 
         screen.cboDhcp.SelectedIndex = 0
         Assert.True(screen.txtIpAddress.Enabled)
