@@ -64,15 +64,17 @@ Public Module Program
 
     ''' <summary>
     ''' Taps the middle of control on the display as a finger does: a real pointer click (xdotool) that
-    ''' reaches whatever window is in front there, with the focus changes a tap makes.
+    ''' reaches whatever window is in front there, with the focus changes a tap makes. A window just
+    ''' shown is let come up first, and the next tap waits out the double-click time.
     ''' </summary>
     Public Sub Tap(ByVal control As Control)
+        Pump(100)
         Dim p As Drawing.Point = control.PointToScreen(New Drawing.Point(control.Width \ 2, control.Height \ 2))
         Dim click As Process = Process.Start("xdotool", String.Format("mousemove {0} {1} click 1", p.X, p.Y))
         Do Until click.HasExited
             Pump(20)
         Loop
-        Pump(300)
+        Pump(SystemInformation.DoubleClickTime)
     End Sub
 
 End Module
