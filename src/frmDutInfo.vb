@@ -10,10 +10,8 @@ Public Class frmDutInfo
     ''' Serves all five boxes; each box's Tag becomes the keypad prompt, and Cancel leaves its text
     ''' unchanged.
     ''' </summary>
-    Private Sub txtDutIdNumber_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDutIdNumber.GotFocus, txtDutManuf.GotFocus, txtDutModel.GotFocus, txtDutSerialNum.GotFocus, txtDutTestedBy.GotFocus
-        ' The focus moves off the box, so the box does not take it back (and reopen the keypad)
-        ' when the keypad closes.
-        frmMain.fDutInfo.imgDone.Focus()
+    Private Sub txtDutIdNumber_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDutIdNumber.Click, txtDutManuf.Click, txtDutModel.Click, txtDutSerialNum.Click, txtDutTestedBy.Click
+        frmMain.fDutInfo.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = DirectCast(sender, TextBox).Tag
         frmMain.fKeyPad.txtKeyPad.Text = ""

@@ -76,11 +76,9 @@ Public Class frmLoadSave
     End Sub
 
     ''' <summary>
-    ''' In save mode the name is typed on the keypad. The focus moves to OK first, so the box
-    ''' does not take it back (and open the keypad again) when the keypad closes.
+    ''' In save mode a tap on the box types the name on the keypad.
     ''' </summary>
-    Private Sub txtFileName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFileName.GotFocus
-        imgOK.Focus()
+    Private Sub txtFileName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFileName.Click
         If Not SaveMode Then Exit Sub
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Filename"

@@ -149,10 +149,8 @@ Public Class frmNetInfo
         frmMain.fToolsScreen.Show()
     End Sub
 
-    Private Sub txtSubnetMask_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.GotFocus, txtIpAddress.GotFocus, txtGateWay.GotFocus
-        ' The focus leaves the box for OK (a form keeps its focused box), so the box does not take
-        ' it back, and open the pad again, when the pad closes.
-        imgUpdateCfg.Focus()
+    Private Sub txtSubnetMask_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.Click, txtIpAddress.Click, txtGateWay.Click
+        Me.Focus()
         frmMain.sndKeyClick.Play()
         ' Each address box's Tag holds its numpad prompt.
         frmMain.fNumPad.lblNumPad.Text = CType(sender, TextBox).Tag
@@ -199,8 +197,8 @@ Public Class frmNetInfo
         Me.Show()
     End Sub
 
-    Private Sub txtNetName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.GotFocus
-        imgUpdateCfg.Focus()
+    Private Sub txtNetName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.Click
+        Me.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Device Network Name"
         frmMain.fKeyPad.txtKeyPad.Text = ""

@@ -140,8 +140,7 @@ Public Class CqmTests
                                                   k.txtKeyPad.Text = name
                                                   Tap(k.imgNumPadEnter)
                                               End Sub)
-        d.txtFileName.Focus()
-        Program.Pump(300)
+        Program.Tap(d.txtFileName)
         Tap(d.imgOK)
     End Sub
 

@@ -33,6 +33,21 @@ Public Class DialogTests
             End Sub)
     End Sub
 
+    ''' <summary>How often the keypad opens while act runs; a keypad that opens a second time is cancelled.</summary>
+    Private Shared Function KeypadShowings(ByVal act As Action) As Integer
+        Dim pad As frmKeypadDialog = Program.Main().fKeyPad
+        Dim shown As Integer
+        Dim count As EventHandler = Sub()
+                                        If Not pad.Visible Then Exit Sub
+                                        shown += 1
+                                        If shown = 2 Then Program.WhenShown(Of frmKeypadDialog)(Sub(k) k.imgNumPadCancel.PerformClick())
+                                    End Sub
+        AddHandler pad.VisibleChanged, count
+        act()
+        RemoveHandler pad.VisibleChanged, count
+        Return shown
+    End Function
+
     <Fact>
     Public Sub CqmListSavedInAFolderIsListedAndOpensAgain()
         Dim m = Program.Main()
@@ -45,14 +60,15 @@ Public Class DialogTests
         cqm.lstCQMList.Items.Clear()
         cqm.lstCQMList.Items.AddRange(New Object() {"10", "150"})
 
-        ' Save: into the subfolder, the name typed on the keypad, without its extension.
+        ' Save: into the subfolder, the name typed on the keypad, without its extension; the box and
+        ' OK tapped.
         FileDialogAnswers(Sub(d)
                               d.lstFiles.SelectedItem = "\issue5"
                               KeypadTypes("bench5")
-                              d.txtFileName.Focus()
-                              d.imgOK.PerformClick()
+                              Program.Tap(d.txtFileName)
+                              Program.Tap(d.imgOK)
                           End Sub)
-        cqm.imgCqmSaveList.PerformClick()
+        Assert.Equal(1, KeypadShowings(Sub() cqm.imgCqmSaveList.PerformClick()))
         Assert.Equal(folder & "\bench5.cqm", m.fLoadSave.FullFilename)
         Assert.True(IO.File.Exists(folder & "\bench5.cqm"))
         Assert.False(m.fLoadSave.SaveMode)
@@ -118,7 +134,7 @@ Public Class DialogTests
                               shown = f.cboPdfFilter.Visible & f.cboPdfResultsFilter.Visible & f.cboSeqFilter.Visible
                               f.cboPdfResultsFilter.SelectedIndex = 1
                               KeypadTypes("run5")
-                              f.txtFileName.Focus()
+                              Program.Tap(f.txtFileName)
                               f.imgOK.PerformClick()
                           End Sub)
         Assert.Equal(DialogResult.OK, d.ShowDialog())
@@ -150,32 +166,23 @@ Public Class DialogTests
         Assert.Equal("", second)
     End Sub
 
-    ''' <summary>A DUT box opens the keypad once and takes its text (it used to reopen it at once).</summary>
+    ''' <summary>A tapped DUT box opens the keypad once and takes its text, and a tap on Done ends the entry.</summary>
     <Fact>
     Public Sub DutBoxTakesOneKeypadEntry()
         Dim m = Program.Main()
-        Dim shown As Integer
-        Dim count As EventHandler = Sub()
-                                        If Not m.fKeyPad.Visible Then Exit Sub
-                                        shown += 1
-                                        ' A second keypad would come back for ever: it is let go.
-                                        If shown = 2 Then Program.WhenShown(Of frmKeypadDialog)(Sub(k)
-                                                                                                    m.fDutInfo.imgDone.Focus()
-                                                                                                    k.imgNumPadCancel.PerformClick()
-                                                                                                End Sub)
-                                    End Sub
-        AddHandler m.fKeyPad.VisibleChanged, count
         m.fDutInfo.txtDutManuf.Text = ""
         Program.WhenShown(Of frmDutInfo)(Sub(dut)
+                                             dut.DialogResult = DialogResult.None
                                              KeypadTypes("acme")
-                                             dut.txtDutManuf.Focus()
-                                             Program.Pump(300)
-                                             dut.imgDone.PerformClick()
+                                             Program.Tap(dut.txtDutManuf)
+                                             Program.Tap(dut.imgDone)
+                                             ' A tap on Done lost to a keypad that opened again: the screen is let go.
+                                             If dut.DialogResult = DialogResult.None Then dut.DialogResult = DialogResult.Cancel
                                          End Sub)
-        m.fDutInfo.ShowDialog()
+        Dim done As DialogResult
+        Assert.Equal(1, KeypadShowings(Sub() done = m.fDutInfo.ShowDialog()))
         m.fDutInfo.Hide()
-        RemoveHandler m.fKeyPad.VisibleChanged, count
-        Assert.Equal(1, shown)
+        Assert.Equal(DialogResult.OK, done)
         Assert.Equal("acme", m.fDutInfo.txtDutManuf.Text)
     End Sub
 
@@ -204,7 +211,7 @@ Public Class DialogTests
                                                drawn = Inked(s.InkBox1.Image, 60)
                                                FileDialogAnswers(Sub(d)
                                                                      KeypadTypes("issue5sig")
-                                                                     d.txtFileName.Focus()
+                                                                     Program.Tap(d.txtFileName)
                                                                      d.imgOK.PerformClick()
                                                                  End Sub)
                                                s.imgSave.PerformClick()

@@ -161,8 +161,9 @@ Public Class ToolsTests
         screen.cboDhcp.SelectedIndex = 0
         Assert.True(screen.txtIpAddress.Enabled)
         NumPad("10.1.2.3")
-        screen.txtIpAddress.Focus()
-        Program.Pump(300)
+        Program.Tap(screen.txtIpAddress)
+        NumPad("255.255.0.0")
+        Program.Tap(screen.txtSubnetMask)
         Assert.Equal("10.1.2.3", screen.txtIpAddress.Text)
         Dim message As List(Of String) = Answer("imgOKonly")
         screen.imgUpdateCfg.PerformClick()
@@ -170,6 +171,7 @@ Public Class ToolsTests
         Assert.Contains("power is cycled", message(0))
         Assert.Equal(0, key.GetValue("EnableDHCP"))
         Assert.Equal("10.1.2.3", CType(key.GetValue("IpAddress"), String())(0))
+        Assert.Equal("255.255.0.0", CType(key.GetValue("SubNetMask"), String())(0))
         Assert.False(screen.Visible)
         key.SetValue("EnableDHCP", 1)
         BackToMain()
@@ -528,8 +530,7 @@ Public Class ToolsTests
                                                   k.txtKeyPad.Text = name
                                                   k.imgNumPadEnter.PerformClick()
                                               End Sub)
-        d.txtFileName.Focus()
-        Program.Pump(300)
+        Program.Tap(d.txtFileName)
         d.imgOK.PerformClick()
     End Sub
 
@@ -610,8 +611,10 @@ Public Class ToolsTests
                                                       k.imgNumPadEnter.PerformClick()
                                                   End Sub)
             Dim boxes As List(Of String) = Answer("imgOKonly", "imgCancel")
-            screen.txtNetName.Focus()
-            Program.Pump(300)
+            ' Shown again after main came back, the screen stays behind main and Tools under Mono (a
+            ' hidden form is shown without being raised): it is raised here so that the tap reaches it.
+            screen.BringToFront()
+            Program.Tap(screen.txtNetName)
             Assert.Contains("Spaces", boxes(0))
             Assert.Contains("reboot", boxes(1))
             Assert.Equal("Bench7", screen.txtNetName.Text)
