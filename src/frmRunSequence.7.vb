@@ -500,8 +500,8 @@ Partial Public Class frmRunSequence
                                     IncVal = CInt(-CurrentStep(10))
                                 End If
                                 ' For example, Hi 10, Lo 50 and step 15 give 40/15 = 2.67, which
-                                ' rounds to 3 steps.
-                                NumSteps = CInt((LoVal - HiVal) / IncVal)
+                                ' rounds up to 3 steps.
+                                NumSteps = Math.Ceiling((LoVal - HiVal) / IncVal)
                             Else
                                 HiVal = CInt(CurrentStep(7))
                                 LoVal = CInt(CurrentStep(8))

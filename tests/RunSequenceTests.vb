@@ -52,10 +52,10 @@ Public Class RunSequenceTests
         Return Join(c, Chr(1))
     End Function
 
-    ' An automatic CQM sweep from 10 to 50 ohms by 10, stopping when the ForceTriad's remote
+    ' An automatic CQM sweep from 10 to 55 ohms by 10, stopping when the ForceTriad's remote
     ' detector alarms (field 12; the list's field 14 says the opposite), passing from 45 to 60.
     Private Shared Function CqmSweep() As String
-        Dim q() As String = Split(Record("3", "REM sweep", "Connect the REM cable.", "10", "0", "2", "0", "10", "50", "0", "10", "4", "1", "10,20", "0", "0", "45", "60"), Chr(1))
+        Dim q() As String = Split(Record("3", "REM sweep", "Connect the REM cable.", "10", "0", "2", "0", "10", "55", "0", "10", "4", "1", "10,20", "0", "0", "45", "60"), Chr(1))
         q(20) = "2,0,1" : q(22) = "115200" : q(25) = "1,1"
         q(23) = Join(New String() {"configure.rem.enable", "read.remstatus", "1", "0", "quit"}, Chr(3))
         Return Join(q, Chr(1))
@@ -171,10 +171,10 @@ Public Class RunSequenceTests
                 Assert.True(runner.imgView.Visible)
                 runner.chkStepFail.PerformClick()
                 runner.imgNextStep.PerformClick()
-                ' CQM: the sweep runs by itself up to 50 ohms (no alarm), passes and ends the sequence.
+                ' CQM: the sweep runs by itself up to its last load, 55 ohms (no alarm), passes and ends the sequence.
                 Assert.True(DutLink.WaitFor(Function() runner.pnlComplete.Visible, 30), Join(boxes.Texts.ToArray(), vbLf))
                 Assert.Equal(New String() {"True", "True", "False", "True"}, Flags(runner))
-                Assert.Equal("50", Split(runner.AutoSequenceResults(3), Chr(1))(2))
+                Assert.Equal("55", Split(runner.AutoSequenceResults(3), Chr(1))(2))
                 Assert.Equal("Autosequence Failed", runner.lblSequenceResults.Text)
                 Assert.True(Link.Has("< read.remstatus"))
             Finally
