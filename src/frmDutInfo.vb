@@ -10,7 +10,7 @@ Public Class frmDutInfo
     ''' Serves all five boxes; each box's Tag becomes the keypad prompt, and Cancel leaves its text
     ''' unchanged.
     ''' </summary>
-    Private Sub txtDutIdNumber_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDutIdNumber.Click, txtDutManuf.Click, txtDutModel.Click, txtDutSerialNum.Click, txtDutTestedBy.Click
+    Private Sub txtDutIdNumber_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDutIdNumber.Click, txtDutManuf.Click, txtDutModel.Click, txtDutSerialNum.Click, txtDutTestedBy.Click
         frmMain.fDutInfo.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = DirectCast(sender, TextBox).Tag

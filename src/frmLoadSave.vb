@@ -78,7 +78,7 @@ Public Class frmLoadSave
     ''' <summary>
     ''' In save mode a tap on the box types the name on the keypad.
     ''' </summary>
-    Private Sub txtFileName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFileName.Click
+    Private Sub txtFileName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFileName.Click
         If Not SaveMode Then Exit Sub
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Filename"

@@ -149,7 +149,7 @@ Public Class frmNetInfo
         frmMain.fToolsScreen.Show()
     End Sub
 
-    Private Sub txtSubnetMask_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.Click, txtIpAddress.Click, txtGateWay.Click
+    Private Sub txtSubnetMask_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubnetMask.Click, txtIpAddress.Click, txtGateWay.Click
         Me.Focus()
         frmMain.sndKeyClick.Play()
         ' Each address box's Tag holds its numpad prompt.
@@ -197,7 +197,7 @@ Public Class frmNetInfo
         Me.Show()
     End Sub
 
-    Private Sub txtNetName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.Click
+    Private Sub txtNetName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNetName.Click
         Me.Focus()
         frmMain.sndKeyClick.Play()
         frmMain.fKeyPad.lblKeyPad.Text = "Enter Device Network Name"

@@ -203,8 +203,7 @@ Public Class DialogTests
                                                      Next
                                                      k.imgNumPadEnter.PerformClick()
                                                  End Sub)
-                                             dut.txtDutIdNumber.Focus()
-                                             Program.Pump(300)
+                                             Program.Tap(dut.txtDutIdNumber)
                                              dut.imgDone.PerformClick()
                                          End Sub)
         m.fDutInfo.ShowDialog()

@@ -613,9 +613,6 @@ Public Class ToolsTests
                                                       k.imgNumPadEnter.PerformClick()
                                                   End Sub)
             Dim boxes As List(Of String) = Answer("imgOKonly", "imgCancel")
-            ' Shown again after main came back, the screen stays behind main and Tools under Mono (a
-            ' hidden form is shown without being raised): it is raised here so that the tap reaches it.
-            screen.BringToFront()
             Program.Tap(screen.txtNetName)
             Assert.Contains("Spaces", boxes(0))
             Assert.Contains("reboot", boxes(1))
