@@ -28,6 +28,7 @@ Public Class PrintJob_Gdi
 
         Dim BytesSrc As Integer
         Dim LogPixelsY As Integer
+        Dim LogPixelsX As Integer
         Dim PhysWidthPixels As Integer
         Dim PhysHeightPixels As Integer
         Dim PhysOffsetX As Integer
@@ -39,6 +40,8 @@ Public Class PrintJob_Gdi
         ' When the device reports no resolution, 150 dpi is assumed so the margins stay near one
         ' inch.
         If LogPixelsY = 0 Then LogPixelsY = 150
+        LogPixelsX = GalveviaUsbPrint.Drawing.GdiGraphics.GetDeviceCaps(hdc, GalveviaUsbPrint.Drawing.CAPS.LOGPIXELSX)
+        If LogPixelsX = 0 Then LogPixelsX = LogPixelsY
 
         PhysWidthPixels = GalveviaUsbPrint.Drawing.GdiGraphics.GetDeviceCaps(hdc, GalveviaUsbPrint.Drawing.CAPS.PHYSICALWIDTH)
         PhysHeightPixels = GalveviaUsbPrint.Drawing.GdiGraphics.GetDeviceCaps(hdc, GalveviaUsbPrint.Drawing.CAPS.PHYSICALHEIGHT)
@@ -58,11 +61,11 @@ Public Class PrintJob_Gdi
 
         ' This is one inch from the paper edge, moved into printable-area coordinates. For
         ' example, at 150 dpi with a 20-pixel offset it is 130.
-        Dim LeftMargin As Integer = LogPixelsY - PhysOffsetX    ' in logical coordinates
+        Dim LeftMargin As Integer = LogPixelsX - PhysOffsetX    ' in logical coordinates
         Dim iTopMargin As Integer = LogPixelsY - PhysOffsetY   ' in logical coordinates
         Dim CurLine As Integer = iTopMargin
         ' The bottom limit is one inch short of the physical page height.
-        Dim iBottomMargin As Integer = PhysHeightPixels - LogPixelsY ' in logical coordinates
+        Dim iBottomMargin As Integer = PhysHeightPixels - LogPixelsY - PhysOffsetY ' in logical coordinates
 
         Try
             Dim di As New GalveviaUsbPrint.Drawing.DOCINFO()
@@ -83,6 +86,8 @@ Public Class PrintJob_Gdi
 
             For i = 0 To iLineCount - 1
                 iLinelen = sArr(i).Length
+                iAdjust = 0
+                If iLinelen > 0 AndAlso sArr(i).Chars(iLinelen - 1) = chCR Then iAdjust = -1
                 ' Empty lines draw nothing but still advance CurLine.
                 If iLinelen > 0 Then
                     GalveviaUsbPrint.Drawing.GdiGraphics.ExtTextOut(hdc, LeftMargin, CurLine, _
@@ -98,8 +103,6 @@ Public Class PrintJob_Gdi
                     CurLine = iTopMargin
                 End If
             Next
-
-            GalveviaUsbPrint.Drawing.GdiGraphics.LineTo(hdc, 50, 50)
 
         Finally
             ' This runs even if drawing throws, so the current page and the document are always
