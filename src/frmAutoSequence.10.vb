@@ -502,7 +502,7 @@ WriteFirstLine:     If line <> Nothing Then lstPowerList.Items.Add(line)
         Dim i As Integer
         Dim szLoad As String = ""
         Dim nInsert As Integer
-        frmMain.fNumPad.SettingLimit = 6400
+        frmMain.fNumPad.SettingLimit = 500
         Me.Focus()
         If frmMain.fNumPad.ShowDialog() = DialogResult.OK Then szLoad = frmMain.fNumPad.txtNumPad.Text
         frmMain.fNumPad.Hide()
