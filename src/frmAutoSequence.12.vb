@@ -108,6 +108,8 @@ Partial Public Class frmAutoSequence
             ' UnauthorizedAccessException.
             If ErrorStr = "UnauthorizedAccessException" OrElse TypeOf ex Is UnauthorizedAccessException Then
                 GalveviaMsgbox("Error saving file, cannot overwrite secure sequence files.", MsgBoxStyle.OkOnly, "Save Autosequence")
+            Else
+                GalveviaMsgbox("Error saving file: " + ErrorStr, MsgBoxStyle.OkOnly, "Save Autosequence")
             End If
             frmMain.fLoadSave.FilterType = 0
         End Try
