@@ -346,8 +346,9 @@ pnlInputRange.Paint, pnlInputMode.Paint, pnlScreenSelect.Paint, pnlMeasureMent.P
 
         ' Makes hard line black border around the button menu
         Dim rectBorder As Rectangle = New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
-        Dim penBorder As New Pen(Color.Black, 1)
-        e.Graphics.DrawRectangle(penBorder, rectBorder)
+        Using penBorder As New Pen(Color.Black, 1)
+            e.Graphics.DrawRectangle(penBorder, rectBorder)
+        End Using
 
     End Sub
 
