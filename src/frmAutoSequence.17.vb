@@ -25,6 +25,8 @@ Partial Public Class frmAutoSequence
         ' with fields taken from that step's record. Any error shows a message box and no file is
         ' written.
         Dim e As New PDFDocument ' Create new PDF document
+        Dim b As Bitmap = Nothing
+        Dim g As System.Drawing.Graphics = Nothing
         Dim p As PDFPage = e.AddPage  ' We'll need to add a page to start.
         ' The page count restarts at 1 on every save.
         PageNumber = 1
@@ -161,8 +163,8 @@ Partial Public Class frmAutoSequence
             Next z
             ' This bitmap and its Graphics exist only for MeasureString, which gives the height of
             ' wrapped text so yOffset can move past it. The bitmap is sized to the page.
-            Dim b As New Bitmap(p.Width, p.Height)
-            Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+            b = New Bitmap(p.Width, p.Height)
+            g = System.Drawing.Graphics.FromImage(b)
             dy = 12
             font.Size = 12
             yOffset = yOffset + dy * 1.25
@@ -255,7 +257,7 @@ Partial Public Class frmAutoSequence
                 ' to 3 print nothing here.
                 Select Case strTemp(0)
                     Case 1              'LCDS configuration information
-                        font.Bold = False
+                        font.Bold = True
                         s = "Step Configuration:"  'Measurement mode
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
                         yOffset = yOffset + dy * 1.25
@@ -801,6 +803,7 @@ Partial Public Class frmAutoSequence
                 ' 3 steps it reads 50 after the first. The Double result is converted to the
                 ' Integer Value.
                 pgbPrintStatus.Value = 25 + (aa + 1) / (UBound(AutoSequence) + 1) * 75
+                f.Dispose()
             Next aa
             g.Dispose()
 
@@ -812,6 +815,8 @@ Partial Public Class frmAutoSequence
         Finally
             ' The progress panel is hidden after both success and failure.
             pnlPrintProgress.Visible = False
+            If g IsNot Nothing Then g.Dispose()
+            If b IsNot Nothing Then b.Dispose()
         End Try
     End Sub
 #End Region
