@@ -98,7 +98,7 @@ Partial Public Class frmCQM
         ' DefaultRow copies the string data of the last row added.
         DefaultRow = New Resco.Controls.AdvancedList.Row(0, 1, AdvancedList1.DataRows(AdvancedList1.DataRows.Count - 1).StringData)
 
-        DefaultSequence(0) = AutoSequence(0)
+        DefaultSequence(0) = Split(AutoSequence(0), Chr(1))(1)
 
         AdvancedList1.SetScrollPos(0, 0, 0)
     End Sub

@@ -332,6 +332,12 @@ Public Class CqmTests
     <Fact>
     Public Sub EveryPanelReturnsToTheMenu()
         Dim cqm As frmCQM = OpenScreen()
+        Tap(cqm.imgRunDefaultCurve)
+        Assert.Equal("120", cqm.lstAutoCQM.Items(0))
+        Assert.Equal(120, Load())
+        Tap(cqm.cmdMain)
+        Assert.True(cqm.pnlCQMMenu.Visible)
+        Assert.False(cqm.pnlAutoCqm.Visible)
         Tap(cqm.imgManualCQM)
         Tap(cqm.cmdMain)
         Assert.True(cqm.pnlCQMMenu.Visible)
