@@ -83,7 +83,7 @@ Partial Public Class frmCQM
 
     ''' <summary>
     ''' One handler serves the value, ohms-step and percent-step buttons. The new text goes to the
-    ''' button that was pressed, but UpdateCQM and LastCQM always take the main value button.
+    ''' button that was pressed, but UpdateCQM and LastCQM only follow the main value button.
     ''' </summary>
     Private Sub imgRunCqm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRunOhmsChange.Click, imgRunCqm.Click, imgRunPercentChange.Click
         ' The edit panel is only visible when the step's allow-edit flag is 1, so locked steps
@@ -102,11 +102,13 @@ Partial Public Class frmCQM
         'Code Common to All Controls
         If frmMain.fNumPad.ShowDialog() = Windows.Forms.DialogResult.OK Then
             CType(sender, Resco.Controls.OutlookControls.ImageButton).TextDefault = frmMain.fNumPad.txtNumPad.Text
-            UpdateCQM(imgRunCqm.TextDefault)
-            LastCQM = imgRunCqm.TextDefault
-            ' A typed value replaces Open, so the Open toggle is cleared.
-            If imgRunOpenCqm.Checked Then
-                imgRunOpenCqm.Checked = False
+            If sender Is imgRunCqm Then
+                UpdateCQM(imgRunCqm.TextDefault)
+                LastCQM = imgRunCqm.TextDefault
+                ' A typed value replaces Open, so the Open toggle is cleared.
+                If imgRunOpenCqm.Checked Then
+                    imgRunOpenCqm.Checked = False
+                End If
             End If
         End If
         frmMain.fNumPad.Hide()
@@ -361,6 +363,7 @@ Partial Public Class frmCQM
         ' steps shows as "Step 3/10".
         lblCqmStepNum.Text = "Step " & SequenceIndex + 1 & "/" & (UBound(AutoSequence) + 1)
         imgRunCqm.TextDefault = SequenceStep(1)
+        imgRunOpenCqm.Checked = (SequenceStep(1) = "Open")
         UpdateCQM(imgRunCqm.TextDefault)
         ' CDbl throws if the flag field is missing or not numeric. Every stored step needs all
         ' three fields.

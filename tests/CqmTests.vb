@@ -309,6 +309,12 @@ Public Class CqmTests
             Tap(cqm.imgRunOpenCqm)
             Assert.Equal("Open", cqm.imgRunCqm.TextDefault)
         Next
+        ' A new ohms step leaves Open as it is, and Up then steps from the number before Open.
+        Pad("5") : Tap(cqm.imgRunOhmsChange)
+        Assert.Equal("Open", cqm.imgRunCqm.TextDefault)
+        Assert.True(cqm.imgRunOpenCqm.Checked)
+        Tap(cqm.imgRunOhmsUp)
+        Assert.Equal(5, Load())
         Box(Function(b) b.imgYes)
         Tap(cqm.imgAbortSequence)
         Leave(cqm)
