@@ -163,7 +163,7 @@ Partial Class frmDateTime
         Me.tchSetDate.DefaultTextColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
         Me.tchSetDate.DropDownButtonWidth = 10
         Me.tchSetDate.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular)
-        Me.tchSetDate.Format = Resco.Controls.OutlookControls.DateTimePickerFormat.LongDate
+        Me.tchSetDate.Format = Resco.Controls.OutlookControls.DateTimePickerFormat.[Custom]
         Me.tchSetDate.InvertedTextColor = System.Drawing.Color.White
         Me.tchSetDate.Location = New System.Drawing.Point(21, 31)
         Me.tchSetDate.Name = "tchSetDate"
