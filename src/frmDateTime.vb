@@ -68,6 +68,7 @@ Public Class frmDateTime
         Else
             chkAutoDST.Checked = False
         End If
+        rkey.Close()
         ' Both pickers start at the same local time. When saving, only the date part of tchSetDate
         ' and the time part of tchSetTime are used.
         tchSetDate.Value = OpenNETCF.WindowsCE.DateTimeHelper.LocalTime
@@ -81,8 +82,6 @@ Public Class frmDateTime
     ' This sub Saves the Time and Date Information 
     Public Sub SetDateTimeInfo()
         Dim rkey As RegistryKey
-        Dim strDate As String
-        Dim strTime As String
         ' TimeZone Information Structure
         Dim tzCurrentInfo As New TimeZoneInformation
         ' Retrieve the Current TimeZone Settings
@@ -111,12 +110,10 @@ Public Class frmDateTime
         Else
             rkey.SetValue("AutoDST", 0)
         End If
-        ' Get the Date and Time 
-        strDate = Format(tchSetDate.Value, "M/dd/yyyy")
-        ' Seconds are included so the combined string keeps them when CDate parses it.
-        strTime = Format(tchSetTime.Value, "h:mm:ss tt")
-        ' Set the New Date and Time
-        OpenNETCF.WindowsCE.DateTimeHelper.LocalTime = CDate(strDate & " " & strTime)
+        rkey.Close()
+        ' Set the New Date and Time: the date part of tchSetDate and the time part of tchSetTime,
+        ' seconds included.
+        OpenNETCF.WindowsCE.DateTimeHelper.LocalTime = New DateTime(tchSetDate.Value.Year, tchSetDate.Value.Month, tchSetDate.Value.Day, tchSetTime.Value.Hour, tchSetTime.Value.Minute, tchSetTime.Value.Second)
         ' Now Retrieve the Top Labels and Update Them With The New Time and Date
         frmMain.lblTime.Text = Format(OpenNETCF.WindowsCE.DateTimeHelper.LocalTime, "h:mm tt")
         ' The clock is read after LocalTime has been set, so the labels show the new value.
