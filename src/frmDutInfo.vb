@@ -26,7 +26,9 @@ Public Class frmDutInfo
         frmMain.sndKeyClick.Play()
         If frmMain.fSignature.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Keeps a separate bitmap copy of the ink image.
+            Dim oldImage As Image = Me.pctDutSignature.Image
             Me.pctDutSignature.Image = New Bitmap(frmMain.fSignature.InkBox1.Image)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
@@ -42,5 +44,6 @@ Public Class frmDutInfo
         Dim rect As New Rectangle(1, 1, DirectCast(sender, Panel).Width - 2, DirectCast(sender, Panel).Height - 2)
         Dim myPen As New System.Drawing.Pen(Drawing.Color.Black, 1)
         e.Graphics.DrawRectangle(myPen, rect)
+        myPen.Dispose()
     End Sub
 End Class
