@@ -37,12 +37,6 @@ Partial Public Class frmLoadCurve
         If ptrReturnFullpath = "" Then Exit Sub
 
 
-        ' Takes the text between the last "\" and the last "."; for example, "\Hard
-        ' Disk\BRIRODOR-2400\Configuration\sweep.lst" gives "sweep".
-        lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
-                                      InStrRev(ptrReturnFullpath, "\") + 1, _
-                                      InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
-
         'Read the file in & populate the step load list
         Try
             Using SR As New StreamReader(ptrReturnFullpath)
@@ -81,6 +75,12 @@ Partial Public Class frmLoadCurve
 
                 ' Selects the first entry so the list has a current item after loading.
                 If lstLoadList.Items.Count > 0 Then lstLoadList.SelectedIndex = 0
+
+                ' Takes the text between the last "\" and the last "."; for example, "\Hard
+                ' Disk\BRIRODOR-2400\Configuration\sweep.lst" gives "sweep".
+                lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
+                                              InStrRev(ptrReturnFullpath, "\") + 1, _
+                                              InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
 
             End Using
         Catch ex As Exception
@@ -127,26 +127,29 @@ Partial Public Class frmLoadCurve
 
         ' The name label is updated only after the overwrite is confirmed, so cancelling keeps the
         ' old name.
-        lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
-                                       InStrRev(ptrReturnFullpath, "\") + 1, _
-                                       InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Try
+            Using SR As New StreamWriter(ptrReturnFullpath)
+                'write load list lable line
+                SR.WriteLine("BRIRODOR-2400 Load List")
+                ' Writes "Versions: ," followed by five comma-separated fields. The loader only looks
+                ' for the "Versions: " prefix, without regard to case, and skips the line, so these
+                ' fields are never read back into the list.
+                SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
+                             frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
+                'iterate through the load list, writing a line for each
+                Dim i As Integer
+                For i = 0 To lstLoadList.Items.Count - 1
+                    SR.WriteLine(lstLoadList.Items.Item(i))
+                Next
 
-        Using SR As New StreamWriter(ptrReturnFullpath)
-            'write load list lable line
-            SR.WriteLine("BRIRODOR-2400 Load List")
-            ' Writes "Versions: ," followed by five comma-separated fields. The loader only looks
-            ' for the "Versions: " prefix, without regard to case, and skips the line, so these
-            ' fields are never read back into the list.
-            SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
-                         frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
-            'iterate through the load list, writing a line for each
-            Dim i As Integer
-            For i = 0 To lstLoadList.Items.Count - 1
-                SR.WriteLine(lstLoadList.Items.Item(i))
-            Next
-
-            SR.Close()
-        End Using
+                SR.Close()
+            End Using
+            lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
+                                           InStrRev(ptrReturnFullpath, "\") + 1, _
+                                           InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Catch ex As Exception
+            GalveviaMsgbox("The file could not be written:", MsgBoxStyle.OkOnly, "")
+        End Try
 
     End Sub
 
@@ -442,6 +445,7 @@ Partial Public Class frmLoadCurve
         End If
 
         frmMain.fNumPad.Hide()
+        frmMain.fNumPad.imgNumPadDp.Visible = False
         ' A cancelled numpad leaves the string empty and adds nothing.
         If strPowerSetting <> "" Then
             'determine where the power setting goes in the list
@@ -483,7 +487,7 @@ Partial Public Class frmLoadCurve
 
         frmMain.sndKeyClick.Play()
         'remove it...
-        lstPowerList.Items.Remove(lstPowerList.SelectedItem)
+        lstPowerList.Items.RemoveAt(selIndex)
 
         'set the selected index so you can keep removing
         If lstPowerList.Items.Count = 0 Then Exit Sub

@@ -417,6 +417,15 @@ Public Class LoadCurveTests
         Pick(Sub() screen.imgLoadList.PerformClick(), Lst)
         Assert.Equal({"25", "120", "500"}, Items(screen.lstLoadList))
         Assert.Equal("LoadCurveTests", screen.lblStepLoadFilename.Text)
+        ' A file that is not a load list is refused, and the list and its name stay.
+        Dim notAList As String = Folder & "Configuration\NotALoadList.lst"
+        File.WriteAllLines(notAList, {"BRIRODOR-2400 Power List", "10"})
+        Dim messages As String = ""
+        Pick(Sub() messages = During(Sub() screen.imgLoadList.PerformClick(), Sub() Return), notAList)
+        Assert.Equal("Error Reading Load List" & vbLf, messages)
+        Assert.Equal({"25", "120", "500"}, Items(screen.lstLoadList))
+        Assert.Equal("LoadCurveTests", screen.lblStepLoadFilename.Text)
+        File.Delete(notAList)
 
         screen.optListPower.Checked = True
         During(Sub() screen.imgMultiPowerClear.PerformClick(), Sub() Return)
@@ -428,6 +437,12 @@ Public Class LoadCurveTests
         Pick(Sub() screen.imgMultiPowerOpen.PerformClick(), Pwr)
         Assert.Equal({"15", "80"}, Items(screen.lstPowerList))
         Assert.Equal("LoadCurveTests", screen.lblStepPowerFilename.Text)
+        ' Delete removes the selected entry, not the first one equal to it.
+        File.WriteAllLines(Pwr, {"BRIRODOR-2400 Power List", "10", "20", "10"})
+        Pick(Sub() screen.imgMultiPowerOpen.PerformClick(), Pwr)
+        screen.lstPowerList.SelectedIndex = 2
+        screen.imgMultiPowerDelete.PerformClick()
+        Assert.Equal({"10", "20"}, Items(screen.lstPowerList))
         File.Delete(Lst)
         File.Delete(Pwr)
         BackToMain(screen)
