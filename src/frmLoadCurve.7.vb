@@ -362,6 +362,7 @@ Partial Public Class frmLoadCurve
                 Fileline = objStreamreader.ReadLine()
                 If Fileline <> "BRIRODOR-2400 Load Curve Configuration" Then
                     GalveviaMessageBox.GalveviaMsgbox("Error Reading Load List", MsgBoxStyle.OkOnly, "")
+                    Return
                 Else
                     VersionLine = objStreamreader.ReadLine()
                     ' True means the older layout, and it stays True when the file has no version

@@ -379,6 +379,28 @@ Public Class LoadCurveTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurationFileWithoutItsHeaderIsRefusedAndRunsNothing()
+        Dim screen As frmLoadCurve = Open()
+        ConfigureFootSwitchCurve(screen, "100", "300", "100", "50")
+        screen.cmdMain.PerformClick()
+        File.WriteAllLines(Ldc, {"BRIRODOR-2400 Load List", "100"})
+        Dim prompts As New Collections.Generic.List(Of String)
+        Dim messages As String = ""
+        Pick(Sub() messages = During(Sub() screen.imgOpenCurveProfile.PerformClick(),
+                                     Sub()
+                                         If screen.pnlSetBRIRODOR.Visible Then
+                                             prompts.Add(screen.lblSetPower.Text)
+                                             screen.imgAbort.PerformClick()
+                                         End If
+                                     End Sub), Ldc)
+        Assert.Equal("Error Reading Load List" & vbLf, messages)
+        Assert.Empty(prompts)
+        Assert.True(screen.pnlCurveMenu.Visible)
+        File.Delete(Ldc)
+        BackToMain(screen)
+    End Sub
+
+    <Fact>
     Public Sub CommandLinesTypedAsMonosTextBoxJoinsThemAreSavedAndRunFromTheConfiguration()
         Dim screen As frmLoadCurve = Open()
         ConfigureFootSwitchCurve(screen, "100", "101", "100", "35")
