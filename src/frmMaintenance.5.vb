@@ -61,15 +61,15 @@ Partial Public Class frmMaintenance
         ' The buffer is sized to the table's column count, so every row is sent with the same
         ' number of fields.
         ReDim AllData(dtCalibration.Columns.Count - 1)
-        ' Exactly 10 grid rows are read, so the table must hold at least 10 rows. The empty check
+        ' Up to 10 grid rows are read, never more than the table holds. The empty check
         ' above only guards against zero.
-        For j = 1 To 10
+        For j = 1 To Math.Min(10, dtCalibration.Rows.Count)
             For i = 0 To UBound(AllData)
                 AllData(i) = Me.DataGrid1(j - 1, i)
             Next i
             Call frmMain.BrirodorWrite("cal:offset " & j & "," & Join(AllData, ","))
         Next j
-        ' This is set only after all 10 rows have been sent.
+        ' This is set only after all rows have been sent.
         SaveCal = True
 
     End Sub
@@ -215,7 +215,7 @@ CalError:
             TempData = {""}
             AllData = TempData
             ReDim AllData(dtCalibration.Columns.Count - 1)
-            For j = 1 To 10
+            For j = 1 To Math.Min(10, dtCalibration.Rows.Count)
                 For i = 0 To UBound(AllData)
                     AllData(i) = Me.DataGrid1(j - 1, i)
                 Next i
@@ -231,7 +231,7 @@ CalError:
 
         frmMain.sndKeyClick.Play()
 
-        If Me.DataGrid1.CurrentRowIndex < 1 Then  ' or not ready
+        If Me.DataGrid1.CurrentRowIndex < 0 Then  ' or not ready
             Exit Sub
         End If
 
@@ -374,11 +374,11 @@ CalError:
         For i = 1 To CInt(Me.imgBurnInCycles.TextDefault)
             ' Footswitch output n is bit n-1 of the mask, as in the footswitch test.
             Call frmMain.BrirodorWrite("syst:foot " & CStr(2 ^ Me.cboBurnInOutput.SelectedIndex))
-            ' Masking off the sign bit keeps tick values non-negative, so elapsed time is a plain
-            ' subtraction of two positive counts.
+            ' Masking off the sign bit keeps tick values non-negative, so elapsed time is the
+            ' subtraction of two positive counts, masked the same way to carry across a wrap.
             iStartTicks = Environment.TickCount And (Int32.MaxValue)
             iCurrentTicks = iStartTicks
-            Do While (iCurrentTicks - iStartTicks) < Me.imgBurnInOnTime.TextDefault * 1000
+            Do While ((iCurrentTicks - iStartTicks) And Int32.MaxValue) < Me.imgBurnInOnTime.TextDefault * 1000
                 ' Pumping events here is what lets the Abort button run and set AbortBurnIn while
                 ' this loop is busy.
                 Application.DoEvents()
@@ -401,7 +401,7 @@ CalError:
             If i = Me.imgBurnInCycles.TextDefault Then Exit For
             iStartTicks = Environment.TickCount And (Int32.MaxValue)
             iCurrentTicks = iStartTicks
-            Do While (iCurrentTicks - iStartTicks) < Me.imgBurnInOffTime.TextDefault * 1000
+            Do While ((iCurrentTicks - iStartTicks) And Int32.MaxValue) < Me.imgBurnInOffTime.TextDefault * 1000
                 Application.DoEvents()
                 If AbortBurnIn = True Then GoTo AbortBurnInHere
                 ' Time left during the off phase of cycle i counts only the later on periods. With
@@ -431,7 +431,7 @@ CalError:
             Call frmMain.sndBurnInComplete.Play()
             iStartTicks = Environment.TickCount And (Int32.MaxValue)
             iCurrentTicks = Environment.TickCount And (Int32.MaxValue)
-            Do While (iCurrentTicks - iStartTicks) < 2000
+            Do While ((iCurrentTicks - iStartTicks) And Int32.MaxValue) < 2000
                 Application.DoEvents()
                 iCurrentTicks = Environment.TickCount And (Int32.MaxValue)
             Loop
