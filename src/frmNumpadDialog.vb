@@ -38,7 +38,7 @@ Public Class frmNumpadDialog
 
         imgPlusMinus.Visible = False
 
-        If txtNumPad.Text <> "" Then
+        If txtNumPad.Text <> "" AndAlso (IsNumeric(txtNumPad.Text) Or lblNumPad.Text = "Enter Access Code" Or IpEntryMode) Then
 
             'REMOVE BAD SYNTAX
             If lblNumPad.Text <> "Enter Access Code" And IpEntryMode = False Then
@@ -97,7 +97,7 @@ Public Class frmNumpadDialog
         If txtNumPad.Text = "" Then
             txtNumPad.Text = 0
         End If
-        txtNumPad.Text = (-CDbl(txtNumPad.Text))
+        If IsNumeric(txtNumPad.Text) Then txtNumPad.Text = (-CDbl(txtNumPad.Text))
     End Sub
 
     Private Sub txtNumPad_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumPad.KeyPress
@@ -111,7 +111,7 @@ Public Class frmNumpadDialog
         End If
 
         'BLOCK PERIOD COMMAND IF IT IS INVISIBLE
-        If e.KeyChar = "." And imgNumPadDp.Visible = False Then
+        If e.KeyChar = "." And (imgNumPadDp.Visible = False Or (InStr(txtNumPad.Text, ".") > 0 And Not IpEntryMode)) Then
             e.Handled = True
         End If
 

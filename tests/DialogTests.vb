@@ -166,6 +166,30 @@ Public Class DialogTests
         Assert.Equal("", second)
     End Sub
 
+    ''' <summary>A lone decimal point on the pad (the averaging window shows that key): Enter keeps the old value.</summary>
+    <Fact>
+    Public Sub NumpadLonePointKeepsTheValue()
+        Dim m = Program.Main()
+        Program.Tap(m.imgTools)
+        Dim tools As frmTools = m.fToolsScreen
+        Dim before As String = tools.imgAvgWindow.TextDefault
+        Dim thrown As Exception = Nothing
+        Program.WhenShown(Of frmNumpadDialog)(Sub(p)
+                                                  p.imgNumPadDp.PerformClick()
+                                                  Try
+                                                      p.imgNumPadEnter.PerformClick()
+                                                  Catch ex As Exception
+                                                      thrown = ex
+                                                      p.DialogResult = DialogResult.Cancel
+                                                  End Try
+                                              End Sub)
+        tools.imgAvgWindow.PerformClick()
+        tools.SaveNeeded = False
+        tools.Hide()
+        Assert.Null(thrown)
+        Assert.Equal(before, tools.imgAvgWindow.TextDefault)
+    End Sub
+
     ''' <summary>A tapped DUT box opens the keypad once and takes its text, and a tap on Done ends the entry.</summary>
     <Fact>
     Public Sub DutBoxTakesOneKeypadEntry()
