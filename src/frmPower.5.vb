@@ -363,7 +363,7 @@ Partial Public Class frmPower
         CompactChart1.LineChart.PrimaryAxis.FormatString = "{0}"
 
         ' The X value is the 1-based sample number, and row num holds Data(num - 1).
-        For num = 1 To UBound(Data)
+        For num = 1 To UBound(Data) + 1
             Dim dtrow As DataRow = dt.NewRow()
             dtrow.Item(0) = num
             dtrow.Item(1) = Data(num - 1)

@@ -367,7 +367,7 @@ Public Class PowerTests
         p.imgGraph.PerformClick()
         Program.Pump(1200)
         Assert.True(p.pnlGraph.Visible)
-        Assert.Equal(Section(1, 128).Take(255), Graph(p))
+        Assert.Equal(Section(1, 128), Graph(p))
         Assert.True(Graph(p).Max() > 0)
 
         For i As Integer = 1 To 7
@@ -375,10 +375,10 @@ Public Class PowerTests
         Next
         Assert.False(p.imgXZoomIn.Enabled)
         Program.Pump(1200)
-        Assert.Equal(Section(1, 1).Take(255), Graph(p))
+        Assert.Equal(Section(1, 1), Graph(p))
         p.hscGraphScrollX.Value = p.hscGraphScrollX.Maximum
         Program.Pump(1200)
-        Assert.Equal(Section(1793, 1).Take(255), Graph(p))
+        Assert.Equal(Section(1793, 1), Graph(p))
         For i As Integer = 1 To 7
             p.imgXZoomOut.PerformClick()
         Next
