@@ -56,7 +56,7 @@ Partial Public Class frmPower
 
         dt.Clear()
 
-        CType(CompactChart1.LineChart, Resco.Controls.CompactChart.XYChart).MainAxis.FormatString = "{0}"
+        CType(chtTissueResponse.LineChart, Resco.Controls.CompactChart.XYChart).MainAxis.FormatString = "{0}"
 
         ' The label text is converted implicitly, so non-numeric text throws here.
         Dim dblScale As Double = lblLampTestCurrent.Text
