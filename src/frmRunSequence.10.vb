@@ -49,6 +49,7 @@ Partial Public Class frmRunSequence
             ' This return comes before the Try, so the Finally block does not run. The registry
             ' value has to be reset here or it would stay at 1.
             regKey.SetValue("Screen", 0)
+            regKey.Close()
             Return
         End If
         hFont = IntPtr.Zero
@@ -437,6 +438,7 @@ Partial Public Class frmRunSequence
                 ReDim Preserve TriggerConfig(4)
 
                 'Print Step Number. header info.
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                 PrintString = "Step Number: " & Format(i + 1, "00")
                 PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
@@ -448,6 +450,7 @@ Partial Public Class frmRunSequence
 
                 'Print Step Pass or Fail
                 yOffset = yOffset + lineHeight * 1.5
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                 If ResultsArray(0) = "True" Then
                     PrintString = "Step Passed"
@@ -461,10 +464,12 @@ Partial Public Class frmRunSequence
                 CheckPageBreak(i, 0.5)
 
                 'Print the Step Title.
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                 PrintString = "Step Title:"
                 PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                 yOffset = yOffset + lineHeight * 1.5
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                 PrintString = PrintTestSummary(1)
                 PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
@@ -481,10 +486,12 @@ Partial Public Class frmRunSequence
                 CheckPageBreak(i, 0.5)
 
                 'print the Step Instructions.
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                 PrintString = "Step Instructions:"
                 PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                 yOffset = yOffset + lineHeight * 1.5
+                f_tnew.Dispose()
                 f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                 PrintString = ResizeString(PrintTestSummary(2), cxPhysPage - 2 * cxOff, f_tnew, cxOff, i)
                 PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
@@ -516,10 +523,12 @@ Partial Public Class frmRunSequence
                         'Print Step Configuration.
 
                         'Print Step Configuration header.
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                         PrintString = "Step Configuration:"
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                         yOffset = yOffset + lineHeight * 1.5
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
 
                         'Print measurement mode.
@@ -709,6 +718,7 @@ Partial Public Class frmRunSequence
                             'Do nothing.
                         Else
                             'Print the measured value
+                            f_tnew.Dispose()
                             f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                             ' This is reached only when the result has more than the pass flag and
                             ' the notes. The value and unit use item 4 of the output list, the
@@ -724,17 +734,20 @@ Partial Public Class frmRunSequence
 
                         'Done Printing 1 step sequence
                         '----------------------------------------------------------------------------------------
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
 
                         '---------- Load Curve Section ------------
                     Case 2
                         'Print the configuration
                         'Print the header
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                         PrintString = "Step Configuration:"
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                         yOffset = yOffset + lineHeight * 1.5
 
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                         PrintString = "Loads:"
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
@@ -959,10 +972,12 @@ Partial Public Class frmRunSequence
                             bmpLoadCurve.Dispose()
                         End If
 
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                         PrintString = "Measurements:"
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                         yOffset = yOffset + lineHeight * 1.5
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
 
 
@@ -995,11 +1010,13 @@ Partial Public Class frmRunSequence
                     Case 3
                         'Print the configuration
                         'Print the header
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                         PrintString = "Step Configuration:"
                         PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                         yOffset = yOffset + lineHeight * 1.5
 
+                        f_tnew.Dispose()
                         f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                         ' An empty field 5 is treated the same as 0, a manual CQM step.
                         Select Case PrintTestSummary(5)
@@ -1118,12 +1135,14 @@ Partial Public Class frmRunSequence
                                 If UBound(ResultsArray) < 2 Then
                                     'nothing to print.
                                 ElseIf Not ResultsArray(2) = "" Then
+                                    f_tnew.Dispose()
                                     f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                                     PrintString = "CQM Trip Resistance:"
                                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                                     PrintString = ResultsArray(2) & " Ohms"
                                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff + 2 * cxyInch, yOffset)
 
+                                    f_tnew.Dispose()
                                     f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                                     yOffset = yOffset + lineHeight * 1.5
                                     yOffset = yOffset + lineHeight * 1.5
@@ -1175,12 +1194,14 @@ Partial Public Class frmRunSequence
                                 If UBound(ResultsArray) < 2 Then
                                     'nothing to print.
                                 ElseIf Not ResultsArray(2) = "" Then
+                                    f_tnew.Dispose()
                                     f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                                     PrintString = "CQM Trip Resistance:"
                                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                                     PrintString = ResultsArray(2) & " Ohms"
                                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff + 2 * cxyInch, yOffset)
 
+                                    f_tnew.Dispose()
                                     f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                                     yOffset = yOffset + lineHeight * 1.5
                                     yOffset = yOffset + lineHeight * 1.5
@@ -1196,11 +1217,13 @@ Partial Public Class frmRunSequence
                     CheckPageBreak(i, 0.5)
 
                     'print NOTES header
+                    f_tnew.Dispose()
                     f_tnew = New Font("Arial", lineHeight, FontStyle.Bold)
                     PrintString = "Notes:"
                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
                     yOffset = yOffset + lineHeight * 1.5
                     'print the actual notes.
+                    f_tnew.Dispose()
                     f_tnew = New Font("Arial", lineHeight, FontStyle.Regular)
                     PrintString = ResizeString(ResultsArray(1), cxPhysPage - 2 * cxOff, f_tnew, cxOff, i)
                     PrintGraphics.DrawString(PrintString, f_tnew, blackBrush, cxOff, yOffset)
@@ -1229,6 +1252,7 @@ Partial Public Class frmRunSequence
                 ' have the same length for the bar to end at 100.
                 pgbPrintStatus.Value = 25 + (((i + 1) / (UBound(AutoSequenceResults) + 1)) * 75)
             Next i
+            f_tnew.Dispose()
 
         Catch ex As Exception
             ' Any exception in the job ends up here, including a bad index or a non-numeric field
@@ -1240,6 +1264,7 @@ Partial Public Class frmRunSequence
         Finally
             ' EndPage has to come before EndDoc, and both before DeleteDC. This block runs after
             ' success, after the GoTo exit and after an exception alike.
+            If PrintGraphics IsNot Nothing Then PrintGraphics.Dispose()
             Printing.EndPage(hdcPrinter)
             Printing.EndDoc(hdcPrinter)
             GdiGraphics.SelectObject(hdcPrinter, hFontPrev)
@@ -1248,6 +1273,7 @@ Partial Public Class frmRunSequence
             PrintSetupDlg.Close(PSD_Settings)
             ' This restores the registry value that was set to 1 at the start.
             regKey.SetValue("Screen", 0)
+            regKey.Close()
             ' This hides the progress panel that was shown before drawing began.
             pnlPrintProgress.Visible = False
         End Try
