@@ -23,6 +23,7 @@ Partial Public Class frmRunSequence
 
         ' This ends the current page before starting the next, so callers must already have an
         ' open page.
+        If PrintGraphics IsNot Nothing Then PrintGraphics.Dispose()
         GalveviaUsbPrint.Drawing.Printing.EndPage(hdcPrinter)
         GalveviaUsbPrint.Drawing.Printing.StartPage(hdcPrinter)
         PageNumber += 1
@@ -42,9 +43,11 @@ Partial Public Class frmRunSequence
 
         Text = "Autosequence: "
         PrintGraphics.DrawString(Text, fntPrintFont, txBrush, cxOff, yOffset)
+        fntPrintFont.Dispose()
         fntPrintFont = New Font("Arial", PrintFont, FontStyle.Regular)
         Text = frmMain.fAutoSeqScreen.lblSequenceName.Text
         PrintGraphics.DrawString(Text, fntPrintFont, txBrush, cxOff + 1.06 * cxyInch, yOffset)
+        fntPrintFont.Dispose()
         fntPrintFont = New Font("Arial", PrintFont, FontStyle.Bold)
         Text = "Page " & PageNumber
         ' The alignment is Far, so the page number ends at cxPhysPage - 2 * cxOff.
@@ -56,6 +59,7 @@ Partial Public Class frmRunSequence
 
         yOffset = yOffset + PrintFont * 1.5
 
+        fntPrintFont.Dispose()
         fntPrintFont = New Font("Arial", PrintFont, FontStyle.Bold)
         Text = "Test Details:"
         ' Steps are 0-based, so the printed number is one higher.
@@ -65,8 +69,13 @@ Partial Public Class frmRunSequence
         yOffset = yOffset + PrintFont * 1.5
         ' The rule has 0.5625 of the font size of space above and below it.
         yOffset = yOffset + PrintFont * 0.75 * 0.75
-        PrintGraphics.DrawLine(New Pen(Color.Black, 1 * cxyInch / 95), cxOff, yOffset, cxPhysPage - 2 * cxOff, yOffset)
+        Dim pnLine As New Pen(Color.Black, 1 * cxyInch / 95)
+        PrintGraphics.DrawLine(pnLine, cxOff, yOffset, cxPhysPage - 2 * cxOff, yOffset)
         yOffset = yOffset + PrintFont * 0.75 * 0.75
+        pnLine.Dispose()
+        fntPrintFont.Dispose()
+        txBrush.Dispose()
+        sfFormatLeft.Dispose()
 
 
     End Sub
