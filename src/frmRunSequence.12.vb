@@ -33,16 +33,16 @@ Partial Public Class frmRunSequence
         ' The document and its first page are created before the Try, so a failure here is not
         ' handled by the Catch below.
         Dim Page As PDFPage = Document.AddPage()
+        Dim bmp As Bitmap = Nothing
+        Dim ptr As System.Drawing.Graphics = Nothing
+        Dim fntFont As System.Drawing.Font = Nothing
 
         Try
 
             'Initialize print objects
             Dim pdfimg As Graphics.Shapes.PDFImage
-            Dim bmp As Bitmap
-            Dim fntFont As System.Drawing.Font
             Dim HeaderFontSize As Single
             Dim rcLoc As System.Drawing.Rectangle
-            Dim ptr As System.Drawing.Graphics
             Dim pen As PDFPen
             Dim FontSize As Single
             Dim rcBounds As Rectangle
@@ -464,6 +464,7 @@ Partial Public Class frmRunSequence
                 yOffset = yOffset + (FontSize * 1.25)
 
                 'Print the step instructions
+                If fntFont IsNot Nothing Then fntFont.Dispose()
                 fntFont = New System.Drawing.Font("Arial", (FontSize * cxyInch) / 95, System.Drawing.FontStyle.Regular)
                 f.Bold = False
                 ' The returned string is both drawn and measured. Drawing one string and measuring
@@ -1219,6 +1220,7 @@ Partial Public Class frmRunSequence
 
             'Dispose of the graphics pointer
             ptr.Dispose()
+            ptr = Nothing
 
             'Save the docuemnt
             Document.Save(Filename)
@@ -1231,6 +1233,9 @@ Partial Public Class frmRunSequence
         Finally
             ' Finally also runs on the early Exit Sub in the summary-only path, so the progress
             ' panel is always hidden.
+            If ptr IsNot Nothing Then ptr.Dispose()
+            If bmp IsNot Nothing Then bmp.Dispose()
+            If fntFont IsNot Nothing Then fntFont.Dispose()
             pnlPrintProgress.Visible = False
         End Try
     End Sub
