@@ -134,6 +134,7 @@ Partial Public Class frmRunSequence
         Next num
 
         grfx.Dispose()
+        bmp.Dispose()
         ' Only text after the last page break is returned. The caller must draw it at the current
         ' yOffset.
         Return NewString
