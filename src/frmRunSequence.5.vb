@@ -307,7 +307,7 @@ Partial Public Class frmRunSequence
         CompactChart1.LineChart.PrimaryAxis.FormatString = "{0}"
 
         ' Row k holds sample k-1, so the x column starts at 1.
-        For k = 1 To UBound(Data)
+        For k = 1 To UBound(Data) + 1
             r = dt.NewRow()
             r.Item(0) = k
             r.Item(1) = Data(k - 1)
