@@ -115,11 +115,11 @@ Partial Public Class frmRunSequence
             If LoadCurveRunning Then
                 frmMain.sndQuestion.Play()
                 If GalveviaMessageBox.GalveviaMsgbox("This will abort the Load Curve, are you sure?", MsgBoxStyle.YesNo, "Abort Load Curve") = MsgBoxResult.No Then
-                    imgPrevious.Checked = False
+                    imgNextStep.Checked = False
                     imgStartCurve.Checked = False
                     Exit Sub
                 Else
-                    imgPrevious.Checked = False
+                    imgNextStep.Checked = False
                     imgStartCurve.Checked = False
                     AbortTest = True
                     LoadCurveRunning = False
@@ -400,8 +400,10 @@ Partial Public Class frmRunSequence
             UpdateCQM(imgCqm.TextDefault)
             ' LastCQM changes here and when the circuit is opened. It is the value restored when
             ' the load leaves the "Open" state.
-            LastCQM = imgCqm.TextDefault
-            If imgOpenCqm.Checked = True Then imgOpenCqm.Checked = False
+            If sender Is imgCqm Then
+                LastCQM = imgCqm.TextDefault
+                If imgOpenCqm.Checked = True Then imgOpenCqm.Checked = False
+            End If
         End If
         frmMain.fNumPad.Hide()
     End Sub

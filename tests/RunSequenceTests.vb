@@ -439,6 +439,27 @@ Public Class RunSequenceTests
     End Sub
 
     <Fact>
+    Public Sub AnOhmsStepKeyedWhileOpenKeepsTheLoadToCloseOn()
+        Dim main As frmMain = Program.Main()
+        Using boxes As New Boxes()
+            Try
+                Dim runner As frmRunSequence = Start(Record("3", "REM alarm", "Check the alarm.", "100", "1", "0"))
+                runner.imgOpenCqm.PerformClick()
+                Assert.Equal("Open", runner.imgCqm.TextDefault)
+                Enter(runner.imgOhmsChange, "5")
+                Assert.True(runner.imgOpenCqm.Checked)
+                runner.imgOhmsUp.PerformClick()
+                Assert.Equal("105", runner.imgCqm.TextDefault)
+                Assert.Equal("1050", main.BrirodorWrite("conf:load:val?"))
+                Assert.Empty(boxes.Texts)
+            Finally
+                main.BrirodorWrite("conf:copen no")
+                Finish()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnRfStepShowsItsSetupAndGradesItsCaptureByTheLimits()
         Dim main As frmMain = Program.Main()
         Using boxes As New Boxes()
