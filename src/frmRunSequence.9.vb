@@ -75,7 +75,7 @@ Partial Public Class frmRunSequence
                 ' This is the upper bound of the results array, so it is one less than the entry
                 ' count.
                 objWriter.WriteLine(UBound(AutoSequenceResults))
-                For I = 0 To UBound(frmMain.fAutoSeqScreen.AutoSequence)
+                For I = 0 To UBound(AutoSequenceResults)
                     s = AutoSequenceResults(I)
                     ' Embedded line breaks (CR LF, LF or CR) become Chr(2) so that each entry
                     ' stays on one line of the file.
@@ -112,7 +112,7 @@ Partial Public Class frmRunSequence
                 Dim SignatureImageStream As New MemoryStream()
                 frmMain.fSignature.InkBox1.Image.Save(SignatureImageStream, System.Drawing.Imaging.ImageFormat.Bmp)
 
-                buff = SignatureImageStream.GetBuffer()
+                buff = SignatureImageStream.ToArray()
                 fswr.Write(buff)
 
                 fswr.Close()
