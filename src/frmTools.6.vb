@@ -29,7 +29,9 @@ Partial Public Class frmTools
                ByVal hDestinationFile As Integer, ByVal lpData As Integer) As Integer
         ' Same percent as the local copy, but shown on the download bar, with the raw byte count
         ' beside it.
-        pgbDownloadStatus.Value = (TotalBytesTransferred / TotalFileSize) * 100
+        If TotalFileSize <> 0 Then
+            pgbDownloadStatus.Value = (TotalBytesTransferred / TotalFileSize) * 100
+        End If
         lblBytesDownloaded.Text = TotalBytesTransferred
         ' Handles pending messages so the bar and label repaint while the transfer is still
         ' running.
@@ -80,6 +82,7 @@ Partial Public Class frmTools
         Dim MSHkey As Microsoft.Win32.RegistryKey
         MSHkey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Hampshire\CurrentVersion\CalType")
         CalType = MSHkey.GetValue("CalType", 4)
+        MSHkey.Close()
         ' Any stored value other than 3, 4, 7 or 20 leaves all four options as they were.
         If CalType = 3 Then optTouchCal3.Checked = True
         If CalType = 4 Then optTouchCal4.Checked = True
@@ -236,7 +239,7 @@ Partial Public Class frmTools
                 hOpen = InternetOpenW(strUrl, 1, vbNullString, vbNullString, 0)
                 ' Exiting here skips the final test, so imgUpdate keeps whatever visibility it had
                 ' before.
-                If hOpen = 1 Then Exit Sub
+                If hOpen = 0 Then Exit Sub
                 ' Opens a connection to a web site
                 hConnection = InternetConnectW(hOpen, "www.microsoft.com", INTERNET_DEFAULT_HTTP_PORT, _
                                   vbNullString, vbNullString, INTERNET_SERVICE_HTTP, 0, 0)
