@@ -164,7 +164,7 @@ Partial Public Class frmTools
 
                 If InStr(RemoteFile.Name, ".s19", CompareMethod.Text) Then
                     CheckVersionString = lblFirmware.Text & ".s19"
-                    If RemoteFile.Name > CheckVersionString Then
+                    If IsLaterVersion(RemoteFile.Name, CheckVersionString) Then
                         NewFirmware = True
                         UpdateFirmwareFile = RemoteFile.Name
                         UpdateFirmwareSize = RemoteFile.Size
@@ -241,6 +241,9 @@ Partial Public Class frmTools
             Next
 
             If NewFirmware = False And NewSoftware = False And NewOsVersion = False Then
+                If ftpConnect.IsConnected = True Then
+                    ftpConnect.Close()
+                End If
                 GalveviaMsgbox("No Updates are available at this time", vbOKOnly, "Update System")
                 pnlUpdate.Visible = False
                 pnlFtpUpdate.Visible = False
@@ -295,6 +298,25 @@ Partial Public Class frmTools
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' True when Remote names a later version than Local. The names are compared part by part
+    ''' between dots, numbers by value and other parts as text, so "1.0.2.0.s19" is later than
+    ''' "1.0.1.30.s19" and "1.0.1.100.s19" than "1.0.1.30.s19".
+    ''' </summary>
+    Private Shared Function IsLaterVersion(ByVal Remote As String, ByVal Local As String) As Boolean
+        Dim RemoteParts() As String = Split(Remote, ".")
+        Dim LocalParts() As String = Split(Local, ".")
+        Dim I As Integer
+        For I = 0 To Math.Min(UBound(RemoteParts), UBound(LocalParts))
+            If IsNumeric(RemoteParts(I)) And IsNumeric(LocalParts(I)) Then
+                If CDbl(RemoteParts(I)) <> CDbl(LocalParts(I)) Then Return CDbl(RemoteParts(I)) > CDbl(LocalParts(I))
+            ElseIf RemoteParts(I) <> LocalParts(I) Then
+                Return RemoteParts(I) > LocalParts(I)
+            End If
+        Next
+        Return UBound(RemoteParts) > UBound(LocalParts)
+    End Function
 
     Private Sub ftp_BytesTransferred(ByVal sender As Object, ByVal e As EnterpriseDT.Net.Ftp.BytesTransferredEventArgs)
         lblBytesDownloaded.Text = CStr(e.ByteCount)

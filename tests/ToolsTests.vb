@@ -411,6 +411,28 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub FtpUpdateOffersFirmwareWithMoreDigitsInAPart()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        ' The running version's last part (30) becomes one with more digits (100): later by value, though earlier as text.
+        Dim parts() As String = Split(t.lblFirmware.Text, ".")
+        parts(UBound(parts)) = "1" & New String("0"c, Len(parts(UBound(parts))))
+        Dim version As String = Join(parts, ".")
+        Using server As New LocalFtpServer()
+            Dim folder As String = Path.Combine(server.Folder, "Flash_Programming/Flash_Programs/Customer_Folder/BRIRODOR-2400")
+            Directory.CreateDirectory(folder)
+            WriteFirmware(Path.Combine(folder, version & ".s19"), version)
+            t.imgFirmwareUpdate.PerformClick()
+            Tap(t.imgUpdate)
+            Assert.True(t.pnlFtpUpdate.Visible)
+            Assert.True(t.chkFirmware.Checked)
+            Assert.Equal("Update Firmware to " & version, t.chkFirmware.Text)
+            t.imgFtpCancelUpdate.PerformClick()
+        End Using
+        BackToMain()
+    End Sub
+
+    <Fact>
     Public Sub FtpUpdateFindsNothingNewerThanTheRunningVersions()
         Dim t As frmTools = OpenTools()
         t.imgSystemFirmware.PerformClick()
