@@ -60,7 +60,7 @@ Partial Public Class frmTools
                 If chkFirmware.Checked = True Then
                     UpdateFlash("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateFirmwareFile)
                     pnlUpdate.Visible = True
-                    System.IO.File.Copy("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateFirmwareFile, "\Hard Disk\BRIRODOR-2400\Backup\" & UpdateFirmwareFile)
+                    System.IO.File.Copy("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateFirmwareFile, "\Hard Disk\BRIRODOR-2400\Backup\" & UpdateFirmwareFile, True)
                 End If
 
                 If chkSoftware.Checked = True Then
@@ -262,6 +262,7 @@ Partial Public Class frmTools
         Dim Key As RegistryKey
         Key = Registry.LocalMachine.CreateSubKey("Ident")
         lblOsVersion.Text = Key.GetValue("SysVersion", "6.0.0")
+        Key.Close()
         pnlFirmwareVersion.Visible = True
         If frmMain.tmrSysTime.Enabled = True Then
             frmMain.tmrSysTime.Enabled = False
@@ -437,6 +438,7 @@ Partial Public Class frmTools
         Dim DrawArea As New System.Drawing.Rectangle(2, 2, CType(sender, System.Windows.Forms.Panel).Width - 4, CType(sender, System.Windows.Forms.Panel).Height - 4)
         Dim RectPen As New System.Drawing.Pen(Drawing.Color.Black, 2)
         e.Graphics.DrawRectangle(RectPen, DrawArea)
+        RectPen.Dispose()
     End Sub
 
 End Class
