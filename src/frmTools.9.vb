@@ -92,11 +92,15 @@ Partial Public Class frmTools
             Me.Refresh()
             ' The running image is copied to the backup first, then the new image replaces it.
             ' Swapping these two copies would leave no copy of the current OS.
-            CopyFileEx("\Hard Disk\nk.bin", sOldNk & ".bin", CopyCallBack, 0, 0, 0)
+            If Not CBool(CopyFileEx("\Hard Disk\nk.bin", sOldNk & ".bin", CopyCallBack, 0, 0, 0)) Then
+                Throw New IOException("The backup copy of the current OS could not be made.")
+            End If
             pgbUpdateStatus.Value = 0
             txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new OS."
             Me.Refresh()
-            CopyFileEx(sMilatroFile, "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)
+            If Not CBool(CopyFileEx(sMilatroFile, "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)) Then
+                Throw New IOException("The selected OS file could not be copied.")
+            End If
 
             ' The value is checked before it is deleted, since DeleteValue throws when the value
             ' is missing.
@@ -110,7 +114,8 @@ Partial Public Class frmTools
             pnlUpdateProgress.Visible = False
 
         Catch ex As Exception
-            GalveviaMessageBox.GalveviaMsgbox("The file could not be read:")
+            pnlUpdateProgress.Visible = False
+            GalveviaMessageBox.GalveviaMsgbox("The file could not be read:" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -234,7 +239,9 @@ Partial Public Class frmTools
                 CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
                 ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
                 Try
-                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CopyCallBack, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CopyCallBack, 0, 0, 0)) Then
+                        Throw New IOException("The selected software could not be restored.")
+                    End If
                 Catch ex As Exception
                     GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
                     pnlUpdateProgress.Visible = False
@@ -258,7 +265,9 @@ Partial Public Class frmTools
                 CopyCallBack = New CopyProgressRoutine(AddressOf myCopyProgressRoutine)
                 ' Software and OS are copied by coredll's CopyFileEx, which this host lacks (README).
                 Try
-                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\Backup\" & sFileData(0), "\Hard Disk\nk.bin", CopyCallBack, 0, 0, 0)) Then
+                        Throw New IOException("The selected OS could not be restored.")
+                    End If
                 Catch ex As Exception
                     GalveviaMessageBox.GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Restore System")
                     pnlUpdateProgress.Visible = False
@@ -413,6 +422,7 @@ Partial Public Class frmTools
         ' CalType is written before hcecal.exe is started.
         rTouch = Registry.LocalMachine.CreateSubKey("Software\Hampshire\CurrentVersion\CalType")
         rTouch.SetValue("CalType", lCalType, RegistryValueKind.DWord)
+        rTouch.Close()
 
         pnlCalibrateOptions.Visible = False
         Try

@@ -624,6 +624,26 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub UpdateSystemFromAnOsFileThatCannotBeCopiedTellsWhy()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Dim name As String = "NK_tools12_" & Guid.NewGuid().ToString("N") & ".bin"
+        IO.File.WriteAllText("\Hard Disk\BRIRODOR-2400\Updates\" & name, "image")
+        t.imgFirmwareUpdate.PerformClick()
+        Try
+            ' This host cannot copy the image (README): the box gives the reason and the progress panel goes.
+            Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, name))
+            Dim boxes As List(Of String) = Answer("imgOKonly")
+            t.imgBrowseOs.PerformClick()
+            Assert.StartsWith("The file could not be read:" & vbCrLf, boxes(0))
+            Assert.False(t.pnlUpdateProgress.Visible)
+        Finally
+            IO.File.Delete("\Hard Disk\BRIRODOR-2400\Updates\" & name)
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
     Public Sub RenameIsStoredByOkWithoutReboot()
         Dim old As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Ident", "Name", "MILATRO")
         Dim t As frmTools = OpenTools()
