@@ -238,7 +238,7 @@ WriteFirstLine:     If line <> Nothing Then lstLoadList.Items.Add(line)
         ' afterwards.
         Dim nLoad As Integer = lstLoadList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstLoadList.Items.Remove(lstLoadList.SelectedItem)
+        lstLoadList.Items.RemoveAt(nLoad)
 
         ' Nothing is left to select once the list is empty.
         If lstLoadList.Items.Count = 0 Then Exit Sub
@@ -538,7 +538,7 @@ WriteFirstLine:     If line <> Nothing Then lstPowerList.Items.Add(line)
 
         Dim nLoad As Integer = lstPowerList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstPowerList.Items.Remove(lstPowerList.SelectedItem)
+        lstPowerList.Items.RemoveAt(nLoad)
 
         If lstPowerList.Items.Count = 0 Then Exit Sub
 

@@ -201,7 +201,7 @@ Partial Public Class frmAutoSequence
         ' holds the next item. If the last item was deleted, the new last item is selected.
         intDeleteToo = lstCqmAutoList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstCqmAutoList.Items.Remove(lstCqmAutoList.SelectedItem)
+        lstCqmAutoList.Items.RemoveAt(intDeleteToo)
 
         ' Nothing is selected once the list is empty.
         If lstCqmAutoList.Items.Count <> 0 Then

@@ -388,7 +388,7 @@ Partial Public Class frmCQM
         End If
         Dim SelectedIndex As Integer = lstCQMList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstCQMList.Items.Remove(lstCQMList.SelectedItem)
+        lstCQMList.Items.RemoveAt(SelectedIndex)
         ' Keeps the selection at the same position, or on the last item when the last one was
         ' removed.
         If lstCQMList.Items.Count <> 0 Then
