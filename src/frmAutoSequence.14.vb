@@ -880,6 +880,7 @@ ReportFooter:
             GalveviaMsgbox("Error connecting to printer." & vbCrLf & ex.ToString, vbOKOnly, "Print Autosequence Report")
         Finally
             'End the page and doc
+            If PrintGraphics IsNot Nothing Then PrintGraphics.Dispose()
             Drawing.Printing.EndPage(hdcPrinter)
             Drawing.Printing.EndDoc(hdcPrinter)
             Drawing.GdiGraphics.SelectObject(hdcPrinter, hOldFont)

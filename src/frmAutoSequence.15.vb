@@ -23,6 +23,7 @@ Partial Public Class frmAutoSequence
         'NOTES:
         'This routine prints the header on the page and starts a new page
         '======================================================
+        If PrintGraphics IsNot Nothing Then PrintGraphics.Dispose()
         GalveviaUsbPrint.Drawing.Printing.EndPage(hdcPrinter)
         GalveviaUsbPrint.Drawing.Printing.StartPage(hdcPrinter)
         PageNumber = PageNumber + 1

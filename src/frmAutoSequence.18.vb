@@ -128,6 +128,7 @@ Partial Public Class frmAutoSequence
             NextCheckString = PrintableString 'this will check the string when concatenated by the next word in the sequence
         Next intX
         gr.Dispose()
+        bm.Dispose()
         ResizePdfString = PrintableString
     End Function
 
