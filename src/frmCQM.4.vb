@@ -45,7 +45,7 @@ Partial Public Class frmCQM
                 line = objReader.ReadLine()
                 If (line <> "BRIRODOR-2400 CQM List") Then
                     GalveviaMessageBox.GalveviaMsgbox("Error Reading Load List")
-                    Exit Try
+                    Exit Sub
                 End If
 
 

@@ -357,4 +357,18 @@ Public Class CqmTests
         Leave(cqm)
     End Sub
 
+    <Fact>
+    Public Sub AResistanceListOfAnotherKindIsNotRun()
+        Dim cqm As frmCQM = OpenScreen()
+        File.WriteAllLines(CqmFile, New String() {"BRIRODOR-2400 Load List", "50"})
+        Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, "cqmtests.cqm"))
+        Dim said As Func(Of String) = Box(Function(b) b.imgOKonly)
+        Tap(cqm.imgOpenCurveProfile)
+        Assert.Equal("Error Reading Load List", said())
+        Assert.False(cqm.pnlAutoCqm.Visible)
+        Assert.True(cqm.pnlCQMMenu.Visible)
+        File.Delete(CqmFile)
+        Leave(cqm)
+    End Sub
+
 End Class
