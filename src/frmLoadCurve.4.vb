@@ -321,10 +321,6 @@ Partial Public Class frmLoadCurve
         If ptrReturnFullpath = "" Then Exit Sub
 
 
-        lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
-                                      InStrRev(ptrReturnFullpath, "\") + 1, _
-                                      InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
-
         'Read the file in & populate the power list
         Try
             Using SR As New StreamReader(ptrReturnFullpath)
@@ -355,6 +351,10 @@ Partial Public Class frmLoadCurve
                 SR.Close()
 
                 If lstPowerList.Items.Count > 0 Then lstPowerList.SelectedIndex = 0
+
+                lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
+                                              InStrRev(ptrReturnFullpath, "\") + 1, _
+                                              InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
 
             End Using
         Catch ex As Exception
@@ -395,23 +395,26 @@ Partial Public Class frmLoadCurve
             End If
         End If
 
-        lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
-                                       InStrRev(ptrReturnFullpath, "\") + 1, _
-                                       InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Try
+            Using SR As New StreamWriter(ptrReturnFullpath)
+                'write power list lable line
+                SR.WriteLine("BRIRODOR-2400 Power List")
+                SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
+                             frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
+                'iterate through the power list, writing a line for each
+                Dim i As Integer
+                For i = 0 To lstPowerList.Items.Count - 1
+                    SR.WriteLine(lstPowerList.Items.Item(i))
+                Next
 
-        Using SR As New StreamWriter(ptrReturnFullpath)
-            'write power list lable line
-            SR.WriteLine("BRIRODOR-2400 Power List")
-            SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
-                         frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
-            'iterate through the power list, writing a line for each
-            Dim i As Integer
-            For i = 0 To lstPowerList.Items.Count - 1
-                SR.WriteLine(lstPowerList.Items.Item(i))
-            Next
-
-            SR.Close()
-        End Using
+                SR.Close()
+            End Using
+            lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
+                                           InStrRev(ptrReturnFullpath, "\") + 1, _
+                                           InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Catch ex As Exception
+            GalveviaMsgbox("The file could not be written:", MsgBoxStyle.OkOnly, "")
+        End Try
 
     End Sub
 
