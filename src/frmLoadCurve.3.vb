@@ -212,7 +212,7 @@ Partial Public Class frmLoadCurve
 
         Dim SelectedNum As Integer = lstLoadList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstLoadList.Items.Remove(lstLoadList.SelectedItem)
+        lstLoadList.Items.RemoveAt(SelectedNum)
 
         ' Nothing is left to select once the list is empty.
         If lstLoadList.Items.Count = 0 Then
