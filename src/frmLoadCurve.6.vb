@@ -272,9 +272,10 @@ reset_table:
                         If j < UBound(Pm0) Then
                             ' The wait pumps messages so that an Abort click is handled during the
                             ' settle delay. Masking with Integer.MaxValue keeps the tick values
-                            ' non-negative.
+                            ' non-negative, and the difference, masked the same way, carries across
+                            ' a wrap.
                             Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
-                            Do While (System.Environment.TickCount And Integer.MaxValue) - Now < ReadingDelay
+                            Do While (((System.Environment.TickCount And Integer.MaxValue) - Now) And Integer.MaxValue) < ReadingDelay
                                 System.Windows.Forms.Application.DoEvents()
                                 If AbortTest Then
                                     GoTo abort1
@@ -300,7 +301,7 @@ reset_table:
                 RowCount = RowCount + 1
                 If Load <= CurveEnd Then
                     Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
-                    Do While (System.Environment.TickCount And Integer.MaxValue) - Now < ReadingDelay
+                    Do While (((System.Environment.TickCount And Integer.MaxValue) - Now) And Integer.MaxValue) < ReadingDelay
                         System.Windows.Forms.Application.DoEvents()
                         If AbortTest Then
                             GoTo abort1
@@ -347,7 +348,7 @@ reset_table:
                         End If
                         If j <> UBound(Pm0) Then
                             Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
-                            Do While (System.Environment.TickCount And Integer.MaxValue) - Now < ReadingDelay
+                            Do While (((System.Environment.TickCount And Integer.MaxValue) - Now) And Integer.MaxValue) < ReadingDelay
                                 System.Windows.Forms.Application.DoEvents()
                                 If AbortTest Then
                                     GoTo abort1
@@ -366,7 +367,7 @@ reset_table:
                 End If
                 If i <> lstLoadList.Items.Count - 1 Then
                     Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
-                    Do While (System.Environment.TickCount And Integer.MaxValue) - Now < ReadingDelay
+                    Do While (((System.Environment.TickCount And Integer.MaxValue) - Now) And Integer.MaxValue) < ReadingDelay
                         System.Windows.Forms.Application.DoEvents()
                         If AbortTest Then
                             GoTo abort1
@@ -531,7 +532,7 @@ abort1:
     ''' <summary>Pumps messages for the given milliseconds, so that Abort is handled, or until the test is aborted.</summary>
     Private Sub WaitReading(ByVal Delay As Integer)
         Dim Now As Integer = System.Environment.TickCount And Integer.MaxValue
-        Do While (System.Environment.TickCount And Integer.MaxValue) - Now < Delay And Not AbortTest
+        Do While (((System.Environment.TickCount And Integer.MaxValue) - Now) And Integer.MaxValue) < Delay And Not AbortTest
             System.Windows.Forms.Application.DoEvents()
             System.Threading.Thread.Sleep(10)
         Loop
