@@ -20,7 +20,9 @@ Partial Public Class frmTools
 
         ' Percent of the copy done, as a Double that the assignment converts to the bar value. For
         ' example, 512 of 2048 bytes gives 25.
-        pgbUpdateStatus.Value = (TotalBytesTransferred / TotalFileSize) * 100
+        If TotalFileSize <> 0 Then
+            pgbUpdateStatus.Value = (TotalBytesTransferred / TotalFileSize) * 100
+        End If
 
     End Function
     Public Function myFtpCopyProgressRoutine(ByVal TotalFileSize As Long, ByVal TotalBytesTransferred As Long, _

@@ -320,7 +320,9 @@ Partial Public Class frmTools
 
     Private Sub ftp_BytesTransferred(ByVal sender As Object, ByVal e As EnterpriseDT.Net.Ftp.BytesTransferredEventArgs)
         lblBytesDownloaded.Text = CStr(e.ByteCount)
-        pgbDownloadStatus.Value = (CDbl(lblBytesDownloaded.Text) / FileSize) * 100
+        If FileSize <> 0 Then
+            pgbDownloadStatus.Value = (CDbl(lblBytesDownloaded.Text) / FileSize) * 100
+        End If
         System.Windows.Forms.Application.DoEvents()
     End Sub
     Private Sub imgCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgCancel.Click, imgFtpCancelUpdate.Click, imgCancelSoftware.Click
