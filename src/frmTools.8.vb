@@ -82,14 +82,18 @@ Partial Public Class frmTools
                     lblDownloadType.Text = "Bytes copied:"
                     Me.Refresh()
                     CP = New frmTools.CopyProgressRoutine(AddressOf myFtpCopyProgressRoutine)
-                    CopyFileEx("\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", strDestFile & ".exe", CP, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", strDestFile & ".exe", CP, 0, 0, 0)) Then
+                        Throw New IOException("The backup copy of the current software could not be made.")
+                    End If
 
                     pgbDownloadStatus.Value = 0
                     lblBytesDownloaded.Text = 0
                     lblFtpUpdateFile.Text = "Upgrading to new software version."
                     Me.Refresh()
 
-                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateSoftwareFile, "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CP, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateSoftwareFile, "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CP, 0, 0, 0)) Then
+                        Throw New IOException("The new software file could not be copied.")
+                    End If
                 End If
 
                 If chkOs.Checked = True Then
@@ -112,14 +116,18 @@ Partial Public Class frmTools
                     lblDownloadType.Text = "Bytes copied:"
                     Me.Refresh()
 
-                    CopyFileEx("\Hard Disk\nk.bin", strDestFile & ".bin", CP, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\nk.bin", strDestFile & ".bin", CP, 0, 0, 0)) Then
+                        Throw New IOException("The backup copy of the current OS could not be made.")
+                    End If
 
                     lblBytesDownloaded.Text = 0
                     pgbDownloadStatus.Value = 0
                     lblFtpUpdateFile.Text = "Upgrading to new OS verison."
                     Me.Refresh()
 
-                    CopyFileEx("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateOsFile, "\Hard Disk\nk.bin", CP, 0, 0, 0)
+                    If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\Updates\" & UpdateOsFile, "\Hard Disk\nk.bin", CP, 0, 0, 0)) Then
+                        Throw New IOException("The new OS file could not be copied.")
+                    End If
 
                 End If
                 If chkSoftware.Checked = True Or chkOs.Checked = True Then
@@ -220,15 +228,20 @@ Partial Public Class frmTools
             txtUpdateInfo.Text = "Making a backup of the existing software."
             Me.Refresh()
             CP = New frmTools.CopyProgressRoutine(AddressOf myCopyProgressRoutine)
-            CopyFileEx("\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", strDestFile & ".exe", CP, 0, 0, 0)
+            If Not CBool(CopyFileEx("\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", strDestFile & ".exe", CP, 0, 0, 0)) Then
+                Throw New IOException("The backup copy of the current software could not be made.")
+            End If
             pgbUpdateStatus.Value = 0
             txtUpdateInfo.Text = "When updating is complete, the system will need to reboot to load the new software."
             Me.Refresh()
-            CopyFileEx(filename, "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CP, 0, 0, 0)
+            If Not CBool(CopyFileEx(filename, "\Hard Disk\BRIRODOR-2400\BRIRODOR-2400.exe", CP, 0, 0, 0)) Then
+                Throw New IOException("The selected software file could not be copied.")
+            End If
             GalveviaMsgbox("The new Software will be loaded after cycling the power." & vbNewLine & vbNewLine & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "Software Update")
             pnlUpdateProgress.Visible = False
         Catch ex As Exception
-            GalveviaMsgbox("The file could not be read:", MsgBoxStyle.OkOnly, "")
+            pnlUpdateProgress.Visible = False
+            GalveviaMsgbox("The file could not be read:" & vbNewLine & ex.Message, MsgBoxStyle.OkOnly, "")
         End Try
     End Sub
     Private Function LookForFlashDrive() As Boolean
