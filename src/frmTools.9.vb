@@ -108,6 +108,7 @@ Partial Public Class frmTools
                 Dim regRegKey As RegistryKey
                 regRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Hampshire\CurrentVersion\Global", True)
                 regRegKey.DeleteValue("pointx0")
+                regRegKey.Close()
             End If
 
             GalveviaMessageBox.GalveviaMsgbox("The new OS will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "OS Update")
@@ -279,6 +280,7 @@ Partial Public Class frmTools
                 If Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Hampshire\CurrentVersion\Global", "pointx0", Nothing) IsNot Nothing Then
                     regRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Hampshire\CurrentVersion\Global", True)
                     regRegKey.DeleteValue("pointx0")
+                    regRegKey.Close()
                 End If
 
                 GalveviaMessageBox.GalveviaMsgbox("The new OS will be loaded after cycling the power." & vbCrLf & vbCrLf & "If you are installing updates for the Software and OS, update both before cycling power.", MsgBoxStyle.OkOnly, "OS Update")
