@@ -224,6 +224,7 @@ Partial Public Class frmTools
         Dim r As New Rectangle(2, 2, pnlTerminalSetup.Width - 5, pnlTerminalSetup.Height - 5)
         Dim myPen As Pen = New Pen(Drawing.Color.Black, 2)
         e.Graphics.DrawRectangle(myPen, r)
+        myPen.Dispose()
     End Sub
 
     ''' <summary>
