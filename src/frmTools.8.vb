@@ -359,7 +359,7 @@ Partial Public Class frmTools
                     RxData = RxData & System.Text.Encoding.ASCII.GetString(RxBytes, 0, RxBytesRead)
                 End If
 
-                If (System.Environment.TickCount And &H7FFFFFFF) - TicksLast > 5000 Then
+                If (((System.Environment.TickCount And &H7FFFFFFF) - TicksLast) And &H7FFFFFFF) > 5000 Then
                     GalveviaMsgbox("Error Updating Firmware:" & vbNewLine & vbNewLine & "Couldn't Enter Programming Mode", MsgBoxStyle.OkOnly, "")
                     pnlUpdateProgress.Visible = False
                     Exit Sub
@@ -381,7 +381,7 @@ Partial Public Class frmTools
                     RxData = RxData & System.Text.Encoding.ASCII.GetString(RxBytes, 0, RxBytesRead)
                 End If
 
-                If (System.Environment.TickCount And &H7FFFFFFF) - TicksLast > 10000 Then
+                If (((System.Environment.TickCount And &H7FFFFFFF) - TicksLast) And &H7FFFFFFF) > 10000 Then
                     GalveviaMsgbox("Error Updating Firmware:" & vbNewLine & vbNewLine & "Couldn't Erase Existing Firmware", MsgBoxStyle.OkOnly, "")
                     pnlUpdateProgress.Visible = False
                     Exit Sub
@@ -417,7 +417,7 @@ Partial Public Class frmTools
                                     ftStatus = D2XX_mod.FT_Read(frmMain.hHc12, RxBytes, ftdiQueueStatus, RxBytesRead)
                                     RxData = RxData & System.Text.Encoding.ASCII.GetString(RxBytes, 0, RxBytesRead)
                                 End If
-                                If (System.Environment.TickCount And &H7FFFFFFF) - TicksLast > 500 Then
+                                If (((System.Environment.TickCount And &H7FFFFFFF) - TicksLast) And &H7FFFFFFF) > 500 Then
                                     GalveviaMsgbox("Error Updating Firmware:" & vbNewLine & vbNewLine & "Couldn't Write New Firmware" & vbNewLine & "At Line " & nLinesWritten & ":" & vbNewLine & objLine, MsgBoxStyle.OkOnly, "")
                                     pnlUpdateProgress.Visible = False
                                     Exit Sub
