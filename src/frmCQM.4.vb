@@ -32,10 +32,6 @@ Partial Public Class frmCQM
 
 
 
-        ' This keeps the file name without folder or extension, e.g. "\Hard
-        ' Disk\BRIRODOR-2400\Configuration\List1.cqm" gives "List1".
-        lblCqmFilename.Text = Mid(strFilename, InStrRev(strFilename, "\") + 1, InStrRev(strFilename, ".") - (InStrRev(strFilename, "\") + 1))
-
 
         Try
             Using objReader As New System.IO.StreamReader(strFilename)
@@ -73,6 +69,10 @@ Partial Public Class frmCQM
                     If line Is Nothing Then Exit Do
                     line = objReader.ReadLine()
                 Loop
+
+                ' This keeps the file name without folder or extension, e.g. "\Hard
+                ' Disk\BRIRODOR-2400\Configuration\List1.cqm" gives "List1".
+                lblCqmFilename.Text = Mid(strFilename, InStrRev(strFilename, "\") + 1, InStrRev(strFilename, ".") - (InStrRev(strFilename, "\") + 1))
 
                 objReader.Close()
             End Using
