@@ -496,7 +496,7 @@ Partial Public Class frmMain
         Dim RxBytesRead, ftdiQueueStatus, ftdiTxQueue, ftdiEvent As Integer
         Dim RxData As New System.Text.StringBuilder
         Dim TicksLast As Integer = System.Environment.TickCount And &H7FFFFFFF
-        Do While RxData.Length <> length AndAlso (System.Environment.TickCount And &H7FFFFFFF) - TicksLast < 1000
+        Do While RxData.Length <> length AndAlso (((System.Environment.TickCount And &H7FFFFFFF) - TicksLast) And &H7FFFFFFF) < 1000
             D2XX_mod.FT_GetStatus(hHc12, ftdiQueueStatus, ftdiTxQueue, ftdiEvent)
             If ftdiQueueStatus > 0 Then
                 If length >= 0 Then ftdiQueueStatus = Math.Min(ftdiQueueStatus, length - RxData.Length)

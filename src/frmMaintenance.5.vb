@@ -386,10 +386,10 @@ CalError:
                 ' Time left during the on phase of cycle i counts this and all later on periods
                 ' plus the later off periods, minus elapsed seconds. With on 10, off 5, 3 cycles
                 ' and i = 1, that is 30 + 10 - elapsed.
-                sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1))) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
+                sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1))) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt(((iCurrentTicks - iStartTicks) And Int32.MaxValue) / 1000))
                 lblTime.Text = ConvertToHms(sTimeRemaining)
                 ' A reading is taken once a second.
-                If iCurrentTicks - iReadTicks >= 1000 Then 'one second passed
+                If ((iCurrentTicks - iReadTicks) And Int32.MaxValue) >= 1000 Then 'one second passed
                     iReadTicks = iCurrentTicks
                     lblMa.Text = frmMain.BrirodorWrite("read:ma?")
                     lblWatts.Text = frmMain.BrirodorWrite("read:wa?")
@@ -406,9 +406,9 @@ CalError:
                 If AbortBurnIn = True Then GoTo AbortBurnInHere
                 ' Time left during the off phase of cycle i counts only the later on periods. With
                 ' on 10, off 5, 3 cycles and i = 1, that is 20 + 10 - elapsed.
-                sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1) - 1)) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt((iCurrentTicks - iStartTicks) / 1000))
+                sTimeRemaining = (Me.imgBurnInOnTime.TextDefault * (Me.imgBurnInCycles.TextDefault - (i - 1) - 1)) + (Me.imgBurnInOffTime.TextDefault * (Me.imgBurnInCycles.TextDefault - 1 - (i - 1)) - CInt(((iCurrentTicks - iStartTicks) And Int32.MaxValue) / 1000))
                 lblTime.Text = ConvertToHms(sTimeRemaining)
-                If iCurrentTicks - iReadTicks >= 1000 Then 'one second passed
+                If ((iCurrentTicks - iReadTicks) And Int32.MaxValue) >= 1000 Then 'one second passed
                     iReadTicks = iCurrentTicks
                     lblMa.Text = frmMain.BrirodorWrite("read:ma?")
                     lblWatts.Text = frmMain.BrirodorWrite("read:wa?")

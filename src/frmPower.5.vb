@@ -240,7 +240,7 @@ Partial Public Class frmPower
 
                     UpdateGraph()
                     ' Milliseconds spent reading and plotting one frame.
-                    txtGraphTime.Text = (Environment.TickCount And Int32.MaxValue) - tick
+                    txtGraphTime.Text = ((Environment.TickCount And Int32.MaxValue) - tick) And Int32.MaxValue
                 End If
 
             End If

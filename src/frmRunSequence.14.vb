@@ -241,7 +241,7 @@ Partial Public Class frmRunSequence
     ''' <summary>Pumps messages for Delay ms, so that Abort is taken, or until the step is aborted.</summary>
     Private Sub WaitReading(ByVal Delay As Integer)
         Dim Start As Integer = System.Environment.TickCount And Integer.MaxValue
-        Do While (System.Environment.TickCount And Integer.MaxValue) - Start < Delay And Not AbortTest
+        Do While (((System.Environment.TickCount And Integer.MaxValue) - Start) And Integer.MaxValue) < Delay And Not AbortTest
             Application.DoEvents()
             System.Threading.Thread.Sleep(10)
         Loop
