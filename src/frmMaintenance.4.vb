@@ -178,6 +178,7 @@ Partial Public Class frmMaintenance
         drawPen = New System.Drawing.Pen(Color.Black, 1)
         e.Graphics.DrawRectangle(drawPen, rect)
         e.Graphics.DrawLine(drawPen, 0, 89, CType(sender, TabPage).Width - 1, 89)
+        drawPen.Dispose()
 
     End Sub
 
@@ -256,6 +257,7 @@ Partial Public Class frmMaintenance
         rect = New System.Drawing.Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
         drawPen = New System.Drawing.Pen(Color.Black, 1)
         e.Graphics.DrawRectangle(drawPen, rect)
+        drawPen.Dispose()
     End Sub
 
 

@@ -122,6 +122,7 @@ Partial Public Class frmPower
         Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
         MyData = New Pen(Color.Black, 1)
         e.Graphics.DrawRectangle(MyData, myline)
+        MyData.Dispose()
     End Sub
 
     'Load Configuration controls to adjust internal and external loads,
@@ -394,6 +395,7 @@ Partial Public Class frmPower
         Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
         MyData = New Pen(Color.Black, 2)
         e.Graphics.DrawRectangle(MyData, myline)
+        MyData.Dispose()
     End Sub
 
     '   Handle Lamp Test At This End. It seems the generator can not do it.

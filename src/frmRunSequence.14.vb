@@ -381,6 +381,7 @@ Partial Public Class frmRunSequence
         Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
         MyData = New Pen(Color.Black, 1)
         e.Graphics.DrawRectangle(MyData, myline)
+        MyData.Dispose()
     End Sub
 
     ''' <summary>
