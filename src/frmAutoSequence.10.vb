@@ -238,7 +238,7 @@ WriteFirstLine:     If line <> Nothing Then lstLoadList.Items.Add(line)
         ' afterwards.
         Dim nLoad As Integer = lstLoadList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstLoadList.Items.Remove(lstLoadList.SelectedItem)
+        lstLoadList.Items.RemoveAt(nLoad)
 
         ' Nothing is left to select once the list is empty.
         If lstLoadList.Items.Count = 0 Then Exit Sub
@@ -502,7 +502,7 @@ WriteFirstLine:     If line <> Nothing Then lstPowerList.Items.Add(line)
         Dim i As Integer
         Dim szLoad As String = ""
         Dim nInsert As Integer
-        frmMain.fNumPad.SettingLimit = 6400
+        frmMain.fNumPad.SettingLimit = 500
         Me.Focus()
         If frmMain.fNumPad.ShowDialog() = DialogResult.OK Then szLoad = frmMain.fNumPad.txtNumPad.Text
         frmMain.fNumPad.Hide()
@@ -538,7 +538,7 @@ WriteFirstLine:     If line <> Nothing Then lstPowerList.Items.Add(line)
 
         Dim nLoad As Integer = lstPowerList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstPowerList.Items.Remove(lstPowerList.SelectedItem)
+        lstPowerList.Items.RemoveAt(nLoad)
 
         If lstPowerList.Items.Count = 0 Then Exit Sub
 

@@ -98,7 +98,7 @@ Partial Public Class frmCQM
         ' DefaultRow copies the string data of the last row added.
         DefaultRow = New Resco.Controls.AdvancedList.Row(0, 1, AdvancedList1.DataRows(AdvancedList1.DataRows.Count - 1).StringData)
 
-        DefaultSequence(0) = AutoSequence(0)
+        DefaultSequence(0) = Split(AutoSequence(0), Chr(1))(1)
 
         AdvancedList1.SetScrollPos(0, 0, 0)
     End Sub
@@ -388,7 +388,7 @@ Partial Public Class frmCQM
         End If
         Dim SelectedIndex As Integer = lstCQMList.SelectedIndex
         frmMain.sndKeyClick.Play()
-        lstCQMList.Items.Remove(lstCQMList.SelectedItem)
+        lstCQMList.Items.RemoveAt(SelectedIndex)
         ' Keeps the selection at the same position, or on the last item when the last one was
         ' removed.
         If lstCQMList.Items.Count <> 0 Then

@@ -37,12 +37,6 @@ Partial Public Class frmLoadCurve
         If ptrReturnFullpath = "" Then Exit Sub
 
 
-        ' Takes the text between the last "\" and the last "."; for example, "\Hard
-        ' Disk\BRIRODOR-2400\Configuration\sweep.lst" gives "sweep".
-        lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
-                                      InStrRev(ptrReturnFullpath, "\") + 1, _
-                                      InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
-
         'Read the file in & populate the step load list
         Try
             Using SR As New StreamReader(ptrReturnFullpath)
@@ -81,6 +75,12 @@ Partial Public Class frmLoadCurve
 
                 ' Selects the first entry so the list has a current item after loading.
                 If lstLoadList.Items.Count > 0 Then lstLoadList.SelectedIndex = 0
+
+                ' Takes the text between the last "\" and the last "."; for example, "\Hard
+                ' Disk\BRIRODOR-2400\Configuration\sweep.lst" gives "sweep".
+                lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
+                                              InStrRev(ptrReturnFullpath, "\") + 1, _
+                                              InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
 
             End Using
         Catch ex As Exception
@@ -127,26 +127,29 @@ Partial Public Class frmLoadCurve
 
         ' The name label is updated only after the overwrite is confirmed, so cancelling keeps the
         ' old name.
-        lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
-                                       InStrRev(ptrReturnFullpath, "\") + 1, _
-                                       InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Try
+            Using SR As New StreamWriter(ptrReturnFullpath)
+                'write load list lable line
+                SR.WriteLine("BRIRODOR-2400 Load List")
+                ' Writes "Versions: ," followed by five comma-separated fields. The loader only looks
+                ' for the "Versions: " prefix, without regard to case, and skips the line, so these
+                ' fields are never read back into the list.
+                SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
+                             frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
+                'iterate through the load list, writing a line for each
+                Dim i As Integer
+                For i = 0 To lstLoadList.Items.Count - 1
+                    SR.WriteLine(lstLoadList.Items.Item(i))
+                Next
 
-        Using SR As New StreamWriter(ptrReturnFullpath)
-            'write load list lable line
-            SR.WriteLine("BRIRODOR-2400 Load List")
-            ' Writes "Versions: ," followed by five comma-separated fields. The loader only looks
-            ' for the "Versions: " prefix, without regard to case, and skips the line, so these
-            ' fields are never read back into the list.
-            SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
-                         frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
-            'iterate through the load list, writing a line for each
-            Dim i As Integer
-            For i = 0 To lstLoadList.Items.Count - 1
-                SR.WriteLine(lstLoadList.Items.Item(i))
-            Next
-
-            SR.Close()
-        End Using
+                SR.Close()
+            End Using
+            lblStepLoadFilename.Text = Mid(ptrReturnFullpath, _
+                                           InStrRev(ptrReturnFullpath, "\") + 1, _
+                                           InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Catch ex As Exception
+            GalveviaMsgbox("The file could not be written:", MsgBoxStyle.OkOnly, "")
+        End Try
 
     End Sub
 
@@ -318,10 +321,6 @@ Partial Public Class frmLoadCurve
         If ptrReturnFullpath = "" Then Exit Sub
 
 
-        lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
-                                      InStrRev(ptrReturnFullpath, "\") + 1, _
-                                      InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
-
         'Read the file in & populate the power list
         Try
             Using SR As New StreamReader(ptrReturnFullpath)
@@ -352,6 +351,10 @@ Partial Public Class frmLoadCurve
                 SR.Close()
 
                 If lstPowerList.Items.Count > 0 Then lstPowerList.SelectedIndex = 0
+
+                lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
+                                              InStrRev(ptrReturnFullpath, "\") + 1, _
+                                              InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
 
             End Using
         Catch ex As Exception
@@ -392,23 +395,26 @@ Partial Public Class frmLoadCurve
             End If
         End If
 
-        lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
-                                       InStrRev(ptrReturnFullpath, "\") + 1, _
-                                       InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Try
+            Using SR As New StreamWriter(ptrReturnFullpath)
+                'write power list lable line
+                SR.WriteLine("BRIRODOR-2400 Power List")
+                SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
+                             frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
+                'iterate through the power list, writing a line for each
+                Dim i As Integer
+                For i = 0 To lstPowerList.Items.Count - 1
+                    SR.WriteLine(lstPowerList.Items.Item(i))
+                Next
 
-        Using SR As New StreamWriter(ptrReturnFullpath)
-            'write power list lable line
-            SR.WriteLine("BRIRODOR-2400 Power List")
-            SR.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & _
-                         frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)
-            'iterate through the power list, writing a line for each
-            Dim i As Integer
-            For i = 0 To lstPowerList.Items.Count - 1
-                SR.WriteLine(lstPowerList.Items.Item(i))
-            Next
-
-            SR.Close()
-        End Using
+                SR.Close()
+            End Using
+            lblStepPowerFilename.Text = Mid(ptrReturnFullpath, _
+                                           InStrRev(ptrReturnFullpath, "\") + 1, _
+                                           InStrRev(ptrReturnFullpath, ".") - (InStrRev(ptrReturnFullpath, "\") + 1))
+        Catch ex As Exception
+            GalveviaMsgbox("The file could not be written:", MsgBoxStyle.OkOnly, "")
+        End Try
 
     End Sub
 
@@ -442,6 +448,7 @@ Partial Public Class frmLoadCurve
         End If
 
         frmMain.fNumPad.Hide()
+        frmMain.fNumPad.imgNumPadDp.Visible = False
         ' A cancelled numpad leaves the string empty and adds nothing.
         If strPowerSetting <> "" Then
             'determine where the power setting goes in the list
@@ -483,7 +490,7 @@ Partial Public Class frmLoadCurve
 
         frmMain.sndKeyClick.Play()
         'remove it...
-        lstPowerList.Items.Remove(lstPowerList.SelectedItem)
+        lstPowerList.Items.RemoveAt(selIndex)
 
         'set the selected index so you can keep removing
         If lstPowerList.Items.Count = 0 Then Exit Sub
@@ -503,6 +510,7 @@ Partial Public Class frmLoadCurve
         Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)
         MyData = New Pen(Color.Black, 1)
         e.Graphics.DrawRectangle(MyData, myline)
+        MyData.Dispose()
     End Sub
 
     ''' <summary>

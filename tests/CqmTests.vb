@@ -309,6 +309,12 @@ Public Class CqmTests
             Tap(cqm.imgRunOpenCqm)
             Assert.Equal("Open", cqm.imgRunCqm.TextDefault)
         Next
+        ' A new ohms step leaves Open as it is, and Up then steps from the number before Open.
+        Pad("5") : Tap(cqm.imgRunOhmsChange)
+        Assert.Equal("Open", cqm.imgRunCqm.TextDefault)
+        Assert.True(cqm.imgRunOpenCqm.Checked)
+        Tap(cqm.imgRunOhmsUp)
+        Assert.Equal(5, Load())
         Box(Function(b) b.imgYes)
         Tap(cqm.imgAbortSequence)
         Leave(cqm)
@@ -332,6 +338,12 @@ Public Class CqmTests
     <Fact>
     Public Sub EveryPanelReturnsToTheMenu()
         Dim cqm As frmCQM = OpenScreen()
+        Tap(cqm.imgRunDefaultCurve)
+        Assert.Equal("120", cqm.lstAutoCQM.Items(0))
+        Assert.Equal(120, Load())
+        Tap(cqm.cmdMain)
+        Assert.True(cqm.pnlCQMMenu.Visible)
+        Assert.False(cqm.pnlAutoCqm.Visible)
         Tap(cqm.imgManualCQM)
         Tap(cqm.cmdMain)
         Assert.True(cqm.pnlCQMMenu.Visible)
@@ -342,6 +354,20 @@ Public Class CqmTests
         Assert.True(cqm.pnlCQMMenu.Visible)
         Assert.False(cqm.pnlCqmAutoSequence.Visible)
         Assert.False(cqm.pnlInsertStep.Visible)
+        Leave(cqm)
+    End Sub
+
+    <Fact>
+    Public Sub AResistanceListOfAnotherKindIsNotRun()
+        Dim cqm As frmCQM = OpenScreen()
+        File.WriteAllLines(CqmFile, New String() {"BRIRODOR-2400 Load List", "50"})
+        Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, "cqmtests.cqm"))
+        Dim said As Func(Of String) = Box(Function(b) b.imgOKonly)
+        Tap(cqm.imgOpenCurveProfile)
+        Assert.Equal("Error Reading Load List", said())
+        Assert.False(cqm.pnlAutoCqm.Visible)
+        Assert.True(cqm.pnlCQMMenu.Visible)
+        File.Delete(CqmFile)
         Leave(cqm)
     End Sub
 

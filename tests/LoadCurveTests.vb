@@ -379,6 +379,28 @@ Public Class LoadCurveTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurationFileWithoutItsHeaderIsRefusedAndRunsNothing()
+        Dim screen As frmLoadCurve = Open()
+        ConfigureFootSwitchCurve(screen, "100", "300", "100", "50")
+        screen.cmdMain.PerformClick()
+        File.WriteAllLines(Ldc, {"BRIRODOR-2400 Load List", "100"})
+        Dim prompts As New Collections.Generic.List(Of String)
+        Dim messages As String = ""
+        Pick(Sub() messages = During(Sub() screen.imgOpenCurveProfile.PerformClick(),
+                                     Sub()
+                                         If screen.pnlSetBRIRODOR.Visible Then
+                                             prompts.Add(screen.lblSetPower.Text)
+                                             screen.imgAbort.PerformClick()
+                                         End If
+                                     End Sub), Ldc)
+        Assert.Equal("Error Reading Load List" & vbLf, messages)
+        Assert.Empty(prompts)
+        Assert.True(screen.pnlCurveMenu.Visible)
+        File.Delete(Ldc)
+        BackToMain(screen)
+    End Sub
+
+    <Fact>
     Public Sub CommandLinesTypedAsMonosTextBoxJoinsThemAreSavedAndRunFromTheConfiguration()
         Dim screen As frmLoadCurve = Open()
         ConfigureFootSwitchCurve(screen, "100", "101", "100", "35")
@@ -417,6 +439,15 @@ Public Class LoadCurveTests
         Pick(Sub() screen.imgLoadList.PerformClick(), Lst)
         Assert.Equal({"25", "120", "500"}, Items(screen.lstLoadList))
         Assert.Equal("LoadCurveTests", screen.lblStepLoadFilename.Text)
+        ' A file that is not a load list is refused, and the list and its name stay.
+        Dim notAList As String = Folder & "Configuration\NotALoadList.lst"
+        File.WriteAllLines(notAList, {"BRIRODOR-2400 Power List", "10"})
+        Dim messages As String = ""
+        Pick(Sub() messages = During(Sub() screen.imgLoadList.PerformClick(), Sub() Return), notAList)
+        Assert.Equal("Error Reading Load List" & vbLf, messages)
+        Assert.Equal({"25", "120", "500"}, Items(screen.lstLoadList))
+        Assert.Equal("LoadCurveTests", screen.lblStepLoadFilename.Text)
+        File.Delete(notAList)
 
         screen.optListPower.Checked = True
         During(Sub() screen.imgMultiPowerClear.PerformClick(), Sub() Return)
@@ -428,6 +459,12 @@ Public Class LoadCurveTests
         Pick(Sub() screen.imgMultiPowerOpen.PerformClick(), Pwr)
         Assert.Equal({"15", "80"}, Items(screen.lstPowerList))
         Assert.Equal("LoadCurveTests", screen.lblStepPowerFilename.Text)
+        ' Delete removes the selected entry, not the first one equal to it.
+        File.WriteAllLines(Pwr, {"BRIRODOR-2400 Power List", "10", "20", "10"})
+        Pick(Sub() screen.imgMultiPowerOpen.PerformClick(), Pwr)
+        screen.lstPowerList.SelectedIndex = 2
+        screen.imgMultiPowerDelete.PerformClick()
+        Assert.Equal({"10", "20"}, Items(screen.lstPowerList))
         File.Delete(Lst)
         File.Delete(Pwr)
         BackToMain(screen)

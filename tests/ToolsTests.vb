@@ -411,6 +411,28 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub FtpUpdateOffersFirmwareWithMoreDigitsInAPart()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        ' The running version's last part (30) becomes one with more digits (100): later by value, though earlier as text.
+        Dim parts() As String = Split(t.lblFirmware.Text, ".")
+        parts(UBound(parts)) = "1" & New String("0"c, Len(parts(UBound(parts))))
+        Dim version As String = Join(parts, ".")
+        Using server As New LocalFtpServer()
+            Dim folder As String = Path.Combine(server.Folder, "Flash_Programming/Flash_Programs/Customer_Folder/BRIRODOR-2400")
+            Directory.CreateDirectory(folder)
+            WriteFirmware(Path.Combine(folder, version & ".s19"), version)
+            t.imgFirmwareUpdate.PerformClick()
+            Tap(t.imgUpdate)
+            Assert.True(t.pnlFtpUpdate.Visible)
+            Assert.True(t.chkFirmware.Checked)
+            Assert.Equal("Update Firmware to " & version, t.chkFirmware.Text)
+            t.imgFtpCancelUpdate.PerformClick()
+        End Using
+        BackToMain()
+    End Sub
+
+    <Fact>
     Public Sub FtpUpdateFindsNothingNewerThanTheRunningVersions()
         Dim t As frmTools = OpenTools()
         t.imgSystemFirmware.PerformClick()
@@ -597,6 +619,26 @@ Public Class ToolsTests
             FlashBack(original)
             IO.File.Delete("\Hard Disk\BRIRODOR-2400\Updates\" & name & ".s19")
             IO.File.Delete(backup)
+        End Try
+        BackToMain()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateSystemFromAnOsFileThatCannotBeCopiedTellsWhy()
+        Dim t As frmTools = OpenTools()
+        t.imgSystemFirmware.PerformClick()
+        Dim name As String = "NK_tools12_" & Guid.NewGuid().ToString("N") & ".bin"
+        IO.File.WriteAllText("\Hard Disk\BRIRODOR-2400\Updates\" & name, "image")
+        t.imgFirmwareUpdate.PerformClick()
+        Try
+            ' This host cannot copy the image (README): the box gives the reason and the progress panel goes.
+            Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, name))
+            Dim boxes As List(Of String) = Answer("imgOKonly")
+            t.imgBrowseOs.PerformClick()
+            Assert.StartsWith("The file could not be read:" & vbCrLf, boxes(0))
+            Assert.False(t.pnlUpdateProgress.Visible)
+        Finally
+            IO.File.Delete("\Hard Disk\BRIRODOR-2400\Updates\" & name)
         End Try
         BackToMain()
     End Sub
