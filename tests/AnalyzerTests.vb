@@ -38,7 +38,7 @@ Public Class AnalyzerTests
                 Assert.True(Double.TryParse(field, Globalization.NumberStyles.Float, Invariant, Nothing), field)
             Next
         Next
-        ' Unkeyed, the readings say "no power applied" (frmPower.7.vb's guard).
+        ' Unkeyed, the readings say "no power applied" (frmPower.LeakageAndLoadConfig.vb's guard).
         Assert.True(Val(idle(0)) <= 2.5 AndAlso Val(idle(1)) <= 25)
         Assert.True(Val(at200(2)) > 0)
         Assert.True(Val(at50(1)) > Val(at200(1)), "a smaller load draws more current")
@@ -58,7 +58,7 @@ Public Class AnalyzerTests
         Assert.Equal(512, Len(data))
         Dim negative As Integer = 0
         For i As Integer = 0 To 255
-            ' Decoded as frmPower.6.vb does: a negative sample's high byte is 0xE0 or more.
+            ' Decoded as frmPower.MeasurementAndGraph.vb does: a negative sample's high byte is 0xE0 or more.
             Dim sample As Integer = Asc(Mid(data, i * 2 + 1, 1)) * 256 + Asc(Mid(data, i * 2 + 2, 1))
             If sample > 8191 Then sample = -(65536 - sample) : negative += 1
             Assert.InRange(sample, -8191, 8191)
