@@ -1,6 +1,7 @@
 ''' <summary>
 ''' A warning popup: lblWarning over an OK button that closes it. While it is up, frmRunSequence
-''' holds back its own "Unrecognized Response" box (frmRunSequence.11.vb reads Visible).
+''' holds back its own "Unrecognized Response" box (frmRunSequence.PagingAndCqmAuto.vb reads
+''' Visible).
 ''' </summary>
 Public Class frmWarning
 

@@ -112,8 +112,8 @@ Public Class DialogTests
     End Sub
 
     ''' <summary>
-    ''' The results save (frmRunSequence.9.vb): FilterType 3 shows its own combo, whose choice
-    ''' gives the extension; after closing, the dialog is back in open mode with no filter.
+    ''' The results save (frmRunSequence.SaveResults.vb): FilterType 3 shows its own combo, whose
+    ''' choice gives the extension; after closing, the dialog is back in open mode with no filter.
     ''' </summary>
     <Fact>
     Public Sub FilterComboGivesTheExtensionAndResetsOnClose()
