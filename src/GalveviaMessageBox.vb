@@ -7,7 +7,7 @@ Public Class GalveviaMessageBox
                                                 MsgBoxResult.No, MsgBoxResult.Ok, MsgBoxResult.Retry, _
                                                 MsgBoxResult.Yes}
 
-    Private Sub frmGalveviaMessageBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub GalveviaMessageBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The designer places Yes and No higher up, so they are moved onto the OK row.
         imgYes.Top = imgOK.Top
         imgNo.Top = imgOK.Top

@@ -422,7 +422,7 @@ Partial Public Class frmAutoSequence
     ''' Reloads the mode list for the selected output from the model's comma-separated table. An
     ''' unmatched manufacturer or model falls back to two "0" entries.
     ''' </summary>
-    Private Sub cboDutOutput_SelectedIndexChanged1(ByVal sender As Object, ByVal e As EventArgs) Handles cboDutOutput.SelectedIndexChanged
+    Private Sub cboDutOutput_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboDutOutput.SelectedIndexChanged
         frmMain.sndOptSelect.Play()
         Me.imgStepDutBack.Focus()
         ' load the available modes
@@ -459,7 +459,7 @@ Partial Public Class frmAutoSequence
     ''' each output. For example, Sys5000 lap mode 2 gives 2 + 17 = 19. Manufacturer 0 is mapped in
     ''' UpdateDUToutputDisplay instead.
     ''' </summary>
-    Private Sub cboDutOutput_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDutBaudRate.SelectedIndexChanged, cboDutMode.SelectedIndexChanged, cboDutFootSwitch.SelectedIndexChanged, cboCqmBaudRate.SelectedIndexChanged, cboInputMode.SelectedIndexChanged, cboInputFilter.SelectedIndexChanged, cboInputRange.SelectedIndexChanged
+    Private Sub cboDutMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDutBaudRate.SelectedIndexChanged, cboDutMode.SelectedIndexChanged, cboDutFootSwitch.SelectedIndexChanged, cboCqmBaudRate.SelectedIndexChanged, cboInputMode.SelectedIndexChanged, cboInputFilter.SelectedIndexChanged, cboInputRange.SelectedIndexChanged
         frmMain.sndOptSelect.Play()
         UpdateDUToutputDisplay()
         Select Case cboBRIRODORMan.SelectedIndex

@@ -448,7 +448,7 @@ Partial Public Class frmAutoSequence
         frmMain.fNumPad.Hide()
     End Sub
 
-    Private Sub cboBRIRODORMan_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.GotFocus, ComboBox2.GotFocus, ComboBox5.GotFocus, ComboBox6.GotFocus, ComboBox7.GotFocus, ComboBox8.GotFocus, cboToleranceType.GotFocus
+    Private Sub cboToleranceType_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.GotFocus, ComboBox2.GotFocus, ComboBox5.GotFocus, ComboBox6.GotFocus, ComboBox7.GotFocus, ComboBox8.GotFocus, cboToleranceType.GotFocus
         frmMain.sndOptSelect.Play()
     End Sub
 

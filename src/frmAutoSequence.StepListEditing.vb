@@ -26,7 +26,7 @@ Partial Public Class frmAutoSequence
         End If
     End Sub
 
-    Private Sub imgNewSquence_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgNewSequence.Click
+    Private Sub imgNewSequence_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgNewSequence.Click
         Call frmMain.sndQuestion.Play()                             'Play the question sound
 
         If GalveviaMsgbox("The current sequence will be erased!" & vbNewLine & vbNewLine & _

@@ -240,7 +240,7 @@ Partial Public Class frmCQM
 
     End Sub
 
-    Private Sub AdvancedList1_ActiveRowChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdvancedList1.Click
+    Private Sub AdvancedList1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdvancedList1.Click
         frmMain.sndOptSelect.Play()
     End Sub
 
@@ -507,7 +507,7 @@ Partial Public Class frmCQM
 
     End Sub
 
-    Private Sub imgNewSquence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles imgNewSequence.Click
+    Private Sub imgNewSequence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles imgNewSequence.Click
 
         frmMain.sndQuestion.Play()
 

@@ -142,7 +142,7 @@ Partial Public Class frmCQM
         If CDec(imgCqm.TextDefault) > 500 Then imgCqm.TextDefault = 500
         UpdateCQM(imgCqm.TextDefault)
     End Sub
-    Public Sub imgPercentDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgPercentDn.Click
+    Public Sub imgPercentDn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgPercentDn.Click
         frmMain.sndKeyClick.Play()
         If imgOpenCqm.Checked Then imgCqm.TextDefault = LastCQM
 

@@ -510,7 +510,7 @@ Partial Public Class frmLoadCurve
     ''' <summary>
     ''' One handler serves several combo boxes. It only plays the sound and moves focus.
     ''' </summary>
-    Private Sub cboDutOutput_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDutBaudRate.SelectedIndexChanged, cboDutMode.SelectedIndexChanged, cboInputRange.SelectedIndexChanged, cboInputMode.SelectedIndexChanged, cboInputFilter.SelectedIndexChanged, cboDutFootSwitch.SelectedIndexChanged
+    Private Sub cboDutMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDutBaudRate.SelectedIndexChanged, cboDutMode.SelectedIndexChanged, cboInputRange.SelectedIndexChanged, cboInputMode.SelectedIndexChanged, cboInputFilter.SelectedIndexChanged, cboDutFootSwitch.SelectedIndexChanged
         frmMain.sndOptSelect.Play()
         cmdMain.Focus()
     End Sub 'general event for various combo boxes
@@ -534,7 +534,7 @@ Partial Public Class frmLoadCurve
         GalveviaMessageBox.GalveviaMsgbox("The 2400 knows how to control some BRIRODOR generators." & vbCrLf & "Other generators can be triggered by the 2400 but must be configured manually.", MsgBoxStyle.OkOnly, "DUT Setup")
     End Sub
 
-    Private Sub imgInputAuto_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgInputAuto.Click, imgInput100.Click, imgInput1000.Click
+    Private Sub imgInputAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgInputAuto.Click, imgInput100.Click, imgInput1000.Click
         frmMain.sndKeyClick.Play()
         ' These three buttons act as one group: all are cleared and only the clicked one is
         ' checked.

@@ -90,7 +90,7 @@ Partial Public Class frmLoadCurve
         End Try
     End Sub
 
-    Private Sub imgSaveList_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgSaveList.MouseUp
+    Private Sub imgSaveList_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgSaveList.MouseUp
         frmMain.sndKeyClick.Play()
 
         Dim ptrReturnFullpath As String = ""
@@ -297,7 +297,7 @@ Partial Public Class frmLoadCurve
         pnlDutControl.Visible = optTriggerMILATRO.Checked
     End Sub
 
-    Private Sub imgMultiPowerOpen_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMultiPowerOpen.MouseUp
+    Private Sub imgMultiPowerOpen_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMultiPowerOpen.MouseUp
         frmMain.sndKeyClick.Play()
 
         Dim ptrReturnFullpath As String = ""
@@ -362,7 +362,7 @@ Partial Public Class frmLoadCurve
         End Try
     End Sub
 
-    Private Sub imgMultiPowerSave_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMultiPowerSave.MouseUp
+    Private Sub imgMultiPowerSave_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgMultiPowerSave.MouseUp
         frmMain.sndKeyClick.Play()
 
         Dim ptrReturnFullpath As String = ""
@@ -504,7 +504,7 @@ Partial Public Class frmLoadCurve
 
     End Sub
 
-    Private Sub pnlLoadCurve_draw(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlActivate.Paint, _
+    Private Sub pnlActivate_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlActivate.Paint, _
         pnlDeactivate.Paint, pnlDutUpdate.Paint, pnlLoadCurveTriggerDelay.Paint
         ' The prompts of the run get the black border, inset 2 pixels, of the other screens' panels.
         Dim MyData As Pen, myline As New Rectangle(2, 2, CType(sender, Panel).Width - 4, CType(sender, Panel).Height - 4)

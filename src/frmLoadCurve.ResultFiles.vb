@@ -301,12 +301,12 @@ Partial Public Class frmLoadCurve
         Next
 
         ' Because the lists were just cleared, setting index 0 fires
-        ' cboDutOutput_SelectedIndexChanged1, which rebuilds the mode list for that output.
+        ' cboDutOutput_SelectedIndexChanged, which rebuilds the mode list for that output.
         cboDutOutput.SelectedIndex = 0
         cboDutMode.SelectedIndex = 0
     End Sub
 
-    Private Sub cboDutOutput_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDutOutput.SelectedIndexChanged
+    Private Sub cboDutOutput_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDutOutput.SelectedIndexChanged
         frmMain.sndOptSelect.Play()
         cmdMain.Focus()
         cboDutMode.Items.Clear()

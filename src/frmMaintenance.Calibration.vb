@@ -81,7 +81,7 @@ Partial Public Class frmMaintenance
         If Visible Then frmMaintenance_Activated(sender, e) Else frmMaintenance_Deactivate(sender, e)
     End Sub
 
-    Private Sub frmTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMaintenance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
 

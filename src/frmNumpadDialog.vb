@@ -7,7 +7,7 @@ Public Class frmNumpadDialog
     Public IpEntryMode As Boolean = False
     Public PasswordMode As Boolean = False
 
-    Private Sub frmNumpadDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub frmNumpadDialog_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ' Every showing starts clean; on hiding, the entry stays for the caller to read.
         If Not Visible Then Exit Sub
         txtNumPad.Text = ""

@@ -79,7 +79,7 @@ Partial Public Class frmPower
         imgS5Z5.TextDefault = ReadingArray(ScreenSetting(4, 4))
     End Sub
 
-    Private Sub cmdHold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgHold.Click, imgGraphHold.Click
+    Private Sub imgHold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgHold.Click, imgGraphHold.Click
         ' During the key delay the click is ignored. Both hold buttons are set back to HoldMode
         ' because clicking already toggled their check state.
         If tmrKeyDelay.Enabled Then

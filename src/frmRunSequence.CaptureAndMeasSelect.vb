@@ -8,7 +8,7 @@ Partial Public Class frmRunSequence
     ''' <summary>
     ''' Live reading stops whenever the form loses focus or is deactivated.
     ''' </summary>
-    Private Sub frmPower_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus, Me.Deactivate
+    Private Sub frmRunSequence_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus, Me.Deactivate
         tmrRead.Enabled = False
     End Sub
 

@@ -5,11 +5,11 @@ Partial Public Class frmRunSequence
     ''' Polling restarts whenever the form is shown or regains focus, so readings resume after
     ''' another window closes over it.
     ''' </summary>
-    Private Sub frmPower_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus, Me.Activated
+    Private Sub frmRunSequence_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus, Me.Activated
         tmrRead.Enabled = True
     End Sub
 
-    Private Sub frmPower_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRunSequence_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Sounds stay muted for the whole layout pass and are unmuted at the end of this handler.
         frmMain.MuteSounds = True
         ScreenIndex = 1

@@ -359,7 +359,7 @@ Partial Public Class frmRunSequence
         UpdateCQM(imgCqm.TextDefault)
     End Sub
 
-    Private Sub imgPercentDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRunPercentDown.Click
+    Private Sub imgRunPercentDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRunPercentDown.Click
         frmMain.sndKeyClick.Play()
         If imgCqm.TextDefault = "Open" Then
             imgOpenCqm.Checked = False

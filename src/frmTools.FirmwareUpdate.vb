@@ -182,7 +182,7 @@ Partial Public Class frmTools
         frmMain.sndTabSelect.Play()
 
     End Sub
-    Private Sub imgBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBrowseSoftware.Click
+    Private Sub imgBrowseSoftware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgBrowseSoftware.Click
         frmMain.sndKeyClick.Play()
         Dim filename As String
         imgBrowseSoftware.Checked = False

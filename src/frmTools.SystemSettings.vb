@@ -12,7 +12,7 @@ Partial Public Class frmTools
         frmMain.fDateTime.GetDateTimeInfo()
     End Sub
 
-    Private Sub imgNetwork_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgNetInfo.Click
+    Private Sub imgNetInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgNetInfo.Click
         frmMain.sndKeyClick.Play()
         frmMain.fNetInfo.Show()
         frmMain.fNetInfo.RefreshAdapterInfo()
@@ -120,7 +120,7 @@ Partial Public Class frmTools
         End Try
     End Sub
 
-    Private Sub nudVolume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudVolume.ValueChanged
+    Private Sub nudVolume_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudVolume.ValueChanged
         Dim sysVolume As Long
         ' While MuteSounds is set, a value change is not applied to the system volume and does not
         ' mark the setup as unsaved.
