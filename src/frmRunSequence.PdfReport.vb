@@ -52,7 +52,7 @@ Partial Public Class frmRunSequence
             Dim s As String
             Dim align As PDFTextAlign
             Dim rcSource As Rectangle
-            Dim strepbp() As String
+            Dim ResultsArray() As String
             Dim pdfimg1 As Graphics.Shapes.PDFImage
             Dim I As Integer
             Dim strFunctions() As String
@@ -329,7 +329,7 @@ Partial Public Class frmRunSequence
                 ' Result fields are split on Chr(1) like the step entries. Index 0 is the pass
                 ' flag, 1 is notes, and 2 onward are readings. The loop bound comes from
                 ' AutoSequence, so AutoSequenceResults must have an entry at every step index.
-                strepbp = Split(AutoSequenceResults(I), Chr(1))
+                ResultsArray = Split(AutoSequenceResults(I), Chr(1))
 
                 ' Two-digit step number, so step 1 prints "01". Steps past 99 print three digits.
                 Page.Canvas.DrawText(Format(I + 1, "00"), f, Nothing, brush, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
@@ -338,7 +338,7 @@ Partial Public Class frmRunSequence
                 Page.Canvas.DrawText(strChart(1), f, Nothing, brush, cxOff + (2.06 * cxyInch), yOffset, 0, PDFTextAlign.TopLeft)
 
                 'check the two step types that need resistance readings 
-                If (CDbl(strChart(0)) = 1) And (UBound(strepbp) > 1) Then
+                If (CDbl(strChart(0)) = 1) And (UBound(ResultsArray) > 1) Then
                     ' Field 16 of a type 1 step is a comma list. Index 0 is the DUT output mode, 2
                     ' the setting, 3 the expected value, and 4 the unit index. Indexes 5 and 6 are
                     ' the high and low tolerances, and 7 is the limit form.
@@ -352,23 +352,23 @@ Partial Public Class frmRunSequence
 
                     ' Result fields 0 and 1 hold status and notes, so readings start at index 2.
                     ' The unit index picks both the result column and its unit text. Example: unit
-                    ' index 1 reads strepbp(3).
-                    s = strepbp(2 + strFunctions(4)) + " " + frmMain.fAutoSeqScreen.ToleranceArray(strFunctions(4))
+                    ' index 1 reads ResultsArray(3).
+                    s = ResultsArray(2 + strFunctions(4)) + " " + frmMain.fAutoSeqScreen.ToleranceArray(strFunctions(4))
 
                     Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (7.2 * cxyInch), yOffset, 0, PDFTextAlign.TopRight)
 
                 ElseIf CDbl(strChart(0)) = 3 Then
 
                     ' A type 3 step with no reading field leaves the measurement cell blank.
-                    If UBound(strepbp) < 2 Then
-                    ElseIf strepbp(2) <> "" Then
-                        s = strepbp(2) + " Ohms"
+                    If UBound(ResultsArray) < 2 Then
+                    ElseIf ResultsArray(2) <> "" Then
+                        s = ResultsArray(2) + " Ohms"
                         Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (7.2 * cxyInch), yOffset, 0, PDFTextAlign.TopRight)
                     End If
                 End If
 
                 ' Any value other than exactly "True", including an empty field, prints Failed.
-                If strepbp(0) = "True" Then
+                If ResultsArray(0) = "True" Then
                     s = "Passed"
                 Else
                     s = "Failed"
@@ -409,7 +409,7 @@ Partial Public Class frmRunSequence
 
                 'Seperate the autosequence entries into a string array
                 strChart = Split(frmMain.fAutoSeqScreen.AutoSequence(T), Chr(1))
-                strepbp = Split(AutoSequenceResults(T), Chr(1))
+                ResultsArray = Split(AutoSequenceResults(T), Chr(1))
 
                 'Print the step number and type
                 TriggerConfig = Split(strChart(20), ",")
@@ -426,7 +426,7 @@ Partial Public Class frmRunSequence
 
                 'Add the step status
                 f.Bold = False
-                If strepbp(0) = "True" Then
+                If ResultsArray(0) = "True" Then
                     s = "Step Passed"
                 Else
                     s = "Step Failed"
@@ -707,14 +707,14 @@ Partial Public Class frmRunSequence
 
                         'Add Measurments
                         'Only add the measurement if it is present
-                        If UBound(strepbp) <> 1 Then
+                        If UBound(ResultsArray) <> 1 Then
                             f.Bold = True
                             s = "Measurement:"
                             Page.Canvas.DrawText(s, f, Nothing, brush, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
 
                             ' Same reading and unit lookup as the summary table, so both sections
                             ' show the same value.
-                            s = strepbp(2 + strFunctions(4)) + " " + frmMain.fAutoSeqScreen.ToleranceArray(strFunctions(4))
+                            s = ResultsArray(2 + strFunctions(4)) + " " + frmMain.fAutoSeqScreen.ToleranceArray(strFunctions(4))
                             Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (1.5 * cxyInch), yOffset, 0, PDFTextAlign.TopLeft)
 
                             yOffset = yOffset + (FontSize * 1.25)
@@ -989,10 +989,10 @@ Partial Public Class frmRunSequence
                         f.Bold = False
 
                         'Print each measurement line
-                        For p = 2 To UBound(strepbp)
+                        For p = 2 To UBound(ResultsArray)
                             ' Each reading field is a comma list, and each value gets its own
                             ' 1-inch column. Value r is placed at cxOff + r * 72.
-                            strReps = Split(strepbp(p), ",")
+                            strReps = Split(ResultsArray(p), ",")
 
                             For r = 0 To UBound(strReps)
                                 s = strReps(r)
@@ -1114,12 +1114,12 @@ Partial Public Class frmRunSequence
                                 yOffset = yOffset + (FontSize * 1.25)
                                 yOffset = yOffset + (FontSize * 1.25)
                                 'Add details
-                                If UBound(strepbp) < 2 Then Exit Select
-                                If strepbp(2) <> "" Then
+                                If UBound(ResultsArray) < 2 Then Exit Select
+                                If ResultsArray(2) <> "" Then
                                     f.Bold = True
                                     s = "CQM Trip Resistance:"
                                     Page.Canvas.DrawText(s, f, Nothing, brush, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
-                                    s = strepbp(2) + " Ohms"
+                                    s = ResultsArray(2) + " Ohms"
                                     Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (2 * cxyInch), yOffset, 0, PDFTextAlign.TopLeft)
                                     f.Bold = False
                                     yOffset = yOffset + (FontSize * 1.25)
@@ -1165,12 +1165,12 @@ Partial Public Class frmRunSequence
                                 yOffset = yOffset + (FontSize * 1.25)
                                 yOffset = yOffset + (FontSize * 1.25)
                                 'Add details
-                                If UBound(strepbp) < 2 Then Exit Select
-                                If strepbp(2) <> "" Then
+                                If UBound(ResultsArray) < 2 Then Exit Select
+                                If ResultsArray(2) <> "" Then
                                     f.Bold = True
                                     s = "CQM Trip Resistance:"
                                     Page.Canvas.DrawText(s, f, Nothing, brush, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
-                                    s = strepbp(2) + " Ohms"
+                                    s = ResultsArray(2) + " Ohms"
                                     Page.Canvas.DrawText(s, f, Nothing, brush, cxOff + (2 * cxyInch), yOffset, 0, PDFTextAlign.TopLeft)
                                     f.Bold = False
                                     yOffset = yOffset + (FontSize * 1.25)
@@ -1188,7 +1188,7 @@ Partial Public Class frmRunSequence
 
                 ' Notes print for every step type, after its configuration. This needs result
                 ' field 1 to exist.
-                If strepbp(1) <> "" Then
+                If ResultsArray(1) <> "" Then
                     CheckPdfPageBreak(Document, Page, T, 0.5)
                     f.Bold = False
                     s = "Notes:"
@@ -1196,7 +1196,7 @@ Partial Public Class frmRunSequence
                     yOffset = yOffset + (FontSize * 1.25)
 
                     f.Bold = False
-                    s = ResizePdfString(Document, Page, strepbp(1), cxPhysPage - (2 * cxOff), fntFont, cxOff, T)
+                    s = ResizePdfString(Document, Page, ResultsArray(1), cxPhysPage - (2 * cxOff), fntFont, cxOff, T)
                     Page.Canvas.DrawTextBox(s, f, Nothing, brush, cxOff, yOffset, Page.Width - cxOff, Page.Height - yOffset, FormatOptions)
                     SizeMeasure = ptr.MeasureString(s, fntFont)
                     yOffset = yOffset + SizeMeasure.Height
