@@ -286,25 +286,25 @@ Partial Public Class frmAutoSequence
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 4.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
                         yOffset = yOffset + dy * 1.25
 
-                        Dim fbout() As String ' new feedback mode
+                        Dim DutArray() As String ' new feedback mode
 
-                        fbout = Split(strTemp(16), ",")
+                        DutArray = Split(strTemp(16), ",")
                         ' modification made to handle old report format
-                        If UBound(fbout) = 6 Then   ' old format
-                            ReDim Preserve fbout(7)
-                            fbout(7) = 0            ' Add "fixed output" for old sequences
+                        If UBound(DutArray) = 6 Then   ' old format
+                            ReDim Preserve DutArray(7)
+                            DutArray(7) = 0            ' Add "fixed output" for old sequences
                         End If
 
                         s = "DUT Output:"
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
-                        ' fbout(0) is a string used as an index into cboBrirodorMode's items; a value
+                        ' DutArray(0) is a string used as an index into cboBrirodorMode's items; a value
                         ' outside the list throws and ends the report.
-                        s = cboBrirodorMode.Items(fbout(0))
+                        s = cboBrirodorMode.Items(DutArray(0))
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 1.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
 
                         s = "DUT Setting:"
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 3.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
-                        s = fbout(2)
+                        s = DutArray(2)
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 4.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
 
                         yOffset = yOffset + dy * 1.25
@@ -313,28 +313,28 @@ Partial Public Class frmAutoSequence
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
                         ' Field 4 indexes ToleranceArray, and that text follows the expected value
                         ' here and in every limit line.
-                        s = fbout(3) & " " & ToleranceArray(fbout(4))
+                        s = DutArray(3) & " " & ToleranceArray(DutArray(4))
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 1.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
                         s = "Limits:"
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 3.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
 
-                        If fbout(7) = 0 Then
+                        If DutArray(7) = 0 Then
                             ' Percentage limits: field 6 is the lower percent and field 5 the
                             ' upper, e.g. expected 100, field 6 = 10, field 5 = 5 gives "90 -
                             ' 105". Fields 5 and 6 are swapped in position compared with the label
                             ' order.
-                            s = CStr((1 - (fbout(6) / 100)) * fbout(3)) & " - " & CStr((1 + (fbout(5) / 100)) * fbout(3)) & " " & ToleranceArray(fbout(4))
-                        ElseIf fbout(7) = 1 Then
-                            s = "Less than " & fbout(3) & " " & ToleranceArray(fbout(4))
-                        ElseIf fbout(7) = 2 Then
-                            s = "More than " & fbout(3) & " " & ToleranceArray(fbout(4))
+                            s = CStr((1 - (DutArray(6) / 100)) * DutArray(3)) & " - " & CStr((1 + (DutArray(5) / 100)) * DutArray(3)) & " " & ToleranceArray(DutArray(4))
+                        ElseIf DutArray(7) = 1 Then
+                            s = "Less than " & DutArray(3) & " " & ToleranceArray(DutArray(4))
+                        ElseIf DutArray(7) = 2 Then
+                            s = "More than " & DutArray(3) & " " & ToleranceArray(DutArray(4))
                         Else
                             ' Absolute limits: the lower bound subtracts field 6 and the upper
                             ' adds field 5, e.g. expected 100, field 6 = 10, field 5 = 5 gives "90
                             ' - 105". CDec is needed on the sum because "+" on two strings would
                             ' join them ("5" + "100" = "5100"), while "-" already converts to
                             ' numbers.
-                            s = CStr(fbout(3) - fbout(6)) & " - " & CStr(CDec(fbout(5)) + CDec(fbout(3))) & " " & ToleranceArray(fbout(4))
+                            s = CStr(DutArray(3) - DutArray(6)) & " - " & CStr(CDec(DutArray(5)) + CDec(DutArray(3))) & " " & ToleranceArray(DutArray(4))
                         End If
 
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 4.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
@@ -499,16 +499,16 @@ Partial Public Class frmAutoSequence
                             yOffset = yOffset + dy * 1.25
 
                         End If
-                        Dim fbout() As String
+                        Dim StepMeasure() As String
 
                         ' Field 24 of a load curve holds the meter's range, mode and filter; the
                         ' curve reads forward power, so a missing reading item is Watts RMS.
-                        fbout = Split(strTemp(24), ",")
-                        If UBound(fbout) < 3 Then ReDim Preserve fbout(3) : fbout(3) = 2
+                        StepMeasure = Split(strTemp(24), ",")
+                        If UBound(StepMeasure) < 3 Then ReDim Preserve StepMeasure(3) : StepMeasure(3) = 2
                         s = "Output: "
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff, yOffset, 0, PDFTextAlign.TopLeft)
-                        ' fbout(3) indexes ReadingArray.
-                        s = ReadingArray(fbout(3))
+                        ' StepMeasure(3) indexes ReadingArray.
+                        s = ReadingArray(StepMeasure(3))
                         p.Canvas.DrawText(s, font, Nothing, br, cxOff + 1.5 * cxyInch, yOffset, 0, PDFTextAlign.TopLeft)
 
                         ' Three line heights (30 points) separate the output line from the power
