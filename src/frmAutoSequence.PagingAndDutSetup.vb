@@ -427,7 +427,7 @@ Partial Public Class frmAutoSequence
         Me.imgStepDutBack.Focus()
         ' load the available modes
         Me.cboDutMode.Items.Clear()
-        Dim DutTextOutputValues() As String = New String() {CStr(0), CStr(0)}
+        Dim DutTextOutputValues() As String = New String() {"0", "0"}
         Select Case Me.cboBRIRODORMan.SelectedIndex
             Case 0
                 Select Case Me.cboBRIRODORModel.SelectedIndex
@@ -527,7 +527,7 @@ Partial Public Class frmAutoSequence
     Private Sub UpdateDUToutputDisplay()
         If cboBRIRODORMan.SelectedIndex = 0 Then
             Dim DutBrirodorValue() As String
-            DutBrirodorValue = New String() {CStr(0), CStr(0)}
+            DutBrirodorValue = New String() {"0", "0"}
 
             If cboBRIRODORModel.SelectedIndex = 0 Then ' force
                 DutBrirodorValue = Split(ForceFxSettings(cboDutOutput.SelectedIndex, cboDutMode.SelectedIndex), ",")

@@ -275,7 +275,7 @@ Partial Public Class frmAutoSequence
         Dim tmp As String = SequenceStep(0)
 
         Select Case tmp
-            Case CStr(0)
+            Case "0"
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 5
                 ' Text longer than 45 characters is cut to 41 plus " ...", which is 45 characters
@@ -286,7 +286,7 @@ Partial Public Class frmAutoSequence
                     TmpStepArray(2) = SequenceStep(2)
                 End If
 
-            Case CStr(1)
+            Case "1"
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 1
                 TmpStepArray(2) = SequenceStep(4) + " Ohms"
@@ -301,7 +301,7 @@ Partial Public Class frmAutoSequence
                     TmpStepArray(4) = "Auto Range"
                 End If
 
-            Case CStr(2)
+            Case "2"
 
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 3
@@ -324,7 +324,7 @@ Partial Public Class frmAutoSequence
                     TmpStepArray(3) = "Load List"
                 End If
 
-            Case CStr(3)
+            Case "3"
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 3
                 TmpStepArray(2) = SequenceStep(3)

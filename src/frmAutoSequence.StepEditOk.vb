@@ -63,11 +63,11 @@ Partial Public Class frmAutoSequence
         Dim InputArray() As String
         Dim j, k As Integer
 
-        CaptureArray(0) = CStr(0)
-        CaptureArray(1) = CStr(0)
+        CaptureArray(0) = "0"
+        CaptureArray(1) = "0"
 
-        If chkAutoAdvance.Checked = True Then CaptureArray(0) = CStr(1)
-        If chkAutoCapture.Checked = True Then CaptureArray(1) = CStr(1)
+        If chkAutoAdvance.Checked = True Then CaptureArray(0) = "1"
+        If chkAutoCapture.Checked = True Then CaptureArray(1) = "1"
 
         ' Stored as "advance,capture" flags, e.g. "1,0" for auto advance without auto capture.
         SequenceStep(25) = Join(CaptureArray, ",")
@@ -76,7 +76,7 @@ Partial Public Class frmAutoSequence
         ' setp type.  Each AdvancedList display setting refers to Templates created for this list.
         ' Setup the controls to reflect the current step parameters.  
         Select Case SequenceStep(0)
-            Case CStr(0)
+            Case "0"
                 ' Step type is a Chart Banner step.
                 ' If text is longer than 45 characters, shorten it to 45 and add "..."
                 If Len(SequenceStep(2)) > 45 Then
@@ -90,18 +90,18 @@ Partial Public Class frmAutoSequence
                 ' type: 5 for banner, 1 for RF, 3 for load curve and CQM.
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 5
-            Case CStr(1)
+            Case "1"
                 ' Type is an RF Measurement step.
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 1
                 SequenceStep(4) = imgIntLoad.TextDefault
                 SequenceStep(5) = imgExtLoad.TextDefault
                 If optInternal.Checked = True Then
-                    SequenceStep(6) = CStr(0)
+                    SequenceStep(6) = "0"
                 ElseIf optExternal.Checked = True Then
-                    SequenceStep(6) = CStr(1)
+                    SequenceStep(6) = "1"
                 Else
-                    SequenceStep(6) = CStr(2)
+                    SequenceStep(6) = "2"
                 End If
                 ' Descriptor fields 3 and 4 show the pulse mode and measurement range.
                 NewDescriptor(2) = lblCombinedLoad.Text & " Ohms"
@@ -164,9 +164,9 @@ Partial Public Class frmAutoSequence
                 If optTriggerManual.Checked = True Then
                     ' The trigger config always has five fields: trigger type, manufacturer,
                     ' model, output and mode. Manual and IR triggers leave the last four at 0.
-                    TriggerConfig = New String() {CStr(0), CStr(0), CStr(0), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"0", "0", "0", "0", "0"}
                 ElseIf cboDutSetup.SelectedIndex = 0 Then
-                    TriggerConfig = New String() {CStr(1), CStr(0), CStr(0), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"1", "0", "0", "0", "0"}
                     SequenceStep(21) = CStr(cboDutFootSwitch.SelectedIndex)
                     If chkDutEnableRs232.Checked = True Then
                         SequenceStep(22) = CStr(cboDutBaudRate.Text)
@@ -174,16 +174,16 @@ Partial Public Class frmAutoSequence
                         ' step is joined and saved.
                         DutCommand = New String() {Replace(Replace(Replace(txtDutCommand.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                     Else
-                        SequenceStep(22) = CStr(0)
+                        SequenceStep(22) = "0"
                         SequenceStep(23) = ""
                     End If
                 Else
-                    TriggerConfig = New String() {CStr(2), CStr(cboBRIRODORMan.SelectedIndex), CStr(cboBRIRODORModel.SelectedIndex), _
+                    TriggerConfig = New String() {"2", CStr(cboBRIRODORMan.SelectedIndex), CStr(cboBRIRODORModel.SelectedIndex), _
                             CStr(cboDutOutput.SelectedIndex), CStr(cboDutMode.SelectedIndex)}
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 0 Then
                         ' DUT connected to Triad generator.
                         SequenceStep(21) = CStr(cboDutOutput.SelectedIndex)
-                        SequenceStep(22) = CStr(9600)
+                        SequenceStep(22) = "9600"
                         ' The mode table holds three modes per output, so the index is output * 3
                         ' + mode. For example, output 1 and mode 2 read entry 5. The string fields
                         ' are converted to numbers implicitly here.
@@ -195,8 +195,8 @@ Partial Public Class frmAutoSequence
                     End If
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
                         ' DUT is a CU-Sim, LithoVue unit, or Photek PC unit connected to Triad generator.
-                        SequenceStep(21) = CStr(0)
-                        SequenceStep(22) = CStr(115200)
+                        SequenceStep(21) = "0"
+                        SequenceStep(22) = "115200"
                         ' Outputs 0 to 3 use the standard command set. Higher outputs use the
                         ' debug command set, which has its own exit sequence.
                         If TriggerConfig(3) < 4 Then
@@ -245,14 +245,14 @@ Partial Public Class frmAutoSequence
                     If TriggerConfig(1) = 1 Then
                         ' CONMED generator in use.
                         SequenceStep(21) = CStr(cboDutOutput.SelectedIndex)
-                        SequenceStep(22) = CStr(19200)
+                        SequenceStep(22) = "19200"
                         ' Both electrode modes call the same builder. Any other model index leaves
                         ' the CONMED command unbuilt.
                         Select Case TriggerConfig(2)
-                            Case CStr(0)
+                            Case "0"
                                 ' Single electorde mode.
                                 BuildCONMEDCommand()
-                            Case CStr(1)
+                            Case "1"
                                 ' Dual electrode mode.
                                 BuildCONMEDCommand()
                         End Select
@@ -267,20 +267,20 @@ Partial Public Class frmAutoSequence
                 SequenceStep(23) = Join(DutCommand, Chr(3))
 
                 ' Grab the load list and input configuration/modify screen flags.
-                LoadArray = New String() {CStr(0), CStr(0)}
+                LoadArray = New String() {"0", "0"}
                 ' LoadArray is reused here for two flags: "modify loads,operator pass/fail".
-                If chkAllowLoadModify.Checked = True Then LoadArray(0) = CStr(1)
-                If chkAllowOperatorPassFail.Checked = True Then LoadArray(1) = CStr(1)
+                If chkAllowLoadModify.Checked = True Then LoadArray(0) = "1"
+                If chkAllowOperatorPassFail.Checked = True Then LoadArray(1) = "1"
                 SequenceStep(24) = Join(LoadArray, ",")
 
-            Case CStr(2)
+            Case "2"
                 ' Type is a Load Curve step.
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 3
                 If optStepLoads.Checked Then
                     ' Load Range is selected (vs. List).
                     ' Update the load settings.
-                    SequenceStep(3) = CStr(0)
+                    SequenceStep(3) = "0"
                     NewDescriptor(2) = imgFirstLoad.TextDefault & "-" & imgLastLoad.TextDefault & " Ohms"
                     If optStepByOhms.Checked Then
                         NewDescriptor(3) = imgStepOhms.TextDefault & " Ohm Steps"
@@ -288,7 +288,7 @@ Partial Public Class frmAutoSequence
                         NewDescriptor(3) = imgStepNum.TextDefault & " Steps Total"
                     End If
                 Else
-                    SequenceStep(3) = CStr(1)
+                    SequenceStep(3) = "1"
                     ' Shows the span of the load list as its first and last entries.
                     NewDescriptor(2) = lstLoadList.Items(0) & "-" & lstLoadList.Items(lstLoadList.Items.Count - 1) & " Ohms"
                     NewDescriptor(3) = "Load List"
@@ -298,9 +298,9 @@ Partial Public Class frmAutoSequence
                 SequenceStep(4) = imgFirstLoad.TextDefault
                 SequenceStep(5) = imgLastLoad.TextDefault
                 If optStepByOhms.Checked Then
-                    SequenceStep(6) = CStr(0)
+                    SequenceStep(6) = "0"
                 Else
-                    SequenceStep(6) = CStr(1)
+                    SequenceStep(6) = "1"
                 End If
                 SequenceStep(7) = imgStepOhms.TextDefault
                 SequenceStep(8) = imgStepNum.TextDefault
@@ -315,11 +315,11 @@ Partial Public Class frmAutoSequence
                 ' Power mode is 0 for constant (tab 0), 1 for stepped and 2 for list.
                 If TabControl3.SelectedIndex = 0 Then
                     ' Changing to CONSTANT power mode.
-                    SequenceStep(10) = CStr(0)
+                    SequenceStep(10) = "0"
                 ElseIf optStepPower.Checked = True Then
-                    SequenceStep(10) = CStr(1)
+                    SequenceStep(10) = "1"
                 Else
-                    SequenceStep(10) = CStr(2)
+                    SequenceStep(10) = "2"
                 End If
 
                 ' Update the power settings.
@@ -327,9 +327,9 @@ Partial Public Class frmAutoSequence
                 SequenceStep(12) = imgMultiPowerStart.TextDefault
                 SequenceStep(13) = imgMultiPowerEnd.TextDefault
                 If optPowerByWatts.Checked Then
-                    SequenceStep(14) = CStr(0)
+                    SequenceStep(14) = "0"
                 Else
-                    SequenceStep(14) = CStr(1)
+                    SequenceStep(14) = "1"
                 End If
                 SequenceStep(15) = imgMultiPowerStepWatts.TextDefault
                 SequenceStep(16) = imgMultiPowerStepNum.TextDefault
@@ -351,24 +351,24 @@ Partial Public Class frmAutoSequence
                 ' AutoSeq DUT irtx trigger = 1.
                 ' CONMED trigger = 2.
                 If optTriggerManual.Checked = True Then
-                    TriggerConfig = New String() {CStr(0), CStr(0), CStr(0), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"0", "0", "0", "0", "0"}
                 ElseIf cboDutSetup.SelectedIndex = 0 Then
-                    TriggerConfig = New String() {CStr(1), CStr(0), CStr(0), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"1", "0", "0", "0", "0"}
                     SequenceStep(21) = CStr(cboDutFootSwitch.SelectedIndex)
                     If chkDutEnableRs232.Checked = True Then
                         SequenceStep(22) = CStr(cboDutBaudRate.Text)
                         DutCommand = New String() {Replace(Replace(Replace(txtDutCommand.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                     Else
-                        SequenceStep(22) = CStr(0)
+                        SequenceStep(22) = "0"
                         SequenceStep(23) = ""
                     End If
                 Else
-                    TriggerConfig = New String() {CStr(2), CStr(cboBRIRODORMan.SelectedIndex), CStr(cboBRIRODORModel.SelectedIndex), _
+                    TriggerConfig = New String() {"2", CStr(cboBRIRODORMan.SelectedIndex), CStr(cboBRIRODORModel.SelectedIndex), _
                             CStr(cboDutOutput.SelectedIndex), CStr(cboDutMode.SelectedIndex)}
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 0 Then
                         ' DUT connected to Triad generator.
                         SequenceStep(21) = CStr(cboDutOutput.SelectedIndex)
-                        SequenceStep(22) = CStr(9600)
+                        SequenceStep(22) = "9600"
                         ' Same indexing as the RF step: output * 3 + mode, so output 1 and mode 2
                         ' read entry 5.
                         DutCommand(0) = DutForceFxModeString((TriggerConfig(3) * 3) + TriggerConfig(4))
@@ -379,8 +379,8 @@ Partial Public Class frmAutoSequence
                     End If
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
                         ' DUT is a CU-Sim, LithoVue unit, or Photek PC unit connected to Triad generator.
-                        SequenceStep(21) = CStr(0)
-                        SequenceStep(22) = CStr(115200)
+                        SequenceStep(21) = "0"
+                        SequenceStep(22) = "115200"
                         If TriggerConfig(3) < 4 Then
                             DutCommand(0) = DutTriadPortConfig(CInt(TriggerConfig(3)))
                             PowerArray = Split(DutTriadPowerConfig(CInt(TriggerConfig(3))), ",")
@@ -401,12 +401,12 @@ Partial Public Class frmAutoSequence
                     If TriggerConfig(1) = 1 Then
                         ' CONMED generator in use.
                         SequenceStep(21) = CStr(cboDutOutput.SelectedIndex)
-                        SequenceStep(22) = CStr(19200)
+                        SequenceStep(22) = "19200"
                         Select Case TriggerConfig(2)
-                            Case CStr(0)
+                            Case "0"
                                 ' Single electorde mode.
                                 BuildCONMEDCommand()
-                            Case CStr(1)
+                            Case "1"
                                 ' Dual electrode mode.
                                 BuildCONMEDCommand()
                         End Select
@@ -417,29 +417,29 @@ Partial Public Class frmAutoSequence
                 SequenceStep(20) = Join(TriggerConfig, ",")
                 SequenceStep(23) = Join(DutCommand, Chr(3))
 
-                InputArray = New String() {CStr(2), CStr(0), CStr(2)}
+                InputArray = New String() {"2", "0", "2"}
                 InputArray(0) = CStr(cboInputRange.SelectedIndex)
                 InputArray(1) = CStr(cboInputMode.SelectedIndex)
                 InputArray(2) = CStr(cboInputFilter.SelectedIndex)
                 ' Input settings are stored as "range,mode,filter" combo indexes.
                 SequenceStep(24) = Join(InputArray, ",")
 
-            Case CStr(3)
+            Case "3"
                 ' Type is a CQM step.
                 ' Grab the CQM, BRIRODOR, and auto advance/capture settings and place in the SequenceStep array.
                 SequenceStep(3) = imgCqm.TextDefault
                 NewDescriptor(2) = imgCqm.TextDefault
                 If chkAllowEdit.Checked Then
-                    SequenceStep(4) = CStr(1)
+                    SequenceStep(4) = "1"
                 Else
-                    SequenceStep(4) = CStr(0)
+                    SequenceStep(4) = "0"
                 End If
 
                 ' Grab the settings for single shot, continuous, or list trigger modes.
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 3
                 If optCqmManual.Checked Then
-                    SequenceStep(5) = CStr(0)
+                    SequenceStep(5) = "0"
                 Else
                     ' AutoCqmMode is 1 for single shot, 2 for step and 3 for list. It replaces the
                     ' manual value 0.
@@ -462,25 +462,25 @@ Partial Public Class frmAutoSequence
 
                 ' Grab the settings for advance only, Adv and capture, or prompt modes.
                 If optCqmAutoSingleNormal.Checked Then
-                    SequenceStep(6) = CStr(0)
+                    SequenceStep(6) = "0"
                 Else
-                    SequenceStep(6) = CStr(1)
+                    SequenceStep(6) = "1"
                 End If
 
                 ' Grab the settings for step mode.
                 SequenceStep(7) = imgCqmAutoStepStart.TextDefault
                 SequenceStep(8) = imgCqmAutoStepStop.TextDefault
                 If optCqmAutoStepOhms.Checked Then
-                    SequenceStep(9) = CStr(0)
+                    SequenceStep(9) = "0"
                 Else
-                    SequenceStep(9) = CStr(1)
+                    SequenceStep(9) = "1"
                 End If
                 SequenceStep(10) = imgCqmAutoStepOhms.TextDefault
                 SequenceStep(11) = imgCqmAutoStepNum.TextDefault
                 If optCqmAutoStepNormal.Checked Then
-                    SequenceStep(12) = CStr(0)
+                    SequenceStep(12) = "0"
                 Else
-                    SequenceStep(12) = CStr(1)
+                    SequenceStep(12) = "1"
                 End If
 
                 ' Grab the settings for list mode.
@@ -490,9 +490,9 @@ Partial Public Class frmAutoSequence
                 Next j
                 SequenceStep(13) = Join(LoadArray, ",")
                 If optCqmAutoListNormal.Checked Then
-                    SequenceStep(14) = CStr(0)
+                    SequenceStep(14) = "0"
                 Else
-                    SequenceStep(14) = CStr(1)
+                    SequenceStep(14) = "1"
                 End If
 
                 ' Grab the auto trip value and high/low limits.
@@ -504,22 +504,22 @@ Partial Public Class frmAutoSequence
                 If optCqmDetectOperator.Checked = True Then
                     ' CQM trigger config has only three fields: detect type, manufacturer and
                     ' model.
-                    TriggerConfig = New String() {CStr(0), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"0", "0", "0"}
                 ElseIf cboCqmDutSetup.SelectedIndex = 0 Then
-                    TriggerConfig = New String() {CStr(1), CStr(0), CStr(0)}
+                    TriggerConfig = New String() {"1", "0", "0"}
                     SequenceStep(22) = CStr(cboCqmBaudRate.Text)
                     DutCommand = New String() {Replace(Replace(Replace(txtCqmDutCommands.Text, vbCrLf, Chr(2)), vbLf, Chr(2)), vbCr, Chr(2)), "", "", "", ""}
                 Else
-                    TriggerConfig = New String() {CStr(2), CStr(cboCqmBrirodorMan.SelectedIndex), CStr(cboCqmBrirodorModel.SelectedIndex)}
+                    TriggerConfig = New String() {"2", CStr(cboCqmBrirodorMan.SelectedIndex), CStr(cboCqmBrirodorModel.SelectedIndex)}
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 0 Then
                         ' DUT connected to Triad generator.
-                        SequenceStep(22) = CStr(9600)
+                        SequenceStep(22) = "9600"
                         DutCommand(0) = ""
                         DutCommand(1) = ""
                     End If
                     If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
                         ' DUT is a CU-Sim, LithoVue unit, or Photek PC unit connected to Triad generator.
-                        SequenceStep(22) = CStr(115200)
+                        SequenceStep(22) = "115200"
                         DutCommand(0) = "configure.rem.enable"
                         DutCommand(1) = "read.remstatus"
                         DutCommand(2) = "1"
@@ -538,14 +538,14 @@ Partial Public Class frmAutoSequence
 
                 ' The CQM checkboxes can only turn flags on. A flag already set by the general
                 ' checkboxes stays set.
-                If chkCqmAutoAdvance.Checked = True Then CaptureArray(0) = CStr(1)
-                If chkCqmAutoCapture.Checked = True Then CaptureArray(1) = CStr(1)
+                If chkCqmAutoAdvance.Checked = True Then CaptureArray(0) = "1"
+                If chkCqmAutoCapture.Checked = True Then CaptureArray(1) = "1"
 
                 ' The capture flags are joined again so the CQM-specific flags replace the value
                 ' stored above.
                 SequenceStep(25) = Join(CaptureArray, ",")
 
-            Case CStr(4)
+            Case "4"
                 ' Type is not yet defined.
 
         End Select

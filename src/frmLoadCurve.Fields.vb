@@ -93,10 +93,10 @@ Partial Public Class frmLoadCurve
     ''' Index order is fixed and must match LoadCurveConfig. Entry 9 lists 36 load points, from 10
     ''' up to 4000.
     ''' </summary>
-    Dim DefaultLoadCurve() As String = {CStr(2), "", "", CStr(0), CStr(50), CStr(6400), CStr(0), CStr(50), CStr(10), _
+    Dim DefaultLoadCurve() As String = {"2", "", "", "0", "50", "6400", "0", "50", "10", _
         "10,20,30,40,50,60,70,80,90,100,110,120,130,140,150,200,250,300,350,400,450,500,600,700,800,900,1000,1200,1400,1600,1800,2000,2500,3000,3500,4000", _
-        CStr(0), CStr(100), CStr(50), CStr(300), CStr(1), CStr(50), CStr(5), "50,100,150,250,300", CStr(0), CStr(0), _
-        "0,0,0,0,0", CStr(0), CStr(0), "", "2,0,1", CStr(0), CStr(0), CStr(0), CStr(0), CStr(0)}
+        "0", "100", "50", "300", "1", "50", "5", "50,100,150,250,300", "0", "0", _
+        "0,0,0,0,0", "0", "0", "", "2,0,1", "0", "0", "0", "0", "0"}
     ''' <summary>
     ''' Index order is a selection code shared with the settings; reordering changes which command
     ''' is sent.

@@ -192,10 +192,10 @@ Partial Public Class frmTools
 
         ' Each Tag holds a prompt, a command prefix ending in a space so a value can be appended,
         ' and two further values for the click handler.
-        imgAvgFast.Tag = New String() {"Enter New Fast Averaging Setting", "syst:aver:fast ", "200", CStr(3)}
-        imgAvgMedium.Tag = New String() {"Enter New Medium Averaging Setting", "syst:aver:medium ", "200", CStr(2)}
-        imgAvgSlow.Tag = New String() {"Enter New Slow Averaging Setting", "syst:aver:slow ", "200", CStr(1)}
-        imgAvgWindow.Tag = New String() {"Enter New Averaging Window Limit", "syst:aver:window ", "100", CStr(4)}
+        imgAvgFast.Tag = New String() {"Enter New Fast Averaging Setting", "syst:aver:fast ", "200", "3"}
+        imgAvgMedium.Tag = New String() {"Enter New Medium Averaging Setting", "syst:aver:medium ", "200", "2"}
+        imgAvgSlow.Tag = New String() {"Enter New Slow Averaging Setting", "syst:aver:slow ", "200", "1"}
+        imgAvgWindow.Tag = New String() {"Enter New Averaging Window Limit", "syst:aver:window ", "100", "4"}
         ' Leading spaces roughly centre each line of the two-line caption on the button.
         imgCalTouch.TextDefault = "    Calibrate" & vbNewLine & "Touchscreen"
         imgSetTime.TextDefault = "Set Time" & vbNewLine & "  & Date"
