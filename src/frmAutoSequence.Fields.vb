@@ -54,7 +54,7 @@ Partial Public Class frmAutoSequence
     'Print variables
     Dim cxPhysPage As Integer = 0, cyPhysPage As Integer = 0, cxOff As Integer = 0, cyOff As Integer = 0, yOffset As Integer = cyOff, cxyInch As Integer = 0
     Dim PageNumber As Integer = 0
-    Dim hdcPrinter As IntPtr = (System.IntPtr.Zero)
+    Dim hdcPrinter As IntPtr = System.IntPtr.Zero
     Public DutModelDisplay() As String = {"Force Fx", "ForceTriad"}
     ''' <summary>
     ''' Entry n is DutForceFxModeString(n) followed by DutForceFxPowerString(n \ 3). For example,

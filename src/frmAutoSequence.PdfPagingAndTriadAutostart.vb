@@ -371,8 +371,8 @@ IncorrectBrirodor:
 
         For Each b As Byte In bytes
             For a = 0 To 7
-                Dim bit As Boolean = CBool(((b >> (7 - a)) And 1) = 1)
-                Dim c15 As Boolean = CBool(((crc >> 15) And 1) = 1)
+                Dim bit As Boolean = ((b >> (7 - a)) And 1) = 1
+                Dim c15 As Boolean = ((crc >> 15) And 1) = 1
                 crc <<= 1
                 If c15 Xor bit Then
                     crc = crc Xor polynominal

@@ -387,7 +387,7 @@ Partial Public Class frmAutoSequence
                                 PrintGraphics.DrawString(ThisString, PrintFont, PrintBrush, cxOff, yOffset)
                                 ' The stored footswitch output is zero-based and printed
                                 ' one-based: a stored 0 prints as 1.
-                                ThisString = CDec(TempArray(21)) + CDec(1)
+                                ThisString = CDec(TempArray(21)) + 1
                                 PrintGraphics.DrawString(ThisString, PrintFont, PrintBrush, cxOff + 1.5 * cxyInch, yOffset)
                                 yOffset += cyScalar * 1.5
 
@@ -597,7 +597,7 @@ Partial Public Class frmAutoSequence
                                 'Print the footswitch output
                                 ThisString = "Footswitch Output:"
                                 PrintGraphics.DrawString(ThisString, PrintFont, PrintBrush, cxOff, yOffset)
-                                ThisString = CDec(TempArray(21)) + CDec(1)
+                                ThisString = CDec(TempArray(21)) + 1
                                 PrintGraphics.DrawString(ThisString, PrintFont, PrintBrush, cxOff + 1.5 * cxyInch, yOffset)
                                 yOffset += cyScalar * 1.5
 

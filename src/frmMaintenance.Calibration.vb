@@ -426,7 +426,7 @@ Partial Public Class frmMaintenance
         Dim MyString() As String = CType(sender, Resco.Controls.OutlookControls.ImageButton).Tag
 
         ' CDec raises an exception if the gain text is not numeric.
-        Me.imgLowGain.TextDefault = CDec(CDec(Me.imgLowGain.TextDefault) - CDec(1))
+        Me.imgLowGain.TextDefault = CDec(Me.imgLowGain.TextDefault) - 1
 
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -439,7 +439,7 @@ Partial Public Class frmMaintenance
         frmMain.sndKeyClick.Play()
         Dim MyString() As String = CType(sender, Resco.Controls.OutlookControls.ImageButton).Tag
 
-        Me.imgLowZero.TextDefault = CDec(CDec(Me.imgLowZero.TextDefault) + CDec(1))
+        Me.imgLowZero.TextDefault = CDec(Me.imgLowZero.TextDefault) + 1
 
         While frmMain.ComoActive = True
             Application.DoEvents()
@@ -452,7 +452,7 @@ Partial Public Class frmMaintenance
         frmMain.sndKeyClick.Play()
         Dim MyString() As String = CType(sender, Resco.Controls.OutlookControls.ImageButton).Tag
 
-        Me.imgLowGain.TextDefault = CDec(CDec(Me.imgLowGain.TextDefault) + CDec(1))
+        Me.imgLowGain.TextDefault = CDec(Me.imgLowGain.TextDefault) + 1
 
         While frmMain.ComoActive = True
             Application.DoEvents()

@@ -230,7 +230,7 @@ Public Class frmNetInfo
 
                 'Rebooting the device
                 Try
-                    result = CBool(KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing))
+                    result = KernelIoControl(IOCTRL_HAL_REBOOT, "", Nothing, "", Nothing, Nothing)
                 Catch ex As Exception
                     ' The reboot is the CE kernel's (README); the name is already stored.
                     GalveviaMsgbox("The following Error has occurred:" & vbCrLf & ex.Message, , "Rename System")
