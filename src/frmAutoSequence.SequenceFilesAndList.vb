@@ -272,9 +272,8 @@ Partial Public Class frmAutoSequence
 
         Dim MinMax() As String
         Dim MeasMinMax() As String
-        Dim tmp As String = SequenceStep(0)
 
-        Select Case tmp
+        Select Case SequenceStep(0)
             Case "0"
                 AdvancedList1.SelectedRow.TemplateIndex = 4
                 AdvancedList1.SelectedRow.SelectedTemplateIndex = 5
