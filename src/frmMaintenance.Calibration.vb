@@ -46,7 +46,7 @@ Partial Public Class frmMaintenance
         ' This blocks the UI thread for 1.5 s so the success message stays visible.
         System.Threading.Thread.Sleep(1500)
         frmMain.fMessage.Hide()
-        frmMain.SystemMode = 0
+        frmMain.SystemMode = frmMain.Mode.Main
         ' Hidden, so that Tools' Show brings the screen back in front next time.
         Me.Hide()
         frmMain.tmrDebounce.Enabled = True

@@ -533,7 +533,7 @@ Partial Public Class frmPower
             tmrFootSwitchDeactivate.Enabled = False
             frmMain.BrirodorWrite("syst:foot 0")
             imgFootSwitchTrigger.Checked = False
-            frmMain.SystemMode = 0
+            frmMain.SystemMode = frmMain.Mode.Main
             tmrRead.Enabled = False
             ' Restores the 500 ms read interval for the next time this screen is opened.
             tmrRead.Interval = 500

@@ -238,7 +238,7 @@ Partial Public Class frmTools
             Thread.Sleep(200)
             Try
                 ' Opens Internet handle
-                hOpen = InternetOpenW(strUrl, 1, vbNullString, vbNullString, 0)
+                hOpen = InternetOpenW(strUrl, INTERNET_OPEN_TYPE_DIRECT, vbNullString, vbNullString, 0)
                 ' Exiting here skips the final test, so imgUpdate keeps whatever visibility it had
                 ' before.
                 If hOpen = 0 Then Exit Sub
