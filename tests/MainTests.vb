@@ -92,8 +92,8 @@ Public Class MainTests
         AfterReturn(main)
         main.fAutoSeqScreen.Hide()
 
-        ' Tools' Main button needs RegFlushKey, and the Load Curve screen's Load fails on Mono
-        ' (their own issues): only the opening is checked here.
+        ' Tools' Main button and the Load Curve screen have tests of their own (ToolsTests,
+        ' LoadCurveTests): only the opening of Tools is checked here.
         Tap(main.imgTools)
         Assert.True(main.fToolsScreen.Visible)
         main.fToolsScreen.Hide()

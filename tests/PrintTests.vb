@@ -20,8 +20,7 @@ Public Class PrintTests
         Return New String() {Join(instruction, Chr(1)), Join(rf, Chr(1)), Join(curve, Chr(1))}
     End Function
 
-    ' The runner's results of its first two steps: pass, notes, then the readings (the load curve's
-    ' chart and images are drawn by the runner's screen, issue 10, not yet on this branch).
+    ' The runner's results of its first two steps: pass, notes, then the readings.
     Private Shared Sub SetResults(ByVal f As frmMain)
         Dim steps As String() = Sequence()
         ReDim Preserve steps(1)
@@ -165,8 +164,6 @@ Public Class PrintTests
         Dim f As frmMain = Program.Main()
         Dim editor As frmAutoSequence = f.fAutoSeqScreen
         File.Delete(Pdf)
-        ' frmLoadSave is still a skeleton on this branch: its filter list is filled here.
-        If f.fLoadSave.cboPdfFilter.Items.Count = 0 Then f.fLoadSave.cboPdfFilter.Items.AddRange(New Object() {"PDF", "Sequence"})
         editor.AutoSequence = Sequence()
         editor.AdvancedList1.DataRows.Add(New Resco.Controls.AdvancedList.Row(0, 0, New String() {"01"}))
         editor.lblSequenceName.Text = "PrintTests"
@@ -194,7 +191,7 @@ Public Class PrintTests
     Public Sub RunnerPrintsTheResults()
         Dim f As frmMain = Program.Main()
         SetResults(f)
-        ' The runner's Load stops on this branch (its screen is issue 10's), so it is not shown.
+        ' The runner's screen is not shown.
         Dim pages As String() = Print(Nothing, f.fRunSequence.imgSequencePrintDetails)
         Assert.Equal(2, pages.Length)
         Assert.True(Shows(pages(0), "Bipolar output check"))
@@ -207,7 +204,7 @@ Public Class PrintTests
         File.Delete(Pdf)
         SetResults(f)
         f.fLoadSave.FullFilename = Pdf
-        ' The runner's Load stops on this branch (its screen is issue 10's), so it is not shown.
+        ' The runner's screen is not shown.
         Assert.Equal("", Messages(Sub() f.fRunSequence.imgSequencePdfDetails.PerformClick()))
         Dim text As String = PdfText(Pdf)
         Assert.Contains("41.5 W", text)

@@ -1,10 +1,10 @@
 ' Stand-in for the electrosurgical generator under test on the DUT link (ForceTriad shell, Force FX, CONMED frames); not the device itself.
 ''' <summary>
 ''' A console program on the far end of a pseudo-terminal pair whose near end the analyzer program
-''' opens as "COM2": GeneratorStandIn PORT [VERSION]. It answers the DUT link's commands
-''' (PROTOCOL.md part 2) from its own state and prints every command it receives ("&lt; ...") and
-''' every reply ("&gt; ..."). Its state is set on standard input: "version 3.60.1", "alarm 1" (remote
-''' alarm) or "alarm 0" (normal).
+''' opens as "COM2": GeneratorStandIn PORT [VERSION]. It answers the DUT link's commands from
+''' its own state and prints every command it receives ("&lt; ...") and every reply ("&gt; ...").
+''' Its state is set on standard input: "version 3.60.1", "alarm 1" (remote alarm) or "alarm 0"
+''' (normal).
 ''' </summary>
 Module Generator
 
