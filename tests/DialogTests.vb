@@ -54,7 +54,7 @@ Public Class DialogTests
         Dim cqm = m.fCqmScreen
         cqm.Show()
         Program.Pump(100)
-        Dim folder As String = Root & "\Configuration\issue5"
+        Dim folder As String = Root & "\Configuration\dialogs"
         If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
         IO.Directory.CreateDirectory(folder)
         cqm.lstCQMList.Items.Clear()
@@ -63,7 +63,7 @@ Public Class DialogTests
         ' Save: into the subfolder, the name typed on the keypad, without its extension; the box and
         ' OK tapped.
         FileDialogAnswers(Sub(d)
-                              d.lstFiles.SelectedItem = "\issue5"
+                              d.lstFiles.SelectedItem = "\dialogs"
                               KeypadTypes("bench5")
                               Program.Tap(d.txtFileName)
                               Program.Tap(d.imgOK)
@@ -79,7 +79,7 @@ Public Class DialogTests
         FileDialogAnswers(Sub(d)
                               d.imgUp.PerformClick()
                               d.lstFiles.SelectedItem = "\Configuration"
-                              d.lstFiles.SelectedItem = "\issue5"
+                              d.lstFiles.SelectedItem = "\dialogs"
                               listed.AddRange(d.lstFiles.Items.Cast(Of String))
                               d.lstFiles.SelectedItem = "bench5.cqm"
                               d.imgOK.PerformClick()
@@ -96,13 +96,13 @@ Public Class DialogTests
     Public Sub CancelOpensNoFile()
         Dim m = Program.Main()
         Dim cqm = m.fCqmScreen
-        Dim file As String = Root & "\Configuration\issue5cancel.cqm"
+        Dim file As String = Root & "\Configuration\dialogcancel.cqm"
         IO.File.WriteAllLines(file, {"BRIRODOR-2400 CQM List", "77"})
         cqm.lstCQMList.Items.Clear()
         cqm.lstCQMList.Items.Add("42")
 
         FileDialogAnswers(Sub(d)
-                              d.lstFiles.SelectedItem = "issue5cancel.cqm"
+                              d.lstFiles.SelectedItem = "dialogcancel.cqm"
                               d.imgCancel.PerformClick()
                           End Sub)
         cqm.imgCqmLoadList.PerformClick()
@@ -252,14 +252,14 @@ Public Class DialogTests
     <Fact>
     Public Sub SignatureSavedAndLoadedBack()
         Dim m = Program.Main()
-        Dim file As String = Root & "\Users\issue5sig.jpg"
+        Dim file As String = Root & "\Users\dialogsig.jpg"
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Dim drawn, cleared As Boolean
         Program.WhenShown(Of frmSignature)(Sub(s)
                                                Stroke(s.InkBox1, 60)
                                                drawn = Inked(s.InkBox1.Image, 60)
                                                FileDialogAnswers(Sub(d)
-                                                                     KeypadTypes("issue5sig")
+                                                                     KeypadTypes("dialogsig")
                                                                      Program.Tap(d.txtFileName)
                                                                      d.imgOK.PerformClick()
                                                                  End Sub)
@@ -267,7 +267,7 @@ Public Class DialogTests
                                                s.imgClear.PerformClick()
                                                cleared = Not Inked(s.InkBox1.Image, 60)
                                                FileDialogAnswers(Sub(d)
-                                                                     d.lstFiles.SelectedItem = "issue5sig.jpg"
+                                                                     d.lstFiles.SelectedItem = "dialogsig.jpg"
                                                                      d.imgOK.PerformClick()
                                                                  End Sub)
                                                s.imgLoad.PerformClick()

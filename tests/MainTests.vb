@@ -30,14 +30,14 @@ Public Class MainTests
     <Fact>
     Public Sub StartUpLoadsTheStoredProfile()
         Dim setup() As String = {"7", "151", "16", "5", "21", "0", "200", "0", "0", "0", "2", "1", "1", "0", "0", "200", "0", "0", "0", "2", "1", "1", "0", "0", "0", "0", "0", "0", "0", "0", "0"}
-        File.WriteAllText("\Hard Disk\BRIRODOR-2400\Configuration\Issue4Start.pfl",
+        File.WriteAllText("\Hard Disk\BRIRODOR-2400\Configuration\StartProfile.pfl",
                           "BRIRODOR-2400 User Profile" & vbCrLf & "Versions: ,1,2,3,4,5" & vbCrLf & "30" & vbCrLf & Join(setup, vbCrLf) & vbCrLf)
         Dim stored As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", Nothing)
         Dim main As frmMain = Global.MILATRO.My.MyProject.Forms.frmMain
         main.Close()
         Program.Pump(100)
         Try
-            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "Issue4Start")
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", "StartProfile")
             main = Program.Main()
         Finally
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", If(stored, ""))
@@ -45,11 +45,11 @@ Public Class MainTests
         Assert.Equal(setup, main.SystemSetup)
         Assert.Equal("151", main.fToolsScreen.imgAvgSlow.TextDefault)
         Assert.Equal("21.0", main.fToolsScreen.imgAvgWindow.TextDefault)
-        Assert.Equal("Issue4Start", main.fToolsScreen.txtProfileName.Text)
+        Assert.Equal("StartProfile", main.fToolsScreen.txtProfileName.Text)
         Assert.False(main.fToolsScreen.SaveNeeded)
         main.fToolsScreen.imgProfileDefault_Click(Nothing, EventArgs.Empty)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\SyraLor", "Profile", If(stored, ""))
-        File.Delete("\Hard Disk\BRIRODOR-2400\Configuration\Issue4Start.pfl")
+        File.Delete("\Hard Disk\BRIRODOR-2400\Configuration\StartProfile.pfl")
     End Sub
 
     <Fact>
@@ -159,13 +159,13 @@ Public Class MainTests
         main.cmdSetupScript.PerformClick()
         Assert.True(main.pnlScriptSetup.Visible)
         Program.WhenShown(Of frmLoadSave)(Sub(d)
-                                               d.FullFilename = "\Hard Disk\BRIRODOR-2400\Configuration\Issue4Script.txt"
+                                               d.FullFilename = "\Hard Disk\BRIRODOR-2400\Configuration\ScriptChoice.txt"
                                                d.DialogResult = DialogResult.OK
                                            End Sub)
         Tap(main.imgScriptBrowse)
-        Assert.Equal("Issue4Script.txt", main.txtScriptFileName.Text)
+        Assert.Equal("ScriptChoice.txt", main.txtScriptFileName.Text)
         Tap(main.imgScriptOK)
-        Assert.Equal("Issue4Script.txt", main.ScriptFilename)
+        Assert.Equal("ScriptChoice.txt", main.ScriptFilename)
         Assert.False(main.pnlScriptSetup.Visible)
         main.ScriptFilename = ""
         main.cmdSetupScript.Visible = False

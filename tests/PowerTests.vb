@@ -402,7 +402,7 @@ Public Class PowerTests
 
     <Fact>
     Public Sub SavedWaveformLoadsBackToTheSameSamples()
-        Dim file As String = "\Hard Disk\BRIRODOR-2400\Data\issue6wave.dat"
+        Dim file As String = "\Hard Disk\BRIRODOR-2400\Data\savedwave.dat"
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Dim p As frmPower = Open(True)
         Tap(p.imgFootSwitchTrigger, 100)
@@ -411,7 +411,7 @@ Public Class PowerTests
         Dim live() As Double = Graph(p)
         Assert.True(live.Max() > 0)
 
-        FileDialogAnswers("issue6wave", True)
+        FileDialogAnswers("savedwave", True)
         p.imgGraphSave.PerformClick()
         Assert.Equal(3 + 32768, IO.File.ReadAllLines(file).Length)
         Assert.Equal("OFF", Board("conf:hold?"))
@@ -421,7 +421,7 @@ Public Class PowerTests
         Loop
         Program.Pump(1200)
         Assert.Equal(0, Graph(p).Max())
-        FileDialogAnswers("issue6wave.dat", False)
+        FileDialogAnswers("savedwave.dat", False)
         p.imgGraphLoad.PerformClick()
         Assert.Equal(live, Graph(p))
         Assert.True(p.lblFileName.Visible)
