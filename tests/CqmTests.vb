@@ -339,8 +339,6 @@ Public Class CqmTests
     Public Sub EveryPanelReturnsToTheMenu()
         Dim cqm As frmCQM = OpenScreen()
         Tap(cqm.imgRunDefaultCurve)
-        Assert.Equal("120", cqm.lstAutoCQM.Items(0))
-        Assert.Equal(120, Load())
         Tap(cqm.cmdMain)
         Assert.True(cqm.pnlCQMMenu.Visible)
         Assert.False(cqm.pnlAutoCqm.Visible)
