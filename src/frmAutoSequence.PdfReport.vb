@@ -805,7 +805,6 @@ Partial Public Class frmAutoSequence
                 pgbPrintStatus.Value = 25 + (aa + 1) / (UBound(AutoSequence) + 1) * 75
                 f.Dispose()
             Next aa
-            g.Dispose()
 
             ' Save is the last statement in the Try, so an exception while laying out any step
             ' shows the error and writes no file.

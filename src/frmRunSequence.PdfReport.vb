@@ -391,7 +391,7 @@ Partial Public Class frmRunSequence
             End If
 
             ' The bitmap exists only so MeasureString has a Graphics to measure against. Its size
-            ' is the page size in units, 612 x 792. ptr is disposed after the detail loop.
+            ' is the page size in units, 612 x 792. Both are disposed in Finally.
             bmp = New Bitmap(CInt(Page.Width), CInt(Page.Height))
             ptr = System.Drawing.Graphics.FromImage(bmp)
 
@@ -1217,10 +1217,6 @@ Partial Public Class frmRunSequence
                 ' AutoSequenceResults, not AutoSequence.
                 pgbPrintStatus.Value = 25 + ((T + 1) / (UBound(AutoSequenceResults) + 1)) * 75
             Next
-
-            'Dispose of the graphics pointer
-            ptr.Dispose()
-            ptr = Nothing
 
             'Save the docuemnt
             Document.Save(Filename)

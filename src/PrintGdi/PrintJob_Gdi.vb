@@ -8,8 +8,7 @@ Public Class PrintJob_Gdi
         Dim s1 As String
         Dim sArr() As String
         s1 = textIn.Text
-        ' Splitting on LF only leaves the CR of each CRLF pair at the end of its line. Split
-        ' always returns at least one element, so sArr(0) exists even for empty text.
+        ' Splitting on LF only leaves the CR of each CRLF pair at the end of its line.
         sArr = s1.Split(delim)
         'determine the longest line
         Dim iMaxChars As Integer = 0
@@ -73,19 +72,13 @@ Public Class PrintJob_Gdi
 
             GalveviaUsbPrint.Drawing.Printing.StartDoc(hdc, di)
             GalveviaUsbPrint.Drawing.Printing.StartPage(hdc)
-            'see if the last char is a Carriage return
-            'and set the ExtTextOut length appropriately
-            Dim iAdjust As Integer = 0
-            Dim iLinelen As Integer = sArr(0).Length
-            Dim chLast As Char
-            If iLinelen > 0 Then chLast = sArr(0).Chars(iLinelen - 1)
-
-            If chLast = chCR Then
-                iAdjust = -1
-            End If
+            Dim iAdjust As Integer
+            Dim iLinelen As Integer
 
             For i = 0 To iLineCount - 1
                 iLinelen = sArr(i).Length
+                'see if the last char is a Carriage return
+                'and set the ExtTextOut length appropriately
                 iAdjust = 0
                 If iLinelen > 0 AndAlso sArr(i).Chars(iLinelen - 1) = chCR Then iAdjust = -1
                 ' Empty lines draw nothing but still advance CurLine.
