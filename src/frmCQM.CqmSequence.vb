@@ -220,7 +220,7 @@ Partial Public Class frmCQM
 
     Private Sub imgStepPrevious_Click(ByVal sender As Object, ByVal e As EventArgs) Handles imgStepPrevious.Click
         ' Stepping changes SelectedIndex, and SelectedIndexChanged then loads that entry.
-        If lstAutoCQM.SelectedIndex() = 0 Then
+        If lstAutoCQM.SelectedIndex() <= 0 Then
             frmMain.sndError.Play()
             Exit Sub
         End If

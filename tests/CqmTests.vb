@@ -369,4 +369,18 @@ Public Class CqmTests
         Leave(cqm)
     End Sub
 
+    <Fact>
+    Public Sub AnEmptyResistanceListOpensAndItsStepsStayPut()
+        Dim cqm As frmCQM = OpenScreen()
+        File.WriteAllLines(CqmFile, New String() {"BRIRODOR-2400 CQM List"})
+        Program.WhenShown(Of frmLoadSave)(Sub(d) OpenFile(d, "cqmtests.cqm"))
+        Tap(cqm.imgOpenCurveProfile)
+        Assert.True(cqm.pnlAutoCqm.Visible)
+        Tap(cqm.imgStepPrevious)
+        Tap(cqm.imgStepNext)
+        Assert.Equal(-1, cqm.lstAutoCQM.SelectedIndex)
+        File.Delete(CqmFile)
+        Leave(cqm)
+    End Sub
+
 End Class
