@@ -330,7 +330,7 @@ Partial Public Class frmAutoSequence
                             If UBound(BrirodorSetup) < 4 Then ReDim Preserve BrirodorSetup(4)
                             txtDutCommand.Text = Replace(BrirodorSetup(0), Chr(2), vbCrLf)
                         End If
-                    Else
+                    ElseIf TriggerConfig(0) <> "0" Then
                         cboBRIRODORMan.SelectedIndex = TriggerConfig(1)
                         cboBRIRODORModel.SelectedIndex = TriggerConfig(2)
                         cboDutOutput.SelectedIndex = TriggerConfig(3)
@@ -468,7 +468,7 @@ Partial Public Class frmAutoSequence
                         ' This runs after the DUT controls are filled, so it rewrites the stored
                         ' baud rate and the five DutCommand entries while cboCqmBaudRate and
                         ' txtCqmDutCommands keep the values loaded from the step.
-                        If TriggerConfig(1) = 0 And TriggerConfig(2) = 1 Then
+                        If TriggerConfig(0) = 2 AndAlso TriggerConfig(1) = 0 AndAlso TriggerConfig(2) = 1 Then
                             ' QPI NGH cable
                             SequenceStep(22) = 115200
                             DutCommand(0) = "viper" & vbCrLf & "0 ui.icon.on" & vbCrLf & "rem.enable"

@@ -436,6 +436,31 @@ Public Class SequenceEditorTests
         Assert.Equal(30, f.Length)
         Assert.Equal({"Old step", "Connect the DUT", "0,0"}, {f(1), f(2), f(25)})
         Assert.Equal("Connect the DUT", s.AdvancedList1.DataRows(0).StringData(2))
+
+        ' Older steps with a one-value trigger field open for editing: a load curve triggered by
+        ' hand, edited after a step set up by model, and a CQM step with its DUT set up by hand.
+        AddStep(s, 2)
+        s.imgEditOk.PerformClick()
+        AddStep(s, 3)
+        s.imgEditOk.PerformClick()
+        Dim curve() As String = Fields(s, 1), cqm() As String = Fields(s, 2)
+        curve(20) = "2,0,0,0,0"
+        Dim byModel As String = Join(curve, Chr(1))
+        curve(20) = "0"
+        cqm(20) = "1"
+        File.WriteAllText(Folder & "Configuration/seqed_rows.seq", "BRIRODOR-2400 AutoSequence Program" & vbCrLf & "2" & vbCrLf & _
+                          byModel & vbCrLf & Join(curve, Chr(1)) & vbCrLf & Join(cqm, Chr(1)) & vbCrLf)
+        PickFile("seqed_rows.seq", 0)
+        s.imgLoadSequence.PerformClick()
+        EditStep(s, 0)
+        Assert.Equal(1, s.cboDutSetup.SelectedIndex)
+        s.imgEditCancel.PerformClick()
+        EditStep(s, 1)
+        Assert.True(s.optTriggerManual.Checked)
+        s.imgEditCancel.PerformClick()
+        EditStep(s, 2)
+        Assert.True(s.optCqmDetectMilatro.Checked)
+        s.imgEditCancel.PerformClick()
         Assert.Empty(Unexpected)
     End Sub
 
