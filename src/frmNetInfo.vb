@@ -5,7 +5,7 @@ Public Class frmNetInfo
 
     Inherits System.Windows.Forms.Form
 
-    Public Declare Function KernelIoControl Lib "coredll" (ByVal dwIoControlCode As Long, ByVal lpInBuf As String, ByVal nInBufSize As Long, ByVal lpOutBuf As String, ByVal lnOutBufferSize As Long, ByVal lpBytesReturned As Long) As Boolean
+    Public Declare Function KernelIoControl Lib "coredll" (ByVal dwIoControlCode As Int32, ByVal lpInBuf As String, ByVal nInBufSize As Int32, ByVal lpOutBuf As String, ByVal lnOutBufferSize As Int32, ByRef lpBytesReturned As Int32) As Boolean
     Private Const IOCTRL_HAL_REBOOT = &H101003C
 
     ''' <summary>

@@ -95,7 +95,7 @@ Partial Public Class frmTools
 
     ''' <summary>
     ''' These decimal control codes are meant for the dwIoControlCode argument of KernelIoControl,
-    ''' which is declared Int64. They fit in 32 bits, so widening them does not change them.
+    ''' a 32-bit DWORD declared Int32.
     ''' </summary>
     Private Const IOCTRL_HAL_REBOOT = 16842812
     Private Const IOCTL_HAL_GET_HIVE_CLEAN_FLAG = 16842948
@@ -199,7 +199,7 @@ Partial Public Class frmTools
     '----------------------------------------------------------------------------
     '  Currently used FTP Commands
     ' -------------------------------------------------------------------------
-    Private Declare Function InternetFindNextFile Lib "wininet.dll" Alias "InternetFindNextFileA" (ByVal hFind As Long, ByVal lpvFindData As WIN32_FIND_DATA) As Long
+    Private Declare Function InternetFindNextFile Lib "wininet.dll" Alias "InternetFindNextFileW" (ByVal hFind As Int32, ByRef lpvFindData As WIN32_FIND_DATA) As Boolean
 
     '----------------------------------------------------------------------------
     ' Function:     InternetConnect
@@ -273,7 +273,7 @@ Partial Public Class frmTools
     ' Description:  Retrieves the current directory for the specified File Transfer Protocol (FTP) session
     '               Wininet.h
     ' -------------------------------------------------------------------------
-    Private Declare Function FtpGetCurrentDirectoryW Lib "wininet.dll" (ByVal hFtpSession As Int32, ByVal lpszCurrentDirectory As String, ByVal lpdwCurrentDirectory As Int32) As Boolean
+    Private Declare Function FtpGetCurrentDirectoryW Lib "wininet.dll" (ByVal hFtpSession As Int32, ByVal lpszCurrentDirectory As String, ByRef lpdwCurrentDirectory As Int32) As Boolean
 
     '----------------------------------------------------------------------------
     ' Function:     FtpFindFirstFile
@@ -301,7 +301,7 @@ Partial Public Class frmTools
     '               that occurred
     '               Wininet.h
     ' -------------------------------------------------------------------------
-    Private Declare Function InternetGetLastResponseInfoW Lib "wininet.dll" (ByVal lpdwError As Int32, ByVal lpszBuffer As String, ByVal lpdwBufferLength As Int32) As Boolean
+    Private Declare Function InternetGetLastResponseInfoW Lib "wininet.dll" (ByRef lpdwError As Int32, ByVal lpszBuffer As String, ByRef lpdwBufferLength As Int32) As Boolean
 
 #End Region
 
@@ -355,7 +355,7 @@ Partial Public Class frmTools
     ''' <summary>
     ''' The return value is True when the kernel handled the control code.
     ''' </summary>
-    Public Declare Function KernelIoControl Lib "coredll" (ByVal dwIoControlCode As Int64, ByVal lpInBuf As String, ByVal nInBufSize As Int64, ByVal lpOutBuf As String, ByVal lnOutBufferSize As Int64, ByVal lpBytesReturned As Int64) As Boolean
+    Public Declare Function KernelIoControl Lib "coredll" (ByVal dwIoControlCode As Int32, ByVal lpInBuf As String, ByVal nInBufSize As Int32, ByVal lpOutBuf As String, ByVal lnOutBufferSize As Int32, ByRef lpBytesReturned As Int32) As Boolean
     ''' <summary>
     ''' RegFlushKey writes pending changes under the key to persistent storage. It takes hKey as
     ''' Integer, to match the HKEY constants above, and returns zero on success, not a Boolean.
