@@ -139,7 +139,7 @@ Partial Public Class frmLoadCurve
                     DutCommand = Split(LoadCurveConfig(23), Chr(3))
                     txtDutCommand.Text = Replace(DutCommand(0), Chr(2), vbCrLf)
                 End If
-            Else
+            ElseIf TriggerConfig(0) <> "0" Then
                 'set brirodor from parameters
                 'set mfg from BRIRODOR tag
                 cboBRIRODORMan.SelectedIndex = TriggerConfig(1)
