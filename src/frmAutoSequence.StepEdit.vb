@@ -340,7 +340,7 @@ Partial Public Class frmAutoSequence
                     ' A stored 0 is replaced by the defaults "2,0,2" and written back into
                     ' SequenceStep, so the step array itself changes even if the edit is
                     ' cancelled.
-                    If SequenceStep(24) = 0 Then SequenceStep(24) = "2,0,2"
+                    If SequenceStep(24) = "0" Then SequenceStep(24) = "2,0,2"
 
                     LoadArray = Split(SequenceStep(24), ",", , CompareMethod.Binary)
                     cboInputRange.SelectedIndex = LoadArray(0)

@@ -153,7 +153,7 @@ Partial Public Class frmLoadCurve
 
 
             'fix bad signature if manual and set range mode low
-            If LoadCurveConfig(24) = 0 Then LoadCurveConfig(24) = "2,0,1"
+            If LoadCurveConfig(24) = "0" Then LoadCurveConfig(24) = "2,0,1"
             'setup the input settings
             PwrTemp = Split(LoadCurveConfig(24), ",")
             ' Field 24 holds the range, mode and filter indexes separated by commas. A value of 0

@@ -341,7 +341,9 @@ Public Class LoadCurveTests
         Enter(screen.imgMultiPowerAdd, "40")
         Enter(screen.imgMultiPowerAdd, "20")
         screen.cboDutFootSwitch.SelectedIndex = 2
-        screen.cboInputRange.SelectedIndex = 1
+        screen.cboInputRange.SelectedIndex = 0
+        screen.cboInputMode.SelectedIndex = 0
+        screen.cboInputFilter.SelectedIndex = 0
         File.Delete(Ldc)
         Pick(Sub() screen.imgSaveLoadConfig.PerformClick(), Ldc)
         Assert.True(File.Exists(Ldc))
@@ -369,7 +371,7 @@ Public Class LoadCurveTests
         Assert.Equal({"20", "40"}, Items(screen.lstPowerList))
         Assert.True(screen.optTriggerMILATRO.Checked)
         Assert.Equal(2, screen.cboDutFootSwitch.SelectedIndex)
-        Assert.Equal(1, screen.cboInputRange.SelectedIndex)
+        Assert.Equal({0, 0, 0}, {screen.cboInputRange.SelectedIndex, screen.cboInputMode.SelectedIndex, screen.cboInputFilter.SelectedIndex})
         Dim dt As Data.DataTable = Table(screen)
         Assert.Equal({"Load", "20W", "40W"}, Names(dt))
         Assert.Equal({"75", "300"}, Column(dt, 0))

@@ -218,7 +218,9 @@ Public Class SequenceEditorTests
         Enter(s.imgMultiPowerStepWatts, "25")
         Enter(s.imgMultiPowerStepNum, "7")
         s.TabControl2.SelectedIndex = 2
-        s.cboInputRange.SelectedIndex = 1
+        s.cboInputRange.SelectedIndex = 0
+        s.cboInputMode.SelectedIndex = 0
+        s.cboInputFilter.SelectedIndex = 0
         s.imgEditBack.PerformClick()
         s.imgDutSetup.PerformClick()
         s.optTriggerMILATRO.PerformClick()
@@ -233,7 +235,7 @@ Public Class SequenceEditorTests
         Assert.Equal({"2", "1", "50,300,750", "1", "25", "7"}, {f(0), f(3), f(9), f(10), f(15), f(16)})
         Assert.Equal({"1,0,0,0,0", "2", "19200"}, {f(20), f(21), f(22)})
         Assert.Equal("MODE 1" & Chr(2) & "POWER %P" & Chr(3) & Chr(3) & Chr(3) & Chr(3), f(23))
-        Assert.Equal("1,0,2", f(24))
+        Assert.Equal("0,0,0", f(24))
         Assert.Equal({"50-750 Ohms", "Load List"}, {s.AdvancedList1.DataRows(0).StringData(2), s.AdvancedList1.DataRows(0).StringData(3)})
 
         Dim first As String = s.AutoSequence(0)
