@@ -46,7 +46,8 @@ Partial Public Class frmLoadCurveImage
                 CurrentStep = Split(frmMain.fAutoSeqScreen.AutoSequence(StepCount), Chr(1))
                 If CurrentStep(0) = 2 Then
                     RetLoadData = Split(frmMain.fRunSequence.AutoSequenceResults(StepCount), Chr(1))
-                    If UBound(RetLoadData) < 3 Then Continue For ' No key loads present
+                    ' A step without key loads gets no image, and one left by an earlier run is removed.
+                    If UBound(RetLoadData) < 3 Then IO.File.Delete("\Hard Disk\BRIRODOR-2400\ScreenShots\LoadCurve" & StepCount & ".bmp") : Continue For
                     LoadValues = Split(RetLoadData(2), ",")
 
                     ' Remove all series except the initial two series

@@ -507,6 +507,8 @@ Public Class LoadCurveTests
     Public Sub CurveImagesAreSavedForEachCurveStepWithData()
         Dim main As frmMain = Program.Main()
         Dim image As String = Folder & "ScreenShots\LoadCurve1.bmp"
+        Dim earlier As String = Folder & "ScreenShots\LoadCurve0.bmp"
+        File.WriteAllText(earlier, "an earlier run's curve")
         Dim curve(29) As String
         curve(0) = "2" : curve(1) = "Cut curve" : curve(20) = "0,0,0,0,0"
         main.fAutoSeqScreen.AutoSequence = New String() {Join(curve, Chr(1)), Join(curve, Chr(1))}
@@ -517,6 +519,7 @@ Public Class LoadCurveTests
         main.fLoadCurveImage.Show()
         main.fLoadCurveImage.GetLoadCurveImages()
         main.fLoadCurveImage.Hide()
+        Assert.False(File.Exists(earlier))
         Assert.True(File.Exists(image))
         Dim colors As New Collections.Generic.HashSet(Of Integer)
         Using bmp As New Drawing.Bitmap(New MemoryStream(File.ReadAllBytes(image)))
