@@ -532,6 +532,7 @@ Partial Public Class frmPower
         Me.imgXZoomOut.BorderColor = System.Drawing.Color.Empty
         Me.imgXZoomOut.ButtonStyle = Resco.Controls.OutlookControls.ImageButton.ButtonType.Default
         Me.imgXZoomOut.Checked = False
+        Me.imgXZoomOut.Enabled = False
         Me.imgXZoomOut.FocusedColor = System.Drawing.Color.Empty
         Me.imgXZoomOut.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular)
         Me.imgXZoomOut.GradientColors = New Resco.Controls.OutlookControls.GradientColor(System.Drawing.Color.LightGray, System.Drawing.Color.Black, Resco.Controls.OutlookControls.FillDirection.Horizontal)

@@ -367,6 +367,7 @@ Public Class PowerTests
         p.imgGraph.PerformClick()
         Program.Pump(1200)
         Assert.True(p.pnlGraph.Visible)
+        Assert.False(p.imgXZoomOut.Enabled)
         Assert.Equal(Section(1, 128), Graph(p))
         Assert.True(Graph(p).Max() > 0)
 
