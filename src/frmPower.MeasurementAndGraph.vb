@@ -454,7 +454,9 @@ Partial Public Class frmPower
         Me.Refresh()
 
         ' The file layout is a title line, a versions line, the Range1000 flag, then one reading
-        ' per line.
+        ' per line. The flag is read from the unit, as ReadData does, since a loaded file leaves its
+        ' own flag in Range1000.
+        Range1000 = (InStr(frmMain.BrirodorWrite("Read:marms?"), ".") = 0)
         Using Writer As StreamWriter = New StreamWriter(Filename)
             Writer.WriteLine("BRIRODOR-2400 RF Waveform Data")
             Writer.WriteLine("Versions: ," & frmMain.fToolsScreen.lblFirmware.Text & "," & frmMain.fToolsScreen.lblSoftware.Text & "," & frmMain.fToolsScreen.lblOsVersion.Text & "," & frmMain.lblSerialNumber.Text & "," & frmMain.lblCalDueDate.Text)

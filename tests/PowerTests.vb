@@ -427,6 +427,18 @@ Public Class PowerTests
         Assert.Equal(live, Graph(p))
         Assert.True(p.lblFileName.Visible)
 
+        ' A waveform of the other range is loaded, then the capture is saved with the unit's range.
+        Dim unitRange As String = CStr(InStr(Board("Read:marms?"), ".") = 0)
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        lines(2) = CStr(Not CBool(unitRange))
+        IO.File.WriteAllLines(file, lines)
+        FileDialogAnswers("savedwave.dat", False)
+        p.imgGraphLoad.PerformClick()
+        FileDialogAnswers("savedwave2", True)
+        p.imgGraphSave.PerformClick()
+        Assert.Equal(unitRange, IO.File.ReadAllLines(file.Replace("wave.", "wave2."))(2))
+        IO.File.Delete(file.Replace("wave.", "wave2."))
+
         p.imgCloseGraph.PerformClick()
         BackToMain(p)
         IO.File.Delete(file)
